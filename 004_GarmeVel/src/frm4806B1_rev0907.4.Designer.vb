@@ -1,0 +1,53 @@
+Partial Class frm4806B1_rev0907
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents TaxDep04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDepTotalNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep12NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep11NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep07NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep06NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxDep05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff12NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff11NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff07NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff06NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Diff01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents AmountToPaidNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents CreditForwardNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents F4806B1DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents F4806B1TitleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonExt2 As VALRENO.Forms.RadioButtonExt
+    Friend WithEvents TblF4806B1_rptBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblF4806B1_rptTableAdapter As GarmeVel.dsClientDataTableAdapters.tblRptF4806B1TableAdapter
+    Friend WithEvents btnF4806B1Date As System.Windows.Forms.PictureBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents btnAmendedDate As System.Windows.Forms.PictureBox
+    Friend WithEvents AmendedDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents F4806B1_C7_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F4806B1_C6_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F4806B1_C5_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F4806B1_C4_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F4806B1_C3_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F4806B1_C1_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F4806B1_C2_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblIndustrialCode As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,550 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsClientData
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblF4806B1DataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblF4806B1Row)
+        
+        Private columnF4806B1ID As Global.System.Data.DataColumn
+        
+        Private columnEntityID As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L01 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L02 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L03 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L04 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L05 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L06 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L07 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L08 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C1_L09 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L01 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L02 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L03 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L04 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L05 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L06 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L07 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L08 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C2_L09 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L01 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L02 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L03 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L04 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L05 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L06 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L07 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L08 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C3_L09 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L01 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L02 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L03 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L04 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L05 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L06 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L07 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L08 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C4_L09 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L01 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L02 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L03 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L04 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L05 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L06 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L07 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L08 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C5_L09 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L01 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L02 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L03 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L04 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L05 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L06 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L07 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L08 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C6_L09 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L01 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L02 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L03 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L04 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L05 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L06 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L07 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L08 As Global.System.Data.DataColumn
+        
+        Private columnF4806B1_C7_L09 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid01 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid02 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid03 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid04 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid05 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid06 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid07 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid08 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid09 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid10 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid11 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaid12 As Global.System.Data.DataColumn
+        
+        Private columnTaxPaidTotal As Global.System.Data.DataColumn
+        
+        Private columnTaxWith01 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith02 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith03 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith04 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith05 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith06 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith07 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith08 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith09 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith10 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith11 As Global.System.Data.DataColumn
+        
+        Private columnTaxWith12 As Global.System.Data.DataColumn
+        
+        Private columnTaxWithTotal As Global.System.Data.DataColumn
+        
+        Private columnTaxDep01 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep02 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep03 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep04 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep05 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep06 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep07 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep08 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep09 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep10 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep11 As Global.System.Data.DataColumn
+        
+        Private columnTaxDep12 As Global.System.Data.DataColumn
+        
+        Private columnTaxDepTotal As Global.System.Data.DataColumn
+        
+        Private columnDiff01 As Global.System.Data.DataColumn
+        
+        Private columnDiff02 As Global.System.Data.DataColumn
+        
+        Private columnDiff03 As Global.System.Data.DataColumn
+        
+        Private columnDiff04 As Global.System.Data.DataColumn
+        
+        Private columnDiff05 As Global.System.Data.DataColumn
+        
+        Private columnDiff06 As Global.System.Data.DataColumn
+        
+        Private columnDiff07 As Global.System.Data.DataColumn
+        
+        Private columnDiff08 As Global.System.Data.DataColumn
+        
+        Private columnDiff09 As Global.System.Data.DataColumn
+        
+        Private columnDiff10 As Global.System.Data.DataColumn
+        
+        Private columnDiff11 As Global.System.Data.DataColumn
+        
+        Private columnDiff12 As Global.System.Data.DataColumn
+        
+        Private columnDiffTotal As Global.System.Data.DataColumn
+        
+        Private columnAmountToPaid As Global.System.Data.DataColumn
+        
+        Private columnCreditForward As Global.System.Data.DataColumn
+        
+        Private columnF4806B1Title As Global.System.Data.DataColumn
+        
+        Private columnF4806B1Date As Global.System.Data.DataColumn
+        
+        Private columnF4806B1TypeOfIndustry As Global.System.Data.DataColumn
+        
+        Private columnOrigAmend As Global.System.Data.DataColumn
+        
+        Private columnChangeOfAddress As Global.System.Data.DataColumn
+        
+        Private columnEfiledDate As Global.System.Data.DataColumn
+        
+        Private columnEFiled As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddtblF4806B1Row( _
+                    ByVal EntityID As Integer,  _
+                    ByVal F4806B1_C1_L01 As Decimal,  _
+                    ByVal F4806B1_C1_L02 As Decimal,  _
+                    ByVal F4806B1_C1_L03 As Decimal,  _
+                    ByVal F4806B1_C1_L04 As Decimal,  _
+                    ByVal F4806B1_C1_L05 As Decimal,  _
+                    ByVal F4806B1_C1_L06 As Decimal,  _
+                    ByVal F4806B1_C1_L07 As Decimal,  _
+                    ByVal F4806B1_C1_L08 As Decimal,  _
+                    ByVal F4806B1_C1_L09 As Decimal,  _
+                    ByVal F4806B1_C2_L01 As Decimal,  _
+                    ByVal F4806B1_C2_L02 As Decimal,  _
+                    ByVal F4806B1_C2_L03 As Decimal,  _
+                    ByVal F4806B1_C2_L04 As Decimal,  _
+                    ByVal F4806B1_C2_L05 As Decimal,  _
+                    ByVal F4806B1_C2_L06 As Decimal,  _
+                    ByVal F4806B1_C2_L07 As Decimal,  _
+                    ByVal F4806B1_C2_L08 As Decimal,  _
+                    ByVal F4806B1_C2_L09 As Decimal,  _
+                    ByVal F4806B1_C3_L01 As Decimal,  _
+                    ByVal F4806B1_C3_L02 As Decimal,  _
+                    ByVal F4806B1_C3_L03 As Decimal,  _
+                    ByVal F4806B1_C3_L04 As Decimal,  _
+                    ByVal F4806B1_C3_L05 As Decimal,  _
+                    ByVal F4806B1_C3_L06 As Decimal,  _
+                    ByVal F4806B1_C3_L07 As Decimal,  _
+                    ByVal F4806B1_C3_L08 As Decimal,  _
+                    ByVal F4806B1_C3_L09 As Decimal,  _
+                    ByVal F4806B1_C4_L01 As Decimal,  _
+                    ByVal F4806B1_C4_L02 As Decimal,  _
+                    ByVal F4806B1_C4_L03 As Decimal,  _
+                    ByVal F4806B1_C4_L04 As Decimal,  _
+                    ByVal F4806B1_C4_L05 As Decimal,  _
+                    ByVal F4806B1_C4_L06 As Decimal,  _
+                    ByVal F4806B1_C4_L07 As Decimal,  _
+                    ByVal F4806B1_C4_L08 As Decimal,  _
+                    ByVal F4806B1_C4_L09 As Decimal,  _
+                    ByVal F4806B1_C5_L01 As Decimal,  _
+                    ByVal F4806B1_C5_L02 As Decimal,  _
+                    ByVal F4806B1_C5_L03 As Decimal,  _
+                    ByVal F4806B1_C5_L04 As Decimal,  _
+                    ByVal F4806B1_C5_L05 As Decimal,  _
+                    ByVal F4806B1_C5_L06 As Decimal,  _
+                    ByVal F4806B1_C5_L07 As Decimal,  _
+                    ByVal F4806B1_C5_L08 As Decimal,  _
+                    ByVal F4806B1_C5_L09 As Decimal,  _
+                    ByVal F4806B1_C6_L01 As Decimal,  _
+                    ByVal F4806B1_C6_L02 As Decimal,  _
+                    ByVal F4806B1_C6_L03 As Decimal,  _
+                    ByVal F4806B1_C6_L04 As Decimal,  _
+                    ByVal F4806B1_C6_L05 As Decimal,  _
+                    ByVal F4806B1_C6_L06 As Decimal,  _
+                    ByVal F4806B1_C6_L07 As Decimal,  _
+                    ByVal F4806B1_C6_L08 As Decimal,  _
+                    ByVal F4806B1_C6_L09 As Decimal,  _
+                    ByVal F4806B1_C7_L01 As Decimal,  _
+                    ByVal F4806B1_C7_L02 As Decimal,  _
+                    ByVal F4806B1_C7_L03 As Decimal,  _
+                    ByVal F4806B1_C7_L04 As Decimal,  _
+                    ByVal F4806B1_C7_L05 As Decimal,  _
+                    ByVal F4806B1_C7_L06 As Decimal,  _
+                    ByVal F4806B1_C7_L07 As Decimal,  _
+                    ByVal F4806B1_C7_L08 As Decimal,  _
+                    ByVal F4806B1_C7_L09 As Decimal,  _
+                    ByVal TaxPaid01 As Decimal,  _
+                    ByVal TaxPaid02 As Decimal,  _
+                    ByVal TaxPaid03 As Decimal,  _
+                    ByVal TaxPaid04 As Decimal,  _
+                    ByVal TaxPaid05 As Decimal,  _
+                    ByVal TaxPaid06 As Decimal,  _
+                    ByVal TaxPaid07 As Decimal,  _
+                    ByVal TaxPaid08 As Decimal,  _
+                    ByVal TaxPaid09 As Decimal,  _
+                    ByVal TaxPaid10 As Decimal,  _
+                    ByVal TaxPaid11 As Decimal,  _
+                    ByVal TaxPaid12 As Decimal,  _
+                    ByVal TaxPaidTotal As Decimal,  _
+                    ByVal TaxWith01 As Decimal,  _
+                    ByVal TaxWith02 As Decimal,  _
+                    ByVal TaxWith03 As Decimal,  _
+                    ByVal TaxWith04 As Decimal,  _
+                    ByVal TaxWith05 As Decimal,  _
+                    ByVal TaxWith06 As Decimal,  _
+                    ByVal TaxWith07 As Decimal,  _
+                    ByVal TaxWith08 As Decimal,  _
+                    ByVal TaxWith09 As Decimal,  _
+                    ByVal TaxWith10 As Decimal,  _
+                    ByVal TaxWith11 As Decimal,  _
+                    ByVal TaxWith12 As Decimal,  _
+                    ByVal TaxWithTotal As Decimal,  _
+                    ByVal TaxDep01 As Decimal,  _
+                    ByVal TaxDep02 As Decimal,  _
+                    ByVal TaxDep03 As Decimal,  _
+                    ByVal TaxDep04 As Decimal,  _
+                    ByVal TaxDep05 As Decimal,  _
+                    ByVal TaxDep06 As Decimal,  _
+                    ByVal TaxDep07 As Decimal,  _
+                    ByVal TaxDep08 As Decimal,  _
+                    ByVal TaxDep09 As Decimal,  _
+                    ByVal TaxDep10 As Decimal,  _
+                    ByVal TaxDep11 As Decimal,  _
+                    ByVal TaxDep12 As Decimal,  _
+                    ByVal TaxDepTotal As Decimal,  _
+                    ByVal Diff01 As Decimal,  _
+                    ByVal Diff02 As Decimal,  _
+                    ByVal Diff03 As Decimal,  _
+                    ByVal Diff04 As Decimal,  _
+                    ByVal Diff05 As Decimal,  _
+                    ByVal Diff06 As Decimal,  _
+                    ByVal Diff07 As Decimal,  _
+                    ByVal Diff08 As Decimal,  _
+                    ByVal Diff09 As Decimal,  _
+                    ByVal Diff10 As Decimal,  _
+                    ByVal Diff11 As Decimal,  _
+                    ByVal Diff12 As Decimal,  _
+                    ByVal DiffTotal As Decimal,  _
+                    ByVal AmountToPaid As Decimal,  _
+                    ByVal CreditForward As Decimal,  _
+                    ByVal F4806B1Title As String,  _
+                    ByVal F4806B1Date As String,  _
+                    ByVal F4806B1TypeOfIndustry As String,  _
+                    ByVal OrigAmend As Boolean,  _
+                    ByVal ChangeOfAddress As Integer,  _
+                    ByVal EfiledDate As Date,  _
+                    ByVal EFiled As Boolean) As tblF4806B1Row
+            Dim rowtblF4806B1Row As tblF4806B1Row = CType(Me.NewRow,tblF4806B1Row)
+            Dim columnValuesArray() As Object = New Object() {Nothing, EntityID, F4806B1_C1_L01, F4806B1_C1_L02, F4806B1_C1_L03, F4806B1_C1_L04, F4806B1_C1_L05, F4806B1_C1_L06, F4806B1_C1_L07, F4806B1_C1_L08, F4806B1_C1_L09, F4806B1_C2_L01, F4806B1_C2_L02, F4806B1_C2_L03, F4806B1_C2_L04, F4806B1_C2_L05, F4806B1_C2_L06, F4806B1_C2_L07, F4806B1_C2_L08, F4806B1_C2_L09, F4806B1_C3_L01, F4806B1_C3_L02, F4806B1_C3_L03, F4806B1_C3_L04, F4806B1_C3_L05, F4806B1_C3_L06, F4806B1_C3_L07, F4806B1_C3_L08, F4806B1_C3_L09, F4806B1_C4_L01, F4806B1_C4_L02, F4806B1_C4_L03, F4806B1_C4_L04, F4806B1_C4_L05, F4806B1_C4_L06, F4806B1_C4_L07, F4806B1_C4_L08, F4806B1_C4_L09, F4806B1_C5_L01, F4806B1_C5_L02, F4806B1_C5_L03, F4806B1_C5_L04, F4806B1_C5_L05, F4806B1_C5_L06, F4806B1_C5_L07, F4806B1_C5_L08, F4806B1_C5_L09, F4806B1_C6_L01, F4806B1_C6_L02, F4806B1_C6_L03, F4806B1_C6_L04, F4806B1_C6_L05, F4806B1_C6_L06, F4806B1_C6_L07, F4806B1_C6_L08, F4806B1_C6_L09, F4806B1_C7_L01, F4806B1_C7_L02, F4806B1_C7_L03, F4806B1_C7_L04, F4806B1_C7_L05, F4806B1_C7_L06, F4806B1_C7_L07, F4806B1_C7_L08, F4806B1_C7_L09, TaxPaid01, TaxPaid02, TaxPaid03, TaxPaid04, TaxPaid05, TaxPaid06, TaxPaid07, TaxPaid08, TaxPaid09, TaxPaid10, TaxPaid11, TaxPaid12, TaxPaidTotal, TaxWith01, TaxWith02, TaxWith03, TaxWith04, TaxWith05, TaxWith06, TaxWith07, TaxWith08, TaxWith09, TaxWith10, TaxWith11, TaxWith12, TaxWithTotal, TaxDep01, TaxDep02, TaxDep03, TaxDep04, TaxDep05, TaxDep06, TaxDep07, TaxDep08, TaxDep09, TaxDep10, TaxDep11, TaxDep12, TaxDepTotal, Diff01, Diff02, Diff03, Diff04, Diff05, Diff06, Diff07, Diff08, Diff09, Diff10, Diff11, Diff12, DiffTotal, AmountToPaid, CreditForward, F4806B1Title, F4806B1Date, F4806B1TypeOfIndustry, OrigAmend, ChangeOfAddress, EfiledDate, EFiled}
+            rowtblF4806B1Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblF4806B1Row)
+            Return rowtblF4806B1Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByF4806B1ID(ByVal F4806B1ID As Integer) As tblF4806B1Row
+            Return CType(Me.Rows.Find(New Object() {F4806B1ID}),tblF4806B1Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblF4806B1DataTable = CType(MyBase.Clone,tblF4806B1DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblF4806B1DataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnF4806B1ID = MyBase.Columns("F4806B1ID")
+            Me.columnEntityID = MyBase.Columns("EntityID")
+            Me.columnF4806B1_C1_L01 = MyBase.Columns("F4806B1_C1_L01")
+            Me.columnF4806B1_C1_L02 = MyBase.Columns("F4806B1_C1_L02")
+            Me.columnF4806B1_C1_L03 = MyBase.Columns("F4806B1_C1_L03")
+            Me.columnF4806B1_C1_L04 = MyBase.Columns("F4806B1_C1_L04")
+            Me.columnF4806B1_C1_L05 = MyBase.Columns("F4806B1_C1_L05")
+            Me.columnF4806B1_C1_L06 = MyBase.Columns("F4806B1_C1_L06")
+            Me.columnF4806B1_C1_L07 = MyBase.Columns("F4806B1_C1_L07")
+            Me.columnF4806B1_C1_L08 = MyBase.Columns("F4806B1_C1_L08")
+            Me.columnF4806B1_C1_L09 = MyBase.Columns("F4806B1_C1_L09")
+            Me.columnF4806B1_C2_L01 = MyBase.Columns("F4806B1_C2_L01")
+            Me.columnF4806B1_C2_L02 = MyBase.Columns("F4806B1_C2_L02")
+            Me.columnF4806B1_C2_L03 = MyBase.Columns("F4806B1_C2_L03")
+            Me.columnF4806B1_C2_L04 = MyBase.Columns("F4806B1_C2_L04")
+            Me.columnF4806B1_C2_L05 = MyBase.Columns("F4806B1_C2_L05")
+            Me.columnF4806B1_C2_L06 = MyBase.Columns("F4806B1_C2_L06")
+            Me.columnF4806B1_C2_L07 = MyBase.Columns("F4806B1_C2_L07")
+            Me.columnF4806B1_C2_L08 = MyBase.Columns("F4806B1_C2_L08")
+            Me.columnF4806B1_C2_L09 = MyBase.Columns("F4806B1_C2_L09")
+            Me.columnF4806B1_C3_L01 = MyBase.Columns("F4806B1_C3_L01")
+            Me.columnF4806B1_C3_L02 = MyBase.Columns("F4806B1_C3_L02")
+            Me.columnF4806B1_C3_L03 = MyBase.Columns("F4806B1_C3_L03")
+            Me.columnF4806B1_C3_L04 = MyBase.Columns("F4806B1_C3_L04")
+            Me.columnF4806B1_C3_L05 = MyBase.Columns("F4806B1_C3_L05")
+            Me.columnF4806B1_C3_L06 = MyBase.Columns("F4806B1_C3_L06")
+            Me.columnF4806B1_C3_L07 = MyBase.Columns("F4806B1_C3_L07")
+            Me.columnF4806B1_C3_L08 = MyBase.Columns("F4806B1_C3_L08")
+            Me.columnF4806B1_C3_L09 = MyBase.Columns("F4806B1_C3_L09")
+            Me.columnF4806B1_C4_L01 = MyBase.Columns("F4806B1_C4_L01")
+            Me.columnF4806B1_C4_L02 = MyBase.Columns("F4806B1_C4_L02")
+            Me.columnF4806B1_C4_L03 = MyBase.Columns("F4806B1_C4_L03")
+            Me.columnF4806B1_C4_L04 = MyBase.Columns("F4806B1_C4_L04")
+            Me.columnF4806B1_C4_L05 = MyBase.Columns("F4806B1_C4_L05")
+            Me.columnF4806B1_C4_L06 = MyBase.Columns("F4806B1_C4_L06")
+            Me.columnF4806B1_C4_L07 = MyBase.Columns("F4806B1_C4_L07")
+            Me.columnF4806B1_C4_L08 = MyBase.Columns("F4806B1_C4_L08")
+            Me.columnF4806B1_C4_L09 = MyBase.Columns("F4806B1_C4_L09")
+            Me.columnF4806B1_C5_L01 = MyBase.Columns("F4806B1_C5_L01")
+            Me.columnF4806B1_C5_L02 = MyBase.Columns("F4806B1_C5_L02")
+            Me.columnF4806B1_C5_L03 = MyBase.Columns("F4806B1_C5_L03")
+            Me.columnF4806B1_C5_L04 = MyBase.Columns("F4806B1_C5_L04")
+            Me.columnF4806B1_C5_L05 = MyBase.Columns("F4806B1_C5_L05")
+            Me.columnF4806B1_C5_L06 = MyBase.Columns("F4806B1_C5_L06")
+            Me.columnF4806B1_C5_L07 = MyBase.Columns("F4806B1_C5_L07")
+            Me.columnF4806B1_C5_L08 = MyBase.Columns("F4806B1_C5_L08")
+            Me.columnF4806B1_C5_L09 = MyBase.Columns("F4806B1_C5_L09")
+            Me.columnF4806B1_C6_L01 = MyBase.Columns("F4806B1_C6_L01")
+            Me.columnF4806B1_C6_L02 = MyBase.Columns("F4806B1_C6_L02")
+            Me.columnF4806B1_C6_L03 = MyBase.Columns("F4806B1_C6_L03")
+            Me.columnF4806B1_C6_L04 = MyBase.Columns("F4806B1_C6_L04")
+            Me.columnF4806B1_C6_L05 = MyBase.Columns("F4806B1_C6_L05")
+            Me.columnF4806B1_C6_L06 = MyBase.Columns("F4806B1_C6_L06")
+            Me.columnF4806B1_C6_L07 = MyBase.Columns("F4806B1_C6_L07")
+            Me.columnF4806B1_C6_L08 = MyBase.Columns("F4806B1_C6_L08")
+            Me.columnF4806B1_C6_L09 = MyBase.Columns("F4806B1_C6_L09")
+            Me.columnF4806B1_C7_L01 = MyBase.Columns("F4806B1_C7_L01")
+            Me.columnF4806B1_C7_L02 = MyBase.Columns("F4806B1_C7_L02")
+            Me.columnF4806B1_C7_L03 = MyBase.Columns("F4806B1_C7_L03")
+            Me.columnF4806B1_C7_L04 = MyBase.Columns("F4806B1_C7_L04")
+            Me.columnF4806B1_C7_L05 = MyBase.Columns("F4806B1_C7_L05")
+            Me.columnF4806B1_C7_L06 = MyBase.Columns("F4806B1_C7_L06")
+            Me.columnF4806B1_C7_L07 = MyBase.Columns("F4806B1_C7_L07")
+            Me.columnF4806B1_C7_L08 = MyBase.Columns("F4806B1_C7_L08")
+            Me.columnF4806B1_C7_L09 = MyBase.Columns("F4806B1_C7_L09")
+            Me.columnTaxPaid01 = MyBase.Columns("TaxPaid01")
+            Me.columnTaxPaid02 = MyBase.Columns("TaxPaid02")
+            Me.columnTaxPaid03 = MyBase.Columns("TaxPaid03")
+            Me.columnTaxPaid04 = MyBase.Columns("TaxPaid04")
+            Me.columnTaxPaid05 = MyBase.Columns("TaxPaid05")
+            Me.columnTaxPaid06 = MyBase.Columns("TaxPaid06")
+            Me.columnTaxPaid07 = MyBase.Columns("TaxPaid07")
+            Me.columnTaxPaid08 = MyBase.Columns("TaxPaid08")
+            Me.columnTaxPaid09 = MyBase.Columns("TaxPaid09")
+            Me.columnTaxPaid10 = MyBase.Columns("TaxPaid10")
+            Me.columnTaxPaid11 = MyBase.Columns("TaxPaid11")
+            Me.columnTaxPaid12 = MyBase.Columns("TaxPaid12")
+            Me.columnTaxPaidTotal = MyBase.Columns("TaxPaidTotal")
+            Me.columnTaxWith01 = MyBase.Columns("TaxWith01")
+            Me.columnTaxWith02 = MyBase.Columns("TaxWith02")
+            Me.columnTaxWith03 = MyBase.Columns("TaxWith03")
+            Me.columnTaxWith04 = MyBase.Columns("TaxWith04")
+            Me.columnTaxWith05 = MyBase.Columns("TaxWith05")
+            Me.columnTaxWith06 = MyBase.Columns("TaxWith06")
+            Me.columnTaxWith07 = MyBase.Columns("TaxWith07")
+            Me.columnTaxWith08 = MyBase.Columns("TaxWith08")
+            Me.columnTaxWith09 = MyBase.Columns("TaxWith09")
+            Me.columnTaxWith10 = MyBase.Columns("TaxWith10")
+            Me.columnTaxWith11 = MyBase.Columns("TaxWith11")
+            Me.columnTaxWith12 = MyBase.Columns("TaxWith12")
+            Me.columnTaxWithTotal = MyBase.Columns("TaxWithTotal")
+            Me.columnTaxDep01 = MyBase.Columns("TaxDep01")
+            Me.columnTaxDep02 = MyBase.Columns("TaxDep02")
+            Me.columnTaxDep03 = MyBase.Columns("TaxDep03")
+            Me.columnTaxDep04 = MyBase.Columns("TaxDep04")
+            Me.columnTaxDep05 = MyBase.Columns("TaxDep05")
+            Me.columnTaxDep06 = MyBase.Columns("TaxDep06")
+            Me.columnTaxDep07 = MyBase.Columns("TaxDep07")
+            Me.columnTaxDep08 = MyBase.Columns("TaxDep08")
+            Me.columnTaxDep09 = MyBase.Columns("TaxDep09")
+            Me.columnTaxDep10 = MyBase.Columns("TaxDep10")
+            Me.columnTaxDep11 = MyBase.Columns("TaxDep11")
+            Me.columnTaxDep12 = MyBase.Columns("TaxDep12")
+            Me.columnTaxDepTotal = MyBase.Columns("TaxDepTotal")
+            Me.columnDiff01 = MyBase.Columns("Diff01")
+            Me.columnDiff02 = MyBase.Columns("Diff02")
+            Me.columnDiff03 = MyBase.Columns("Diff03")
+            Me.columnDiff04 = MyBase.Columns("Diff04")
+            Me.columnDiff05 = MyBase.Columns("Diff05")
+            Me.columnDiff06 = MyBase.Columns("Diff06")
+            Me.columnDiff07 = MyBase.Columns("Diff07")
+            Me.columnDiff08 = MyBase.Columns("Diff08")
+            Me.columnDiff09 = MyBase.Columns("Diff09")
+            Me.columnDiff10 = MyBase.Columns("Diff10")
+            Me.columnDiff11 = MyBase.Columns("Diff11")
+            Me.columnDiff12 = MyBase.Columns("Diff12")
+            Me.columnDiffTotal = MyBase.Columns("DiffTotal")
+            Me.columnAmountToPaid = MyBase.Columns("AmountToPaid")
+            Me.columnCreditForward = MyBase.Columns("CreditForward")
+            Me.columnF4806B1Title = MyBase.Columns("F4806B1Title")
+            Me.columnF4806B1Date = MyBase.Columns("F4806B1Date")
+            Me.columnF4806B1TypeOfIndustry = MyBase.Columns("F4806B1TypeOfIndustry")
+            Me.columnOrigAmend = MyBase.Columns("OrigAmend")
+            Me.columnChangeOfAddress = MyBase.Columns("ChangeOfAddress")
+            Me.columnEfiledDate = MyBase.Columns("EfiledDate")
+            Me.columnEFiled = MyBase.Columns("EFiled")
+        End Sub
+        
+    End Class
+    
+End Class

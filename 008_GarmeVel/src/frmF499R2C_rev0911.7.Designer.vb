@@ -1,0 +1,60 @@
+Imports VALRENO.Forms
+Partial Class frmF499R2C_rev0911
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents CommissionsFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CommissionsNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents WagesDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents WagesCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents WagesFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents WagesNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents CostPensionAnnuityDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents CostPensionAnnuityCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents CostPensionAnnuityFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CostPensionAnnuityNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecTipsDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecTipsCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecTipsFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SocSecTipsNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents MedTaxWithheldDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents MedTaxWithheldCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents MedTaxWithheldFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents MedTaxWithheldNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents MedWagesTipsDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents MedWagesTipsCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents MedWagesTipsFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents MedWagesTipsNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecTaxWithheldDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecTaxWithheldCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecTaxWithheldFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SocSecTaxWithheldNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecWagesDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecWagesCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SocSecWagesFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SocSecWagesNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SalActNo324DiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SalActNo324CorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents SalActNo324FlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SalActNo324NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents ContCODAPlansDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents ContCODAPlansCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents ContCODAPlansFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ContCODAPlansNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents RetirementFundDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents RetirementFundCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents RetirementFundFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents RetirementFundNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxWithheldDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxWithheldCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TaxWithheldFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TaxWithheldNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents ReimbursedExpensesDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents ReimbursedExpensesCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents ReimbursedExpensesFlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ReimbursedExpensesNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TotalWagesDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TotalWagesCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TotalWagesNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TipsDiffNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents TipsCorrNumericTextBox As VALRENO.Forms.NumericTextBox
+End Class

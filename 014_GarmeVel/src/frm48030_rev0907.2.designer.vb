@@ -1,0 +1,56 @@
+Partial Class frm48030_rev0907
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents F48030_C1_L06NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents F48030_C4_L02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C6_L05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C6_L04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C6_L03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C6_L02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C6_L01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_TotalNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L07NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L06NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C5_L01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L07NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L06NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C7_L01NumericTextBox As VALRENO.Forms.NumericTextBox
+End Class

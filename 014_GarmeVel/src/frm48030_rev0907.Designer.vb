@@ -1,0 +1,51 @@
+Partial Class frm48030_rev0907
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents CustomPanel3 As VALRENO.CustomPanel
+    Friend WithEvents HeaderTextLabel As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CollapsablePanel1 As VALRENO.Forms.CollapsablePanel
+    Friend WithEvents DsClientData As GarmeVel.dsClientData
+    Friend WithEvents tblF48030PartIBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents tblF48030PartITableAdapter As GarmeVel.dsClientDataTableAdapters.tblF48030PartITableAdapter
+    Friend WithEvents CollapsablePanel2 As VALRENO.Forms.CollapsablePanel
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents F48030_C4_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L07NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L06NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C4_L01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L07NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C3_L01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_TotalNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L07NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L06NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L05NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L04NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L03NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L02NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C2_L01NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_TotalNumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L10NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L09NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L08NumericTextBox As VALRENO.Forms.NumericTextBox
+    Friend WithEvents F48030_C1_L07NumericTextBox As VALRENO.Forms.NumericTextBox
+End Class
