@@ -46,7 +46,7 @@ Public Interface IPluginHost
 
     ReadOnly Property ApplicationDataPath() As String
     ReadOnly Property CurrentTaxYear() As String
-
+    Sub FindPlugins(ByVal Path As String)
 
     Event OnEntitySelectedChanged(ByVal IELTaxReturn As IELTaxReturn)
 
