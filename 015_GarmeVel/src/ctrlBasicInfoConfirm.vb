@@ -77,10 +77,10 @@ Public Class ctrlBasicInfoConfirm
 
         ' A 9-digit ZIP+4 is split, so "123456789" becomes "12345-6789". Any other length is shown
         ' unchanged.
-        If rowItem.PostalZipCode.Length = 9 Then
-            txtCompanyZipCodeTMP.Text = rowItem.PostalZipCode.Substring(0, 5) & "-" & rowItem.PostalZipCode.Substring(5, 4)
+        If rowItem.CompanyPostalZip.Length = 9 Then
+            txtCompanyZipCodeTMP.Text = rowItem.CompanyPostalZip.Substring(0, 5) & "-" & rowItem.CompanyPostalZip.Substring(5, 4)
         Else
-            txtCompanyZipCodeTMP.Text = rowItem.PostalZipCode
+            txtCompanyZipCodeTMP.Text = rowItem.CompanyPostalZip
         End If
         
     End Sub

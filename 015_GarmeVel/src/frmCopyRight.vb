@@ -12,6 +12,7 @@ Public Class frmCopyRight
 #Region "Members"
 
     Private theSelectedOption As SelectedOptionEnum
+    Private theNewCompanyInfo As dsEntityInfo.tblBasicInfoDataTable
 
 #End Region
 
@@ -23,6 +24,15 @@ Public Class frmCopyRight
     Public ReadOnly Property SelectedOption() As SelectedOptionEnum
         Get
             Return theSelectedOption
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The company the login of a Create returned (one row), for the company wizard.
+    ''' </summary>
+    Public ReadOnly Property NewCompanyInfo() As dsEntityInfo.tblBasicInfoDataTable
+        Get
+            Return theNewCompanyInfo
         End Get
     End Property
 
@@ -91,9 +101,10 @@ Public Class frmCopyRight
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
         If CheckDataPath() = True Then
 
-            Dim frmNewCompanies As New frmCopyProtection_New
+            Dim frmNewCompanies As New frmLogin_New
             If frmNewCompanies.ShowDialog = Windows.Forms.DialogResult.OK Then
                 theSelectedOption = SelectedOptionEnum.Create
+                theNewCompanyInfo = frmNewCompanies.BasicInfo
                 Me.DialogResult = DialogResult.OK
             End If
         End If
@@ -101,7 +112,7 @@ Public Class frmCopyRight
 
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         If CheckDataPath() = True Then
-            Dim frmOpenCompanies As New frmCopyProtection_Open
+            Dim frmOpenCompanies As New frmLogin_Open
             If frmOpenCompanies.ShowDialog = Windows.Forms.DialogResult.OK Then
                 theSelectedOption = SelectedOptionEnum.Open
                 Me.DialogResult = DialogResult.OK

@@ -34,7 +34,7 @@ Public Class frmLogin_Open
         strErrString = ""
 
         If intErrCount = 0 Then
-            strConnect = GetConnectionString(AppInfo.DataPath & "\" & AppInfo.LastOpen & FileExtension)
+            strConnect = GetConnectionString(AppInfo.DataPath & "\" & txtSSN.Text & FileExtension)
             InitializeConnection(strConnect)
 
             Dim da As dsEntityInfoTableAdapters.tblBasicInfoTableAdapter
@@ -52,6 +52,8 @@ Public Class frmLogin_Open
                 If dr.CompanyIDNumber = txtSSN.Text And _
                 dr.AccessCode = txtPIN.Text Then
                     AppInfo.FormType = dr.FormType
+                    AppInfo.LastOpen = txtSSN.Text
+                    WriteDLLInfo()
                     Me.DialogResult = DialogResult.OK
                 Else
                     MsgBox(GetTextLanguage("YOU CANNOT OPEN THIS DATA FILE!  " & vbCrLf & _

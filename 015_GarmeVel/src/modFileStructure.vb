@@ -39,7 +39,7 @@ Module modFileStructure
         Try
             ' CreateNewFile gets the folder and strSSN rather than the full path, so it has to
             ' produce the same name as strFilePath for the connection to find the file.
-            CreateNewFile(AppInfo.DataPath, strSSN)
+            If CreateNewFile(AppInfo.DataPath, strSSN) = False Then Return False
         Catch ex As SystemException
             ' Only SystemException is caught here. On this path AppInfo.LastOpen and FormType have
             ' not been touched yet.
@@ -68,6 +68,26 @@ Module modFileStructure
         ' True means the file was created, AppInfo was filled, the connection was set and
         ' WriteDLLInfo ran, in that order.
         Return (True)
+    End Function
+
+    ''' <summary>
+    ''' Creates the company file of the confirmed wizard row and stores that row in its tblBasicInfo
+    ''' (the postal address taken from the company address, as frmBasicInfoEdit does).
+    ''' </summary>
+    Public Function SaveNewCompany(ByVal BasicInfo As dsEntityInfo.tblBasicInfoDataTable) As Boolean
+        Dim theRow As dsEntityInfo.tblBasicInfoRow = BasicInfo(0)
+        If CreateNewCompany(theRow.CompanyIDNumber, CStr(theRow.FormType)) = False Then Return False
+        theRow.PostalAddress1 = theRow.CompanyPostalAddress1
+        If theRow.IsCompanyPostalAddress2Null = False Then theRow.PostalAddress2 = theRow.CompanyPostalAddress2
+        theRow.PostalCity = theRow.CompanyPostalCity
+        theRow.PostalState = theRow.CompanyPostalState
+        theRow.PostalZipCode = theRow.CompanyPostalZip
+        theRow.TaxYear = PayYear
+        theRow.CreatedDateTime = Now
+        Dim daBasicInfo As New dsEntityInfoTableAdapters.tblBasicInfoTableAdapter
+        daBasicInfo.Connection = Conn
+        daBasicInfo.Update(BasicInfo)
+        Return True
     End Function
 
     Public Sub AddFormToFile(ByVal FormType As Integer)

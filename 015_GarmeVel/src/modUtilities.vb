@@ -11,14 +11,18 @@ Module modUtilities
 #Region "Program Properties"
     Public CalendarDay As String
     Public BuildNumber As String = "100"
-    Public frmMain As Main = New Main
+    Public frmMain As Main
     Public Conn As OleDbConnection
     Public DA As OleDbDataAdapter
     Public DARpt As OleDbDataAdapter
     Public DLLName As String = "UserInfo.dll"
     Public PayYear As String = "2011"
-    Public DefaultDataPath As String = "C:\DH\INFORMATIVAS\Data\" & PayYear
-    Public FileExtension As String = ".I11"
+    Public DefaultDataPath As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DH", "INFORMATIVAS", "Data", PayYear)
+    Public ReadOnly Property FileExtension As String
+        Get
+            Return My.Settings.FileExtensionIEL
+        End Get
+    End Property
     Public TablesExtension As String = ".xml"
     Public MaxRecords As Integer = 249
     Public UserAuth As Boolean = False

@@ -27,7 +27,7 @@ Public Class PluginServices
         End Get
     End Property
 
-    Public ReadOnly Property TaxReturnContainer(TaxReturn As PluginInterface3.IELTaxReturn) As System.Windows.Forms.Panel Implements PluginInterface3.IPluginHost.TaxReturnContainer
+    Public ReadOnly Property TaxReturnContainer(TaxReturn As IELTaxReturn) As System.Windows.Forms.Panel Implements PluginInterface3.IPluginHost.TaxReturnContainer
         Get
             ' Every return gets the same panel, whatever TaxReturn is passed.
             Return frmReturnContainer.MainSplitContainer.Panel2
