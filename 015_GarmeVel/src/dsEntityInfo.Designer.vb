@@ -109,7 +109,7 @@ Partial Public Class dsEntityInfo
             Me.Columns.Add("PINSocSec", GetType(System.String))
             Me.Columns.Add("TypeOfDepositor", GetType(System.Int32))
             Me.Columns.Add("OperClosingDate", GetType(System.String))
-            Me.Columns.Add("ClosingBussInd", GetType(System.Boolean))
+            Me.Columns.Add("ClosingBussInd", GetType(System.Boolean)).DefaultValue = False
             Me.Columns.Add("MethodOfNotification", GetType(System.Int32))
             Me.Columns.Add("ResubIndicator", GetType(System.Int32))
             Me.Columns.Add("ResubWFID", GetType(System.String))
@@ -140,8 +140,8 @@ Partial Public Class dsEntityInfo
             Me.Columns.Add("CompanyMuninID", GetType(System.Int32))
             Me.Columns.Add("CompanyBankAcct", GetType(System.String))
             Me.Columns.Add("FormType", GetType(System.Int16))
-            Me.Columns.Add("EFInternetOnly", GetType(System.Boolean))
-            Me.Columns.Add("CreatedIn511", GetType(System.Boolean))
+            Me.Columns.Add("EFInternetOnly", GetType(System.Boolean)).DefaultValue = False
+            Me.Columns.Add("CreatedIn511", GetType(System.Boolean)).DefaultValue = False
             Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.Columns("EntityID")}
         End Sub
 
