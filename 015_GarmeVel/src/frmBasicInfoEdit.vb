@@ -13,6 +13,13 @@ Public Class frmBasicInfoEdit
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the company row from the file again, dropping unsaved edits.
+    ''' </summary>
+    Private Sub Menu_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Refresh.Click
+        frmBasicInfoEdit_Load(sender, e)
+    End Sub
+
     Private Sub btnContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContinue.Click
 
         If ValidateInformation() Then
@@ -214,7 +221,7 @@ Public Class frmBasicInfoEdit
     ''' <summary>
     ''' Closes without EndEdit or Update, so nothing is written.
     ''' </summary>
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click, MenuClose.Click
         frmMainMenu.Visible = True
         Me.Close()
     End Sub

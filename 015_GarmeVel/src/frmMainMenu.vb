@@ -45,7 +45,7 @@ Public Class frmMainMenu
     ''' <summary>
     ''' Closes the shared connection before this form closes, then hands control back to Main.
     ''' </summary>
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click, Archivo_Cerrar.Click
         modUtilities.CloseConnection()
         Me.Close()
         Main.OpenMain()
