@@ -1,0 +1,102 @@
+Imports System.IO
+Imports System.Data.OleDb
+Imports GarmeVel
+Imports Xunit
+
+''' <summary>
+''' The host's jobs through its own code: a new company file, the open check and the menu counts.
+''' </summary>
+Public Class HostTests
+
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "HostTests_" & Guid.NewGuid.ToString("N"))
+
+    ''' <summary>A confirmed company as login and wizard leave it, saved as a new company file.</summary>
+    Private Function CreateCompany(ByVal ein As String, ByVal pin As String) As dsEntityInfo.tblBasicInfoDataTable
+        Directory.CreateDirectory(Folder)
+        modUtilities.DefaultDataPath = Folder
+        modUtilities.AppInfo.DataPath = Folder
+        Dim info As New dsEntityInfo.tblBasicInfoDataTable
+        Dim row As dsEntityInfo.tblBasicInfoRow = info.NewtblBasicInfoRow
+        row.EntityID = 1
+        row.CompanyName = "EMPRESAS EJEMPLO INC"
+        row.CompanyIDNumber = ein
+        row.AccessCode = pin
+        row.CompanyPostalAddress1 = "CALLE UNO 123"
+        row.CompanyPostalCity = "SAN JUAN"
+        row.CompanyPostalState = "PR"
+        row.CompanyPostalZip = "00901"
+        row.FormType = 1
+        info.Rows.Add(row)
+        Assert.True(modFileStructure.SaveNewCompany(info))
+        Return info
+    End Function
+
+    <Fact>
+    Public Sub CreatedFileHoldsTheConfirmedCompany()
+        CreateCompany("660000001", "12345")
+        Assert.True(File.Exists(Path.Combine(Folder, "660000001" & modUtilities.FileExtension)))
+        Assert.Equal("660000001", modUtilities.AppInfo.LastOpen)
+
+        Dim stored As New dsEntityInfo.tblBasicInfoDataTable
+        Dim ta As New dsEntityInfoTableAdapters.tblBasicInfoTableAdapter
+        ta.Connection = New OleDbConnection(modUtilities.GetConnectionString(Path.Combine(Folder, "660000001" & modUtilities.FileExtension)))
+        ta.Fill(stored)
+        Assert.Equal(1, stored.Count)
+        Assert.Equal("EMPRESAS EJEMPLO INC", stored(0).CompanyName)
+        Assert.Equal("12345", stored(0).AccessCode)
+        Assert.Equal(CShort(1), stored(0).FormType)
+        ' The postal address is taken from the confirmed company address.
+        Assert.Equal("SAN JUAN", stored(0).PostalCity)
+        Assert.Equal("00901", stored(0).PostalZipCode)
+        ' A second company file under the same EIN is refused (its message box is answered).
+        CloseMessageBoxes()
+        Assert.False(modFileStructure.CreateNewCompany("660000001", "1"))
+    End Sub
+
+    <Fact>
+    Public Sub OpenChecksEinAndPin()
+        CreateCompany("660000002", "ABCDE")
+        Assert.Equal(DialogResult.Cancel, TryOpen("660000002", "WRONG"))
+        Assert.Equal(DialogResult.OK, TryOpen("660000002", "abcde"))
+    End Sub
+
+    <Fact>
+    Public Sub MenuCountsReadWhatIsStored()
+        CreateCompany("660000003", "12345")
+        modUtilities.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (EntityID, EFiled) VALUES (1, True)")
+        modUtilities.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (EntityID, EFiled) VALUES (1, False)")
+        modUtilities.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (EntityID, EFiled) VALUES (1, False)")
+        modUtilities.ExecuteSQLStatement("INSERT INTO tblF4806X (EntityID, F4806XType, Efiled) VALUES (1, '3', False)")
+        Using menu As New frmMainMenu
+            menu.SetAmounts()
+            Assert.Equal("1", menu.lblW2EF.Text)
+            Assert.Equal("2", menu.lblW2NotEF.Text)
+            Assert.Equal("3", menu.lblW2Total.Text)
+            Assert.Equal("0", menu.lbl4806AEF.Text)
+            Assert.Equal("1", menu.lbl4806BTotal.Text)
+        End Using
+    End Sub
+
+    Private Function TryOpen(ByVal ein As String, ByVal pin As String) As DialogResult
+        Using login As New frmLogin_Open
+            login.Show()
+            login.txtSSN.Text = ein
+            login.txtPIN.Text = pin
+            CloseMessageBoxes()
+            login.btnEnter.PerformClick()
+            Return login.DialogResult
+        End Using
+    End Function
+
+    ''' <summary>Answers the next message boxes the code shows (they run their own message loop).</summary>
+    Private Sub CloseMessageBoxes()
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType.Name.Contains("MessageBox") Then f.Close() : t.Stop()
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+End Class
