@@ -126,7 +126,7 @@ Namespace System.Data.OleDb
             ' Statement forms.
             If t(0).Is("CREATE") AndAlso t.Count > 2 AndAlso t(1).Is("PROCEDURE", "PROC") Then
                 t(1) = New Tok(Kind.Word, "VIEW")
-                If t.Count > 3 AndAlso t(3).Is("(") Then t.RemoveRange(3, t.FindIndex(3, Function(x) x.Is(")")) - 2)
+                If t.Count > 3 AndAlso t(3).Is("(") Then t.RemoveRange(3, t.FindIndex(3, Function(x) x.Is("AS")) - 3)
             ElseIf t(0).Is("DROP") AndAlso t.Count > 1 AndAlso t(1).Is("PROCEDURE", "PROC") Then
                 t(1) = New Tok(Kind.Word, "VIEW")
             ElseIf t(0).Is("EXEC", "EXECUTE") AndAlso t.Count > 1 Then
@@ -138,7 +138,7 @@ Namespace System.Data.OleDb
             ElseIf (t(0).Is("CREATE") OrElse t(0).Is("ALTER")) AndAlso t.Count > 1 AndAlso t(1).Is("TABLE") Then
                 For i As Integer = 3 To t.Count - 1
                     Dim mapped As String = Nothing
-                    If t(i).K = Kind.Word AndAlso t(i - 1).K <> Kind.Symbol AndAlso DdlTypes.TryGetValue(t(i).T, mapped) Then
+                    If i < t.Count AndAlso t(i).K = Kind.Word AndAlso t(i - 1).K <> Kind.Symbol AndAlso DdlTypes.TryGetValue(t(i).T, mapped) Then
                         t(i) = New Tok(Kind.Word, mapped)
                         If i + 3 < t.Count AndAlso t(i + 1).Is("(") AndAlso t(i + 3).Is(")") Then t.RemoveRange(i + 1, 3)
                     End If

@@ -173,7 +173,7 @@ Namespace System.Data.OleDb
         End Function
 
         Private Shared Function Failure(ex As SqliteException) As OleDbException
-            Return New OleDbException(ex.Message, ex.ErrorCode, ex)
+            Return New OleDbException(ex.Message.Replace("SQLite error" & vbCrLf, ""), ex.ErrorCode, ex)
         End Function
 
         Public Overrides Function ExecuteNonQuery() As Integer
