@@ -177,6 +177,7 @@ Namespace System.Data.OleDb
         End Function
 
         Public Overrides Function ExecuteNonQuery() As Integer
+            If _connection IsNot Nothing AndAlso _connection.IsamKind = "excel" AndAlso _connection.State = ConnectionState.Open Then Return Isam.InsertExcel(_connection, _text, _parameters)
             Using cmd = Prepared()
                 Try
                     Dim n As Integer = cmd.ExecuteNonQuery()
@@ -200,10 +201,13 @@ Namespace System.Data.OleDb
         End Function
 
         Public Shadows Function ExecuteReader(behavior As CommandBehavior) As OleDbDataReader
+            Dim closeWith As OleDbConnection = If((behavior And CommandBehavior.CloseConnection) <> 0, _connection, Nothing)
+            If _connection IsNot Nothing AndAlso _connection.IsamKind = "text" AndAlso _connection.State = ConnectionState.Open Then
+                Return New OleDbDataReader(Nothing, Isam.ReadText(OleDbConnection.LocalPath(_connection.DataSource), _text).CreateDataReader(), closeWith)
+            End If
             Dim cmd = Prepared()
             Try
-                Dim closeConnection As OleDbConnection = If((behavior And CommandBehavior.CloseConnection) <> 0, _connection, Nothing)
-                Return New OleDbDataReader(cmd, cmd.ExecuteReader(behavior And Not CommandBehavior.CloseConnection), closeConnection)
+                Return New OleDbDataReader(cmd, cmd.ExecuteReader(behavior And Not CommandBehavior.CloseConnection), closeWith)
             Catch ex As SqliteException
                 cmd.Dispose()
                 Throw Failure(ex)

@@ -15,6 +15,10 @@ Namespace System.Data.OleDb
         Friend Sqlite As SqliteConnection
         Friend CurrentTransaction As OleDbTransaction
         Friend TextColumns As Dictionary(Of String, Boolean)
+        ' "text" or "excel" when Extended Properties names one of Jet's ISAMs; "" for a database.
+        Friend IsamKind As String = ""
+        Friend Workbook As NPOI.SS.UserModel.IWorkbook
+        Friend WorkbookChanged As Boolean
 
         Public Sub New()
         End Sub
@@ -93,7 +97,15 @@ Namespace System.Data.OleDb
             If _state = ConnectionState.Open Then Throw New InvalidOperationException("The connection is already open.")
             Dim path As String = LocalPath(DataSource)
             If path = "" Then Throw New InvalidOperationException("The ConnectionString property has not been initialized.")
+            Dim ext = Part("Extended Properties").ToLowerInvariant()
+            IsamKind = If(ext.StartsWith("text", StringComparison.Ordinal), "text", If(ext.StartsWith("excel", StringComparison.Ordinal), "excel", ""))
+            If IsamKind = "text" Then
+                If Not IO.Directory.Exists(path) Then Throw New OleDbException("'" & DataSource & "' is not a valid path.", -2147467259)
+                SetOpen()
+                Return
+            End If
             If Not IO.File.Exists(path) Then Throw New OleDbException("Could not find file '" & DataSource & "'.", -2147467259)
+            If IsamKind = "excel" Then SetOpen() : Return
             JetFunctions.RegisterAll()
             Dim c As New SqliteConnection("Data Source=" & path & ";Version=3;FailIfMissing=True;Default Timeout=30")
             Try
@@ -102,6 +114,10 @@ Namespace System.Data.OleDb
                 Throw New OleDbException(ex.Message, ex.ErrorCode, ex)
             End Try
             Sqlite = c
+            SetOpen()
+        End Sub
+
+        Private Sub SetOpen()
             _state = ConnectionState.Open
             OnStateChange(New StateChangeEventArgs(ConnectionState.Closed, ConnectionState.Open))
         End Sub
@@ -109,9 +125,10 @@ Namespace System.Data.OleDb
         Public Overrides Sub Close()
             If _state = ConnectionState.Closed Then Return
             If CurrentTransaction IsNot Nothing Then CurrentTransaction.Rollback()
-            Sqlite.Close()
-            Sqlite.Dispose()
-            Sqlite = Nothing
+            If Sqlite IsNot Nothing Then Sqlite.Close() : Sqlite.Dispose() : Sqlite = Nothing
+            If WorkbookChanged Then Isam.Save(Me)
+            Workbook = Nothing
+            WorkbookChanged = False
             TextColumns = Nothing
             _state = ConnectionState.Closed
             OnStateChange(New StateChangeEventArgs(ConnectionState.Open, ConnectionState.Closed))

@@ -1,4 +1,5 @@
-' Stand-in for the Access/Jet OLE DB provider: a forward-only reader over SQLite's rows, giving
+' Stand-in for the Access/Jet OLE DB provider: a forward-only reader over SQLite's rows (or a text
+' file's), giving
 ' Jet's types (Long Integer as Int32, Yes/No as Boolean, Currency as Decimal).
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
@@ -8,12 +9,12 @@ Namespace System.Data.OleDb
     Public NotInheritable Class OleDbDataReader
         Inherits DbDataReader
 
-        Private ReadOnly _command As SqliteCommand
-        Private ReadOnly _inner As SqliteDataReader
+        Private ReadOnly _command As IDisposable
+        Private ReadOnly _inner As DbDataReader
         Private ReadOnly _closeConnection As OleDbConnection
         Private _names() As String
 
-        Friend Sub New(command As SqliteCommand, inner As SqliteDataReader, closeConnection As OleDbConnection)
+        Friend Sub New(command As IDisposable, inner As DbDataReader, closeConnection As OleDbConnection)
             _command = command
             _inner = inner
             _closeConnection = closeConnection
@@ -64,7 +65,7 @@ Namespace System.Data.OleDb
         Public Overrides Sub Close()
             If _inner.IsClosed Then Return
             _inner.Close()
-            _command.Dispose()
+            If _command IsNot Nothing Then _command.Dispose()
             If _closeConnection IsNot Nothing Then _closeConnection.Close()
         End Sub
 
@@ -101,7 +102,7 @@ Namespace System.Data.OleDb
                     Next
                     If dup Then
                         If schema Is Nothing Then schema = _inner.GetSchemaTable()
-                        Dim t = Convert.ToString(schema.Rows(i)("BaseTableName"))
+                        Dim t = If(schema.Columns.Contains("BaseTableName"), Convert.ToString(schema.Rows(i)("BaseTableName")), "")
                         If t <> "" Then n(i) = t & "." & _inner.GetName(i)
                     End If
                 Next

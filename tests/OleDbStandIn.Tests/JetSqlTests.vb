@@ -84,8 +84,8 @@ Public Class JetSqlTests
         Db.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (SocialSecurityNo, EFiled) VALUES ('111', False)")
         Assert.True(Db.ExecuteSQLStatement("UPDATE tblF499R2W2 SET EFiled=True, EFiledDate = Date(), EFiledTime = Time()"))
         Dim r = Table("SELECT EFiled, EFiledDate, EFiledTime FROM tblF499R2W2").Rows(0)
-        Assert.Equal(True, r("EFiled"))
-        Assert.Equal(Date.Today, r("EFiledDate"))
+        Assert.Equal(Of Object)(True, r("EFiled"))
+        Assert.Equal(Of Object)(Date.Today, r("EFiledDate"))
         Assert.Equal(New Date(1899, 12, 30), CDate(r("EFiledTime")).Date)
     End Sub
 
@@ -125,8 +125,8 @@ Public Class JetSqlTests
         Assert.True(Db.ExecuteSQLStatement("ALTER TABLE tblF499R2W2 ADD COLUMN BankAnswer bit DEFAULT 0"))
         Assert.True(Db.ExecuteSQLStatement("ALTER TABLE tblF499R2W2 ADD COLUMN F499R311 money DEFAULT 0"))
         Dim r = Table("SELECT BankAnswer, F499R311 FROM tblF499R2W2").Rows(0)
-        Assert.Equal(False, r("BankAnswer"))
-        Assert.Equal(0D, r("F499R311"))
+        Assert.Equal(Of Object)(False, r("BankAnswer"))
+        Assert.Equal(Of Object)(0D, r("F499R311"))
     End Sub
 
     <Fact>
@@ -154,8 +154,8 @@ Public Class JetSqlTests
         End Using
         Dim back = Table("SELECT * FROM tblF499R2W2 WHERE EFiled = -1")
         Assert.Equal(1, back.Rows.Count)
-        Assert.Equal(20D, back.Rows(0)("Wages"))
-        Assert.Equal(#3/15/2011#, back.Rows(0)("EFiledDate"))
+        Assert.Equal(Of Object)(20D, back.Rows(0)("Wages"))
+        Assert.Equal(Of Object)(#3/15/2011#, back.Rows(0)("EFiledDate"))
         Assert.Equal(GetType(Boolean), back.Columns("EFiled").DataType)
     End Sub
 
