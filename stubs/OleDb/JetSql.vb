@@ -89,7 +89,8 @@ Namespace System.Data.OleDb
                     i = j + 1
                 ElseIf c = "#"c AndAlso sql.IndexOf("#"c, i + 1) > i Then
                     Dim j = sql.IndexOf("#"c, i + 1)
-                    Dim d As DateTime = DateTime.Parse(sql.Substring(i + 1, j - i - 1), CultureInfo.InvariantCulture)
+                    Dim d As DateTime
+                    If Not DateTime.TryParse(sql.Substring(i + 1, j - i - 1), CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then d = DateTime.Parse(sql.Substring(i + 1, j - i - 1), CultureInfo.CurrentCulture)
                     list.Add(New Tok(Kind.Literal, "'" & DateText(d) & "'"))
                     i = j + 1
                 ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c Then
@@ -132,6 +133,15 @@ Namespace System.Data.OleDb
             ElseIf t(0).Is("EXEC", "EXECUTE") AndAlso t.Count > 1 Then
                 t.RemoveAt(0)
                 t.InsertRange(0, {New Tok(Kind.Word, "SELECT"), New Tok(Kind.Symbol, "*"), New Tok(Kind.Word, "FROM")})
+            ElseIf t(0).Is("UPDATE") Then
+                ' SET tbl.col = ... : SQLite takes only the column name.
+                Dim depth As Integer = 0
+                For i As Integer = t.FindIndex(Function(x) x.Is("SET")) + 1 To t.Count - 4
+                    If i <= 0 OrElse t(i).Is("WHERE") AndAlso depth = 0 Then Exit For
+                    If t(i).Is("(") Then depth += 1
+                    If t(i).Is(")") Then depth -= 1
+                    If depth = 0 AndAlso (t(i - 1).Is("SET") OrElse t(i - 1).Is(",")) AndAlso t(i + 1).Is(".") AndAlso t(i + 3).Is("=") Then t.RemoveRange(i, 2)
+                Next
             ElseIf t(0).Is("DELETE") Then
                 Dim f = t.FindIndex(Function(x) x.Is("FROM"))
                 If f > 1 Then t.RemoveRange(1, f - 1)

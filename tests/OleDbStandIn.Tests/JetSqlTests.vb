@@ -90,6 +90,16 @@ Public Class JetSqlTests
     End Sub
 
     <Fact>
+    Public Sub UpdateWithTableQualifiedSetTargets()
+        ' 004 NavigationControl "UPDATE tblF4806B1 SET tblF4806B1.F4806B1_C1_L10 = 0 ..."; 013 OledbDatabases.UpdateValue.
+        Db.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (SocialSecurityNo, Wages) VALUES ('111', 5)")
+        Assert.True(Db.UpdateValue("Wages", "tblF499R2W2", 7, "SocialSecurityNo='111'"))
+        Assert.Equal(7, CInt(Db.LookUpValue("Wages", "tblF499R2W2")))
+        Assert.True(Db.ExecuteSQLStatement("UPDATE tblF499R2W2 SET tblF499R2W2.Wages = 0, tblF499R2W2.Surname = 'X' WHERE (((tblF499R2W2.F499R2W2ID)=1));"))
+        Assert.Equal("X", Db.LookUpValue("Surname", "tblF499R2W2", "Wages = 0"))
+    End Sub
+
+    <Fact>
     Public Sub DeleteStar_FormsOfTheProgram()
         ' 015 modUtilities "DELETE * FROM tblControlNumbers"; 009 "DELETE *.* FROM tblEmployees WHERE ..."
         Db.ExecuteSQLStatement("INSERT INTO tblEmployees (SocialSecurityNo) VALUES ('111')")
