@@ -50,7 +50,8 @@ Public Class NumericTextBox
         Set(ByVal value As Boolean)
             ' As in PercentTextBox, clearing the flag drops the sign of the value held.
             nAllowNegatives = value
-            Me.Value = nValue
+            nValue = RoundValue(nValue)
+            ShowValue()
         End Set
     End Property
 
@@ -61,7 +62,8 @@ Public Class NumericTextBox
         End Get
         Set(ByVal value As Integer)
             nDecimalPlaces = value
-            Me.Value = nValue
+            nValue = RoundValue(nValue)
+            ShowValue()
         End Set
     End Property
 
@@ -158,6 +160,23 @@ Public Class NumericTextBox
     Public Sub New()
         Me.TextAlign = HorizontalAlignment.Right
         Me.Text = "0"
+        AddHandler Me.DataBindings.CollectionChanged, AddressOf DataBindings_CollectionChanged
+    End Sub
+
+    ''' <summary>
+    ''' A binding on Text writes a blank box back as a null (Mono's Binding would fail to parse it).
+    ''' </summary>
+    Private Sub DataBindings_CollectionChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+        Dim b As Binding = TryCast(e.Element, Binding)
+        If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing AndAlso b.PropertyName = "Text" Then
+            AddHandler b.Parse, AddressOf Binding_Parse
+        End If
+    End Sub
+
+    Private Sub Binding_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso CStr(e.Value).Trim.Length = 0 AndAlso e.DesiredType IsNot GetType(String) Then
+            e.Value = DBNull.Value
+        End If
     End Sub
 
     Private Function RoundValue(ByVal d As Decimal) As Decimal
