@@ -84,23 +84,31 @@ Public Class ControlsTests
 
     <Fact>
     Public Sub GroupBoxExtSelectedValueFollowsAndChecksItsOptions()
-        Dim g As New GroupBoxExt()
-        Dim y As New RadioButtonExt() With {.Value = "Y"}
-        Dim n As New RadioButtonExt() With {.Value = "N"}
-        g.Controls.Add(y)
-        g.Controls.Add(n)
-        Dim raised As Object = Nothing
-        AddHandler g.OnSelectedValueChanged, Sub(v) raised = v
-        Assert.Null(g.SelectedValue)
-        g.SelectedValue = "N"
-        Assert.True(n.Checked)
-        Assert.Equal("N", raised)
-        y.Checked = True
-        Assert.Equal("Y", g.SelectedValue)
-        Assert.Equal("Y", raised)
-        Assert.False(n.Checked)
-        g.SelectedValue = DBNull.Value
-        Assert.False(y.Checked Or n.Checked)
+        Dim t As New DataTable()
+        t.Columns.Add("Opt", GetType(String))
+        t.Rows.Add("N")
+        Using f As New Form()
+            Dim g As New GroupBoxExt()
+            Dim y As New RadioButtonExt() With {.Value = "Y"}
+            Dim n As New RadioButtonExt() With {.Value = "N"}
+            g.Controls.Add(y)
+            g.Controls.Add(n)
+            f.Controls.Add(g)
+            Dim raised As Object = Nothing
+            AddHandler g.OnSelectedValueChanged, Sub(v) raised = v
+            g.DataBindings.Add(New Binding("SelectedValue", t, "Opt", True, DataSourceUpdateMode.OnPropertyChanged))
+            f.Show()
+            Assert.True(n.Checked)
+            Assert.Equal("N", raised)
+            y.Checked = True
+            Assert.Equal("Y", g.SelectedValue)
+            Assert.Equal("Y", raised)
+            Assert.False(n.Checked)
+            Assert.Equal("Y", t.Rows(0)("Opt"))
+            g.SelectedValue = DBNull.Value
+            Assert.False(y.Checked Or n.Checked)
+            Assert.Null(g.SelectedValue)
+        End Using
     End Sub
 
     <Fact>
