@@ -1,10 +1,11 @@
 #!/usr/bin/env bash
 # Builds every part (GarmeVel.slnx) and runs every test project in tests/ under Mono.
 set -euo pipefail
+shopt -s nullglob
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build GarmeVel.slnx -nologo -v:q -clp:ErrorsOnly
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 mkdir -p tests/results
 # Forms under test need a display: use the one there is, else a private Xvfb.
 if [ -z "${DISPLAY:-}" ]; then
