@@ -65,15 +65,15 @@ Public Class ControlsTests
         t.Rows.Add(DBNull.Value)
         Using f As New Form()
             Dim bs As New BindingSource(t, Nothing)
-            Dim b As NumericTextBox = Box(NumericTextBox.NegativeSignType.Minus)
+            Dim b As NumericTextBox = Box(NumericTextBox.NegativeSignType.TRAILING)
             f.Controls.Add(b)
             b.DataBindings.Add(New Binding("Text", bs, "Amount", True))
             f.Show()
             Assert.Equal("12.50", b.Text)
             Assert.Equal(12.5D, b.Value)
-            b.Value = -3.25D
+            b.Value = -1234.25D
             b.DataBindings(0).WriteValue()
-            Assert.Equal(-3.25D, t.Rows(0)("Amount"))
+            Assert.Equal(-1234.25D, t.Rows(0)("Amount"))
             bs.Position = 1
             Assert.Equal("", b.Text)
             Assert.Equal(0D, b.Value)

@@ -164,7 +164,9 @@ Public Class NumericTextBox
     End Sub
 
     ''' <summary>
-    ''' A binding on Text writes a blank box back as a null (Mono's Binding would fail to parse it).
+    ''' A binding on Text writes back the value held, converted to the type of the data, and a blank
+    ''' box as a null: Mono's Binding parses neither separators, a sign after the number, parentheses
+    ''' nor a blank.
     ''' </summary>
     Private Sub DataBindings_CollectionChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
         Dim b As Binding = TryCast(e.Element, Binding)
@@ -174,8 +176,11 @@ Public Class NumericTextBox
     End Sub
 
     Private Sub Binding_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If TypeOf e.Value Is String AndAlso CStr(e.Value).Trim.Length = 0 AndAlso e.DesiredType IsNot GetType(String) Then
+        If Not TypeOf e.Value Is String OrElse e.DesiredType Is GetType(String) OrElse e.DesiredType Is GetType(Object) Then Exit Sub
+        If CStr(e.Value).Trim.Length = 0 Then
             e.Value = DBNull.Value
+        Else
+            e.Value = Convert.ChangeType(ParseValue(CStr(e.Value)), If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType))
         End If
     End Sub
 
