@@ -30,7 +30,6 @@ Public Class CollapsablePanel
     Public Sub New()
         MyBase.New()
         Me.DoubleBuffered = True
-        SetHeaderPadding()
     End Sub
 
     Public Property HeaderText() As String
@@ -49,7 +48,7 @@ Public Class CollapsablePanel
         End Get
         Set(ByVal value As Font)
             theHeadingFont = value
-            SetHeaderPadding()
+            PerformLayout()
             Invalidate()
         End Set
     End Property
@@ -185,9 +184,15 @@ Public Class CollapsablePanel
         End Set
     End Property
 
-    Private Sub SetHeaderPadding()
-        Me.Padding = New Padding(Me.Padding.Left, HeaderHeight, Me.Padding.Right, Me.Padding.Bottom)
-    End Sub
+    ''' <summary>
+    ''' Docked children fill the body, below the heading.
+    ''' </summary>
+    Public Overrides ReadOnly Property DisplayRectangle() As Rectangle
+        Get
+            Dim r As Rectangle = MyBase.DisplayRectangle
+            Return New Rectangle(r.X, r.Y + HeaderHeight, r.Width, Math.Max(r.Height - HeaderHeight, 0))
+        End Get
+    End Property
 
     Private Function HelpRectangle() As Rectangle
         Return New Rectangle(Me.Width - 2 * HeaderHeight, 0, HeaderHeight, HeaderHeight)
