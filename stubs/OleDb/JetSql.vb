@@ -167,6 +167,10 @@ Namespace System.Data.OleDb
                     t.RemoveAt(k) : Continue While
                 ElseIf x.Is("@@IDENTITY") Then
                     t(k) = New Tok(Kind.Word, "last_insert_rowid()")
+                ElseIf x.Is("/") Then
+                    ' Jet's "/" always divides as floating point; SQLite's divides integers as integers.
+                    t.InsertRange(k, {New Tok(Kind.Symbol, "*"), New Tok(Kind.Number, "1.0")})
+                    k += 2
                 ElseIf x.Is("!") Then
                     t(k) = New Tok(Kind.Symbol, ".")
                 ElseIf x.Is("?") Then
@@ -289,11 +293,15 @@ Namespace System.Data.OleDb
         Private Class JetCDate
             Inherits SqliteFunction
             Public Overrides Function Invoke(args() As Object) As Object
+                ' A number is an OLE Automation date (cdate(1/1/1950) in the program's SQL is one); text is
+                ' read in the current culture. What can't be read gives Null: a callback must not throw.
                 If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return DBNull.Value
+                If TypeOf args(0) Is Long OrElse TypeOf args(0) Is Double Then Return JetSql.DateText(DateTime.FromOADate(Convert.ToDouble(args(0))))
                 Dim s = Convert.ToString(args(0), CultureInfo.InvariantCulture)
                 Dim d As DateTime
                 If DateTime.TryParseExact(s, "yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return s
-                Return JetSql.DateText(DateTime.Parse(s, CultureInfo.CurrentCulture))
+                If DateTime.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return JetSql.DateText(d)
+                Return DBNull.Value
             End Function
         End Class
 

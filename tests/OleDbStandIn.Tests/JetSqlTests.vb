@@ -87,6 +87,9 @@ Public Class JetSqlTests
         Assert.Equal(Of Object)(True, r("EFiled"))
         Assert.Equal(Of Object)(Date.Today, r("EFiledDate"))
         Assert.Equal(New Date(1899, 12, 30), CDate(r("EFiledTime")).Date)
+        ' 009 tblF499R2W2TableAdapter resets with cdate(1/1/1950): Jet divides as floating point, a date 44 s past day 0.
+        Assert.True(Db.ExecuteSQLStatement("UPDATE tblF499R2W2 SET Efiled = 0, EfiledDate = cdate(1/1/1950)"))
+        Assert.Equal(#12/30/1899 12:00:44 AM#, CDate(Db.LookUpValue("EFiledDate", "tblF499R2W2", "EFiled = False")))
     End Sub
 
     <Fact>
