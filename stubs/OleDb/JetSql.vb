@@ -146,13 +146,25 @@ Namespace System.Data.OleDb
                 Dim f = t.FindIndex(Function(x) x.Is("FROM"))
                 If f > 1 Then t.RemoveRange(1, f - 1)
             ElseIf (t(0).Is("CREATE") OrElse t(0).Is("ALTER")) AndAlso t.Count > 1 AndAlso t(1).Is("TABLE") Then
+                Dim counter As Boolean = False
                 For i As Integer = 3 To t.Count - 1
                     Dim mapped As String = Nothing
-                    If i < t.Count AndAlso t(i).K = Kind.Word AndAlso t(i - 1).K <> Kind.Symbol AndAlso DdlTypes.TryGetValue(t(i).T, mapped) Then
+                    If i < t.Count AndAlso t(i).K = Kind.Word AndAlso t(i - 1).K <> Kind.Symbol AndAlso Not t(i - 1).Is("KEY", "TABLE", "COLUMN", "CONSTRAINT") AndAlso DdlTypes.TryGetValue(t(i).T, mapped) Then
+                        If mapped.Contains("AUTOINCREMENT") Then
+                            counter = True
+                            If i + 1 < t.Count AndAlso t(i + 1).Is("PRIMARY") OrElse i + 3 < t.Count AndAlso t(i + 1).Is("CONSTRAINT") AndAlso t(i + 3).Is("PRIMARY") Then mapped = "INTEGER"
+                        End If
                         t(i) = New Tok(Kind.Word, mapped)
                         If i + 3 < t.Count AndAlso t(i + 1).Is("(") AndAlso t(i + 3).Is(")") Then t.RemoveRange(i + 1, 3)
+                        If i + 5 < t.Count AndAlso t(i + 1).Is("(") AndAlso t(i + 5).Is(")") Then t.RemoveRange(i + 1, 5)
                     End If
                 Next
+                ' A COUNTER column is SQLite's primary key: a table-level "[CONSTRAINT name] PRIMARY KEY (col)" would be a second one.
+                Dim pk = t.FindIndex(Function(x) x.Is("PRIMARY"))
+                If counter AndAlso pk > 2 AndAlso pk + 2 < t.Count AndAlso t(pk + 2).Is("(") AndAlso (t(pk - 1).Is(",") OrElse t(pk - 2).Is("CONSTRAINT")) Then
+                    Dim start = If(t(pk - 2).Is("CONSTRAINT"), pk - 3, pk - 1)
+                    t.RemoveRange(start, t.FindIndex(pk, Function(x) x.Is(")")) - start + 1)
+                End If
             End If
             ' Words, functions and operators.
             Dim k As Integer = 0

@@ -18,10 +18,10 @@ Public Class JetSqlTests
         Db = New OledbDatabases(File, "pwd")
         For Each stmt In {
             "CREATE TABLE tblEmployees (EmployeeID COUNTER, FirstName TEXT(50), MiddleName TEXT(1), LastFather TEXT(50), LastMother TEXT(50), SocialSecurityNo TEXT(11))",
-            "CREATE TABLE tblPayroll (PayrollID COUNTER, EntityID LONG, PayrollDate DATETIME)",
+            "CREATE TABLE tblPayroll (PayrollID COUNTER, EntityID LONG, PayrollDate DATETIME, CONSTRAINT PrimaryKey PRIMARY KEY (PayrollID))",
             "CREATE TABLE tblPayrollDetail (PayrollDetailID COUNTER, PayrollID LONG, EmployeeID LONG, Wages CURRENCY, Commissions CURRENCY, Allowances CURRENCY, Tips CURRENCY, ReimbursedExpenses CURRENCY, SalActNo324 CURRENCY)",
             "CREATE TABLE tblF499R2W2 (F499R2W2ID COUNTER, SocialSecurityNo TEXT(11), Surname TEXT(50), FirstName TEXT(50), MiddleName TEXT(1), EFiled YESNO, EFiledDate DATETIME, EFiledTime DATETIME, Wages CURRENCY)",
-            "CREATE TABLE tblF499R2cW2c (F499R2cW2cID COUNTER, F499R2W2ID LONG)"}
+            "CREATE TABLE tblF499R2cW2c (F499R2cW2cID AUTOINCREMENT CONSTRAINT pk PRIMARY KEY, F499R2W2ID LONG)"}
             Assert.True(Db.ExecuteSQLStatement(stmt), stmt & ": " & Db.returnedException?.Message)
         Next
     End Sub
