@@ -47,7 +47,8 @@ Namespace System.Data.OleDb
             {"Mid", "substr"}, {"Len", "length"}, {"UCase", "upper"}, {"LCase", "lower"}}
 
         Private Shared ReadOnly DdlTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-            {"TEXT", "TEXT"}, {"VARCHAR", "TEXT"}, {"CHAR", "TEXT"}, {"MEMO", "TEXT"}, {"LONGTEXT", "TEXT"},
+            {"TEXT", "TEXT COLLATE NOCASE"}, {"VARCHAR", "TEXT COLLATE NOCASE"}, {"CHAR", "TEXT COLLATE NOCASE"}, {"MEMO", "TEXT COLLATE NOCASE"},
+            {"LONGTEXT", "TEXT COLLATE NOCASE"},
             {"CURRENCY", "CURRENCY"}, {"MONEY", "CURRENCY"}, {"YESNO", "BIT"}, {"BIT", "BIT"}, {"LOGICAL", "BIT"},
             {"LONG", "INTEGER"}, {"INTEGER", "INTEGER"}, {"INT", "INTEGER"}, {"SHORT", "SMALLINT"}, {"SMALLINT", "SMALLINT"},
             {"BYTE", "TINYINT"}, {"DOUBLE", "DOUBLE"}, {"FLOAT", "DOUBLE"}, {"SINGLE", "REAL"}, {"REAL", "REAL"},

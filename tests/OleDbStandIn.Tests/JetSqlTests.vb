@@ -75,6 +75,7 @@ Public Class JetSqlTests
             "tblEmployees.LastFather, tblEmployees.LastMother, tblEmployees.SocialSecurityNo, tblPayrollDetail.EmployeeID" & vbCrLf &
             "HAVING      (SUM(tblPayrollDetail.Wages) = 0) AND (SUM(tblPayrollDetail.Commissions) = 0)", 1, "01/01/2011", "03/31/2011")
         Assert.Equal("Rivera Soto, Ana ", dt.Rows.Cast(Of DataRow).Single()("FullName"))
+        Assert.Equal("111", Db.LookUpValue("SocialSecurityNo", "tblEmployees", "LastFather = 'RIVERA'")) ' Jet compares text without case
         Assert.Equal(0, Table("SELECT * FROM tblPayroll WHERE PayrollDate BETWEEN cdate(?) AND cdate(?)", "04/01/2011", "06/30/2011").Rows.Count)
     End Sub
 
