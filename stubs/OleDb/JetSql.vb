@@ -88,11 +88,9 @@ Namespace System.Data.OleDb
                     If j < 0 Then j = sql.Length - 1
                     list.Add(New Tok(Kind.Bracket, sql.Substring(i, j - i + 1)))
                     i = j + 1
-                ElseIf c = "#"c AndAlso sql.IndexOf("#"c, i + 1) > i Then
+                ElseIf c = "#"c AndAlso sql.IndexOf("#"c, i + 1) > i AndAlso DateLiteral(sql.Substring(i + 1, sql.IndexOf("#"c, i + 1) - i - 1)) IsNot Nothing Then
                     Dim j = sql.IndexOf("#"c, i + 1)
-                    Dim d As DateTime
-                    If Not DateTime.TryParse(sql.Substring(i + 1, j - i - 1), CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then d = DateTime.Parse(sql.Substring(i + 1, j - i - 1), CultureInfo.CurrentCulture)
-                    list.Add(New Tok(Kind.Literal, "'" & DateText(d) & "'"))
+                    list.Add(New Tok(Kind.Literal, DateLiteral(sql.Substring(i + 1, j - i - 1))))
                     i = j + 1
                 ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c Then
                     Dim j As Integer = i
@@ -120,6 +118,13 @@ Namespace System.Data.OleDb
             Return list
         End Function
 
+        ''' <summary>#date# as text: Jet reads it US-style; the current culture as a fallback.</summary>
+        Private Shared Function DateLiteral(text As String) As String
+            Dim d As DateTime
+            If DateTime.TryParse(text, CultureInfo.InvariantCulture, DateTimeStyles.None, d) OrElse DateTime.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return "'" & DateText(d) & "'"
+            Return Nothing
+        End Function
+
         ''' <summary>Jet SQL to SQLite SQL; count is the number of "?" parameters it holds.</summary>
         Friend Shared Function Rewrite(sql As String, connection As OleDbConnection, ByRef count As Integer) As String
             Dim t = Tokens(sql)
@@ -128,7 +133,8 @@ Namespace System.Data.OleDb
             ' Statement forms.
             If t(0).Is("CREATE") AndAlso t.Count > 2 AndAlso t(1).Is("PROCEDURE", "PROC") Then
                 t(1) = New Tok(Kind.Word, "VIEW")
-                If t.Count > 3 AndAlso t(3).Is("(") Then t.RemoveRange(3, t.FindIndex(3, Function(x) x.Is("AS")) - 3)
+                Dim asAt = t.FindIndex(Function(x) x.Is("AS"))
+                If t.Count > 3 AndAlso t(3).Is("(") AndAlso asAt > 3 Then t.RemoveRange(3, asAt - 3)
             ElseIf t(0).Is("DROP") AndAlso t.Count > 1 AndAlso t(1).Is("PROCEDURE", "PROC") Then
                 t(1) = New Tok(Kind.Word, "VIEW")
             ElseIf t(0).Is("EXEC", "EXECUTE") AndAlso t.Count > 1 Then
@@ -137,12 +143,13 @@ Namespace System.Data.OleDb
             ElseIf t(0).Is("UPDATE") Then
                 ' SET tbl.col = ... : SQLite takes only the column name.
                 Dim depth As Integer = 0
-                For i As Integer = t.FindIndex(Function(x) x.Is("SET")) + 1 To t.Count - 4
-                    If i <= 0 OrElse t(i).Is("WHERE") AndAlso depth = 0 Then Exit For
+                Dim i As Integer = t.FindIndex(Function(x) x.Is("SET")) + 1
+                While i > 0 AndAlso i + 3 < t.Count AndAlso Not (depth = 0 AndAlso t(i).Is("WHERE"))
                     If t(i).Is("(") Then depth += 1
                     If t(i).Is(")") Then depth -= 1
                     If depth = 0 AndAlso (t(i - 1).Is("SET") OrElse t(i - 1).Is(",")) AndAlso t(i + 1).Is(".") AndAlso t(i + 3).Is("=") Then t.RemoveRange(i, 2)
-                Next
+                    i += 1
+                End While
             ElseIf t(0).Is("DELETE") Then
                 Dim f = t.FindIndex(Function(x) x.Is("FROM"))
                 If f > 1 Then t.RemoveRange(1, f - 1)
