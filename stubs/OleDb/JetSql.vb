@@ -157,7 +157,7 @@ Namespace System.Data.OleDb
                 Dim counter As Boolean = False
                 For i As Integer = 3 To t.Count - 1
                     Dim mapped As String = Nothing
-                    If i < t.Count AndAlso t(i).K = Kind.Word AndAlso t(i - 1).K <> Kind.Symbol AndAlso Not t(i - 1).Is("KEY", "TABLE", "COLUMN", "CONSTRAINT") AndAlso DdlTypes.TryGetValue(t(i).T, mapped) Then
+                    If i < t.Count AndAlso t(i).K = Kind.Word AndAlso t(i - 1).K <> Kind.Symbol AndAlso Not t(i - 1).Is("KEY", "TABLE", "COLUMN", "CONSTRAINT", "ADD") AndAlso DdlTypes.TryGetValue(t(i).T, mapped) Then
                         If mapped.Contains("AUTOINCREMENT") Then
                             counter = True
                             If i + 1 < t.Count AndAlso t(i + 1).Is("PRIMARY") OrElse i + 3 < t.Count AndAlso t(i + 1).Is("CONSTRAINT") AndAlso t(i + 3).Is("PRIMARY") Then mapped = "INTEGER"
