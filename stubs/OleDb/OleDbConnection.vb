@@ -90,6 +90,13 @@ Namespace System.Data.OleDb
         Friend Shared Function LocalPath(source As String) As String
             Dim p As String = source.Trim().Replace("\"c, "/"c)
             If p.Length >= 2 AndAlso p(1) = ":"c AndAlso Char.IsLetter(p(0)) Then p = p.Substring(2)
+            ' SQLite opens the name as given: take the file's own spelling when only the case differs.
+            Dim dir = IO.Path.GetDirectoryName(p)
+            If IO.Directory.Exists(If(dir = "", ".", dir)) Then
+                Dim names = IO.Directory.GetFileSystemEntries(If(dir = "", ".", dir)).Select(Function(f) IO.Path.GetFileName(f)).ToList()
+                Dim found = names.FirstOrDefault(Function(f) String.Equals(f, IO.Path.GetFileName(p), StringComparison.OrdinalIgnoreCase))
+                If Not names.Contains(IO.Path.GetFileName(p)) AndAlso found IsNot Nothing Then p = IO.Path.Combine(dir, found)
+            End If
             Return p
         End Function
 
