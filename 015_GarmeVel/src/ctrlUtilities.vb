@@ -12,6 +12,7 @@ Public Class ctrlUtilities
             txtDefaultDatapath.Text() = strPath
             ' ProxyManager reads and writes under this path, so later saves go to the new folder.
             AppInfo.DataPath = strPath
+            WriteDLLInfo()
         End If
     End Sub
 

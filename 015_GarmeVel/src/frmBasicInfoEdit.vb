@@ -174,18 +174,20 @@ Public Class frmBasicInfoEdit
         '--------------------------------
         Dim strCTB As Integer
         strCTB = theRow.CompanyTypeofBusiness
-        ' A value outside 1 to 5 leaves the text box empty.
+        ' The codes are the company wizard's (ctrlBasicInfoNew); a value outside 1 to 6 leaves the text box empty.
         Select Case strCTB
             Case 1
                 CompanyTypeofBusinessText.Text = GetTextLanguage("INDIVIDUAL", "INDIVIDUO")
             Case 2
-                CompanyTypeofBusinessText.Text = GetTextLanguage("PARTNERSHIP", "SOCIEDAD")
+                CompanyTypeofBusinessText.Text = GetTextLanguage("OTHERS", "OTROS")
             Case 3
                 CompanyTypeofBusinessText.Text = GetTextLanguage("CORPORATION/EMPLOYER", "CORPORACION/PATRONO")
             Case 4
-                CompanyTypeofBusinessText.Text = GetTextLanguage("ESTATE OR TRUST", "SUCESION O FIDEICOMISO")
+                CompanyTypeofBusinessText.Text = GetTextLanguage("PARTNERSHIP", "SOCIEDAD")
             Case 5
-                CompanyTypeofBusinessText.Text = GetTextLanguage("OTHERS", "OTROS")
+                CompanyTypeofBusinessText.Text = GetTextLanguage("ESTATE OR TRUST", "SUCESION O FIDEICOMISO")
+            Case 6
+                CompanyTypeofBusinessText.Text = GetTextLanguage("GOVERNMENT AGENCY", "AGENCIA GUBERNAMENTAL")
         End Select
 
 
