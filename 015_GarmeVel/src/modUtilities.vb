@@ -891,11 +891,7 @@ Module modUtilities
     End Function
 
     Public Function IsNull(ByVal Value As Object, ByVal ReturnValue As Object)
-        If IsDBNull(Value) Then
-            Return ReturnValue
-        Else
-            Return Value
-        End If
+        Return VALRENO.Utilities.Functions.IsNull(Value, ReturnValue)
     End Function
 
     Public Function ReadI03Keys(ByVal FilePath As String, ByRef XMLKey As String, ByRef FormType As String)
@@ -971,17 +967,7 @@ Module modUtilities
     ''' <returns>String formated to the lenght required as required</returns>
     ''' <remarks></remarks>
     Public Function FillBlanks(ByVal Value As Object, ByVal FixLength As Integer, Optional ByVal Filler As String = " ") As String
-        Dim Data As String
-        Dim i As Integer
-        Data = UCase(IsNull(Value, ""))
-        If Data.Length >= FixLength Then
-            Return Left(UCase(Data), FixLength)
-        Else
-            For i = 1 To FixLength - Data.Length
-                Data = Data & Filler
-            Next
-        End If
-        Return Data
+        Return VALRENO.Utilities.Functions.FillBlanks(Value, FixLength, Filler)
     End Function
 
     ''' <summary>
@@ -993,30 +979,7 @@ Module modUtilities
     ''' <returns>String that contains field lenght required</returns>
     ''' <remarks></remarks>
     Public Function FillCurrency(ByVal Value As Decimal, ByVal FixLength As Integer, Optional ByVal Filler As String = "0", Optional ByVal IncludeDecPos As Boolean = False) As String
-        Dim bValue As Boolean
-        Dim size As Integer
-        Dim Fillers As String
-        Dim Data As String
-        Dim i As Integer
-        bValue = Value < 0
-        Value = FormatNumber(System.Math.Abs(Value), 2)
-
-        If IncludeDecPos = False Then Data = CType(Value * 100, Int64).ToString Else Data = Value.ToString
-
-        size = Data.Length + IIf(bValue, 1, 0)
-
-        If size >= FixLength Then
-            Data = IIf(bValue, "-", "") & Data
-
-            Return Left(Data, FixLength)
-        Else
-            For i = 1 To FixLength - size
-                Fillers &= Filler
-            Next
-
-            Data = IIf(bValue, "-", "") & Fillers & Data
-            Return Data
-        End If
+        Return VALRENO.Utilities.Functions.FillCurrency(Value, FixLength, Filler, IncludeDecPos)
     End Function
 
     Public Sub OpenCalculator()
@@ -1179,25 +1142,7 @@ Module modUtilities
     End Function
 
     Public Function CleanString(ByVal parString As String) As String
-        Dim newstr As String
-        For Each ch As Char In parString
-            Select Case ch
-                Case "Ñ", "ñ"
-                    ch = "N"
-                Case "Á", "á"
-                    ch = "A"
-                Case "É", "é"
-                    ch = "E"
-                Case "Í", "í"
-                    ch = "I"
-                Case "Ó", "ó"
-                    ch = "O"
-                Case "Ú", "Ü", "ú", "ü"
-                    ch = "U"
-            End Select
-            newstr &= UCase(ch)
-        Next
-        Return newstr
+        Return VALRENO.Utilities.Functions.CleanString(parString)
     End Function
 
     Public Function CleanStringV2(ByVal parString As String) As String
