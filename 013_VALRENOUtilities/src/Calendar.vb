@@ -23,6 +23,8 @@ Public Class Calendar
             dlg.MinimizeBox = False
             dlg.MaximizeBox = False
             dlg.ShowInTaskbar = False
+            ' Mono draws the day grid only once a font is set on the control.
+            cal.Font = New Font(cal.Font.FontFamily, 8.0F)
             cal.MaxSelectionCount = 1
             cal.SetDate(start)
             cal.Location = New Point(8, 8)
