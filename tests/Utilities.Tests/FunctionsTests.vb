@@ -42,6 +42,12 @@ Public Class FunctionsTests
     End Sub
 
     <Fact>
+    Public Sub KeyEvent_EnterMovesLikeTab()
+        Assert.Equal("{TAB}", Functions.KeyEvent(Keys.Enter))
+        Assert.Equal("", Functions.KeyEvent(Keys.A))
+    End Sub
+
+    <Fact>
     Public Sub DataRowChanged_OnlyForRealEdits()
         Dim t As New DataTable("tblPayees")
         t.Columns.Add("ID", GetType(Integer)).AutoIncrement = True
