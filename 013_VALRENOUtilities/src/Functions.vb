@@ -4,7 +4,8 @@ Imports System.Text
 ''' <summary>
 ''' Field formatting and checks shared by the forms and the e-file records. The members are
 ''' Shared, so both an instance (New Functions) and Imports VALRENO.Utilities.Functions reach
-''' them; DataRowChanged is an instance member because the C# plugin calls it through one.
+''' them; DataRowChanged and GenerateTableScript are instance members because the C# plugin
+''' calls them through an instance.
 ''' </summary>
 Public Class Functions
 
@@ -150,7 +151,7 @@ Public Class Functions
     ''' The CREATE TABLE statement (Access SQL) for a typed table: its columns with their types
     ''' and text sizes, and its primary key.
     ''' </summary>
-    Public Shared Function GenerateTableScript(ByVal Table As DataTable) As String
+    Public Function GenerateTableScript(ByVal Table As DataTable) As String
         Dim cols As New List(Of String)
         For Each col As DataColumn In Table.Columns
             If col.Expression = "" Then cols.Add("[" & col.ColumnName & "] " & JetType(col))

@@ -77,6 +77,6 @@ Public Class FunctionsTests
         t.Columns.Add("Amount", GetType(Decimal))
         t.Columns.Add("Done", GetType(Boolean))
         t.PrimaryKey = {id}
-        Assert.Equal("CREATE TABLE [tblX] ([ID] COUNTER, [Name] TEXT(40), [Amount] CURRENCY, [Done] BIT, CONSTRAINT [PK_tblX] PRIMARY KEY ([ID]))", Functions.GenerateTableScript(t))
+        Assert.Equal("CREATE TABLE [tblX] ([ID] COUNTER, [Name] TEXT(40), [Amount] CURRENCY, [Done] BIT, CONSTRAINT [PK_tblX] PRIMARY KEY ([ID]))", New Functions().GenerateTableScript(t))
     End Sub
 End Class
