@@ -77,6 +77,20 @@ Public Class FunctionsTests
         t.Columns.Add("Amount", GetType(Decimal))
         t.Columns.Add("Done", GetType(Boolean))
         t.PrimaryKey = {id}
-        Assert.Equal("CREATE TABLE [tblX] ([ID] COUNTER, [Name] TEXT(40), [Amount] CURRENCY, [Done] BIT, CONSTRAINT [PK_tblX] PRIMARY KEY ([ID]))", New Functions().GenerateTableScript(t))
+        Dim sql = New Functions().GenerateTableScript(t)
+        Assert.Equal("CREATE TABLE [tblX] ([ID] COUNTER, [Name] TEXT(40), [Amount] CURRENCY, [Done] BIT, CONSTRAINT [PK_tblX] PRIMARY KEY ([ID]))", sql)
+
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".I11")
+        Dim mdb As New MdbManagement
+        Assert.True(mdb.CreateMDBFile(mdb.CreateConnectionString(file, "")))
+        Dim conn As New OleDb.OleDbConnection(mdb.CreateConnectionString(file, ""))
+        Assert.True(ExecuteSQLStatement(sql, conn))
+        Assert.True(ExecuteSQLStatement("INSERT INTO tblX (Name, Amount, Done) VALUES ('Ana', 12.5, True)", conn))
+        Assert.False(ExecuteSQLStatement("INSERT INTO tblNone (Name) VALUES ('x')", conn))
+        Dim back As New DataTable
+        Call New OleDb.OleDbDataAdapter("SELECT * FROM tblX", conn).Fill(back)
+        Assert.Equal(12.5D, back.Rows(0)("Amount"))
+        Assert.Equal(True, back.Rows(0)("Done"))
+        conn.Close()
     End Sub
 End Class
