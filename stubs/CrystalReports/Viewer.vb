@@ -20,6 +20,8 @@ Namespace CrystalDecisions.Windows.Forms
             _text.Font = New System.Drawing.Font(System.Drawing.FontFamily.GenericMonospace, 9.0F)
             _text.Dock = System.Windows.Forms.DockStyle.Fill
             Controls.Add(_text)
+            ' A read-only listing: entering the box leaves nothing selected.
+            AddHandler _text.GotFocus, Sub() _text.Select(0, 0)
         End Sub
 
         Public Property DisplayToolbar As Boolean = True
