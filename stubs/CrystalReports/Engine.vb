@@ -165,6 +165,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 lines.Add("")
             End If
             For Each t As DataTable In _data.Tables
+                ' A typed DataSet brings all its tables; only those holding rows are listed.
+                If t.Rows.Count = 0 Then Continue For
                 lines.Add(t.TableName & " (" & t.Rows.Count & " rows)")
                 Dim n As Integer = 0
                 For Each r As DataRow In t.Rows
