@@ -259,13 +259,13 @@ Public Class ControlNumbers
     End Function
 
     ''' <summary>
-    ''' Builds an ORDER BY list from the tblF4807C sort settings, joined in SortOrder. If no
+    ''' Builds an ORDER BY list from the 480.7C sort settings, joined in SortOrder. If no
     ''' settings exist, it falls back to SocialSecurityNo.
     ''' </summary>
     Private Function GetSortSettings()
         Dim daSort As OleDb.OleDbDataAdapter
         Dim tblSort As New dsClientData
-        Dim tblName As String = "tblF4807C"
+        Dim tblName As String = "480.7C"
         daSort = New OleDb.OleDbDataAdapter("SELECT * FROM tblSortSettings WHERE TableName='" & tblName & "' ORDER BY SortOrder", Me.Connection)
         Dim sortSt As String = ""
         daSort.Fill(tblSort.tblSortSettings)

@@ -99,7 +99,7 @@ Partial Public Class NavigationControl
                 Dim theReturn As IELTaxReturn = DirectCast(Me.TaxReturn, IELTaxReturn)
                 ' Setting the combo here, before the filter below is built, makes the filter show
                 ' corrections when the return was opened in corrections mode.
-                If theReturn.SelectedFormType = IELTaxReturn.SelectedFormTypeEnum.CorrectionsForm Then
+                If theReturn.SelectedFormType = IELTaxReturn.SelectedFormTypeEnum.F4807Cc Then
                     'Select the Last Form Type selected
 
                     Me.cmbFormType.SelectedValue = "Yc"
@@ -1264,7 +1264,7 @@ Partial Public Class NavigationControl
             End If
 
             Dim theReturn As IELTaxReturn = DirectCast(Me.TaxReturn, IELTaxReturn)
-            If Not (theReturn.SelectedFormType = IELTaxReturn.SelectedFormTypeEnum.CorrectionsForm) AndAlso _
+            If Not (theReturn.SelectedFormType = IELTaxReturn.SelectedFormTypeEnum.F4807Cc) AndAlso _
                 Me.FormsDataGridView.RowCount = 0 Then
                 Me.AddNewPayee()
             End If
