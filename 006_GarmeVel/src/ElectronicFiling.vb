@@ -111,13 +111,13 @@ Public Class ElectronicFiling
             prgESF.IncreaseProgress()
 
             ' The summary is a single line. Each 480.7C record below gets its own line break.
-            the4805String.AppendLine()
+            the4805String.Append(vbCrLf)
 
             'Write F4807C
             For Each F4807Crow As dsClientData.tblElectronicFilingRow In theData.tblElectronicFiling.Rows
                 Call Load4807C_Specification(F4807Crow)
                 prgESF.IncreaseProgress()
-                theFileString.AppendLine()
+                theFileString.Append(vbCrLf)
             Next
 
             prgESF.IncreaseProgress()
@@ -264,13 +264,13 @@ Public Class ElectronicFiling
                 Call Load4805_Specification(dr)
                 prgESF.IncreaseProgress()
 
-                the4805String.AppendLine()
+                the4805String.Append(vbCrLf)
 
                 'Write F4807C
                 For Each F4807Crow As dsClientData.tblElectronicFilingRow In theData.tblElectronicFiling.Rows
                     Call Load4807C_Specification(F4807Crow)
                     prgESF.IncreaseProgress()
-                    theFileString.AppendLine()
+                    theFileString.Append(vbCrLf)
                 Next
 
                 prgESF.IncreaseProgress()

@@ -13,10 +13,13 @@ Public Class frmControlNumbers
             Dim theAnnualReturn As AnnualTaxReturn = CType(Me.TaxReturn, AnnualTaxReturn)
             Me.Connection = theAnnualReturn.FileConnection
             Me.EntityID = theAnnualReturn.EntityID
-        Else
+        ElseIf modUtilities.MyHostType = modUtilities.ReturnType.PARENT Then
             Dim theInformativeReturn As InformativeTaxReturn = CType(Me.TaxReturn, InformativeTaxReturn)
             Me.Connection = theInformativeReturn.FileConnection
             Me.EntityID = theInformativeReturn.EntityID
+        Else
+            Me.Connection = CType(Me.TaxReturn, IELTaxReturn).FileConnection
+            Me.EntityID = CType(Me.TaxReturn, IELTaxReturn).EntityID
         End If
 
 
@@ -156,7 +159,7 @@ Public Class frmControlNumbers
         ' Reassignment runs only after Update, so it works from the saved ranges.
         If ForceReassignment Then
             theForm = New ControlNumbers(Me.TaxReturn)
-            theForm.ReAssignControlNumbers(Me.theFormType)
+            theForm.ReAssignControlNumbers(Me.theFormName)
         End If
         Me.Close()
     End Sub

@@ -1013,7 +1013,7 @@ Partial Class frmF4807C
         '
         'F4807CDupCheckBox
         '
-        Me.F4807CDupCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4807CBindingSource, "F4807CDup", True))
+        Me.F4807CDupCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4807CBindingSource, "F4807CDup", True))
         resources.ApplyResources(Me.F4807CDupCheckBox, "F4807CDupCheckBox")
         Me.F4807CDupCheckBox.Name = "F4807CDupCheckBox"
         '

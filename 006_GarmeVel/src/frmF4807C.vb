@@ -835,6 +835,8 @@ Public Class frmF4807C
         ' gives 175. Both boxes stay read-only, so only this sum sets them.
         Paid14ENumericTextBox.Value = Me.Paid14ANumericTextBox.Value + Me.Paid14BNumericTextBox.Value + Me.Paid14CNumericTextBox.Value + Me.Paid14DNumericTextBox.Value
         Paid12NumericTextBox.Value = Me.Paid14ANumericTextBox.Value + Me.Paid14BNumericTextBox.Value + Me.Paid14CNumericTextBox.Value + Me.Paid14DNumericTextBox.Value
+        Paid14ENumericTextBox.DataBindings("Text").WriteValue()
+        Paid12NumericTextBox.DataBindings("Text").WriteValue()
         Me.TblF4807CBindingSource.EndEdit()
     End Sub
 

@@ -579,6 +579,9 @@ Public Class frmF4807Cc
             ' boxes are named Paid14A to Paid14D but are bound to the Paid15A to Paid15D columns.
             ' For example, 100.00 + 50.00 + 25.00 + 0.00 gives 175.00.
             Paid14ENumericTextBox.Value = (tmpF4807C.Paid15A + tmpF4807C.Paid15B + tmpF4807C.Paid15C + tmpF4807C.Paid15D)
+            ' Line 12 carries the same total, as on the original.
+            .Paid15E = Paid14ENumericTextBox.Value
+            .Paid12 = .Paid15E
 
         End With
     End Sub

@@ -28,8 +28,13 @@ Public Class frmImportMatchEmployees
                 Connection = .FileConnection
                 EntityID = .EntityID
             End With
-        Else
+        ElseIf modUtilities.MyHostType = ReturnType.PARENT Then
             With CType(TaxReturn, InformativeTaxReturn)
+                Connection = .FileConnection
+                EntityID = .EntityID
+            End With
+        Else
+            With CType(TaxReturn, IELTaxReturn)
                 Connection = .FileConnection
                 EntityID = .EntityID
             End With

@@ -18,8 +18,12 @@ Public Class frmPayeeSelect
             Dim tax As AnnualTaxReturn = DirectCast(theTaxReturn, AnnualTaxReturn)
             Connection = tax.FileConnection
             EntityID = tax.EntityID
-        Else
+        ElseIf MyHostType = ReturnType.PARENT Then
             Dim tax As InformativeTaxReturn = DirectCast(theTaxReturn, InformativeTaxReturn)
+            Connection = tax.FileConnection
+            EntityID = tax.EntityID
+        Else
+            Dim tax As IELTaxReturn = DirectCast(theTaxReturn, IELTaxReturn)
             Connection = tax.FileConnection
             EntityID = tax.EntityID
         End If

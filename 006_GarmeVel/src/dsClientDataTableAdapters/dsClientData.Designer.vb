@@ -134,7 +134,7 @@ Namespace dsClientDataTableAdapters
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT     tblF4807Cc.F4807CcID AS F4807CID, tblF4807Cc.Name, tblF4807Cc.SocialSecur"& _ 
-                "ityNo, tblF4807Cc.BankAcctNumber, tblF4807Cc.ControlNumber, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      tblF4807Cc.EFiled"& _ 
+                "ityNo, tblF4807Cc.BankAcctNumber AS AcctNumber, tblF4807Cc.ControlNumber AS ControlNo, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      tblF4807Cc.EFiled"& _ 
                 ", 2 AS OrigAmend, '' AS Amended"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         (tblF4807C INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      tblF4807Cc ON"& _ 
                 " tblF4807C.F4807CID = tblF4807Cc.F4807CID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (tblF4807C.EntityID = ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY tblF4807C"& _ 
                 "c.SocialSecurityNo"

@@ -1,0 +1,120 @@
+Imports GarmeVel
+Imports GarmeVel.PluginInterface3
+Imports Xunit
+
+''' <summary>One test per job, through the plugin's own code on a company file; then the rules.</summary>
+Public Class JobTests
+
+    <Fact>
+    Public Sub Registers_AsTheF4807CPlugin()
+        ' What the host's FindPlugins does: every public IIELReturn class of the assembly.
+        Dim found = GetType(GarmeVel.PluginInterface3.Plugin).Assembly.GetExportedTypes().Where(Function(t) GetType(IIELReturn).IsAssignableFrom(t)).ToList()
+        Assert.Single(found)
+        Assert.Equal(IELReturnTypeEnum.F4807C, CType(Activator.CreateInstance(found(0)), IIELReturn).ReturnType)
+    End Sub
+
+    <Fact>
+    Public Sub List_ShowsOriginalsAndCorrections()
+        Using f As New F4807CFile
+            Dim id = f.AddForm("581234567")
+            f.AddForm("581234568", "ANA LOPEZ")
+            f.Sql("INSERT INTO tblF4807Cc (F4807CID, PayeeID, Name, SocialSecurityNo, BankAcctNumber, ControlNumber) VALUES (" & id & ", 1, 'JUAN DEL PUEBLO', '581234567', '', '000000101');")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Dim rows = nav.DsClientData.tblF4807CGridView
+            Assert.Equal(2, rows.Select("OrigAmend = 1").Length)
+            Assert.Equal("000000101", rows.Select("OrigAmend = 2").Single()("ControlNo"))
+        End Using
+    End Sub
+
+    Private Shared Sub Fill(ByVal frm As frmF4807C, ByVal ssn As String)
+        frm.SocialSecurityNoMaskedTextBox.Text = ssn
+        frm.NameTextBox.Text = "JUAN DEL PUEBLO"
+        frm.PayeeAddress1TextBox.Text = "CALLE LUNA 1"
+        frm.PayeeCityTextBox.Text = "SAN JUAN"
+        frm.PayeeStateTextBox.Text = "PR"
+        frm.PayeeZipMaskedTextBox.Text = "00901"
+        frm.rblTotal.Checked = True
+        frm.rblPrivate.Checked = True
+        frm.optA.Checked = True
+        frm.Paid13NumericTextBox.Value = 1000D
+        frm.Paid4NumericTextBox.Value = 200D
+        frm.Paid14ANumericTextBox.Value = 10D
+        frm.Paid14BNumericTextBox.Value = 5D
+        ' Leaving each box, as the user does, writes it to the bound row.
+        frm.ValidateChildren(ValidationConstraints.None)
+    End Sub
+
+    <Fact>
+    Public Sub NewForm_SavesComputesTotalsAndReopens()
+        Using f As New F4807CFile
+            Dim frm As New frmF4807C(f.TaxReturn)
+            f.Container.Controls.Add(frm)
+            Fill(frm, "581234567")
+            frm.btnSave.PerformClick()
+            Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")))
+            Dim id = CInt(f.Scalar("SELECT F4807CID FROM tblF4807C"))
+            ' Line 12 and 15E are the sum of 15A-15D.
+            Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
+            Assert.Equal(15D, CDec(f.Scalar("SELECT Paid15E FROM tblF4807C")))
+            Assert.Equal("A", f.Scalar("SELECT DistributionCode FROM tblF4807C"))
+            ' Reopen, edit and save again.
+            Dim again As New frmF4807C(f.TaxReturn, id)
+            f.Container.Controls.Add(again)
+            Assert.Equal("JUAN DEL PUEBLO", again.NameTextBox.Text)
+            again.Paid13NumericTextBox.Value = 2000D
+            again.Paid4NumericTextBox.Value = 400D
+            again.ValidateChildren(ValidationConstraints.None)
+            again.btnSave.PerformClick()
+            Dim walk As Action(Of Control) = Nothing
+            walk = Sub(c As Control)
+                       If again.CEGerror.GetError(c) <> "" Then Console.WriteLine(c.Name & ": " & again.CEGerror.GetError(c))
+                       For Each k As Control In c.Controls : walk(k) : Next
+                   End Sub
+            walk(again)
+            Assert.Equal(2000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807C WHERE F4807CID = " & id)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewForm_WithholdingBelowRate_IsNotSaved()
+        Using f As New F4807CFile
+            Dim frm As New frmF4807C(f.TaxReturn)
+            f.Container.Controls.Add(frm)
+            Fill(frm, "581234567")
+            frm.Paid4NumericTextBox.Value = 150D
+            frm.btnSave.PerformClick()
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Delete_IsRefusedOnceFiled()
+        Using f As New F4807CFile
+            Dim filed = f.AddForm("581234567", filed:=-1)
+            Dim open = f.AddForm("581234568", "ANA LOPEZ")
+            For Each id In {filed, open}
+                Dim frm As New frmF4807C(f.TaxReturn, id)
+                f.Container.Controls.Add(frm)
+                frm.btnDelete.PerformClick()
+            Next
+            Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807C")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GetElectronicFileData4806X_GivesTheRecordsAndMarksFiled()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '100', '199', '100', 1);")
+            Dim f4807c As String = Nothing, f4805 As String = Nothing
+            Assert.True(f.Plugin.GetElectronicFileData4806X(f.TaxReturn, False, False, False, False, Nothing, Nothing, Nothing, f4807c, f4805))
+            Dim record = f4807c.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Single()
+            Assert.Equal(2500, record.Length)
+            Assert.Contains("000000100", record)
+            Assert.Contains("581234567", record)
+            Assert.Equal("A", record.Substring(526, 1))
+            Assert.Equal("0000000001", f4805.Substring(158, 10))
+            Assert.True(CBool(f.Scalar("SELECT EFiled FROM tblF4807C")))
+        End Using
+    End Sub
+End Class
