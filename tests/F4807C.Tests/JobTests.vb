@@ -57,7 +57,8 @@ Public Class JobTests
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid15E FROM tblF4807C")))
             Assert.Equal("A", f.Scalar("SELECT DistributionCode FROM tblF4807C"))
-            ' Reopen, edit and save again.
+            ' Reopen with the bank account the payee got, edit and save again.
+            f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '12345'); UPDATE tblF4807C SET AccountID = last_insert_rowid();")
             Dim again As New frmF4807C(f.TaxReturn, id)
             f.Container.Controls.Add(again)
             Assert.Equal("JUAN DEL PUEBLO", again.NameTextBox.Text)
@@ -65,12 +66,6 @@ Public Class JobTests
             again.Paid4NumericTextBox.Value = 400D
             again.ValidateChildren(ValidationConstraints.None)
             again.btnSave.PerformClick()
-            Dim walk As Action(Of Control) = Nothing
-            walk = Sub(c As Control)
-                       If again.CEGerror.GetError(c) <> "" Then Console.WriteLine(c.Name & ": " & again.CEGerror.GetError(c))
-                       For Each k As Control In c.Controls : walk(k) : Next
-                   End Sub
-            walk(again)
             Assert.Equal(2000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807C WHERE F4807CID = " & id)))
         End Using
     End Sub
