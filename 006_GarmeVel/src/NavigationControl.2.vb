@@ -40,8 +40,10 @@ Partial Public Class NavigationControl
         For Each dr As dsImport.F4807CImportLayoutRow In importData.Rows
             mybar.IncreaseProgress()
             lineNumber += 1
+            ' The layout's column defaults are the designer's quoted empty strings ('' and "").
             For Each col As DataColumn In importData.Columns
-                dr(col) = If(dr.IsNull(col), "", dr(col).ToString.Trim)
+                Dim value As String = If(dr.IsNull(col), "", dr(col).ToString.Trim)
+                dr(col) = If(value = "''" OrElse value = """""", "", value)
             Next
             Dim err As dsImport.tblImportErrorRow = dtError.NewtblImportErrorRow
             ' Excel's first row holds the column names.

@@ -113,3 +113,61 @@ Public Class JobTests
         End Using
     End Sub
 End Class
+
+''' <summary>The list's other jobs: corrections, import, control numbers.</summary>
+Public Class ListJobTests
+
+    Private Shared Sub Click(ByVal target As Object, ByVal handler As String)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub Correction_IsAddedForFiledOriginalsOnly()
+        Using f As New F4807CFile(IELTaxReturn.SelectedFormTypeEnum.F4807Cc)
+            Dim filed = f.AddForm("581234567", filed:=-1)
+            f.AddForm("581234568", "ANA LOPEZ")
+            Dim pick As New frmPayeeSelectCorr(f.TaxReturn)
+            Assert.Equal(1, pick.DsClientData.tblF4807C_NoCorr.Count)
+            Click(pick, "btnSelectAll_Click")
+            Click(pick, "btnAdd_Click")
+            Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807Cc")))
+            Assert.Equal(1000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807Cc")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Import_AddsValidRowsAndReportsTheOthers()
+        Using f As New F4807CFile
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Dim data As New dsImport.F4807CImportLayoutDataTable
+            For Each zip In {"00901", "9"}
+                Dim r = data.NewF4807CImportLayoutRow()
+                r.SocialSecurityNo = If(zip = "9", "581234568", "581234567") : r.Name = "JUAN DEL PUEBLO" : r.PayeeAddress1 = "CALLE LUNA 1"
+                r.PayeeCity = "SAN JUAN" : r.PayeeState = "PR" : r.PayeeZipCode = zip : r.BankAccountNumber = "12345"
+                r.TypeOfFormDist = "L" : r.TypeOfPlan = "P" : r.DistributionCode = "a" : r.Paid13 = "1000" : r.Paid4 = "200" : r.Paid15A = "10" : r.Paid15B = "5"
+                data.AddF4807CImportLayoutRow(r)
+            Next
+            nav.GetType().GetMethod("ProcessImportData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(nav, {data, 0})
+            Assert.Equal("A|15|15|12345|2", f.Scalar("SELECT DistributionCode || '|' || Paid12 || '|' || Paid15E || '|' || AcctNumber || '|' || optPlan FROM tblF4807C INNER JOIN tblPayeesAccts ON AccountID = AcctID"))
+            Assert.Equal(1L, CLng(f.Scalar("SELECT ImportCount FROM tblImportLog")))
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ControlNumbers_AreAssignedInSortOrderAndReset()
+        Using f As New F4807CFile
+            f.AddForm("581234568", "BETO")
+            f.AddForm("581234567", "ANA")
+            f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '100', '199', '100', 1);" &
+                  "INSERT INTO tblSortSettings (TableName, FieldName, SortOrder) VALUES ('480.7C', 'Name', 1);")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Click(nav, "AssignControlNumbersToolStripMenuItem_Click")
+            Assert.Equal("000000100", f.Scalar("SELECT ControlNo FROM tblF4807C INNER JOIN tblPayees ON tblF4807C.PayeeID = tblPayees.PayeeID WHERE Name = 'ANA'"))
+            Assert.Equal("000000102", f.Scalar("SELECT ControlMax FROM tblControlNumbers"))
+            Click(nav, "ResetControlNumbersToolStripMenuItem_Click")
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C WHERE ControlNo <> ''")))
+            Assert.Equal("100", f.Scalar("SELECT ControlMax FROM tblControlNumbers"))
+        End Using
+    End Sub
+End Class
