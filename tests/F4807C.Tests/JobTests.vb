@@ -40,8 +40,22 @@ Public Class JobTests
         frm.Paid4NumericTextBox.Value = 200D
         frm.Paid14ANumericTextBox.Value = 10D
         frm.Paid14BNumericTextBox.Value = 5D
-        ' Leaving each box, as the user does, writes it to the bound row.
-        frm.ValidateChildren(ValidationConstraints.None)
+        Leave(frm)
+    End Sub
+
+    ''' <summary>Leaving each box, as the user does: validates it and writes it to the bound row.</summary>
+    Private Shared Sub Leave(ByVal frm As Control)
+        CType(frm, ContainerControl).ValidateChildren(ValidationConstraints.None)
+        WriteBindings(frm)
+    End Sub
+
+    Private Shared Sub WriteBindings(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+        For Each child As Control In c.Controls
+            WriteBindings(child)
+        Next
     End Sub
 
     <Fact>
@@ -51,7 +65,7 @@ Public Class JobTests
             f.Container.Controls.Add(frm)
             Fill(frm, "581234567")
             frm.btnSave.PerformClick()
-            Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")))
+            Assert.True(1L = CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")), String.Join(" / ", f.Messages))
             Dim id = CInt(f.Scalar("SELECT F4807CID FROM tblF4807C"))
             ' Line 12 and 15E are the sum of 15A-15D.
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
@@ -64,7 +78,7 @@ Public Class JobTests
             Assert.Equal("JUAN DEL PUEBLO", again.NameTextBox.Text)
             again.Paid13NumericTextBox.Value = 2000D
             again.Paid4NumericTextBox.Value = 400D
-            again.ValidateChildren(ValidationConstraints.None)
+            Leave(again)
             again.btnSave.PerformClick()
             Assert.Equal(2000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807C WHERE F4807CID = " & id)))
         End Using
