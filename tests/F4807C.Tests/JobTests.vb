@@ -65,7 +65,7 @@ Public Class JobTests
             f.Container.Controls.Add(frm)
             Fill(frm, "581234567")
             frm.btnSave.PerformClick()
-            Assert.True(1L = CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")), String.Join(" / ", f.Messages))
+            Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")))
             Dim id = CInt(f.Scalar("SELECT F4807CID FROM tblF4807C"))
             ' Line 12 and 15E are the sum of 15A-15D.
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
