@@ -91,7 +91,7 @@ Public Class Plugin
 
     Public ReadOnly Property ReturnType() As InformativeType Implements InformativeReturn.ReturnType
         Get
-            Return InformativeType.W2
+            Return InformativeType.Annual
         End Get
     End Property
 

@@ -50,7 +50,7 @@ Public Class Plugin
 
     Public ReadOnly Property ReturnType() As IELReturnTypeEnum Implements IIELReturn.ReturnType
         Get
-            Return IELReturnTypeEnum.STANDARD
+            Return IELReturnTypeEnum.W2
         End Get
     End Property
 
