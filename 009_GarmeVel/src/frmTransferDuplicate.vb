@@ -26,14 +26,19 @@ Public Class frmTransferDuplicate
                 Connection = .FileConnection
                 EntityID = .EntityID
             End With
-        Else
+        ElseIf MyHostType = ReturnType.PARENT Then
             With DirectCast(theTaxReturn, PayrollTaxReturn)
+                Connection = .FileConnection
+                EntityID = .EntityID
+            End With
+        Else
+            With DirectCast(theTaxReturn, IELTaxReturn)
                 Connection = .FileConnection
                 EntityID = .EntityID
             End With
         End If
 
-        F499R2W2ImportLayoutBindingSource.DataSource = Duplicates
+        DsClientData.tblEmployees.Merge(Duplicates)
 
         ' Add any initialization after the InitializeComponent() call.
         theImportID = ImportID
@@ -69,6 +74,9 @@ Public Class frmTransferDuplicate
         spa.Connection = Connection
         f499r2w2ta.Connection = Connection
         transferR2TA.Connection = Connection
+        Dim settingsTA As New dsTransferToReturnTableAdapters.tblPayrollSettingsTableAdapter
+        settingsTA.Connection = Connection
+        settingsTA.Fill(theTransferData.tblPayrollSettings, EntityID)
 
         'validate user input
         For Each r As DataGridViewRow In PayeeInformationLayoutDataGridView.Rows
