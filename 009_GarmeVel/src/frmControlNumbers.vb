@@ -22,8 +22,12 @@ Public Class frmControlNumbers
             Dim objTaxReturn As AnnualTaxReturn = DirectCast(theTaxReturn, AnnualTaxReturn)
             Me.Connection = objTaxReturn.FileConnection
             Me.EntityID = objTaxReturn.EntityID
-        Else
+        ElseIf modUtilities.MyHostType = modUtilities.ReturnType.PARENT Then
             Dim objTaxReturn As PayrollTaxReturn = DirectCast(theTaxReturn, PayrollTaxReturn)
+            Me.Connection = objTaxReturn.FileConnection
+            Me.EntityID = objTaxReturn.EntityID
+        Else
+            Dim objTaxReturn As IELTaxReturn = DirectCast(theTaxReturn, IELTaxReturn)
             Me.Connection = objTaxReturn.FileConnection
             Me.EntityID = objTaxReturn.EntityID
         End If

@@ -31,10 +31,14 @@ Public Class frmExport
             Dim AnnualReturn As AnnualTaxReturn = theTaxReturn
             Connection = AnnualReturn.FileConnection
             EntityID = AnnualReturn.EntityID
-        Else
+        ElseIf MyHostType = ReturnType.PARENT Then
             Dim PaymentReturn As PayrollTaxReturn = theTaxReturn
             Connection = PaymentReturn.FileConnection
             EntityID = PaymentReturn.EntityID
+        Else
+            Dim IELReturn As IELTaxReturn = theTaxReturn
+            Connection = IELReturn.FileConnection
+            EntityID = IELReturn.EntityID
         End If
     End Sub
 

@@ -483,7 +483,7 @@ Partial Class frmF499W2_rev11
         '
         'NoTaxWithheldCheckBox
         '
-        Me.NoTaxWithheldCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF499R2W2BindingSource, "NoTaxWithheld", True))
+        Me.NoTaxWithheldCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF499R2W2BindingSource, "NoTaxWithheld", True))
         resources.ApplyResources(Me.NoTaxWithheldCheckBox, "NoTaxWithheldCheckBox")
         Me.NoTaxWithheldCheckBox.Name = "NoTaxWithheldCheckBox"
         Me.NoTaxWithheldCheckBox.UseVisualStyleBackColor = True

@@ -12,10 +12,14 @@ Public Class frmImportBatch
             Dim annualTR As AnnualTaxReturn = theTaxReturn
             Connection = annualTR.FileConnection
             EntityID = annualTR.EntityID
-        Else
+        ElseIf MyHostType = ReturnType.PARENT Then
             Dim PayrollTR As PayrollTaxReturn = theTaxReturn
             Connection = PayrollTR.FileConnection
             EntityID = PayrollTR.EntityID
+        Else
+            Dim IELTR As IELTaxReturn = theTaxReturn
+            Connection = IELTR.FileConnection
+            EntityID = IELTR.EntityID
         End If
         LoadData()
     End Sub

@@ -26,10 +26,14 @@ Public Class frmSettings
             Dim atr As AnnualTaxReturn = theTaxReturn
             Connection = atr.FileConnection
             EntityID = atr.EntityID
-        Else
+        ElseIf MyHostType = ReturnType.PARENT Then
             Dim ptr As PayrollTaxReturn = theTaxReturn
             Connection = ptr.FileConnection
             EntityID = ptr.EntityID
+        Else
+            Dim itr As IELTaxReturn = theTaxReturn
+            Connection = itr.FileConnection
+            EntityID = itr.EntityID
         End If
         Dim ds As New dsClientData
         DSSelected = DsClientData

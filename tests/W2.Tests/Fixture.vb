@@ -5,7 +5,8 @@ Imports GarmeVel.PluginInterface3
 
 ''' <summary>
 ''' A company file made from the schema scripts, opened the way the host opens it, with the plugin
-''' loaded under the IEL host. Message boxes are answered Yes/OK by a timer and their texts kept.
+''' loaded under the IEL host. Message boxes are answered Yes/OK by a timer and their texts kept; an
+''' error the plugin reports through the host fails the test when the file is disposed.
 ''' </summary>
 Public Class W2File
     Implements IPluginHost, IDisposable
@@ -17,6 +18,7 @@ Public Class W2File
     Public ReadOnly Container As New Panel With {.Dock = DockStyle.Fill}
     Public ReadOnly Window As New Form With {.Width = 1000, .Height = 800}
     Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Handler As New VALRENO.Utilities.ErrorHandler With {.Title = "W2 test error"}
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
     Public Sub New()
@@ -27,7 +29,8 @@ Public Class W2File
         For Each script In Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f)
             Sql(File.ReadAllText(script))
         Next
-        Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode, PhoneNumber) VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234');" &
+        Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalAddress2, PostalCity, PostalState, PostalZipCode, PhoneNumber, PINSocSec, SpecialistNumber, AccessCode, ContactPerson, ContactPhone, ContactEmail, EmployerCode, PreparerCode, OperClosingDate, ResubWFID, TaxYear) " &
+            "VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', '', 'SAN JUAN', 'PR', '00901', '7875551234', '12345678', '', '', 'ANA', '7875551234', 'a@b.pr', '', '', '', '', '2011');" &
             "INSERT INTO tblPayrollSettings (EntityID, MaxSocialSecurity, MaxSocSecTaxWith) VALUES (1, 106800, 6621.60);")
         Connection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path)
         TaxReturn = New IELTaxReturn(Connection, IELTaxReturn.SelectedFormTypeEnum.W2)
@@ -66,22 +69,21 @@ Public Class W2File
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
-            Dim buttons = AllControls(f).OfType(Of Button)().ToList()
-            Messages.Add(String.Join(" ", AllControls(f).OfType(Of Label)().Select(Function(l) l.Text)) & f.Text)
-            Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes), buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK))
-            If b IsNot Nothing Then f.DialogResult = b.DialogResult Else f.Close()
+            Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", flags)?.GetValue(f)))
+            Dim buttons = CType(If(f.GetType().GetField("msgbox_buttons", flags)?.GetValue(f), MessageBoxButtons.OK), MessageBoxButtons)
+            f.DialogResult = If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK)
         Next
     End Sub
 
-    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Answerer.Stop()
         Window.Dispose()
         Connection.Close()
         File.Delete(Path)
+        Dim errors = Messages.Where(Function(m) m.StartsWith(Handler.Title)).ToList()
+        If errors.Count > 0 Then Throw New Exception(String.Join(vbLf, errors))
     End Sub
 
     Public ReadOnly Property TaxReturnContainer(ByVal tr As IELTaxReturn) As Panel Implements IPluginHost.TaxReturnContainer
@@ -94,10 +96,9 @@ Public Class W2File
             Return AppDomain.CurrentDomain.BaseDirectory
         End Get
     End Property
-    ''' <summary>None: an error the plugin reports surfaces as a NullReferenceException in the test.</summary>
     Public ReadOnly Property ErrorHandler As VALRENO.Utilities.ErrorHandler Implements IPluginHost.ErrorHandler
         Get
-            Return Nothing
+            Return Handler
         End Get
     End Property
     Public ReadOnly Property ApplicationDataPath As String Implements IPluginHost.ApplicationDataPath

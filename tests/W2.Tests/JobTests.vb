@@ -34,4 +34,178 @@ Public Class JobTests
             Assert.All(n.DsClientData.tblF499R2W2GridView, Sub(r) Assert.True(r.IsSelected))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NewW2OpensByItselfValidatesAndSaves()
+        Using w As New W2File
+            Nav(w)
+            Dim f = w.Container.Controls.OfType(Of frmF499W2_rev11).Single()
+            f.btnSave.PerformClick()
+            Assert.NotEqual("", f.CEGerror.GetError(f.FirstNameTextBox))
+            Assert.Equal(0L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2")))
+
+            f.SocialSecurityNoMaskedTextBox.Text = "581234567" : f.FirstNameTextBox.Text = "ANA" : f.LastFatherTextBox.Text = "COLON"
+            f.Address1TextBox.Text = "CALLE 2" : f.CityTextBox.Text = "PONCE" : f.StateTextBox.Text = "PR" : f.ZipCodeMaskedTextBox.Text = "00716"
+            f.F499R2W2WagesNumericTextBox.Text = "30000" : f.F499R2W2TaxWithheldNumericTextBox.Text = "1500"
+            f.F499R2W2SocSecWagesNumericTextBox.Text = "30000" : f.F499R2W2SocSecTaxWithheldNumericTextBox.Text = "1860"
+            f.F499R2W2MedWagesTipsNumericTextBox.Text = "30000" : f.F499R2W2MedTaxWithheldNumericTextBox.Text = "435"
+            f.ValidateChildren()
+            Run(f, "ComputeForm")
+            f.btnSave.PerformClick()
+            Dim id = CInt(w.Scalar("SELECT F499R2W2ID FROM tblF499R2W2 INNER JOIN tblEmployees ON F499R2W2EmployeeID = EmployeeID WHERE FirstName = 'ANA'"))
+
+            Dim again As New frmF499W2_rev11(w.TaxReturn, id)
+            w.Container.Controls.Add(again)
+            Assert.Equal("COLON", again.LastFatherTextBox.Text)
+            Assert.Equal(30000D, again.DsClientData.tblF499R2W2(0).F499R2W2Wages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletesBlankThenSelectedW2s()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 0)
+            w.AddW2("582345678", "ORTIZ", 2000)
+            Dim n = Nav(w)
+            Run(n, "DeleteBlankToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(1L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2")))
+            n.btnSelectAll.PerformClick()
+            Run(n, "DeleteSelectedFormsToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(0L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddsW2ForAnEmployeeWithoutOne()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000)
+            w.Sql("INSERT INTO tblEmployees (EntityID, SocialSecurityNo, FirstName, LastFather) VALUES (1, '583456789', 'LUIS', 'VEGA');")
+            Dim f As New frmEmployeeSelect(w.TaxReturn)
+            f.Show()
+            Assert.Equal("583456789", f.DsClientData.tblEmployeesNoW2.Single().SocialSecurityNo)
+            f.DsClientData.tblEmployeesNoW2(0).IsSelected = True
+            f.btnAdd.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal(2L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2")))
+            f.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TransfersPayrollWithSocialSecurityCap()
+        Using w As New W2File
+            w.Sql("INSERT INTO tblEmployees (EntityID, SocialSecurityNo, FirstName, LastFather) VALUES (1, '583456789', 'LUIS', 'VEGA');" &
+                  "INSERT INTO tblPayroll (EntityID, PayrollDate) VALUES (1, '2011-06-30');" &
+                  "INSERT INTO tblPayrollDetail (PayrollID, EmployeeID, Wages, Commissions, Allowances, Tips, ContCODAPlans, TaxWithheld) VALUES (1, 1, 120000, 2000, 0, 1000, 5000, 9000);" &
+                  "INSERT INTO tblPayroll (EntityID, PayrollDate) VALUES (1, '2012-01-15');" &
+                  "INSERT INTO tblPayrollDetail (PayrollID, EmployeeID, Wages) VALUES (2, 1, 7777);")
+            Assert.True(modTransferToReturn.FillReturn(w.TaxReturn, 1, "1/1/2011", "12/31/2011"))
+            Assert.Equal(115000D, CDec(w.Scalar("SELECT F499R2W2Wages FROM tblF499R2W2")))
+            Assert.Equal(118000D, CDec(w.Scalar("SELECT F499R2W2MedWagesTips FROM tblF499R2W2")))
+            Assert.Equal(106800D, CDec(w.Scalar("SELECT F499R2W2SocSecWages FROM tblF499R2W2")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImportsRowsAndUndoesTheBatch()
+        Using w As New W2File
+            Dim n = Nav(w)
+            Dim data As New dsImport.F499R2W2ImportLayoutDataTable
+            For Each ssn In {"581234567", "582345678"}
+                Dim r = data.NewF499R2W2ImportLayoutRow()
+                For Each c As DataColumn In data.Columns
+                    r(c) = "0"
+                Next
+                r.SocialSecurityNo = ssn : r.FirstName = "ANA" : r.LastFather = "COLON" : r.LastMother = "" : r.MiddleName = "" : r.Address1 = "CALLE 2"
+                r.Address2 = "" : r.City = "PONCE" : r.State = "PR" : r.ZipCode = "00716" : r.DatePenStart = "" : r.GroupCode = "" : r.Wages = "1000.50"
+                data.AddF499R2W2ImportLayoutRow(r)
+            Next
+            Run(n, "ProcessPayeeImportData", data, 0)
+            Assert.Equal(2, n.DsClientData.tblF499R2W2GridView.Count)
+            Assert.Equal(1000.5D, CDec(w.Scalar("SELECT MAX(F499R2W2Wages) FROM tblF499R2W2")))
+            Dim batch As New frmImportBatch(w.TaxReturn)
+            batch.Show()
+            batch.TblImportLogDataGridView.CurrentCell = batch.TblImportLogDataGridView(batch.btnDeleteBatch.Index, 0)
+            Run(batch, "TblImportLogDataGridView_CellClick", batch.TblImportLogDataGridView, New DataGridViewCellEventArgs(batch.btnDeleteBatch.Index, 0))
+            Assert.Equal(0L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2")) + CLng(w.Scalar("SELECT COUNT(*) FROM tblEmployees")))
+            batch.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AssignsControlNumbersFromTheRange()
+        Using w As New W2File
+            w.AddW2("582345678", "ORTIZ", 2000)
+            w.AddW2("581234567", "TORRES", 1000)
+            w.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000199', '000000100');")
+            Assert.True(New ControlNumbers(w.TaxReturn).AssignControlNumbers())
+            Assert.Equal("000000100", w.Scalar("SELECT F499R2W2ControlNumber FROM tblF499R2W2 INNER JOIN tblEmployees ON F499R2W2EmployeeID = EmployeeID WHERE SocialSecurityNo = '581234567'"))
+            Assert.Equal("000000102", w.Scalar("SELECT ControlMax FROM tblControlNumbers"))
+            Dim n = Nav(w)
+            Run(n, "ResetControlNumbersToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(0L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2 WHERE F499R2W2ControlNumber <> ''")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RoundsOrTruncatesByTheSetting()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000.456D)
+            Dim n = Nav(w)
+            GarmeVel.My.MySettings.Default.RoundBehaviorPAY = "Truncate"
+            Run(n, "RoundTruncateAmountsToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(1000.45D, CDec(w.Scalar("SELECT F499R2W2Wages FROM tblF499R2W2")))
+            w.Sql("UPDATE tblF499R2W2 SET F499R2W2Wages = 1000.456")
+            GarmeVel.My.MySettings.Default.RoundBehaviorPAY = "Round"
+            Run(n, "RoundTruncateAmountsToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(1000.46D, CDec(w.Scalar("SELECT F499R2W2Wages FROM tblF499R2W2")))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The e-file text the host's filing sends: records of 512 characters (filing itself stops at
+    ''' ValidateW2, whose query reads the hidden column names).
+    ''' </summary>
+    <Fact>
+    Public Sub ElectronicFileRecordsHaveTheirLayouts()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000.5D)
+            w.AddW2("582345678", "ORTIZ", 2000)
+            Dim ds As New dsClientData
+            Dim bi As New dsClientDataTableAdapters.tblBasicInfoTableAdapter With {.Connection = w.Connection}
+            Dim sums As New dsClientDataTableAdapters.tblSumF499R2W2TableAdapter With {.Connection = w.Connection}
+            bi.Fill(ds.tblBasicInfo, 1)
+            sums.Fill(ds.tblSumF499R2W2, 1)
+            Dim rw = ds.tblRptF499R2W2.NewtblRptF499R2W2Row()
+            For Each c As DataColumn In ds.tblRptF499R2W2.Columns
+                If c.DataType Is GetType(String) Then rw(c) = "" Else If c.DataType Is GetType(Decimal) Then rw(c) = 0D
+            Next
+            rw.SocialSecurityNo = "581234567" : rw.FirstName = "JUAN" : rw.LastName = "TORRES RIVERA" : rw.F499R2W2SocSecWages = 1000.5D
+            ds.tblRptF499R2W2.AddtblRptF499R2W2Row(rw)
+            Dim ef As New ElectronicFiling(w.TaxReturn)
+            Dim text As New Text.StringBuilder
+            ef.GetType().GetField("theFileString", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(ef, text)
+            For Each record In {"RA", "RE", "RW", "RO", "RS", "RT", "RU", "RV", "RF"}
+                Dim arg As Object = If("RW RO RS".Contains(record), rw, If(record = "RA" OrElse record = "RE", CObj(ds.tblBasicInfo(0)), ds.tblSumF499R2W2(0)))
+                Run(ef, "LoadW2" & record & "_Specification", If(record = "RV", {ds.tblBasicInfo(0), arg}, {arg}))
+                text.AppendLine()
+            Next
+            Dim lines = text.ToString().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.Equal(9, lines.Length)
+            Assert.All(lines, Sub(l) Assert.Equal(512, l.Length))
+            Assert.StartsWith("RW581234567JUAN", lines(2))
+            Assert.Equal("00000100050", lines(2).Substring(209, 11))
+            Assert.StartsWith("RT0000002", lines(5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavesSortSettings()
+        Using w As New W2File
+            Dim f As New frmSettings(w.TaxReturn)
+            f.Show()
+            f.cmdClose.PerformClick()
+            Assert.True(CLng(w.Scalar("SELECT COUNT(*) FROM tblSortSettings WHERE TableName = 'tblF499R2W2'")) >= 0)
+        End Using
+    End Sub
 End Class

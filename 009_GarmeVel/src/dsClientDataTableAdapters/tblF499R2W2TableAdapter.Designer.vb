@@ -140,7 +140,7 @@ Namespace dsClientDataTableAdapters
             Me._commandCollection(12) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(12).Connection = Me.Connection
             Me._commandCollection(12).CommandText = "UPDATE    tblF499R2W2"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SET              F499R2W2ControlNumber = '', Efiled = 0, E"& _ 
-                "filedDate = cdate(1/1/1950), EfiledTime = cdate(1/1/1950)"
+                "filedDate = cdate('1/1/1950'), EfiledTime = cdate('1/1/1950')"
             Me._commandCollection(12).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(13) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(13).Connection = Me.Connection

@@ -220,7 +220,7 @@ Namespace dsImportTableAdapters
             Return CType(returnValue,Integer)
         End Function
 
-        Public Overridable Overloads Function Insert(ByVal ImportType As String, ByVal ImportCount As Integer, ByVal ImportDateTime As Date) As Integer
+        Public Overridable Overloads Function Insert(ByVal ImportType As String, ByVal ImportCount As Integer, ByVal ImportDateTime As Global.System.Nullable(Of Date)) As Integer
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.Adapter.InsertCommand
             If (ImportType Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
@@ -228,7 +228,11 @@ Namespace dsImportTableAdapters
                 command.Parameters(0).Value = CType(ImportType,String)
             End If
             command.Parameters(1).Value = CType(ImportCount,Integer)
-            command.Parameters(2).Value = CType(ImportDateTime,Date)
+            If (ImportDateTime.HasValue = true) Then
+                command.Parameters(2).Value = CType(ImportDateTime.Value,Date)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
@@ -245,7 +249,7 @@ Namespace dsImportTableAdapters
             Return CType(returnValue,Integer)
         End Function
 
-        Public Overridable Overloads Function Update(ByVal ImportType As String, ByVal ImportCount As Integer, ByVal ImportDateTime As Date, ByVal Original_ImportID As Integer) As Integer
+        Public Overridable Overloads Function Update(ByVal ImportType As String, ByVal ImportCount As Integer, ByVal ImportDateTime As Global.System.Nullable(Of Date), ByVal Original_ImportID As Integer) As Integer
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
             If (ImportType Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
@@ -253,7 +257,11 @@ Namespace dsImportTableAdapters
                 command.Parameters(0).Value = CType(ImportType,String)
             End If
             command.Parameters(1).Value = CType(ImportCount,Integer)
-            command.Parameters(2).Value = CType(ImportDateTime,Date)
+            If (ImportDateTime.HasValue = true) Then
+                command.Parameters(2).Value = CType(ImportDateTime.Value,Date)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
             command.Parameters(3).Value = CType(Original_ImportID,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
