@@ -204,8 +204,20 @@ Public Class JobTests
         Using w As New W2File
             Dim f As New frmSettings(w.TaxReturn)
             f.Show()
+            f.SortOptions.SelectedIndex = 1
+            f.cmdSelect.PerformClick()
             f.cmdClose.PerformClick()
-            Assert.True(CLng(w.Scalar("SELECT COUNT(*) FROM tblSortSettings WHERE TableName = 'tblF499R2W2'")) >= 0)
+            Assert.Equal("SocialSecurityNo", w.Scalar("SELECT FieldName FROM tblSortSettings WHERE TableName = 'tblF499R2W2' AND SortOrder = 1"))
         End Using
+    End Sub
+
+    <Theory>
+    <InlineData("581234567", True)>
+    <InlineData("000123456", False)>
+    <InlineData("123456789", False)>
+    <InlineData("345678901", False)>
+    <InlineData("777777772", False)>
+    Public Sub SocialSecurityNumberRules(ByVal ssn As String, ByVal valid As Boolean)
+        Assert.Equal(valid, modUtilities.ValidSocialSecurity(ssn))
     End Sub
 End Class
