@@ -211,6 +211,26 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExportsToTheExcelTemplate()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000.5D)
+            Dim ds As New dsClientData
+            Dim ta As New dsClientDataTableAdapters.tblExportF499R2W2TableAdapter With {.Connection = w.Connection}
+            ta.Fill(ds.tblExportF499R2W2, 1)
+            Dim keep = ds.ExportF499R2W2Layout.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).Where(Function(c) ds.tblExportF499R2W2.Columns.Contains(c))
+            Dim data = ds.tblExportF499R2W2.DefaultView.ToTable(False, keep.ToArray())
+            Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+            Assert.True(CBool(Run(New frmExport(w.TaxReturn), "ExportToExcel", data.CreateDataReader(), file)))
+            Using stream = IO.File.OpenRead(file)
+                Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheet("ExportF499R2W2")
+                Dim col = sheet.GetRow(0).Cells.First(Function(c) c.StringCellValue = "SocialSecurityNo").ColumnIndex
+                Assert.Equal("581234567", sheet.GetRow(1).GetCell(col).ToString())
+            End Using
+            IO.File.Delete(file)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("581234567", True)>
     <InlineData("000123456", False)>
