@@ -180,7 +180,7 @@ Partial Public Class NavigationControl
 
             If (Trim(importRecord.Address1).Length < 4 OrElse importRecord.Address1.Length > 50 OrElse importRecord.Address2.Length > 50 OrElse
                 importRecord.City.Length < 4 OrElse importRecord.City.Length > 30) OrElse (Not IsNumeric(importRecord.ZipCode.Replace("-", "")) And importRecord.ZipCode.Length > 10) _
-                OrElse Not importRecord.ZipCode.IndexOf("-") <> 5 Then 'state / zipcode
+                OrElse (importRecord.ZipCode.Contains("-") AndAlso importRecord.ZipCode.IndexOf("-") <> 5) Then 'state / zipcode
                 nRecordErrorCount += 1
                 errorRow.Address1Flag = True
             End If

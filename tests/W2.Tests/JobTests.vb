@@ -111,17 +111,17 @@ Public Class JobTests
         Using w As New W2File
             Dim n = Nav(w)
             Dim data As New dsImport.F499R2W2ImportLayoutDataTable
-            For Each ssn In {"581234567", "582345678"}
+            For Each ssn In {"581234567", "582345678", "583456789"}
                 Dim r = data.NewF499R2W2ImportLayoutRow()
                 For Each c As DataColumn In data.Columns
                     r(c) = "0"
                 Next
                 r.SocialSecurityNo = ssn : r.FirstName = "ANA" : r.LastFather = "COLON" : r.LastMother = "" : r.MiddleName = "" : r.Address1 = "CALLE 2"
-                r.Address2 = "" : r.City = "PONCE" : r.State = "PR" : r.ZipCode = "00716" : r.DatePenStart = "" : r.GroupCode = "" : r.Wages = "1000.50"
+                r.Address2 = "" : r.City = "PONCE" : r.State = "PR" : r.ZipCode = If(ssn.EndsWith("9"), "00716-1234", "00716") : r.DatePenStart = "" : r.GroupCode = "" : r.Wages = "1000.50"
                 data.AddF499R2W2ImportLayoutRow(r)
             Next
             Run(n, "ProcessPayeeImportData", data, 0)
-            Assert.Equal(2, n.DsClientData.tblF499R2W2GridView.Count)
+            Assert.Equal(3, n.DsClientData.tblF499R2W2GridView.Count)
             Assert.Equal(1000.5D, CDec(w.Scalar("SELECT MAX(F499R2W2Wages) FROM tblF499R2W2")))
             Dim batch As New frmImportBatch(w.TaxReturn)
             batch.Show()
