@@ -148,6 +148,20 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SavesControlNumberRanges()
+        Using w As New W2File
+            Dim f As New frmControlNumbers(w.TaxReturn)
+            f.Show()
+            f.TblControlNumbersDataGridView.AllowUserToAddRows = False
+            f.DsClientData.tblControlNumbers.AddtblControlNumbersRow(1, "", "", "100", "199", "")
+            Run(f, "ComputeTotal")
+            f.btnSave.PerformClick()
+            Assert.Equal("000000100", w.Scalar("SELECT ControlMax FROM tblControlNumbers WHERE ControlForm = 'tblF499R2W2' AND ControlTo = '000000199'"))
+            f.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RoundsOrTruncatesByTheSetting()
         Using w As New W2File
             w.AddW2("581234567", "TORRES", 1000.456D)
