@@ -133,6 +133,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ImportTemplateHasTheImportLayout()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+        IO.File.WriteAllBytes(file, GarmeVel.My.Resources.import_499r2w2_rev20071212)
+        Dim import As New VALRENO.Utilities.ImportFromExcel
+        import.ImportData(file)
+        IO.File.Delete(file)
+        Assert.True(import.Imported)
+        Assert.True(import.IsValidLayout(New dsImport.F499R2W2ImportLayoutDataTable), import.MissingColumns)
+    End Sub
+
+    <Fact>
     Public Sub AssignsControlNumbersFromTheRange()
         Using w As New W2File
             w.AddW2("582345678", "ORTIZ", 2000)
