@@ -5,7 +5,8 @@ Imports GarmeVel.PluginInterface3
 
 ''' <summary>
 ''' A company file made from the schema scripts, opened the way the host opens it, with the plugin
-''' loaded under the IEL host. Message boxes are answered Yes/OK by a timer and their texts kept; an
+''' loaded under the IEL host. Message boxes are answered Yes/OK and report previews closed by a timer,
+''' their texts kept; an
 ''' error the plugin reports through the host fails the test when the file is disposed.
 ''' </summary>
 Public Class W2File
@@ -68,6 +69,10 @@ Public Class W2File
     ''' <summary>Answers the open message box: Yes where offered, else OK.</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "ReportPreview" Then
+                Messages.Add("Report: " & f.Text)
+                f.Close()
+            End If
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
             Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", flags)?.GetValue(f)))

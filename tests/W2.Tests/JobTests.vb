@@ -133,6 +133,36 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ImportsAFixedWidthTextFile()
+        Using w As New W2File
+            Dim n = Nav(w)
+            Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+            IO.Directory.CreateDirectory(dir)
+            n.CreateSchemaFileIEL(False, dir, "w2.txt")
+            Dim values As New Dictionary(Of String, String) From {{"FirstName", "ANA"}, {"LastFather", "COLON"}, {"SocialSecurityNo", "581234567"},
+                {"Address1", "CALLE 2"}, {"City", "PONCE"}, {"State", "PR"}, {"ZipCode", "00716"}, {"Wages", "1000.50"}}
+            Dim line As New Text.StringBuilder
+            For Each m As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(IO.Path.Combine(dir, "schema.ini")), "Col\d+=(\w+) Char Width (\d+)")
+                Dim v As String = Nothing
+                If Not values.TryGetValue(m.Groups(1).Value, v) Then v = If(CInt(m.Groups(2).Value) = 11, "0", "")
+                line.Append(v.PadRight(CInt(m.Groups(2).Value)))
+            Next
+            Assert.Equal(503, line.Length)
+            IO.File.WriteAllText(IO.Path.Combine(dir, "w2.txt"), line.ToString() & vbCrLf)
+            Dim data As New dsImport
+            Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dir & ";Extended Properties=""text;HDR=Yes;"";")
+                cn.Open()
+                Dim da As New OleDb.OleDbDataAdapter(New OleDb.OleDbCommand("Select * From [w2.txt]", cn))
+                da.Fill(data.F499R2W2ImportLayout)
+            End Using
+            Run(n, "ProcessPayeeImportData", data.F499R2W2ImportLayout, 1)
+            IO.Directory.Delete(dir, True)
+            Assert.DoesNotContain(w.Messages, Function(m) m.StartsWith("Report"))
+            Assert.Equal(1000.5D, CDec(w.Scalar("SELECT F499R2W2Wages FROM tblF499R2W2")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImportTemplateHasTheImportLayout()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
         IO.File.WriteAllBytes(file, GarmeVel.My.Resources.import_499r2w2_rev20071212)
