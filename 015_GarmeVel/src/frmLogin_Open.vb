@@ -34,7 +34,8 @@ Public Class frmLogin_Open
         strErrString = ""
 
         If intErrCount = 0 Then
-            strConnect = GetConnectionString(AppInfo.DataPath & "\" & txtSSN.Text & FileExtension)
+            ' The file of the EIN entered, or when there is none the last one opened (whose EIN then fails the check).
+            strConnect = GetConnectionString(AppInfo.DataPath & "\" & IIf(IO.File.Exists(AppInfo.DataPath & "\" & txtSSN.Text & FileExtension), txtSSN.Text, AppInfo.LastOpen) & FileExtension)
             InitializeConnection(strConnect)
 
             Dim da As dsEntityInfoTableAdapters.tblBasicInfoTableAdapter

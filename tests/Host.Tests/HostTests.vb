@@ -57,6 +57,7 @@ Public Class HostTests
     Public Sub OpenChecksEinAndPin()
         CreateCompany("660000002", "ABCDE")
         Assert.Equal(DialogResult.Cancel, TryOpen("660000002", "WRONG"))
+        Assert.Equal(DialogResult.Cancel, TryOpen("660000009", "ABCDE"))
         Assert.Equal(DialogResult.OK, TryOpen("660000002", "abcde"))
     End Sub
 
