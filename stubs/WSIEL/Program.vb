@@ -8,6 +8,7 @@ Module Program
         Dim dataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WSIELStandIn.employers.xml")
         Dim server As New StandInServer(dataFile, If(args.Length > 1, args(1), Path.GetDirectoryName(dataFile)))
         Dim port As Integer = If(args.Length > 0, CInt(args(0)), server.DefaultPort)
+        server.Log = Console.Out
         server.Start(port)
         Console.WriteLine("WSIEL_2011 stand-in listening on http://127.0.0.1:{0}/", port)
         Thread.Sleep(Timeout.Infinite)

@@ -16,6 +16,9 @@ Public Class StandInServer
     Private ReadOnly State As XElement
     Private Listener As HttpListener
 
+    ''' <summary>Where each request and fault is logged (the console when run as a program).</summary>
+    Public Property Log As TextWriter = TextWriter.Null
+
     ''' <summary>Reads the registry from dataFile; remembers what it hands out in stateFolder.</summary>
     Public Sub New(ByVal dataFile As String, ByVal stateFolder As String)
         Data = XElement.Load(dataFile)
@@ -70,7 +73,7 @@ Public Class StandInServer
             content = New XElement(Soap + "Fault",
                                    New XElement("faultcode", If(TypeOf ex Is RefusedException, "soap:Client", "soap:Server")),
                                    New XElement("faultstring", ex.Message), New XElement("detail"))
-            Console.WriteLine("Fault: " & ex.Message)
+            Log.WriteLine("Fault: " & ex.Message)
         End Try
         Dim envelope As New XElement(Soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", Soap.NamespaceName),
                                      New XElement(Soap + "Body", content))
@@ -85,7 +88,7 @@ Public Class StandInServer
     Private Function Answer(ByVal request As XElement) As XElement
         Dim method As String = request.Name.LocalName
         Dim arg = Function(name As String) CStr(request.Element(Ns + name))
-        Console.WriteLine("{0:s} {1} {2}", Now, method, arg("SSN"))
+        Log.WriteLine("{0:s} {1} {2}", Now, method, arg("SSN"))
 
         Select Case method
             Case "CheckInternetConnection"
