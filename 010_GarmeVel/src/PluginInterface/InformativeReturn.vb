@@ -46,5 +46,8 @@ Namespace PluginInterface
         ''' Spelled as declared. Renaming it breaks code that refers to this member by name.
         ''' </summary>
         Quaterly
+        W2
+        W2c
+        PARENT
     End Enum
 End Namespace
