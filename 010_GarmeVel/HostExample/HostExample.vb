@@ -3,7 +3,7 @@
 ' (PluginInterface2: AnnualReturn). For each entry class of a plugin it creates a blank data file,
 ' hands the plugin a host and the return, and calls its lifecycle members.
 '   mono HostExample.exe <plugin .dll> [folder for the data files]
-Module HostExample
+Public Module HostExample
 
     Public Const TaxYear As String = "2011"
 
@@ -21,11 +21,36 @@ Module HostExample
         Next
     End Sub
 
-    ''' <summary>Creates a blank data file for the return (replacing one left from an earlier run) and opens it.</summary>
+    ''' <summary>
+    ''' The host's own tables (employees and payrolls), which the plugins' transfers read. Their shapes are
+    ''' those of the program's schema scripts (Schema\*.sql next to this program).
+    ''' </summary>
+    Public ReadOnly HostTables() As String = {"tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail"}
+
+    ''' <summary>
+    ''' Creates a data file for the return (replacing one left from an earlier run) holding only the host's
+    ''' own tables (the schema scripts are SQLite SQL, run on the file as such), and opens it.
+    ''' </summary>
     Public Function OpenBlank(Of T As PayrollTaxReturn)(ByVal taxReturn As T) As T
         If File.Exists(taxReturn.FilePath) Then File.Delete(taxReturn.FilePath)
         Dim manager As New VALRENO.Utilities.MdbManagement
         If Not manager.CreateMDBFile(taxReturn.ConnectionString) Then Throw New IOException("Cannot create " & taxReturn.FilePath)
+        Dim created As New List(Of String)
+        Dim sqlite As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & taxReturn.FilePath)
+        sqlite.Open()
+        For Each script As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema"), "*.sql").OrderBy(Function(f) f, StringComparer.Ordinal)
+            Dim text As String = String.Join(vbLf, File.ReadAllLines(script).Where(Function(l) Not l.TrimStart().StartsWith("--")))
+            For Each statement As String In text.Split(";"c)
+                Dim table As Match = Regex.Match(statement, "^\s*CREATE\s+TABLE\s+(IF\s+NOT\s+EXISTS\s+)?(\w+)", RegexOptions.IgnoreCase)
+                If table.Success AndAlso HostTables.Contains(table.Groups(2).Value) AndAlso Not created.Contains(table.Groups(2).Value) Then
+                    Using command As New Mono.Data.Sqlite.SqliteCommand(statement, sqlite)
+                        command.ExecuteNonQuery()
+                    End Using
+                    created.Add(table.Groups(2).Value)
+                End If
+            Next
+        Next
+        sqlite.Close()
         taxReturn.EntityID = 1
         If Not taxReturn.OpenConnection() Then Throw taxReturn.ReturnedExeption
         Return taxReturn
