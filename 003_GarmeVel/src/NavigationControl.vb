@@ -58,7 +58,7 @@ Public Class NavigationControl
     ''' </summary>
     Private Sub LoadData(ByVal EntityID As Integer)
         Dim items As ListViewItem
-        For Each items In QuartersListView.Items
+        For Each items In QuartersListView.Items.Cast(Of ListViewItem).ToList()
             If items.Group.Name = "FormsGroup" Then
                 QuartersListView.Items.Remove(items)
             End If
@@ -121,8 +121,8 @@ Public Class NavigationControl
         If MyHostType = ReturnType.IEL Then
             FormToolStrip.Visible = False
             ' Forms are appended after the two designer items, so index 1 is the Rev. 0808 blank
-            ' item. Every further call would remove whatever item then sits at index 1.
-            QuartersListView.Items(1).Remove()
+            ' item on the first call only; later calls leave the forms in place.
+            If QuartersListView.Items(1).Group.Name <> "FormsGroup" Then QuartersListView.Items(1).Remove()
             BasicSearchPanel.Visible = False
             NavigateBarCaption1.Visible = False
         End If

@@ -154,7 +154,7 @@ Partial Class frm4805_rev0907
         'F4805AmendedCheckBox
         '
         resources.ApplyResources(Me.F4805AmendedCheckBox, "F4805AmendedCheckBox")
-        Me.F4805AmendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4805BindingSource, "F4805Amended", True))
+        Me.F4805AmendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4805BindingSource, "F4805Amended", True))
         Me.F4805AmendedCheckBox.Name = "F4805AmendedCheckBox"
         '
         'TblF4805BindingSource
@@ -175,7 +175,7 @@ Partial Class frm4805_rev0907
         'F4805DuplicateCheckBox
         '
         resources.ApplyResources(Me.F4805DuplicateCheckBox, "F4805DuplicateCheckBox")
-        Me.F4805DuplicateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4805BindingSource, "F4805Duplicate", True))
+        Me.F4805DuplicateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4805BindingSource, "F4805Duplicate", True))
         Me.F4805DuplicateCheckBox.Name = "F4805DuplicateCheckBox"
         '
         'Label7

@@ -230,8 +230,8 @@ Module modTransfertoReturns
                 Dim F4806Summary As dsTransferToReturn.tblSummaryRow = DirectCast(dsF4806X.tblSummary.Rows(0), dsTransferToReturn.tblSummaryRow)
                 If NumberOfForms = 0 Then
                     tblF4805TableAdapter.Insert(EntityID, False, False, F4806Summary.FormsCount, _
-                                             0, _
-                                             0, _
+                                             F4806Summary.F4806With01 + F4806Summary.F4806With02 + F4806Summary.F4806With03 + F4806Summary.F4806With04 + F4806Summary.F4806With05 + F4806Summary.F4806With06 + F4806Summary.F4806With07 + F4806Summary.F4806With08 + F4806Summary.F4806With09 + F4806Summary.F4806With10 + F4806Summary.F4806With11, _
+                                             F4806Summary.F4806Paid01 + F4806Summary.F4806Paid02 + F4806Summary.F4806Paid03 + F4806Summary.F4806Paid04 + F4806Summary.F4806Paid05 + F4806Summary.F4806Paid06 + F4806Summary.F4806Paid07 + F4806Summary.F4806Paid08 + F4806Summary.F4806Paid09 + F4806Summary.F4806Paid10 + F4806Summary.F4806Paid11, _
                                              Nothing, "", CalledFrom4805, "")
                 Else
                     tblF4805TableAdapter.Fill(dsF4805.tblF4805, tblFormsTableAdapter.GetFormId(EntityID, CalledFrom4805))
@@ -275,8 +275,8 @@ Module modTransfertoReturns
                 If F4806Summary.IsF4806Paid01Null = False Then
                     If NumberOfForms = 0 Then
                         tblF4805TableAdapter.Insert(EntityID, False, False, F4806Summary.FormsCount, _
-                                                      F4806Summary.F4806With01 + F4806Summary.F4806With02 + F4806Summary.F4806With03 + F4806Summary.F4806With04 + F4806Summary.F4806With05, _
-                                                      F4806Summary.F4806Paid01 + F4806Summary.F4806Paid02 + F4806Summary.F4806Paid03 + F4806Summary.F4806Paid04 + F4806Summary.F4806Paid05, _
+                                                      F4806Summary.F4806With01 + F4806Summary.F4806With02 + F4806Summary.F4806With03 + F4806Summary.F4806With04 + F4806Summary.F4806With05 + F4806Summary.F4806With06 + F4806Summary.F4806With07, _
+                                                      F4806Summary.F4806Paid01 + F4806Summary.F4806Paid02 + F4806Summary.F4806Paid03 + F4806Summary.F4806Paid04 + F4806Summary.F4806Paid05 + F4806Summary.F4806Paid06 + F4806Summary.F4806Paid07 + F4806Summary.F4806Paid08 + F4806Summary.F4806Paid09 + F4806Summary.F4806Paid10, _
                                                       Nothing, "", CalledFrom4805, "")
                     Else
                         tblF4805TableAdapter.Fill(dsF4805.tblF4805, tblFormsTableAdapter.GetFormId(EntityID, CalledFrom4805))
