@@ -216,7 +216,8 @@ Public Class NavigationControl
     End Sub
 
     Private Sub QuartersListView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuartersListView.DoubleClick
-        If MyHostType <> ReturnType.IEL Then
+        ' Under IEL only the forms transfer on a double-click; the blank return it keeps listed opens as elsewhere.
+        If MyHostType <> ReturnType.IEL OrElse (QuartersListView.SelectedItems.Count > 0 AndAlso QuartersListView.SelectedItems(0).Group.Name <> "FormsGroup") Then
             Dim TemplatePath As String
             If MyHostType = ReturnType.ANNUAL Then
                 ' Replace changes every "ANN" in the path, so an application path ending in "\ANN"

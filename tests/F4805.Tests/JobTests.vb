@@ -115,4 +115,24 @@ Public Class JobTests
             Assert.Null(Par(doc, "EFSigned"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub OpensTheBlankReturn()
+        Using f As New F4805File
+            Dim dir = IO.Path.Combine(f.ApplicationPath, "Templates")
+            IO.Directory.CreateDirectory(dir)
+            Using fs = IO.File.Create(IO.Path.Combine(dir, "F4805_rev0907.PDF"))
+                Dim d As New iTextSharp.text.Document
+                iTextSharp.text.pdf.PdfWriter.GetInstance(d, fs)
+                d.Open() : d.Add(New iTextSharp.text.Paragraph("480.5")) : d.Close()
+            End Using
+            Dim made = Function() IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarmeVel_*.pdf").Length
+            Dim before = made()
+            Dim nav = f.Nav()
+            SelectItem(nav, "F480.5")
+            F4805File.Run(nav, "QuartersListView_DoubleClick", nav, EventArgs.Empty)
+            Assert.Empty(f.Messages)
+            Assert.Equal(before + 1, made())
+        End Using
+    End Sub
 End Class
