@@ -73,6 +73,31 @@ Public Class F4805File
         Return c
     End Function
 
+    ''' <summary>A blank form in the program's Templates folder with a text field per name.</summary>
+    Public Sub Template(ByVal name As String, ParamArray fields() As String)
+        Dim dir = IO.Path.Combine(ApplicationPath, "Templates")
+        Directory.CreateDirectory(dir)
+        Using fs = File.Create(IO.Path.Combine(dir, name))
+            Dim d As New iTextSharp.text.Document
+            Dim w = iTextSharp.text.pdf.PdfWriter.GetInstance(d, fs)
+            d.Open()
+            d.Add(New iTextSharp.text.Paragraph(name))
+            For i = 0 To fields.Length - 1
+                w.AddAnnotation(New iTextSharp.text.pdf.TextField(w, New iTextSharp.text.Rectangle(40, 600 - 30 * i, 400, 620 - 30 * i), fields(i)).GetTextField())
+            Next
+            d.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The text of the newest PDF the program wrote to the temp folder.</summary>
+    Public Shared Function LastPdfText() As String
+        Dim pdf = New DirectoryInfo(IO.Path.GetTempPath()).GetFiles("GarmeVel_*.pdf").OrderBy(Function(x) x.LastWriteTimeUtc).Last()
+        Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+        Dim text = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return text
+    End Function
+
     ''' <summary>Runs SQL on the file with the sqlite3 tool (test data only).</summary>
     Public Sub Sql(ByVal text As String)
         Dim p As New Process With {.StartInfo = New ProcessStartInfo("sqlite3", """" & Path & """") With {

@@ -113,26 +113,24 @@ Public Class JobTests
             doc = CType(F4805File.Run(print, "PrintDocument", 1), VALRENO.Utilities.PDFClass.PrintDocumentInfo)
             Assert.Equal("NOT FILED ELECTRONICALLY", Par(doc, "WatermarkIEL"))
             Assert.Null(Par(doc, "EFSigned"))
+            f.Template("F4805_Rev0911.pdf", "CompanyName", "F4805TotalAmountPaid")
+            Dim frm As New frm4805_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(frm)
+            CType(F4805File.Field(frm, "btnPrint"), Button).PerformClick()
+            Dim text = F4805File.LastPdfText()
+            Assert.True(text.Contains("ACME INC") AndAlso text.Contains("110") AndAlso text.Contains("FI"), text)
         End Using
     End Sub
 
     <Fact>
     Public Sub OpensTheBlankReturn()
         Using f As New F4805File
-            Dim dir = IO.Path.Combine(f.ApplicationPath, "Templates")
-            IO.Directory.CreateDirectory(dir)
-            Using fs = IO.File.Create(IO.Path.Combine(dir, "F4805_rev0907.PDF"))
-                Dim d As New iTextSharp.text.Document
-                iTextSharp.text.pdf.PdfWriter.GetInstance(d, fs)
-                d.Open() : d.Add(New iTextSharp.text.Paragraph("480.5")) : d.Close()
-            End Using
-            Dim made = Function() IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarmeVel_*.pdf").Length
-            Dim before = made()
+            f.Template("F4805_rev0907.PDF", "CompanyName")
             Dim nav = f.Nav()
             SelectItem(nav, "F480.5")
             F4805File.Run(nav, "QuartersListView_DoubleClick", nav, EventArgs.Empty)
             Assert.Empty(f.Messages)
-            Assert.Equal(before + 1, made())
+            Assert.Contains("F4805_rev0907.PDF", F4805File.LastPdfText())
         End Using
     End Sub
 End Class
