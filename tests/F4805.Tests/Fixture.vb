@@ -34,7 +34,7 @@ Public Class F4805File
             root = IO.Path.GetDirectoryName(root.TrimEnd("/"c, "\"c))
         Loop
         Dim scripts = Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f).ToList()
-        For Each script In scripts.Where(Function(f) IO.Path.GetFileName(f) < "008")
+        For Each script In scripts.Where(Function(f) IO.Path.GetFileName(f) < "015")
             Sql(File.ReadAllText(script))
         Next
         Sql("CREATE TABLE IF NOT EXISTS tblF4806X (F4806XID INTEGER PRIMARY KEY AUTOINCREMENT, EntityID INTEGER, PayeeID INTEGER, F4806XType TEXT, " & Paid & ");" &
@@ -46,11 +46,8 @@ Public Class F4805File
             "CREATE VIEW IF NOT EXISTS qryF4807C_ElectronicFiling AS SELECT * FROM tblF4807C;" &
             "CREATE TABLE IF NOT EXISTS tblF4807D (F4807DID INTEGER PRIMARY KEY AUTOINCREMENT, EntityID INTEGER, PayeeID INTEGER, " & Lines7D & ");" &
             "CREATE TABLE IF NOT EXISTS tblF4807Dc (F4807DcID INTEGER PRIMARY KEY AUTOINCREMENT, F4807DID INTEGER, PayeeID INTEGER, " & Lines7D & ");" &
-            "CREATE VIEW IF NOT EXISTS qryF4807D_ElectronicFiling AS SELECT * FROM tblF4807D;" &
-            "CREATE TABLE IF NOT EXISTS tblBasicInfo (EntityID INTEGER PRIMARY KEY, CompanyName TEXT, CompanyIDNumber TEXT, CompanyPostalAddress1 TEXT, CompanyPostalAddress2 TEXT, CompanyPostalCity TEXT, CompanyPostalState TEXT, CompanyPostalZip TEXT, " &
-            "CompanyPhysicalAddress1 TEXT, CompanyPhysicalAddress2 TEXT, CompanyPhysicalCity TEXT, CompanyPhysicalState TEXT, CompanyPhysicalZip TEXT, CompanyPhone TEXT, CompanyTypeofBusiness INTEGER, CompanyTaxYear TEXT, CompanyBankAcct TEXT, " &
-            "ContactPerson TEXT, ContactPhone TEXT, CreatedBy INTEGER, CreatedDateTime DATETIME, ContactEmail TEXT, CompanyPIN TEXT, CompanyMuninID INTEGER, CompanyIndustrialCode TEXT);")
-        For Each script In scripts.Where(Function(f) IO.Path.GetFileName(f) >= "008")
+            "CREATE VIEW IF NOT EXISTS qryF4807D_ElectronicFiling AS SELECT * FROM tblF4807D;")
+        For Each script In scripts.Where(Function(f) IO.Path.GetFileName(f) >= "015")
             Sql(File.ReadAllText(script))
         Next
         Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, CompanyPostalAddress1, CompanyPostalAddress2, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyTypeofBusiness, CompanyTaxYear) " &
