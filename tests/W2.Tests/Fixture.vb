@@ -116,5 +116,7 @@ Public Class W2File
             Return "2011"
         End Get
     End Property
+    Public Sub FindPlugins(ByVal path As String) Implements IPluginHost.FindPlugins
+    End Sub
     Public Event OnEntitySelectedChanged(ByVal tr As IELTaxReturn) Implements IPluginHost.OnEntitySelectedChanged
 End Class
