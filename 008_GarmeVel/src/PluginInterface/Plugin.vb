@@ -10,39 +10,39 @@ Public Class Plugin
 
     Private NavControl As NavigationControl
 
-    Public ReadOnly Property ActivationCode() As Integer Implements GarmeVel.InformativeReturn.ActivationCode
+    Public ReadOnly Property ActivationCode() As Integer Implements InformativeReturn.ActivationCode
         Get
             Return MyActivationCode
         End Get
     End Property
 
-    Public Function CreateStructure(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As Boolean Implements GarmeVel.InformativeReturn.CreateStructure
+    Public Function CreateStructure(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As Boolean Implements InformativeReturn.CreateStructure
         ' Only the connection is forwarded. The same connection is used by FileConsistency and
         ' IsEmpty.
         Return MyCreateStructure(PayrollTaxReturn.FileConnection)
     End Function
 
-    Public ReadOnly Property Description() As String Implements GarmeVel.InformativeReturn.Description
+    Public ReadOnly Property Description() As String Implements InformativeReturn.Description
         Get
             Return MyDescription
         End Get
     End Property
 
-    Public Sub Dispose() Implements GarmeVel.InformativeReturn.Dispose
+    Public Sub Dispose() Implements InformativeReturn.Dispose
 
     End Sub
 
-    Public Function FileConsistency(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As Boolean Implements GarmeVel.InformativeReturn.FileConsistency
+    Public Function FileConsistency(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As Boolean Implements InformativeReturn.FileConsistency
         Return MyFileConsistency(PayrollTaxReturn.FileConnection)
     End Function
 
-    Public Property Host() As GarmeVel.IPluginHost Implements GarmeVel.InformativeReturn.Host
+    Public Property Host() As IPluginHost Implements InformativeReturn.Host
         Get
             ' The informative host is kept in MyHost2, so setting it does not affect the hosts
             ' held for the annual or IEL plug-ins.
             Return MyHost2
         End Get
-        Set(ByVal Value As GarmeVel.IPluginHost)
+        Set(ByVal Value As IPluginHost)
             MyHost2 = Value
         End Set
     End Property
@@ -53,26 +53,26 @@ Public Class Plugin
         MyHostType = modUtilities.ReturnType.PARENT
     End Sub
 
-    Public ReadOnly Property IsEmpty(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As Boolean Implements GarmeVel.InformativeReturn.IsEmpty
+    Public ReadOnly Property IsEmpty(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As Boolean Implements InformativeReturn.IsEmpty
         Get
             ' The entity ID is passed along with the connection, as in the annual plug-in.
             Return MyIsEmpty(PayrollTaxReturn.FileConnection, PayrollTaxReturn.EntityID)
         End Get
     End Property
 
-    Public ReadOnly Property name() As String Implements GarmeVel.InformativeReturn.Name
+    Public ReadOnly Property name() As String Implements InformativeReturn.Name
         Get
             Return MyName
         End Get
     End Property
 
-    Public ReadOnly Property NextExpirationDate() As String Implements GarmeVel.InformativeReturn.NextExpirationDate
+    Public ReadOnly Property NextExpirationDate() As String Implements InformativeReturn.NextExpirationDate
         Get
             Return MyNextExpirationDate
         End Get
     End Property
 
-    Public ReadOnly Property RelatedControl(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As System.Windows.Forms.Control Implements GarmeVel.InformativeReturn.RelatedControl
+    Public ReadOnly Property RelatedControl(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn) As System.Windows.Forms.Control Implements InformativeReturn.RelatedControl
         Get
             ' Each read creates a fresh NavigationControl for the given return and replaces the
             ' previous reference.
@@ -81,23 +81,23 @@ Public Class Plugin
         End Get
     End Property
 
-    Public Sub ReloadSettings() Implements GarmeVel.InformativeReturn.ReloadSettings
+    Public Sub ReloadSettings() Implements InformativeReturn.ReloadSettings
         My.Settings.Reload()
     End Sub
 
-    Public ReadOnly Property RemainingDays() As Integer Implements GarmeVel.InformativeReturn.RemainingDays
+    Public ReadOnly Property RemainingDays() As Integer Implements InformativeReturn.RemainingDays
         Get
             Return MyRemainingDays
         End Get
     End Property
 
-    Public ReadOnly Property ReturnGroup() As String Implements GarmeVel.InformativeReturn.ReturnGroup
+    Public ReadOnly Property ReturnGroup() As String Implements InformativeReturn.ReturnGroup
         Get
             Return MyReturnGroup
         End Get
     End Property
 
-    Public ReadOnly Property ReturnType() As GarmeVel.InformativeType Implements GarmeVel.InformativeReturn.ReturnType
+    Public ReadOnly Property ReturnType() As InformativeType Implements InformativeReturn.ReturnType
         Get
             ' Each host interface has its own W2c enum member. All three plug-in classes report
             ' the same form through their host's enum.
@@ -105,11 +105,11 @@ Public Class Plugin
         End Get
     End Property
 
-    Public Function TransferInformationToReturn(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn, ByVal dateFrom As String, ByVal dateTo As String) As Boolean Implements GarmeVel.InformativeReturn.TransferInformationToReturn
-        Return TransferInformationToReturn(PayrollTaxReturn, dateFrom, dateTo)
+    Public Function TransferInformationToReturn(ByVal PayrollTaxReturn As GarmeVel.PayrollTaxReturn, ByVal dateFrom As String, ByVal dateTo As String) As Boolean Implements InformativeReturn.TransferInformationToReturn
+        Return MyTransferInformationToReturn(PayrollTaxReturn, dateFrom, dateTo)
     End Function
 
-    Public ReadOnly Property Version() As String Implements GarmeVel.InformativeReturn.Version
+    Public ReadOnly Property Version() As String Implements InformativeReturn.Version
         Get
             Return MyVersion
         End Get

@@ -35,13 +35,13 @@ Public Class Plugin
         Return MyFileConsistency(AnnualTaxReturn.FileConnection)
     End Function
 
-    Public Property Host() As GarmeVel.IPluginHost Implements GarmeVel.AnnualReturn.Host
+    Public Property Host() As PluginInterface2.IPluginHost Implements GarmeVel.AnnualReturn.Host
         Get
             ' The annual host is kept in MyHost1, separate from the fields the other plug-in
             ' classes use.
             Return MyHost1
         End Get
-        Set(ByVal Value As GarmeVel.IPluginHost)
+        Set(ByVal Value As PluginInterface2.IPluginHost)
             MyHost1 = Value
         End Set
     End Property
@@ -79,9 +79,9 @@ Public Class Plugin
         End Get
     End Property
 
-    Public ReadOnly Property ReturnType() As GarmeVel.AnnualType Implements GarmeVel.AnnualReturn.ReturnType
+    Public ReadOnly Property ReturnType() As ETSettingsType.AnnualType Implements GarmeVel.AnnualReturn.ReturnType
         Get
-            Return AnnualType.W2c
+            Return ETSettingsType.AnnualType.W2c
         End Get
     End Property
 
