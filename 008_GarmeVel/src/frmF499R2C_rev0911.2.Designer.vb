@@ -19,7 +19,7 @@ Partial Class frmF499R2C_rev0911
         'F499R2W2SavingsFlagCheckBox
         '
         resources.ApplyResources(Me.F499R2W2SavingsFlagCheckBox, "F499R2W2SavingsFlagCheckBox")
-        Me.F499R2W2SavingsFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.tblF499R2cW2cBindingSource, "SaveDuplicateFlag", True))
+        Me.F499R2W2SavingsFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.tblF499R2cW2cBindingSource, "SaveDuplicateFlag", True))
         Me.CEGerror.SetError(Me.F499R2W2SavingsFlagCheckBox, resources.GetString("F499R2W2SavingsFlagCheckBox.Error"))
         Me.CEGerror.SetIconAlignment(Me.F499R2W2SavingsFlagCheckBox, CType(resources.GetObject("F499R2W2SavingsFlagCheckBox.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
         Me.CEGerror.SetIconPadding(Me.F499R2W2SavingsFlagCheckBox, CType(resources.GetObject("F499R2W2SavingsFlagCheckBox.IconPadding"), Integer))
@@ -148,7 +148,7 @@ Partial Class frmF499R2C_rev0911
         'F499R2W2HealthFlagCheckBox
         '
         resources.ApplyResources(Me.F499R2W2HealthFlagCheckBox, "F499R2W2HealthFlagCheckBox")
-        Me.F499R2W2HealthFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.tblF499R2cW2cBindingSource, "HealthCoverageFlag", True))
+        Me.F499R2W2HealthFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.tblF499R2cW2cBindingSource, "HealthCoverageFlag", True))
         Me.CEGerror.SetError(Me.F499R2W2HealthFlagCheckBox, resources.GetString("F499R2W2HealthFlagCheckBox.Error"))
         Me.CEGerror.SetIconAlignment(Me.F499R2W2HealthFlagCheckBox, CType(resources.GetObject("F499R2W2HealthFlagCheckBox.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
         Me.CEGerror.SetIconPadding(Me.F499R2W2HealthFlagCheckBox, CType(resources.GetObject("F499R2W2HealthFlagCheckBox.IconPadding"), Integer))

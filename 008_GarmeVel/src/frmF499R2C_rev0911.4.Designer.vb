@@ -354,7 +354,7 @@ Partial Class frmF499R2C_rev0911
         'CorrDupCheckBox
         '
         resources.ApplyResources(Me.CorrDupCheckBox, "CorrDupCheckBox")
-        Me.CorrDupCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.tblF499R2cW2cBindingSource, "CorrDup", True))
+        Me.CorrDupCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.tblF499R2cW2cBindingSource, "CorrDup", True))
         CEGerror.SetError(Me.CorrDupCheckBox, resources.GetString("CorrDupCheckBox.Error"))
         CEGerror.SetIconAlignment(Me.CorrDupCheckBox, CType(resources.GetObject("CorrDupCheckBox.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
         CEGerror.SetIconPadding(Me.CorrDupCheckBox, CType(resources.GetObject("CorrDupCheckBox.IconPadding"), Integer))
@@ -441,7 +441,7 @@ Partial Class frmF499R2C_rev0911
         'NameIncorrFlagCheckBox
         '
         resources.ApplyResources(Me.NameIncorrFlagCheckBox, "NameIncorrFlagCheckBox")
-        Me.NameIncorrFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.tblF499R2cW2cBindingSource, "NameIncorrFlag", True))
+        Me.NameIncorrFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.tblF499R2cW2cBindingSource, "NameIncorrFlag", True))
         CEGerror.SetError(Me.NameIncorrFlagCheckBox, resources.GetString("NameIncorrFlagCheckBox.Error"))
         CEGerror.SetIconAlignment(Me.NameIncorrFlagCheckBox, CType(resources.GetObject("NameIncorrFlagCheckBox.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
         CEGerror.SetIconPadding(Me.NameIncorrFlagCheckBox, CType(resources.GetObject("NameIncorrFlagCheckBox.IconPadding"), Integer))
@@ -476,7 +476,7 @@ Partial Class frmF499R2C_rev0911
         'SocSecIncorrFlagCheckBox
         '
         resources.ApplyResources(Me.SocSecIncorrFlagCheckBox, "SocSecIncorrFlagCheckBox")
-        Me.SocSecIncorrFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.tblF499R2cW2cBindingSource, "SocSecIncorrFlag", True))
+        Me.SocSecIncorrFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.tblF499R2cW2cBindingSource, "SocSecIncorrFlag", True))
         CEGerror.SetError(Me.SocSecIncorrFlagCheckBox, resources.GetString("SocSecIncorrFlagCheckBox.Error"))
         CEGerror.SetIconAlignment(Me.SocSecIncorrFlagCheckBox, CType(resources.GetObject("SocSecIncorrFlagCheckBox.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
         CEGerror.SetIconPadding(Me.SocSecIncorrFlagCheckBox, CType(resources.GetObject("SocSecIncorrFlagCheckBox.IconPadding"), Integer))

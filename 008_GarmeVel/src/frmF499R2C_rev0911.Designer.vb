@@ -648,7 +648,7 @@ Partial Class frmF499R2C_rev0911
         'F499R2W2CharitableFlagCheckBox
         '
         resources.ApplyResources(Me.F499R2W2CharitableFlagCheckBox, "F499R2W2CharitableFlagCheckBox")
-        Me.F499R2W2CharitableFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.tblF499R2cW2cBindingSource, "ContributionsFlag", True))
+        Me.F499R2W2CharitableFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.tblF499R2cW2cBindingSource, "ContributionsFlag", True))
         Me.CEGerror.SetError(Me.F499R2W2CharitableFlagCheckBox, resources.GetString("F499R2W2CharitableFlagCheckBox.Error"))
         Me.CEGerror.SetIconAlignment(Me.F499R2W2CharitableFlagCheckBox, CType(resources.GetObject("F499R2W2CharitableFlagCheckBox.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
         Me.CEGerror.SetIconPadding(Me.F499R2W2CharitableFlagCheckBox, CType(resources.GetObject("F499R2W2CharitableFlagCheckBox.IconPadding"), Integer))

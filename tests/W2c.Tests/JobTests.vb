@@ -1,0 +1,100 @@
+Imports GarmeVel
+Imports Xunit
+
+''' <summary>One test per job of the W-2c plugin, run through its own code on a company file.</summary>
+Public Class JobTests
+
+    Private Shared Function Nav(ByVal w As W2cFile) As NavigationControl
+        Dim n = CType(w.Plugin.RelatedControl(w.TaxReturn), NavigationControl)
+        w.Container.Controls.Add(n)
+        Return n
+    End Function
+
+    <Fact>
+    Public Sub RegistersInTheW2cSlotAndTransfersNothingFromPayroll()
+        Using w As New W2cFile
+            Assert.Equal(PluginInterface3.IELReturnTypeEnum.W2c, w.Plugin.ReturnType)
+            Assert.False(New GarmeVel.PluginInterface.Plugin().TransferInformationToReturn(Nothing, "1/1/2011", "12/31/2011"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ListShowsTheCorrectionsSearchesAndSelectsAll()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            w.AddW2c("582345678", "ORTIZ", 2000, 2500)
+            Dim n = Nav(w)
+            Assert.Equal(2, n.DsClientData.tblF499R2cW2cGridView.Count)
+            n.EmployeeSearchTextBox.Text = "ORTIZ"
+            W2cFile.Run(n, "EmployeeSearchTextBox_KeyUp", n.EmployeeSearchTextBox, New KeyEventArgs(Keys.Z))
+            Assert.Equal(1, n.TblF499R2cW2cGridViewBindingSource.Count)
+            n.btnSelectAll.PerformClick()
+            Assert.True(CBool(n.FormsDataGridView.Rows(0).Cells(n.optSelected.Index).Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CreatesACorrectionForEachTickedFiledW2()
+        Using w As New W2cFile
+            Dim f As New frmEmployeeSelect(w.TaxReturn)
+            Dim t = f.DsClientData.tblF499R2W2_NoCorr
+            Dim r = t.NewtblF499R2W2_NoCorrRow()
+            For Each c As DataColumn In t.Columns
+                r(c) = If(c.DataType Is GetType(String), CObj(""), If(c.DataType Is GetType(Boolean), CObj(False), Convert.ChangeType(0, c.DataType)))
+            Next
+            r.EmployeeID = 7 : r.F499R2W2ID = 9 : r.SocialSecurityNo = "581234567" : r.FirstName = "ANA" : r.MiddleName = "M" : r.LastFather = "RIVERA"
+            r.F499R2W2Wages = 1000 : r.F499R2W2Commissions = 200 : r.F499R2W2Tips = 50 : r("Selected") = True
+            t.AddtblF499R2W2_NoCorrRow(r)
+            W2cFile.Run(f, "btnAdd_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal("ANA M. RIVERA|1250|1000|9", w.Scalar("SELECT CompleteName || '|' || TotalWages || '|' || Wages || '|' || F499R2W2ID FROM tblF499R2cW2c"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditComputesTheDifferenceAndSaves()
+        Using w As New W2cFile
+            Dim id = w.AddW2c("581234567", "TORRES", 1000, 1000)
+            Dim frm As New frmF499R2C_rev0911(w.TaxReturn, id)
+            w.Container.Controls.Add(frm)
+            Dim row = frm.DsClientData.tblF499R2cW2c(0)
+            row.WagesCorr = 1500
+            W2cFile.Run(frm, "btnSave_Click", Nothing, EventArgs.Empty)
+            Assert.True(500D = CDec(w.Scalar("SELECT WagesDiff FROM tblF499R2cW2c")), String.Join("|", w.Messages))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletesTheTickedRows()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            w.AddW2c("582345678", "ORTIZ", 2000, 2500)
+            Dim n = Nav(w)
+            n.FormsDataGridView.Rows(0).Cells(n.optSelected.Index).Value = True
+            W2cFile.Run(n, "DeleteToolStripButton_Click", Nothing, EventArgs.Empty)
+            Assert.True(1L = CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2cW2c")), String.Join("|", w.Messages))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GetElectronicFileDataWritesTheRecordsAndMarksTheFormsFiled()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            w.AddR3AndRange()
+            Dim text = w.Plugin.GetElectronicFileData(w.TaxReturn)
+            Dim kinds = text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Substring(0, 2)).ToList()
+            Assert.Equal({"SU", "PA"}, kinds.Take(2))
+            Assert.Equal("RF", kinds.Last())
+            Assert.Contains("E0", kinds)
+            Assert.Equal("000000100", w.Scalar("SELECT ControlNumberCorr FROM tblF499R2cW2c"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GetElectronicFileDataIsFalseWithoutAFiled499R3()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            Assert.Equal("False", w.Plugin.GetElectronicFileData(w.TaxReturn))
+        End Using
+    End Sub
+End Class
