@@ -57,8 +57,9 @@ Public Class JobTests
             Dim id = w.AddW2c("581234567", "TORRES", 1000, 1000)
             Dim frm As New frmF499R2C_rev0911(w.TaxReturn, id)
             w.Container.Controls.Add(frm)
-            Dim row = frm.DsClientData.tblF499R2cW2c(0)
-            row.WagesCorr = 1500
+            frm.WagesCorrNumericTextBox.Text = "1,500.00"
+            frm.WagesCorrNumericTextBox.DataBindings("Text").WriteValue()
+            W2cFile.Run(frm, "NumericTextBox_Validating", frm.WagesCorrNumericTextBox, New System.ComponentModel.CancelEventArgs)
             W2cFile.Run(frm, "btnSave_Click", Nothing, EventArgs.Empty)
             Assert.True(500D = CDec(w.Scalar("SELECT WagesDiff FROM tblF499R2cW2c")), String.Join("|", w.Messages))
         End Using
