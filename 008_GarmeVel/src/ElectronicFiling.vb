@@ -1213,7 +1213,7 @@ Public Class ElectronicFiling
             ' Error rows are labelled with the corrected SSN.
             drError.SocialSecurityNo = dsRow.SocialSecurityNoCorr
             Dim errorCount As Integer = 0
-            If dsRow.SocialSecurityNo.Length <> 9 Then
+            If dsRow.SocialSecurityNoCorr.Length <> 9 Then
                 drError.SocialSecurityNoFlag = True
                 errorCount += 1
             End If

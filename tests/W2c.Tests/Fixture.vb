@@ -19,6 +19,7 @@ Public Class W2cFile
     Public ReadOnly Container As New Panel With {.Dock = DockStyle.Fill}
     Public ReadOnly Window As New Form With {.Width = 1000, .Height = 800}
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Previews As New List(Of Form)
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
     Public Sub New()
@@ -82,7 +83,7 @@ Public Class W2cFile
     ''' <summary>Answers the open message box (Yes where offered, else OK) and closes report previews.</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name.Contains("ReportPreview") Then Messages.Add(f.Text) : f.Close() : Continue For
+            If TypeOf f Is VALRENO.Utilities.ReportPreview Then Messages.Add(f.Text) : Previews.Add(f) : f.Close() : Continue For
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))

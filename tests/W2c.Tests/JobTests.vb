@@ -98,4 +98,55 @@ Public Class JobTests
             Assert.Equal("False", w.Plugin.GetElectronicFileData(w.TaxReturn))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PrintsTheTickedRowsAsCopyA()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            w.AddW2c("582345678", "ORTIZ", 2000, 2500)
+            Dim n = Nav(w)
+            n.FormsDataGridView.Rows(1).Cells(n.optSelected.Index).Value = True
+            W2cFile.Run(n, "HaciendasCopyToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Application.DoEvents() : Threading.Thread.Sleep(200) : Application.DoEvents()
+            Dim rpt = Assert.IsType(Of rpt499R_2cW2cCopyA)(W2cFile.Field(w.Previews.Single(), "_report"))
+            Dim rows = rpt.DataSource.Tables("tblF499R2cW2c_rpt").Rows
+            Assert.Equal("TORRES", rows.Cast(Of DataRow).Single()("LastFatherCorr"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValidateReportsAWrongSocialSecurityNumber()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            w.Sql("UPDATE tblF499R2cW2c SET SocialSecurityNoCorr = '58123'")
+            Assert.False(New ElectronicFiling(w.TaxReturn).ValidateW2c())
+            Assert.Contains("F499R-2c/W-2c Error", w.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ControlNumberRangeStartsAtItsFromNumber()
+        Using w As New W2cFile
+            Dim f As New frmControlNumbers(w.TaxReturn)
+            Dim t = CType(CType(f.grdRanges.DataSource, DataTable), dsClientData.tblControlNumbersDataTable)
+            Dim r = t.NewtblControlNumbersRow()
+            r.ControlFrom = "000000500" : r.ControlTo = "000000599"
+            t.AddtblControlNumbersRow(r)
+            W2cFile.Run(f, "btnSave_Click", Nothing, EventArgs.Empty)
+            Assert.Equal("tblF499R2cW2c|000000500|1", w.Scalar("SELECT ControlForm || '|' || ControlMax || '|' || EntityID FROM tblControlNumbers"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExportsTheCorrectionsAsText()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            Dim file = IO.Path.GetTempFileName()
+            Call New frmExport(w.TaxReturn).ExportTo(file)
+            Dim lines = IO.File.ReadAllLines(file)
+            IO.File.Delete(file)
+            Assert.Equal(2, lines.Length)
+            Assert.Contains("581234567", lines(1))
+        End Using
+    End Sub
 End Class
