@@ -4,6 +4,9 @@ Imports System.Reflection
 Imports GarmeVel
 Imports GarmeVel.PluginInterface3
 
+' Windows Forms under Mono takes one thread: the test classes run one after the other.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' A company file made from the schema scripts, opened the way the host opens it, with the plugin
 ''' loaded under the IEL host. Message boxes and report previews are answered Yes/OK or closed by a
