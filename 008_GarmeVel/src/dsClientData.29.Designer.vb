@@ -176,11 +176,6 @@ Partial Public Class dsClientData
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property SortSettingIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSortSettingID
@@ -231,14 +226,6 @@ Partial Public Class dsClientData
         Public Overloads Sub AddtblSortSettingsRow(ByVal row As tblSortSettingsRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddtblSortSettingsRow(ByVal TableName As String, ByVal FieldName As String, ByVal SortOrder As Integer, ByVal Description As String) As tblSortSettingsRow
-            Dim rowtblSortSettingsRow As tblSortSettingsRow = CType(Me.NewRow,tblSortSettingsRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, TableName, FieldName, SortOrder, Description}
-            rowtblSortSettingsRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtblSortSettingsRow)
-            Return rowtblSortSettingsRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As tblSortSettingsDataTable = CType(MyBase.Clone,tblSortSettingsDataTable)
@@ -305,20 +292,6 @@ Partial Public Class dsClientData
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent tblSortSettingsRowDeleting(Me, New tblSortSettingsRowChangeEvent(CType(e.Row,tblSortSettingsRow), e.Action))
-        End Sub
-
-        Public Sub RemovetblSortSettingsRow(ByVal row As tblSortSettingsRow)
-            Me.Rows.Remove(row)
-        End Sub
-    End Class
-
-    Partial Public Class tblSortSettingsRow
-        Public Function IsSortSettingIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblSortSettings.SortSettingIDColumn)
-        End Function
-
-        Public Sub SetSortSettingIDNull()
-            Me(Me.tabletblSortSettings.SortSettingIDColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -420,11 +393,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property EntityIDColumn() As Global.System.Data.DataColumn
@@ -792,337 +760,57 @@ Partial Public Class dsClientData
     End Class
 
     Partial Public Class tblBasicInfoRow
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tabletblBasicInfo.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetPhoneNumberNull()
-            Me(Me.tabletblBasicInfo.PhoneNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTypeofBusinessNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.TypeofBusinessColumn)
-        End Function
-
-        Public Sub SetTypeofBusinessNull()
-            Me(Me.tabletblBasicInfo.TypeofBusinessColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsIndustrialCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.IndustrialCodeColumn)
         End Function
-
-        Public Sub SetIndustrialCodeNull()
-            Me(Me.tabletblBasicInfo.IndustrialCodeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsContactPersonNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.ContactPersonColumn)
         End Function
 
-        Public Sub SetContactPersonNull()
-            Me(Me.tabletblBasicInfo.ContactPersonColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsContactPhoneNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.ContactPhoneColumn)
         End Function
-
-        Public Sub SetContactPhoneNull()
-            Me(Me.tabletblBasicInfo.ContactPhoneColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsContactEmailNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.ContactEmailColumn)
         End Function
 
-        Public Sub SetContactEmailNull()
-            Me(Me.tabletblBasicInfo.ContactEmailColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSpecialistNumberNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.SpecialistNumberColumn)
         End Function
-
-        Public Sub SetSpecialistNumberNull()
-            Me(Me.tabletblBasicInfo.SpecialistNumberColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsPINSocSecNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.PINSocSecColumn)
         End Function
 
-        Public Sub SetPINSocSecNull()
-            Me(Me.tabletblBasicInfo.PINSocSecColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTypeOfDepositorNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.TypeOfDepositorColumn)
-        End Function
-
-        Public Sub SetTypeOfDepositorNull()
-            Me(Me.tabletblBasicInfo.TypeOfDepositorColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsOperClosingDateNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.OperClosingDateColumn)
         End Function
-
-        Public Sub SetOperClosingDateNull()
-            Me(Me.tabletblBasicInfo.OperClosingDateColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClosingBussIndNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.ClosingBussIndColumn)
-        End Function
-
-        Public Sub SetClosingBussIndNull()
-            Me(Me.tabletblBasicInfo.ClosingBussIndColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMethodOfNotificationNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MethodOfNotificationColumn)
-        End Function
-
-        Public Sub SetMethodOfNotificationNull()
-            Me(Me.tabletblBasicInfo.MethodOfNotificationColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsResubIndicatorNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.ResubIndicatorColumn)
-        End Function
-
-        Public Sub SetResubIndicatorNull()
-            Me(Me.tabletblBasicInfo.ResubIndicatorColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsResubWFIDNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.ResubWFIDColumn)
         End Function
 
-        Public Sub SetResubWFIDNull()
-            Me(Me.tabletblBasicInfo.ResubWFIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsResubIndicatorCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.ResubIndicatorCorrColumn)
-        End Function
-
-        Public Sub SetResubIndicatorCorrNull()
-            Me(Me.tabletblBasicInfo.ResubIndicatorCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsResubWFIDCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.ResubWFIDCorrColumn)
         End Function
-
-        Public Sub SetResubWFIDCorrNull()
-            Me(Me.tabletblBasicInfo.ResubWFIDCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsTaxYearNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.TaxYearColumn)
         End Function
 
-        Public Sub SetTaxYearNull()
-            Me(Me.tabletblBasicInfo.TaxYearColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPayrollTypeNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.PayrollTypeColumn)
-        End Function
-
-        Public Sub SetPayrollTypeNull()
-            Me(Me.tabletblBasicInfo.PayrollTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPreparerCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.PreparerCodeColumn)
         End Function
-
-        Public Sub SetPreparerCodeNull()
-            Me(Me.tabletblBasicInfo.PreparerCodeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsEmployerCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.EmployerCodeColumn)
         End Function
 
-        Public Sub SetEmployerCodeNull()
-            Me(Me.tabletblBasicInfo.EmployerCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAccessCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo.AccessCodeColumn)
         End Function
-
-        Public Sub SetAccessCodeNull()
-            Me(Me.tabletblBasicInfo.AccessCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsExpr1Null() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.Expr1Column)
-        End Function
-
-        Public Sub SetExpr1Null()
-            Me(Me.tabletblBasicInfo.Expr1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxDisabilityNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MaxDisabilityColumn)
-        End Function
-
-        Public Sub SetMaxDisabilityNull()
-            Me(Me.tabletblBasicInfo.MaxDisabilityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxStateUnemploymentNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MaxStateUnemploymentColumn)
-        End Function
-
-        Public Sub SetMaxStateUnemploymentNull()
-            Me(Me.tabletblBasicInfo.MaxStateUnemploymentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxFederalUnemploymentNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MaxFederalUnemploymentColumn)
-        End Function
-
-        Public Sub SetMaxFederalUnemploymentNull()
-            Me(Me.tabletblBasicInfo.MaxFederalUnemploymentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxSocialSecurityNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MaxSocialSecurityColumn)
-        End Function
-
-        Public Sub SetMaxSocialSecurityNull()
-            Me(Me.tabletblBasicInfo.MaxSocialSecurityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxBonusNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MaxBonusColumn)
-        End Function
-
-        Public Sub SetMaxBonusNull()
-            Me(Me.tabletblBasicInfo.MaxBonusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxSocSecTaxWithNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MaxSocSecTaxWithColumn)
-        End Function
-
-        Public Sub SetMaxSocSecTaxWithNull()
-            Me(Me.tabletblBasicInfo.MaxSocSecTaxWithColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxCODANull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.MaxCODAColumn)
-        End Function
-
-        Public Sub SetMaxCODANull()
-            Me(Me.tabletblBasicInfo.MaxCODAColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateDisability_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateDisability_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateDisability_EmployeeNull()
-            Me(Me.tabletblBasicInfo.RateDisability_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateDisability_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateDisability_EmployerColumn)
-        End Function
-
-        Public Sub SetRateDisability_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateDisability_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateStateUnemployment_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateStateUnemployment_EmployerColumn)
-        End Function
-
-        Public Sub SetRateStateUnemployment_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateStateUnemployment_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateFederalUnemployment_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateFederalUnemployment_EmployerColumn)
-        End Function
-
-        Public Sub SetRateFederalUnemployment_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateFederalUnemployment_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateSpecialAssesment_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateSpecialAssesment_EmployerColumn)
-        End Function
-
-        Public Sub SetRateSpecialAssesment_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateSpecialAssesment_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateSocialSecurity_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateSocialSecurity_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateSocialSecurity_EmployeeNull()
-            Me(Me.tabletblBasicInfo.RateSocialSecurity_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateSocialSecurity_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateSocialSecurity_EmployerColumn)
-        End Function
-
-        Public Sub SetRateSocialSecurity_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateSocialSecurity_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateBonus_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateBonus_EmployerColumn)
-        End Function
-
-        Public Sub SetRateBonus_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateBonus_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateMedicare_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateMedicare_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateMedicare_EmployeeNull()
-            Me(Me.tabletblBasicInfo.RateMedicare_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateMedicare_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateMedicare_EmployerColumn)
-        End Function
-
-        Public Sub SetRateMedicare_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateMedicare_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateChauffer_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateChauffer_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateChauffer_EmployeeNull()
-            Me(Me.tabletblBasicInfo.RateChauffer_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateChauffer_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo.RateChauffer_EmployerColumn)
-        End Function
-
-        Public Sub SetRateChauffer_EmployerNull()
-            Me(Me.tabletblBasicInfo.RateChauffer_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblBasicInfoRowChangeEventHandler(ByVal sender As Object, ByVal e As tblBasicInfoRowChangeEvent)
@@ -1179,10 +867,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent tblEmployeesRowDeleting(Me, New tblEmployeesRowChangeEvent(CType(e.Row,tblEmployeesRow), e.Action))
         End Sub
-
-        Public Sub RemovetblEmployeesRow(ByVal row As tblEmployeesRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class tblEmployeesRow
@@ -1204,229 +888,37 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsEmployeeIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.EmployeeIDColumn)
-        End Function
-
-        Public Sub SetEmployeeIDNull()
-            Me(Me.tabletblEmployees.EmployeeIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsMiddleNameNull() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.MiddleNameColumn)
         End Function
-
-        Public Sub SetMiddleNameNull()
-            Me(Me.tabletblEmployees.MiddleNameColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsLastFatherNull() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.LastFatherColumn)
         End Function
 
-        Public Sub SetLastFatherNull()
-            Me(Me.tabletblEmployees.LastFatherColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsLastMotherNull() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.LastMotherColumn)
         End Function
-
-        Public Sub SetLastMotherNull()
-            Me(Me.tabletblEmployees.LastMotherColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAddress1Null() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.Address1Column)
         End Function
 
-        Public Sub SetAddress1Null()
-            Me(Me.tabletblEmployees.Address1Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAddress2Null() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.Address2Column)
         End Function
-
-        Public Sub SetAddress2Null()
-            Me(Me.tabletblEmployees.Address2Column) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsCityNull() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.CityColumn)
         End Function
 
-        Public Sub SetCityNull()
-            Me(Me.tabletblEmployees.CityColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsStateNull() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.StateColumn)
         End Function
 
-        Public Sub SetStateNull()
-            Me(Me.tabletblEmployees.StateColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsZipCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblEmployees.ZipCodeColumn)
         End Function
-
-        Public Sub SetZipCodeNull()
-            Me(Me.tabletblEmployees.ZipCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSexNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.SexColumn)
-        End Function
-
-        Public Sub SetSexNull()
-            Me(Me.tabletblEmployees.SexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLicenseNumberNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.LicenseNumberColumn)
-        End Function
-
-        Public Sub SetLicenseNumberNull()
-            Me(Me.tabletblEmployees.LicenseNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIsDriverNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.IsDriverColumn)
-        End Function
-
-        Public Sub SetIsDriverNull()
-            Me(Me.tabletblEmployees.IsDriverColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCFSECodeNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.CFSECodeColumn)
-        End Function
-
-        Public Sub SetCFSECodeNull()
-            Me(Me.tabletblEmployees.CFSECodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComputeDisabilityNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.ComputeDisabilityColumn)
-        End Function
-
-        Public Sub SetComputeDisabilityNull()
-            Me(Me.tabletblEmployees.ComputeDisabilityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIncomeTaxTypeNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.IncomeTaxTypeColumn)
-        End Function
-
-        Public Sub SetIncomeTaxTypeNull()
-            Me(Me.tabletblEmployees.IncomeTaxTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFixedRateNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.FixedRateColumn)
-        End Function
-
-        Public Sub SetFixedRateNull()
-            Me(Me.tabletblEmployees.FixedRateColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsExemptionTypeNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.ExemptionTypeColumn)
-        End Function
-
-        Public Sub SetExemptionTypeNull()
-            Me(Me.tabletblEmployees.ExemptionTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFillingTypeNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.FillingTypeColumn)
-        End Function
-
-        Public Sub SetFillingTypeNull()
-            Me(Me.tabletblEmployees.FillingTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsExemptionPercentNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.ExemptionPercentColumn)
-        End Function
-
-        Public Sub SetExemptionPercentNull()
-            Me(Me.tabletblEmployees.ExemptionPercentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumberOfDependantsNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.NumberOfDependantsColumn)
-        End Function
-
-        Public Sub SetNumberOfDependantsNull()
-            Me(Me.tabletblEmployees.NumberOfDependantsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConcesionByDeductionClassNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.ConcesionByDeductionClassColumn)
-        End Function
-
-        Public Sub SetConcesionByDeductionClassNull()
-            Me(Me.tabletblEmployees.ConcesionByDeductionClassColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConcesionByDeductionTypeNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.ConcesionByDeductionTypeColumn)
-        End Function
-
-        Public Sub SetConcesionByDeductionTypeNull()
-            Me(Me.tabletblEmployees.ConcesionByDeductionTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConcesionByDeductionOptionalNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.ConcesionByDeductionOptionalColumn)
-        End Function
-
-        Public Sub SetConcesionByDeductionOptionalNull()
-            Me(Me.tabletblEmployees.ConcesionByDeductionOptionalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSuplementaryRetirementPlanNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.SuplementaryRetirementPlanColumn)
-        End Function
-
-        Public Sub SetSuplementaryRetirementPlanNull()
-            Me(Me.tabletblEmployees.SuplementaryRetirementPlanColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPensionAmountNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.PensionAmountColumn)
-        End Function
-
-        Public Sub SetPensionAmountNull()
-            Me(Me.tabletblEmployees.PensionAmountColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCreatedDateTimeNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.CreatedDateTimeColumn)
-        End Function
-
-        Public Sub SetCreatedDateTimeNull()
-            Me(Me.tabletblEmployees.CreatedDateTimeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLastModifyDateTimeNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.LastModifyDateTimeColumn)
-        End Function
-
-        Public Sub SetLastModifyDateTimeNull()
-            Me(Me.tabletblEmployees.LastModifyDateTimeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImportIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblEmployees.ImportIDColumn)
-        End Function
-
-        Public Sub SetImportIDNull()
-            Me(Me.tabletblEmployees.ImportIDColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblEmployeesRowChangeEventHandler(ByVal sender As Object, ByVal e As tblEmployeesRowChangeEvent)
@@ -1507,11 +999,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property EntityIDColumn() As Global.System.Data.DataColumn
@@ -1757,14 +1244,6 @@ Partial Public Class dsClientData
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddtblBasicInfo2Row(ByVal CompanyName As String, ByVal BusinessName As String, ByVal CompanyIDNumber As String, ByVal EmployerAccountNum As String, ByVal ChofferAccountNum As String, ByVal PostalAddress1 As String, ByVal PostalAddress2 As String, ByVal PostalCity As String, ByVal PostalState As String, ByVal PostalZipCode As String, ByVal PhysicalAddress1 As String, ByVal PhysicalAddress2 As String, ByVal PhysicalCity As String, ByVal PhysicalState As String, ByVal PhysicalZipCode As String, ByVal PhoneNumber As String, ByVal TypeofBusiness As Integer, ByVal IndustrialCode As String, ByVal ContactPerson As String, ByVal ContactPhone As String, ByVal ContactEmail As String, ByVal SpecialistNumber As String, ByVal PINSocSec As String, ByVal TypeOfDepositor As Integer, ByVal OperClosingDate As String, ByVal ClosingBussInd As Boolean, ByVal MethodOfNotification As Integer, ByVal ResubIndicator As Integer, ByVal ResubWFID As String, ByVal ResubIndicatorCorr As Integer, ByVal ResubWFIDCorr As String, ByVal TaxYear As String, ByVal PayrollType As Integer, ByVal PreparerCode As String, ByVal EmployerCode As String, ByVal AccessCode As String) As tblBasicInfo2Row
-            Dim rowtblBasicInfo2Row As tblBasicInfo2Row = CType(Me.NewRow,tblBasicInfo2Row)
-            Dim columnValuesArray() As Object = New Object() {Nothing, CompanyName, BusinessName, CompanyIDNumber, EmployerAccountNum, ChofferAccountNum, PostalAddress1, PostalAddress2, PostalCity, PostalState, PostalZipCode, PhysicalAddress1, PhysicalAddress2, PhysicalCity, PhysicalState, PhysicalZipCode, PhoneNumber, TypeofBusiness, IndustrialCode, ContactPerson, ContactPhone, ContactEmail, SpecialistNumber, PINSocSec, TypeOfDepositor, OperClosingDate, ClosingBussInd, MethodOfNotification, ResubIndicator, ResubWFID, ResubIndicatorCorr, ResubWFIDCorr, TaxYear, PayrollType, PreparerCode, EmployerCode, AccessCode}
-            rowtblBasicInfo2Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtblBasicInfo2Row)
-            Return rowtblBasicInfo2Row
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As tblBasicInfo2DataTable = CType(MyBase.Clone,tblBasicInfo2DataTable)
             cln.InitVars
@@ -1794,14 +1273,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblBasicInfo2.EntityIDColumn) = value
             End Set
         End Property
-
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo2.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tabletblBasicInfo2.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property CompanyName() As String
             Get
@@ -1972,161 +1443,57 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Sub SetTypeofBusinessNull()
-            Me(Me.tabletblBasicInfo2.TypeofBusinessColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsIndustrialCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.IndustrialCodeColumn)
         End Function
-
-        Public Sub SetIndustrialCodeNull()
-            Me(Me.tabletblBasicInfo2.IndustrialCodeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsContactPersonNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.ContactPersonColumn)
         End Function
 
-        Public Sub SetContactPersonNull()
-            Me(Me.tabletblBasicInfo2.ContactPersonColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsContactPhoneNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.ContactPhoneColumn)
         End Function
-
-        Public Sub SetContactPhoneNull()
-            Me(Me.tabletblBasicInfo2.ContactPhoneColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsContactEmailNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.ContactEmailColumn)
         End Function
 
-        Public Sub SetContactEmailNull()
-            Me(Me.tabletblBasicInfo2.ContactEmailColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSpecialistNumberNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.SpecialistNumberColumn)
         End Function
-
-        Public Sub SetSpecialistNumberNull()
-            Me(Me.tabletblBasicInfo2.SpecialistNumberColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsPINSocSecNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.PINSocSecColumn)
         End Function
 
-        Public Sub SetPINSocSecNull()
-            Me(Me.tabletblBasicInfo2.PINSocSecColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTypeOfDepositorNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo2.TypeOfDepositorColumn)
-        End Function
-
-        Public Sub SetTypeOfDepositorNull()
-            Me(Me.tabletblBasicInfo2.TypeOfDepositorColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsOperClosingDateNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.OperClosingDateColumn)
         End Function
-
-        Public Sub SetOperClosingDateNull()
-            Me(Me.tabletblBasicInfo2.OperClosingDateColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClosingBussIndNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo2.ClosingBussIndColumn)
-        End Function
-
-        Public Sub SetClosingBussIndNull()
-            Me(Me.tabletblBasicInfo2.ClosingBussIndColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMethodOfNotificationNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo2.MethodOfNotificationColumn)
-        End Function
-
-        Public Sub SetMethodOfNotificationNull()
-            Me(Me.tabletblBasicInfo2.MethodOfNotificationColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsResubIndicatorNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo2.ResubIndicatorColumn)
-        End Function
-
-        Public Sub SetResubIndicatorNull()
-            Me(Me.tabletblBasicInfo2.ResubIndicatorColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsResubWFIDNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.ResubWFIDColumn)
         End Function
 
-        Public Sub SetResubWFIDNull()
-            Me(Me.tabletblBasicInfo2.ResubWFIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsResubIndicatorCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo2.ResubIndicatorCorrColumn)
-        End Function
-
-        Public Sub SetResubIndicatorCorrNull()
-            Me(Me.tabletblBasicInfo2.ResubIndicatorCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsResubWFIDCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.ResubWFIDCorrColumn)
         End Function
-
-        Public Sub SetResubWFIDCorrNull()
-            Me(Me.tabletblBasicInfo2.ResubWFIDCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsTaxYearNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.TaxYearColumn)
         End Function
 
-        Public Sub SetTaxYearNull()
-            Me(Me.tabletblBasicInfo2.TaxYearColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPayrollTypeNull() As Boolean
-            Return Me.IsNull(Me.tabletblBasicInfo2.PayrollTypeColumn)
-        End Function
-
-        Public Sub SetPayrollTypeNull()
-            Me(Me.tabletblBasicInfo2.PayrollTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPreparerCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.PreparerCodeColumn)
         End Function
-
-        Public Sub SetPreparerCodeNull()
-            Me(Me.tabletblBasicInfo2.PreparerCodeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsEmployerCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.EmployerCodeColumn)
         End Function
 
-        Public Sub SetEmployerCodeNull()
-            Me(Me.tabletblBasicInfo2.EmployerCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAccessCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblBasicInfo2.AccessCodeColumn)
         End Function
-
-        Public Sub SetAccessCodeNull()
-            Me(Me.tabletblBasicInfo2.AccessCodeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblBasicInfo2RowChangeEventHandler(ByVal sender As Object, ByVal e As tblBasicInfo2RowChangeEvent)
@@ -2783,10 +2150,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent tblF499R2cW2cRowDeleting(Me, New tblF499R2cW2cRowChangeEvent(CType(e.Row,tblF499R2cW2cRow), e.Action))
         End Sub
-
-        Public Sub RemovetblF499R2cW2cRow(ByVal row As tblF499R2cW2cRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class tblF499R2cW2cRow
@@ -2808,14 +2171,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsF499R2cW2cIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.F499R2cW2cIDColumn)
-        End Function
-
-        Public Sub SetF499R2cW2cIDNull()
-            Me(Me.tabletblF499R2cW2c.F499R2cW2cIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EmployeeID() As Integer
             Get
                 Try
@@ -2828,14 +2183,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.EmployeeIDColumn) = value
             End Set
         End Property
-
-        Public Function IsEmployeeIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.EmployeeIDColumn)
-        End Function
-
-        Public Sub SetEmployeeIDNull()
-            Me(Me.tabletblF499R2cW2c.EmployeeIDColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property F499R2W2ID() As Integer
             Get
@@ -2850,14 +2197,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsF499R2W2IDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.F499R2W2IDColumn)
-        End Function
-
-        Public Sub SetF499R2W2IDNull()
-            Me(Me.tabletblF499R2cW2c.F499R2W2IDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EntityID() As Integer
             Get
                 Try
@@ -2870,14 +2209,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.EntityIDColumn) = value
             End Set
         End Property
-
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tabletblF499R2cW2c.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property CorrDup() As Boolean
             Get
@@ -2892,14 +2223,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsCorrDupNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CorrDupColumn)
-        End Function
-
-        Public Sub SetCorrDupNull()
-            Me(Me.tabletblF499R2cW2c.CorrDupColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SocialSecurityNoCorr() As String
             Get
                 Try
@@ -2912,14 +2235,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.SocialSecurityNoCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsSocialSecurityNoCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocialSecurityNoCorrColumn)
-        End Function
-
-        Public Sub SetSocialSecurityNoCorrNull()
-            Me(Me.tabletblF499R2cW2c.SocialSecurityNoCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property FirstNameCorr() As String
             Get
@@ -2934,14 +2249,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsFirstNameCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.FirstNameCorrColumn)
-        End Function
-
-        Public Sub SetFirstNameCorrNull()
-            Me(Me.tabletblF499R2cW2c.FirstNameCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property MiddleNameCorr() As String
             Get
                 Try
@@ -2954,14 +2261,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.MiddleNameCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsMiddleNameCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MiddleNameCorrColumn)
-        End Function
-
-        Public Sub SetMiddleNameCorrNull()
-            Me(Me.tabletblF499R2cW2c.MiddleNameCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property LastFatherCorr() As String
             Get
@@ -2976,14 +2275,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsLastFatherCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.LastFatherCorrColumn)
-        End Function
-
-        Public Sub SetLastFatherCorrNull()
-            Me(Me.tabletblF499R2cW2c.LastFatherCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property LastMotherCorr() As String
             Get
                 Try
@@ -2996,14 +2287,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.LastMotherCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsLastMotherCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.LastMotherCorrColumn)
-        End Function
-
-        Public Sub SetLastMotherCorrNull()
-            Me(Me.tabletblF499R2cW2c.LastMotherCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property Address1Corr() As String
             Get
@@ -3018,14 +2301,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsAddress1CorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.Address1CorrColumn)
-        End Function
-
-        Public Sub SetAddress1CorrNull()
-            Me(Me.tabletblF499R2cW2c.Address1CorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property Address2Corr() As String
             Get
                 Try
@@ -3039,14 +2314,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsAddress2CorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.Address2CorrColumn)
-        End Function
-
-        Public Sub SetAddress2CorrNull()
-            Me(Me.tabletblF499R2cW2c.Address2CorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property CityCorr() As String
             Get
                 Try
@@ -3059,14 +2326,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.CityCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsCityCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CityCorrColumn)
-        End Function
-
-        Public Sub SetCityCorrNull()
-            Me(Me.tabletblF499R2cW2c.CityCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property StateCorr() As String
             Get
@@ -3085,10 +2344,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.StateCorrColumn)
         End Function
 
-        Public Sub SetStateCorrNull()
-            Me(Me.tabletblF499R2cW2c.StateCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ZipCodeCorr() As String
             Get
                 Try
@@ -3106,10 +2361,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.ZipCodeCorrColumn)
         End Function
 
-        Public Sub SetZipCodeCorrNull()
-            Me(Me.tabletblF499R2cW2c.ZipCodeCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SocSecIncorrFlag() As Boolean
             Get
                 Try
@@ -3122,14 +2373,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.SocSecIncorrFlagColumn) = value
             End Set
         End Property
-
-        Public Function IsSocSecIncorrFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecIncorrFlagColumn)
-        End Function
-
-        Public Sub SetSocSecIncorrFlagNull()
-            Me(Me.tabletblF499R2cW2c.SocSecIncorrFlagColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property SocialSecurityNo() As String
             Get
@@ -3148,10 +2391,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.SocialSecurityNoColumn)
         End Function
 
-        Public Sub SetSocialSecurityNoNull()
-            Me(Me.tabletblF499R2cW2c.SocialSecurityNoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property NameIncorrFlag() As Boolean
             Get
                 Try
@@ -3164,14 +2403,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.NameIncorrFlagColumn) = value
             End Set
         End Property
-
-        Public Function IsNameIncorrFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.NameIncorrFlagColumn)
-        End Function
-
-        Public Sub SetNameIncorrFlagNull()
-            Me(Me.tabletblF499R2cW2c.NameIncorrFlagColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property CompleteName() As String
             Get
@@ -3190,10 +2421,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.CompleteNameColumn)
         End Function
 
-        Public Sub SetCompleteNameNull()
-            Me(Me.tabletblF499R2cW2c.CompleteNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property DatePenStart() As String
             Get
                 Try
@@ -3210,10 +2437,6 @@ Partial Public Class dsClientData
         Public Function IsDatePenStartNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c.DatePenStartColumn)
         End Function
-
-        Public Sub SetDatePenStartNull()
-            Me(Me.tabletblF499R2cW2c.DatePenStartColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property ControlNumber() As String
             Get
@@ -3232,10 +2455,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.ControlNumberColumn)
         End Function
 
-        Public Sub SetControlNumberNull()
-            Me(Me.tabletblF499R2cW2c.ControlNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ControlNumberCorr() As String
             Get
                 Try
@@ -3253,10 +2472,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.ControlNumberCorrColumn)
         End Function
 
-        Public Sub SetControlNumberCorrNull()
-            Me(Me.tabletblF499R2cW2c.ControlNumberCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property CostPensionAnnuity() As Decimal
             Get
                 Try
@@ -3269,14 +2484,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.CostPensionAnnuityColumn) = value
             End Set
         End Property
-
-        Public Function IsCostPensionAnnuityNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CostPensionAnnuityColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityNull()
-            Me(Me.tabletblF499R2cW2c.CostPensionAnnuityColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property CostPensionAnnuityFlag() As Boolean
             Get
@@ -3291,573 +2498,9 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsCostPensionAnnuityFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CostPensionAnnuityFlagColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityFlagNull()
-            Me(Me.tabletblF499R2cW2c.CostPensionAnnuityFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CostPensionAnnuityCorrColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityCorrNull()
-            Me(Me.tabletblF499R2cW2c.CostPensionAnnuityCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CostPensionAnnuityDiffColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityDiffNull()
-            Me(Me.tabletblF499R2cW2c.CostPensionAnnuityDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.WagesColumn)
-        End Function
-
-        Public Sub SetWagesNull()
-            Me(Me.tabletblF499R2cW2c.WagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.WagesFlagColumn)
-        End Function
-
-        Public Sub SetWagesFlagNull()
-            Me(Me.tabletblF499R2cW2c.WagesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.WagesCorrColumn)
-        End Function
-
-        Public Sub SetWagesCorrNull()
-            Me(Me.tabletblF499R2cW2c.WagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.WagesDiffColumn)
-        End Function
-
-        Public Sub SetWagesDiffNull()
-            Me(Me.tabletblF499R2cW2c.WagesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CommissionsColumn)
-        End Function
-
-        Public Sub SetCommissionsNull()
-            Me(Me.tabletblF499R2cW2c.CommissionsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CommissionsFlagColumn)
-        End Function
-
-        Public Sub SetCommissionsFlagNull()
-            Me(Me.tabletblF499R2cW2c.CommissionsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CommissionsCorrColumn)
-        End Function
-
-        Public Sub SetCommissionsCorrNull()
-            Me(Me.tabletblF499R2cW2c.CommissionsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.CommissionsDiffColumn)
-        End Function
-
-        Public Sub SetCommissionsDiffNull()
-            Me(Me.tabletblF499R2cW2c.CommissionsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.AllowancesColumn)
-        End Function
-
-        Public Sub SetAllowancesNull()
-            Me(Me.tabletblF499R2cW2c.AllowancesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.AllowancesFlagColumn)
-        End Function
-
-        Public Sub SetAllowancesFlagNull()
-            Me(Me.tabletblF499R2cW2c.AllowancesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.AllowancesCorrColumn)
-        End Function
-
-        Public Sub SetAllowancesCorrNull()
-            Me(Me.tabletblF499R2cW2c.AllowancesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.AllowancesDiffColumn)
-        End Function
-
-        Public Sub SetAllowancesDiffNull()
-            Me(Me.tabletblF499R2cW2c.AllowancesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TipsColumn)
-        End Function
-
-        Public Sub SetTipsNull()
-            Me(Me.tabletblF499R2cW2c.TipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TipsFlagColumn)
-        End Function
-
-        Public Sub SetTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c.TipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TipsCorrColumn)
-        End Function
-
-        Public Sub SetTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c.TipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TipsDiffColumn)
-        End Function
-
-        Public Sub SetTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c.TipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotalWagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TotalWagesColumn)
-        End Function
-
-        Public Sub SetTotalWagesNull()
-            Me(Me.tabletblF499R2cW2c.TotalWagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotalWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TotalWagesCorrColumn)
-        End Function
-
-        Public Sub SetTotalWagesCorrNull()
-            Me(Me.tabletblF499R2cW2c.TotalWagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotalWagesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TotalWagesDiffColumn)
-        End Function
-
-        Public Sub SetTotalWagesDiffNull()
-            Me(Me.tabletblF499R2cW2c.TotalWagesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ReimbursedExpensesColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesNull()
-            Me(Me.tabletblF499R2cW2c.ReimbursedExpensesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ReimbursedExpensesFlagColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesFlagNull()
-            Me(Me.tabletblF499R2cW2c.ReimbursedExpensesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ReimbursedExpensesCorrColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesCorrNull()
-            Me(Me.tabletblF499R2cW2c.ReimbursedExpensesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ReimbursedExpensesDiffColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesDiffNull()
-            Me(Me.tabletblF499R2cW2c.ReimbursedExpensesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TaxWithheldColumn)
-        End Function
-
-        Public Sub SetTaxWithheldNull()
-            Me(Me.tabletblF499R2cW2c.TaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TaxWithheldFlagColumn)
-        End Function
-
-        Public Sub SetTaxWithheldFlagNull()
-            Me(Me.tabletblF499R2cW2c.TaxWithheldFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetTaxWithheldCorrNull()
-            Me(Me.tabletblF499R2cW2c.TaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.TaxWithheldDiffColumn)
-        End Function
-
-        Public Sub SetTaxWithheldDiffNull()
-            Me(Me.tabletblF499R2cW2c.TaxWithheldDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.RetirementFundColumn)
-        End Function
-
-        Public Sub SetRetirementFundNull()
-            Me(Me.tabletblF499R2cW2c.RetirementFundColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.RetirementFundFlagColumn)
-        End Function
-
-        Public Sub SetRetirementFundFlagNull()
-            Me(Me.tabletblF499R2cW2c.RetirementFundFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.RetirementFundCorrColumn)
-        End Function
-
-        Public Sub SetRetirementFundCorrNull()
-            Me(Me.tabletblF499R2cW2c.RetirementFundCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.RetirementFundDiffColumn)
-        End Function
-
-        Public Sub SetRetirementFundDiffNull()
-            Me(Me.tabletblF499R2cW2c.RetirementFundDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContCODAPlansColumn)
-        End Function
-
-        Public Sub SetContCODAPlansNull()
-            Me(Me.tabletblF499R2cW2c.ContCODAPlansColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContCODAPlansFlagColumn)
-        End Function
-
-        Public Sub SetContCODAPlansFlagNull()
-            Me(Me.tabletblF499R2cW2c.ContCODAPlansFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContCODAPlansCorrColumn)
-        End Function
-
-        Public Sub SetContCODAPlansCorrNull()
-            Me(Me.tabletblF499R2cW2c.ContCODAPlansCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContCODAPlansDiffColumn)
-        End Function
-
-        Public Sub SetContCODAPlansDiffNull()
-            Me(Me.tabletblF499R2cW2c.ContCODAPlansDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324Null() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SalActNo324Column)
-        End Function
-
-        Public Sub SetSalActNo324Null()
-            Me(Me.tabletblF499R2cW2c.SalActNo324Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324FlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SalActNo324FlagColumn)
-        End Function
-
-        Public Sub SetSalActNo324FlagNull()
-            Me(Me.tabletblF499R2cW2c.SalActNo324FlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324CorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SalActNo324CorrColumn)
-        End Function
-
-        Public Sub SetSalActNo324CorrNull()
-            Me(Me.tabletblF499R2cW2c.SalActNo324CorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324DiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SalActNo324DiffColumn)
-        End Function
-
-        Public Sub SetSalActNo324DiffNull()
-            Me(Me.tabletblF499R2cW2c.SalActNo324DiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecWagesColumn)
-        End Function
-
-        Public Sub SetSocSecWagesNull()
-            Me(Me.tabletblF499R2cW2c.SocSecWagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecWagesFlagColumn)
-        End Function
-
-        Public Sub SetSocSecWagesFlagNull()
-            Me(Me.tabletblF499R2cW2c.SocSecWagesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecWagesCorrColumn)
-        End Function
-
-        Public Sub SetSocSecWagesCorrNull()
-            Me(Me.tabletblF499R2cW2c.SocSecWagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecWagesDiffColumn)
-        End Function
-
-        Public Sub SetSocSecWagesDiffNull()
-            Me(Me.tabletblF499R2cW2c.SocSecWagesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTaxWithheldColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTaxWithheldFlagColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldFlagNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTaxWithheldFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldCorrNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTaxWithheldDiffColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldDiffNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTaxWithheldDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedWagesTipsColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsNull()
-            Me(Me.tabletblF499R2cW2c.MedWagesTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedWagesTipsFlagColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c.MedWagesTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedWagesTipsCorrColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c.MedWagesTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedWagesTipsDiffColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c.MedWagesTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedTaxWithheldColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldNull()
-            Me(Me.tabletblF499R2cW2c.MedTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedTaxWithheldFlagColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldFlagNull()
-            Me(Me.tabletblF499R2cW2c.MedTaxWithheldFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedTaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldCorrNull()
-            Me(Me.tabletblF499R2cW2c.MedTaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.MedTaxWithheldDiffColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldDiffNull()
-            Me(Me.tabletblF499R2cW2c.MedTaxWithheldDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTipsColumn)
-        End Function
-
-        Public Sub SetSocSecTipsNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTipsFlagColumn)
-        End Function
-
-        Public Sub SetSocSecTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTipsCorrColumn)
-        End Function
-
-        Public Sub SetSocSecTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SocSecTipsDiffColumn)
-        End Function
-
-        Public Sub SetSocSecTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c.SocSecTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncSocSecTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsNull()
-            Me(Me.tabletblF499R2cW2c.UncSocSecTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncSocSecTaxTipsFlagColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c.UncSocSecTaxTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncSocSecTaxTipsCorrColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c.UncSocSecTaxTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncSocSecTaxTipsDiffColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c.UncSocSecTaxTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncMedTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsNull()
-            Me(Me.tabletblF499R2cW2c.UncMedTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncMedTaxTipsFlagColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c.UncMedTaxTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncMedTaxTipsCorrColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c.UncMedTaxTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.UncMedTaxTipsDiffColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c.UncMedTaxTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsReasonsChangeNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c.ReasonsChangeColumn)
         End Function
-
-        Public Sub SetReasonsChangeNull()
-            Me(Me.tabletblF499R2cW2c.ReasonsChangeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property PayYearCorr() As String
             Get
@@ -3876,10 +2519,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.PayYearCorrColumn)
         End Function
 
-        Public Sub SetPayYearCorrNull()
-            Me(Me.tabletblF499R2cW2c.PayYearCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property OperationCloseDateCorr() As String
             Get
                 Try
@@ -3897,10 +2536,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.OperationCloseDateCorrColumn)
         End Function
 
-        Public Sub SetOperationCloseDateCorrNull()
-            Me(Me.tabletblF499R2cW2c.OperationCloseDateCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EFiled() As Boolean
             Get
                 Try
@@ -3914,14 +2549,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsEFiledNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.EFiledColumn)
-        End Function
-
-        Public Sub SetEFiledNull()
-            Me(Me.tabletblF499R2cW2c.EFiledColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EFiledDate() As Date
             Get
                 Try
@@ -3934,14 +2561,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.EFiledDateColumn) = value
             End Set
         End Property
-
-        Public Function IsEFiledDateNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.EFiledDateColumn)
-        End Function
-
-        Public Sub SetEFiledDateNull()
-            Me(Me.tabletblF499R2cW2c.EFiledDateColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property FirstName() As String
             Get
@@ -3960,10 +2579,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.FirstNameColumn)
         End Function
 
-        Public Sub SetFirstNameNull()
-            Me(Me.tabletblF499R2cW2c.FirstNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property MiddleName() As String
             Get
                 Try
@@ -3980,10 +2595,6 @@ Partial Public Class dsClientData
         Public Function IsMiddleNameNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c.MiddleNameColumn)
         End Function
-
-        Public Sub SetMiddleNameNull()
-            Me(Me.tabletblF499R2cW2c.MiddleNameColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property LastFather() As String
             Get
@@ -4002,10 +2613,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.LastFatherColumn)
         End Function
 
-        Public Sub SetLastFatherNull()
-            Me(Me.tabletblF499R2cW2c.LastFatherColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property LastMother() As String
             Get
                 Try
@@ -4023,10 +2630,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c.LastMotherColumn)
         End Function
 
-        Public Sub SetLastMotherNull()
-            Me(Me.tabletblF499R2cW2c.LastMotherColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SignatureTitle() As String
             Get
                 Try
@@ -4039,14 +2642,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.SignatureTitleColumn) = value
             End Set
         End Property
-
-        Public Function IsSignatureTitleNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SignatureTitleColumn)
-        End Function
-
-        Public Sub SetSignatureTitleNull()
-            Me(Me.tabletblF499R2cW2c.SignatureTitleColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property SignatureDate() As String
             Get
@@ -4061,14 +2656,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsSignatureDateNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SignatureDateColumn)
-        End Function
-
-        Public Sub SetSignatureDateNull()
-            Me(Me.tabletblF499R2cW2c.SignatureDateColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property HealthCoverage() As Decimal
             Get
                 Try
@@ -4081,14 +2668,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.HealthCoverageColumn) = value
             End Set
         End Property
-
-        Public Function IsHealthCoverageNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.HealthCoverageColumn)
-        End Function
-
-        Public Sub SetHealthCoverageNull()
-            Me(Me.tabletblF499R2cW2c.HealthCoverageColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property HealthCoverageFlag() As Boolean
             Get
@@ -4103,14 +2682,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsHealthCoverageFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.HealthCoverageFlagColumn)
-        End Function
-
-        Public Sub SetHealthCoverageFlagNull()
-            Me(Me.tabletblF499R2cW2c.HealthCoverageFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property HealthCoverageCorr() As Decimal
             Get
                 Try
@@ -4123,14 +2694,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.HealthCoverageCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsHealthCoverageCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.HealthCoverageCorrColumn)
-        End Function
-
-        Public Sub SetHealthCoverageCorrNull()
-            Me(Me.tabletblF499R2cW2c.HealthCoverageCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property HealthCoverageDiff() As Decimal
             Get
@@ -4145,14 +2708,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsHealthCoverageDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.HealthCoverageDiffColumn)
-        End Function
-
-        Public Sub SetHealthCoverageDiffNull()
-            Me(Me.tabletblF499R2cW2c.HealthCoverageDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property Contributions() As Decimal
             Get
                 Try
@@ -4165,14 +2720,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.ContributionsColumn) = value
             End Set
         End Property
-
-        Public Function IsContributionsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContributionsColumn)
-        End Function
-
-        Public Sub SetContributionsNull()
-            Me(Me.tabletblF499R2cW2c.ContributionsColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property ContributionsFlag() As Boolean
             Get
@@ -4187,14 +2734,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsContributionsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContributionsFlagColumn)
-        End Function
-
-        Public Sub SetContributionsFlagNull()
-            Me(Me.tabletblF499R2cW2c.ContributionsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ContributionsCorr() As Decimal
             Get
                 Try
@@ -4207,14 +2746,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.ContributionsCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsContributionsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContributionsCorrColumn)
-        End Function
-
-        Public Sub SetContributionsCorrNull()
-            Me(Me.tabletblF499R2cW2c.ContributionsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property ContributionsDiff() As Decimal
             Get
@@ -4229,14 +2760,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsContributionsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.ContributionsDiffColumn)
-        End Function
-
-        Public Sub SetContributionsDiffNull()
-            Me(Me.tabletblF499R2cW2c.ContributionsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SaveDuplicate() As Decimal
             Get
                 Try
@@ -4249,14 +2772,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.SaveDuplicateColumn) = value
             End Set
         End Property
-
-        Public Function IsSaveDuplicateNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SaveDuplicateColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateNull()
-            Me(Me.tabletblF499R2cW2c.SaveDuplicateColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property SaveDuplicateFlag() As Boolean
             Get
@@ -4271,14 +2786,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsSaveDuplicateFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SaveDuplicateFlagColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateFlagNull()
-            Me(Me.tabletblF499R2cW2c.SaveDuplicateFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SaveDuplicateCorr() As Decimal
             Get
                 Try
@@ -4292,14 +2799,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsSaveDuplicateCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SaveDuplicateCorrColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateCorrNull()
-            Me(Me.tabletblF499R2cW2c.SaveDuplicateCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SaveDuplicateDiff() As Decimal
             Get
                 Try
@@ -4312,14 +2811,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c.SaveDuplicateDiffColumn) = value
             End Set
         End Property
-
-        Public Function IsSaveDuplicateDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c.SaveDuplicateDiffColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateDiffNull()
-            Me(Me.tabletblF499R2cW2c.SaveDuplicateDiffColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblF499R2cW2cRowChangeEventHandler(ByVal sender As Object, ByVal e As tblF499R2cW2cRowChangeEvent)
@@ -4510,11 +3001,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property EntityIDColumn() As Global.System.Data.DataColumn
@@ -5389,14 +3875,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tabletblF499R2cW2c_rpt.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property CompanyName() As String
             Get
                 Try
@@ -5413,10 +3891,6 @@ Partial Public Class dsClientData
         Public Function IsCompanyNameNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CompanyNameColumn)
         End Function
-
-        Public Sub SetCompanyNameNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CompanyNameColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property BusinessName() As String
             Get
@@ -5435,10 +3909,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.BusinessNameColumn)
         End Function
 
-        Public Sub SetBusinessNameNull()
-            Me(Me.tabletblF499R2cW2c_rpt.BusinessNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property CompanyIDNumber() As String
             Get
                 Try
@@ -5455,10 +3925,6 @@ Partial Public Class dsClientData
         Public Function IsCompanyIDNumberNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CompanyIDNumberColumn)
         End Function
-
-        Public Sub SetCompanyIDNumberNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CompanyIDNumberColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property PostalAddress1() As String
             Get
@@ -5477,10 +3943,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PostalAddress1Column)
         End Function
 
-        Public Sub SetPostalAddress1Null()
-            Me(Me.tabletblF499R2cW2c_rpt.PostalAddress1Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property PostalAddress2() As String
             Get
                 Try
@@ -5497,10 +3959,6 @@ Partial Public Class dsClientData
         Public Function IsPostalAddress2Null() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PostalAddress2Column)
         End Function
-
-        Public Sub SetPostalAddress2Null()
-            Me(Me.tabletblF499R2cW2c_rpt.PostalAddress2Column) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property PostalCity() As String
             Get
@@ -5519,10 +3977,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PostalCityColumn)
         End Function
 
-        Public Sub SetPostalCityNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PostalCityColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property PostalState() As String
             Get
                 Try
@@ -5539,10 +3993,6 @@ Partial Public Class dsClientData
         Public Function IsPostalStateNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PostalStateColumn)
         End Function
-
-        Public Sub SetPostalStateNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PostalStateColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property PostalZipCode() As String
             Get
@@ -5561,10 +4011,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PostalZipCodeColumn)
         End Function
 
-        Public Sub SetPostalZipCodeNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PostalZipCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property TypeofBusiness() As Integer
             Get
                 Try
@@ -5577,14 +4023,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.TypeofBusinessColumn) = value
             End Set
         End Property
-
-        Public Function IsTypeofBusinessNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TypeofBusinessColumn)
-        End Function
-
-        Public Sub SetTypeofBusinessNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TypeofBusinessColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property IndustrialCode() As String
             Get
@@ -5603,10 +4041,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.IndustrialCodeColumn)
         End Function
 
-        Public Sub SetIndustrialCodeNull()
-            Me(Me.tabletblF499R2cW2c_rpt.IndustrialCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ContactPerson() As String
             Get
                 Try
@@ -5623,10 +4057,6 @@ Partial Public Class dsClientData
         Public Function IsContactPersonNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContactPersonColumn)
         End Function
-
-        Public Sub SetContactPersonNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContactPersonColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property ContactPhone() As String
             Get
@@ -5645,10 +4075,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContactPhoneColumn)
         End Function
 
-        Public Sub SetContactPhoneNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContactPhoneColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ContactEmail() As String
             Get
                 Try
@@ -5665,10 +4091,6 @@ Partial Public Class dsClientData
         Public Function IsContactEmailNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContactEmailColumn)
         End Function
-
-        Public Sub SetContactEmailNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContactEmailColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property PINSocSec() As String
             Get
@@ -5687,10 +4109,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PINSocSecColumn)
         End Function
 
-        Public Sub SetPINSocSecNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PINSocSecColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property TypeOfDepositor() As Integer
             Get
                 Try
@@ -5703,14 +4121,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.TypeOfDepositorColumn) = value
             End Set
         End Property
-
-        Public Function IsTypeOfDepositorNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TypeOfDepositorColumn)
-        End Function
-
-        Public Sub SetTypeOfDepositorNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TypeOfDepositorColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property OperClosingDate() As String
             Get
@@ -5729,10 +4139,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.OperClosingDateColumn)
         End Function
 
-        Public Sub SetOperClosingDateNull()
-            Me(Me.tabletblF499R2cW2c_rpt.OperClosingDateColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ClosingBussInd() As Boolean
             Get
                 Try
@@ -5745,14 +4151,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.ClosingBussIndColumn) = value
             End Set
         End Property
-
-        Public Function IsClosingBussIndNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ClosingBussIndColumn)
-        End Function
-
-        Public Sub SetClosingBussIndNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ClosingBussIndColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property MethodOfNotification() As Integer
             Get
@@ -5767,14 +4165,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsMethodOfNotificationNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MethodOfNotificationColumn)
-        End Function
-
-        Public Sub SetMethodOfNotificationNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MethodOfNotificationColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ResubIndicatorCorr() As Integer
             Get
                 Try
@@ -5787,14 +4177,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.ResubIndicatorCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsResubIndicatorCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ResubIndicatorCorrColumn)
-        End Function
-
-        Public Sub SetResubIndicatorCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ResubIndicatorCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property ResubWFIDCorr() As String
             Get
@@ -5813,10 +4195,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ResubWFIDCorrColumn)
         End Function
 
-        Public Sub SetResubWFIDCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ResubWFIDCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property TaxYear() As String
             Get
                 Try
@@ -5833,10 +4211,6 @@ Partial Public Class dsClientData
         Public Function IsTaxYearNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TaxYearColumn)
         End Function
-
-        Public Sub SetTaxYearNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TaxYearColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property PreparerCode() As String
             Get
@@ -5855,10 +4229,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PreparerCodeColumn)
         End Function
 
-        Public Sub SetPreparerCodeNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PreparerCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EmployerCode() As String
             Get
                 Try
@@ -5875,10 +4245,6 @@ Partial Public Class dsClientData
         Public Function IsEmployerCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.EmployerCodeColumn)
         End Function
-
-        Public Sub SetEmployerCodeNull()
-            Me(Me.tabletblF499R2cW2c_rpt.EmployerCodeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property AccessCode() As String
             Get
@@ -5897,10 +4263,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.AccessCodeColumn)
         End Function
 
-        Public Sub SetAccessCodeNull()
-            Me(Me.tabletblF499R2cW2c_rpt.AccessCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property CorrDup() As Boolean
             Get
                 Try
@@ -5913,14 +4275,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.CorrDupColumn) = value
             End Set
         End Property
-
-        Public Function IsCorrDupNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CorrDupColumn)
-        End Function
-
-        Public Sub SetCorrDupNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CorrDupColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property SocialSecurityNoCorr() As String
             Get
@@ -5935,14 +4289,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsSocialSecurityNoCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocialSecurityNoCorrColumn)
-        End Function
-
-        Public Sub SetSocialSecurityNoCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocialSecurityNoCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property FirstNameCorr() As String
             Get
                 Try
@@ -5955,14 +4301,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.FirstNameCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsFirstNameCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.FirstNameCorrColumn)
-        End Function
-
-        Public Sub SetFirstNameCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.FirstNameCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property MiddleNameCorr() As String
             Get
@@ -5977,14 +4315,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsMiddleNameCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MiddleNameCorrColumn)
-        End Function
-
-        Public Sub SetMiddleNameCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MiddleNameCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property LastFatherCorr() As String
             Get
                 Try
@@ -5997,14 +4327,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.LastFatherCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsLastFatherCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.LastFatherCorrColumn)
-        End Function
-
-        Public Sub SetLastFatherCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.LastFatherCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property LastMotherCorr() As String
             Get
@@ -6019,14 +4341,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsLastMotherCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.LastMotherCorrColumn)
-        End Function
-
-        Public Sub SetLastMotherCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.LastMotherCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property Address1Corr() As String
             Get
                 Try
@@ -6039,14 +4353,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.Address1CorrColumn) = value
             End Set
         End Property
-
-        Public Function IsAddress1CorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.Address1CorrColumn)
-        End Function
-
-        Public Sub SetAddress1CorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.Address1CorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property Address2Corr() As String
             Get
@@ -6061,14 +4367,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsAddress2CorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.Address2CorrColumn)
-        End Function
-
-        Public Sub SetAddress2CorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.Address2CorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property CityCorr() As String
             Get
                 Try
@@ -6082,901 +4380,97 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsCityCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CityCorrColumn)
-        End Function
-
-        Public Sub SetCityCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CityCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsStateCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.StateCorrColumn)
         End Function
-
-        Public Sub SetStateCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.StateCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsZipCodeCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ZipCodeCorrColumn)
         End Function
 
-        Public Sub SetZipCodeCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ZipCodeCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecIncorrFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecIncorrFlagColumn)
-        End Function
-
-        Public Sub SetSocSecIncorrFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecIncorrFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSocialSecurityNoNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocialSecurityNoColumn)
         End Function
-
-        Public Sub SetSocialSecurityNoNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocialSecurityNoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNameIncorrFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.NameIncorrFlagColumn)
-        End Function
-
-        Public Sub SetNameIncorrFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.NameIncorrFlagColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsCompleteNameNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CompleteNameColumn)
         End Function
 
-        Public Sub SetCompleteNameNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CompleteNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDatePenStartNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.DatePenStartColumn)
         End Function
-
-        Public Sub SetDatePenStartNull()
-            Me(Me.tabletblF499R2cW2c_rpt.DatePenStartColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsControlNumberNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ControlNumberColumn)
         End Function
 
-        Public Sub SetControlNumberNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ControlNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsControlNumberCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ControlNumberCorrColumn)
         End Function
-
-        Public Sub SetControlNumberCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ControlNumberCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityFlagColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityCorrColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityDiffColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CostPensionAnnuityDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.WagesColumn)
-        End Function
-
-        Public Sub SetWagesNull()
-            Me(Me.tabletblF499R2cW2c_rpt.WagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.WagesFlagColumn)
-        End Function
-
-        Public Sub SetWagesFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.WagesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.WagesCorrColumn)
-        End Function
-
-        Public Sub SetWagesCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.WagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.WagesDiffColumn)
-        End Function
-
-        Public Sub SetWagesDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.WagesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CommissionsColumn)
-        End Function
-
-        Public Sub SetCommissionsNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CommissionsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CommissionsFlagColumn)
-        End Function
-
-        Public Sub SetCommissionsFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CommissionsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CommissionsCorrColumn)
-        End Function
-
-        Public Sub SetCommissionsCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CommissionsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.CommissionsDiffColumn)
-        End Function
-
-        Public Sub SetCommissionsDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.CommissionsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.AllowancesColumn)
-        End Function
-
-        Public Sub SetAllowancesNull()
-            Me(Me.tabletblF499R2cW2c_rpt.AllowancesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.AllowancesFlagColumn)
-        End Function
-
-        Public Sub SetAllowancesFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.AllowancesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.AllowancesCorrColumn)
-        End Function
-
-        Public Sub SetAllowancesCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.AllowancesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.AllowancesDiffColumn)
-        End Function
-
-        Public Sub SetAllowancesDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.AllowancesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TipsColumn)
-        End Function
-
-        Public Sub SetTipsNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TipsFlagColumn)
-        End Function
-
-        Public Sub SetTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TipsCorrColumn)
-        End Function
-
-        Public Sub SetTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TipsDiffColumn)
-        End Function
-
-        Public Sub SetTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotalWagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TotalWagesColumn)
-        End Function
-
-        Public Sub SetTotalWagesNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TotalWagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotalWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TotalWagesCorrColumn)
-        End Function
-
-        Public Sub SetTotalWagesCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TotalWagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotalWagesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TotalWagesDiffColumn)
-        End Function
-
-        Public Sub SetTotalWagesDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TotalWagesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesFlagColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesCorrColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesDiffColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ReimbursedExpensesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TaxWithheldColumn)
-        End Function
-
-        Public Sub SetTaxWithheldNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TaxWithheldFlagColumn)
-        End Function
-
-        Public Sub SetTaxWithheldFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TaxWithheldFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetTaxWithheldCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.TaxWithheldDiffColumn)
-        End Function
-
-        Public Sub SetTaxWithheldDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.TaxWithheldDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.RetirementFundColumn)
-        End Function
-
-        Public Sub SetRetirementFundNull()
-            Me(Me.tabletblF499R2cW2c_rpt.RetirementFundColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.RetirementFundFlagColumn)
-        End Function
-
-        Public Sub SetRetirementFundFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.RetirementFundFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.RetirementFundCorrColumn)
-        End Function
-
-        Public Sub SetRetirementFundCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.RetirementFundCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.RetirementFundDiffColumn)
-        End Function
-
-        Public Sub SetRetirementFundDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.RetirementFundDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContCODAPlansColumn)
-        End Function
-
-        Public Sub SetContCODAPlansNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContCODAPlansColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContCODAPlansFlagColumn)
-        End Function
-
-        Public Sub SetContCODAPlansFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContCODAPlansFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContCODAPlansCorrColumn)
-        End Function
-
-        Public Sub SetContCODAPlansCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContCODAPlansCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContCODAPlansDiffColumn)
-        End Function
-
-        Public Sub SetContCODAPlansDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContCODAPlansDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324Null() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SalActNo324Column)
-        End Function
-
-        Public Sub SetSalActNo324Null()
-            Me(Me.tabletblF499R2cW2c_rpt.SalActNo324Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324FlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SalActNo324FlagColumn)
-        End Function
-
-        Public Sub SetSalActNo324FlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SalActNo324FlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324CorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SalActNo324CorrColumn)
-        End Function
-
-        Public Sub SetSalActNo324CorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SalActNo324CorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324DiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SalActNo324DiffColumn)
-        End Function
-
-        Public Sub SetSalActNo324DiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SalActNo324DiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecWagesColumn)
-        End Function
-
-        Public Sub SetSocSecWagesNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecWagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecWagesFlagColumn)
-        End Function
-
-        Public Sub SetSocSecWagesFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecWagesFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecWagesCorrColumn)
-        End Function
-
-        Public Sub SetSocSecWagesCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecWagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecWagesDiffColumn)
-        End Function
-
-        Public Sub SetSocSecWagesDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecWagesDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldFlagColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldDiffColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTaxWithheldDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedWagesTipsColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedWagesTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedWagesTipsFlagColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedWagesTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedWagesTipsCorrColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedWagesTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedWagesTipsDiffColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedWagesTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldFlagColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldDiffColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MedTaxWithheldDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTipsColumn)
-        End Function
-
-        Public Sub SetSocSecTipsNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTipsFlagColumn)
-        End Function
-
-        Public Sub SetSocSecTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTipsCorrColumn)
-        End Function
-
-        Public Sub SetSocSecTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SocSecTipsDiffColumn)
-        End Function
-
-        Public Sub SetSocSecTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SocSecTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsFlagColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsCorrColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsDiffColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncSocSecTaxTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsFlagColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsCorrColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsDiffColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.UncMedTaxTipsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsReasonsChangeNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ReasonsChangeColumn)
         End Function
 
-        Public Sub SetReasonsChangeNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ReasonsChangeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPayYearCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PayYearCorrColumn)
         End Function
-
-        Public Sub SetPayYearCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PayYearCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsOperationCloseDateCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.OperationCloseDateCorrColumn)
         End Function
 
-        Public Sub SetOperationCloseDateCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.OperationCloseDateCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEFiledNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.EFiledColumn)
-        End Function
-
-        Public Sub SetEFiledNull()
-            Me(Me.tabletblF499R2cW2c_rpt.EFiledColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEFiledDateNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.EFiledDateColumn)
-        End Function
-
-        Public Sub SetEFiledDateNull()
-            Me(Me.tabletblF499R2cW2c_rpt.EFiledDateColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmployeeIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.EmployeeIDColumn)
-        End Function
-
-        Public Sub SetEmployeeIDNull()
-            Me(Me.tabletblF499R2cW2c_rpt.EmployeeIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPhoneNumberNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PhoneNumberColumn)
         End Function
-
-        Public Sub SetPhoneNumberNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PhoneNumberColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsSpecialistNumberNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SpecialistNumberColumn)
         End Function
 
-        Public Sub SetSpecialistNumberNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SpecialistNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsEmployerAccountNumNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.EmployerAccountNumColumn)
         End Function
-
-        Public Sub SetEmployerAccountNumNull()
-            Me(Me.tabletblF499R2cW2c_rpt.EmployerAccountNumColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsChofferAccountNumNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ChofferAccountNumColumn)
         End Function
 
-        Public Sub SetChofferAccountNumNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ChofferAccountNumColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFirstNameNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.FirstNameColumn)
         End Function
-
-        Public Sub SetFirstNameNull()
-            Me(Me.tabletblF499R2cW2c_rpt.FirstNameColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsMiddleNameNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.MiddleNameColumn)
         End Function
 
-        Public Sub SetMiddleNameNull()
-            Me(Me.tabletblF499R2cW2c_rpt.MiddleNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsLastFatherNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.LastFatherColumn)
         End Function
-
-        Public Sub SetLastFatherNull()
-            Me(Me.tabletblF499R2cW2c_rpt.LastFatherColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsLastMotherNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.LastMotherColumn)
         End Function
 
-        Public Sub SetLastMotherNull()
-            Me(Me.tabletblF499R2cW2c_rpt.LastMotherColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPhysicalAddress1Null() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PhysicalAddress1Column)
         End Function
-
-        Public Sub SetPhysicalAddress1Null()
-            Me(Me.tabletblF499R2cW2c_rpt.PhysicalAddress1Column) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsPhysicalAddress2Null() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PhysicalAddress2Column)
         End Function
 
-        Public Sub SetPhysicalAddress2Null()
-            Me(Me.tabletblF499R2cW2c_rpt.PhysicalAddress2Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPhysicalCityNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PhysicalCityColumn)
         End Function
-
-        Public Sub SetPhysicalCityNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PhysicalCityColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsPhysicalStateNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PhysicalStateColumn)
         End Function
 
-        Public Sub SetPhysicalStateNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PhysicalStateColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPhysicalZipCodeNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.PhysicalZipCodeColumn)
         End Function
-
-        Public Sub SetPhysicalZipCodeNull()
-            Me(Me.tabletblF499R2cW2c_rpt.PhysicalZipCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSignatureDateNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SignatureDateColumn)
-        End Function
-
-        Public Sub SetSignatureDateNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SignatureDateColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSignatureTitleNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SignatureTitleColumn)
-        End Function
-
-        Public Sub SetSignatureTitleNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SignatureTitleColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHealthCoverageNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.HealthCoverageColumn)
-        End Function
-
-        Public Sub SetHealthCoverageNull()
-            Me(Me.tabletblF499R2cW2c_rpt.HealthCoverageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHealthCoverageFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.HealthCoverageFlagColumn)
-        End Function
-
-        Public Sub SetHealthCoverageFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.HealthCoverageFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHealthCoverageCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.HealthCoverageCorrColumn)
-        End Function
-
-        Public Sub SetHealthCoverageCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.HealthCoverageCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHealthCoverageDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.HealthCoverageDiffColumn)
-        End Function
-
-        Public Sub SetHealthCoverageDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.HealthCoverageDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContributionsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContributionsColumn)
-        End Function
-
-        Public Sub SetContributionsNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContributionsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContributionsFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContributionsFlagColumn)
-        End Function
-
-        Public Sub SetContributionsFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContributionsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContributionsCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContributionsCorrColumn)
-        End Function
-
-        Public Sub SetContributionsCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContributionsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContributionsDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.ContributionsDiffColumn)
-        End Function
-
-        Public Sub SetContributionsDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.ContributionsDiffColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSaveDuplicateNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SaveDuplicateColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SaveDuplicateColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSaveDuplicateFlagNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SaveDuplicateFlagColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateFlagNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SaveDuplicateFlagColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property SaveDuplicateCorr() As Decimal
             Get
@@ -6991,14 +4485,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsSaveDuplicateCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SaveDuplicateCorrColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateCorrNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SaveDuplicateCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SaveDuplicateDiff() As Decimal
             Get
                 Try
@@ -7011,14 +4497,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2c_rpt.SaveDuplicateDiffColumn) = value
             End Set
         End Property
-
-        Public Function IsSaveDuplicateDiffNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2c_rpt.SaveDuplicateDiffColumn)
-        End Function
-
-        Public Sub SetSaveDuplicateDiffNull()
-            Me(Me.tabletblF499R2cW2c_rpt.SaveDuplicateDiffColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblF499R2cW2c_rptRowChangeEventHandler(ByVal sender As Object, ByVal e As tblF499R2cW2c_rptRowChangeEvent)
@@ -7053,27 +4531,6 @@ Partial Public Class dsClientData
             Me.tabletblF499R3 = CType(Me.Table,tblF499R3DataTable)
         End Sub
 
-        Public Property F499R3ID() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R3IDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R3ID' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R3IDColumn) = value
-            End Set
-        End Property
-
-        Public Function IsF499R3IDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R3.F499R3IDColumn)
-        End Function
-
-        Public Sub SetF499R3IDNull()
-            Me(Me.tabletblF499R3.F499R3IDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EntityID() As Integer
             Get
                 Try
@@ -7087,19 +4544,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Property F499R3NumberStatements() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R3NumberStatementsColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R3NumberStatements' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R3NumberStatementsColumn) = value
-            End Set
-        End Property
-
         Public Property F499R3OperStartingDate() As String
             Get
                 Try
@@ -7110,136 +4554,6 @@ Partial Public Class dsClientData
             End Get
             Set
                 Me(Me.tabletblF499R3.F499R3OperStartingDateColumn) = value
-            End Set
-        End Property
-
-        Public Property F499R301() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R301Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R301' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R301Column) = value
-            End Set
-        End Property
-
-        Public Property F499R302() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R302Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R302' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R302Column) = value
-            End Set
-        End Property
-
-        Public Property F499R303() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R303Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R303' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R303Column) = value
-            End Set
-        End Property
-
-        Public Property F499R304() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R304Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R304' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R304Column) = value
-            End Set
-        End Property
-
-        Public Property F499R305() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R305Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R305' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R305Column) = value
-            End Set
-        End Property
-
-        Public Property F499R306() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R306Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R306' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R306Column) = value
-            End Set
-        End Property
-
-        Public Property F499R307() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R307Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R307' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R307Column) = value
-            End Set
-        End Property
-
-        Public Property F499R308() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R308Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R308' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R308Column) = value
-            End Set
-        End Property
-
-        Public Property F499R309() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R309Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R309' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R309Column) = value
-            End Set
-        End Property
-
-        Public Property F499R310() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tabletblF499R3.F499R310Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R310' in table 'tblF499R3' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblF499R3.F499R310Column) = value
             End Set
         End Property
 
@@ -7281,160 +4595,6 @@ Partial Public Class dsClientData
                 Return Me.eventAction
             End Get
         End Property
-    End Class
-
-    Partial Public Class tblPayrollSettingsRow
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tabletblPayrollSettings.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxStateUnemploymentNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.MaxStateUnemploymentColumn)
-        End Function
-
-        Public Sub SetMaxStateUnemploymentNull()
-            Me(Me.tabletblPayrollSettings.MaxStateUnemploymentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxFederalUnemploymentNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.MaxFederalUnemploymentColumn)
-        End Function
-
-        Public Sub SetMaxFederalUnemploymentNull()
-            Me(Me.tabletblPayrollSettings.MaxFederalUnemploymentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxSocialSecurityNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.MaxSocialSecurityColumn)
-        End Function
-
-        Public Sub SetMaxSocialSecurityNull()
-            Me(Me.tabletblPayrollSettings.MaxSocialSecurityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxBonusNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.MaxBonusColumn)
-        End Function
-
-        Public Sub SetMaxBonusNull()
-            Me(Me.tabletblPayrollSettings.MaxBonusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxSocSecTaxWithNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.MaxSocSecTaxWithColumn)
-        End Function
-
-        Public Sub SetMaxSocSecTaxWithNull()
-            Me(Me.tabletblPayrollSettings.MaxSocSecTaxWithColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMaxCODANull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.MaxCODAColumn)
-        End Function
-
-        Public Sub SetMaxCODANull()
-            Me(Me.tabletblPayrollSettings.MaxCODAColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateDisability_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateDisability_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateDisability_EmployeeNull()
-            Me(Me.tabletblPayrollSettings.RateDisability_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateDisability_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateDisability_EmployerColumn)
-        End Function
-
-        Public Sub SetRateDisability_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateDisability_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateStateUnemployment_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateStateUnemployment_EmployerColumn)
-        End Function
-
-        Public Sub SetRateStateUnemployment_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateStateUnemployment_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateFederalUnemployment_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateFederalUnemployment_EmployerColumn)
-        End Function
-
-        Public Sub SetRateFederalUnemployment_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateFederalUnemployment_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateSpecialAssesment_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateSpecialAssesment_EmployerColumn)
-        End Function
-
-        Public Sub SetRateSpecialAssesment_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateSpecialAssesment_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateSocialSecurity_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateSocialSecurity_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateSocialSecurity_EmployeeNull()
-            Me(Me.tabletblPayrollSettings.RateSocialSecurity_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateSocialSecurity_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateSocialSecurity_EmployerColumn)
-        End Function
-
-        Public Sub SetRateSocialSecurity_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateSocialSecurity_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateBonus_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateBonus_EmployerColumn)
-        End Function
-
-        Public Sub SetRateBonus_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateBonus_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateMedicare_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateMedicare_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateMedicare_EmployeeNull()
-            Me(Me.tabletblPayrollSettings.RateMedicare_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateMedicare_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateMedicare_EmployerColumn)
-        End Function
-
-        Public Sub SetRateMedicare_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateMedicare_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateChauffer_EmployeeNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateChauffer_EmployeeColumn)
-        End Function
-
-        Public Sub SetRateChauffer_EmployeeNull()
-            Me(Me.tabletblPayrollSettings.RateChauffer_EmployeeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRateChauffer_EmployerNull() As Boolean
-            Return Me.IsNull(Me.tabletblPayrollSettings.RateChauffer_EmployerColumn)
-        End Function
-
-        Public Sub SetRateChauffer_EmployerNull()
-            Me(Me.tabletblPayrollSettings.RateChauffer_EmployerColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblPayrollSettingsRowChangeEventHandler(ByVal sender As Object, ByVal e As tblPayrollSettingsRowChangeEvent)
@@ -7488,11 +4648,6 @@ Partial Public Class dsClientData
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property ControlFormIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnControlFormID
@@ -7508,12 +4663,6 @@ Partial Public Class dsClientData
         Public ReadOnly Property ControlFormColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnControlForm
-            End Get
-        End Property
-
-        Public ReadOnly Property ControlPrefixColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnControlPrefix
             End Get
         End Property
 
@@ -7632,10 +4781,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent tblControlNumbersRowDeleting(Me, New tblControlNumbersRowChangeEvent(CType(e.Row,tblControlNumbersRow), e.Action))
         End Sub
-
-        Public Sub RemovetblControlNumbersRow(ByVal row As tblControlNumbersRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class tblControlNumbersRow
@@ -7660,14 +4805,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsControlFormIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblControlNumbers.ControlFormIDColumn)
-        End Function
-
-        Public Sub SetControlFormIDNull()
-            Me(Me.tabletblControlNumbers.ControlFormIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EntityID() As Integer
             Get
                 Try
@@ -7680,56 +4817,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblControlNumbers.EntityIDColumn) = value
             End Set
         End Property
-
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblControlNumbers.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tabletblControlNumbers.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Property ControlForm() As String
-            Get
-                Try
-                    Return CType(Me(Me.tabletblControlNumbers.ControlFormColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlForm' in table 'tblControlNumbers' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblControlNumbers.ControlFormColumn) = value
-            End Set
-        End Property
-
-        Public Function IsControlFormNull() As Boolean
-            Return Me.IsNull(Me.tabletblControlNumbers.ControlFormColumn)
-        End Function
-
-        Public Sub SetControlFormNull()
-            Me(Me.tabletblControlNumbers.ControlFormColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Property ControlPrefix() As String
-            Get
-                Try
-                    Return CType(Me(Me.tabletblControlNumbers.ControlPrefixColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlPrefix' in table 'tblControlNumbers' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblControlNumbers.ControlPrefixColumn) = value
-            End Set
-        End Property
-
-        Public Function IsControlPrefixNull() As Boolean
-            Return Me.IsNull(Me.tabletblControlNumbers.ControlPrefixColumn)
-        End Function
-
-        Public Sub SetControlPrefixNull()
-            Me(Me.tabletblControlNumbers.ControlPrefixColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property ControlFrom() As String
             Get
@@ -7744,14 +4831,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsControlFromNull() As Boolean
-            Return Me.IsNull(Me.tabletblControlNumbers.ControlFromColumn)
-        End Function
-
-        Public Sub SetControlFromNull()
-            Me(Me.tabletblControlNumbers.ControlFromColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ControlTo() As String
             Get
                 Try
@@ -7764,14 +4843,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblControlNumbers.ControlToColumn) = value
             End Set
         End Property
-
-        Public Function IsControlToNull() As Boolean
-            Return Me.IsNull(Me.tabletblControlNumbers.ControlToColumn)
-        End Function
-
-        Public Sub SetControlToNull()
-            Me(Me.tabletblControlNumbers.ControlToColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property ControlMax() As String
             Get
@@ -7789,10 +4860,6 @@ Partial Public Class dsClientData
         Public Function IsControlMaxNull() As Boolean
             Return Me.IsNull(Me.tabletblControlNumbers.ControlMaxColumn)
         End Function
-
-        Public Sub SetControlMaxNull()
-            Me(Me.tabletblControlNumbers.ControlMaxColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblControlNumbersRowChangeEventHandler(ByVal sender As Object, ByVal e As tblControlNumbersRowChangeEvent)
@@ -7842,11 +4909,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property F499R2cW2cIDColumn() As Global.System.Data.DataColumn
@@ -7899,14 +4961,6 @@ Partial Public Class dsClientData
         Public Overloads Sub AddtblF499R2cW2cGridViewRow(ByVal row As tblF499R2cW2cGridViewRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddtblF499R2cW2cGridViewRow(ByVal F499R2cW2cID As Integer, ByVal EntityID As Integer, ByVal SocialSecurityNoCorr As String, ByVal CompleteName As String, ByVal ControlNumberCorr As String) As tblF499R2cW2cGridViewRow
-            Dim rowtblF499R2cW2cGridViewRow As tblF499R2cW2cGridViewRow = CType(Me.NewRow,tblF499R2cW2cGridViewRow)
-            Dim columnValuesArray() As Object = New Object() {F499R2cW2cID, EntityID, SocialSecurityNoCorr, CompleteName, ControlNumberCorr}
-            rowtblF499R2cW2cGridViewRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtblF499R2cW2cGridViewRow)
-            Return rowtblF499R2cW2cGridViewRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As tblF499R2cW2cGridViewDataTable = CType(MyBase.Clone,tblF499R2cW2cGridViewDataTable)
@@ -7970,10 +5024,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent tblF499R2cW2cGridViewRowDeleting(Me, New tblF499R2cW2cGridViewRowChangeEvent(CType(e.Row,tblF499R2cW2cGridViewRow), e.Action))
         End Sub
-
-        Public Sub RemovetblF499R2cW2cGridViewRow(ByVal row As tblF499R2cW2cGridViewRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class tblF499R2cW2cGridViewRow
@@ -7998,14 +5048,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsF499R2cW2cIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2cGridView.F499R2cW2cIDColumn)
-        End Function
-
-        Public Sub SetF499R2cW2cIDNull()
-            Me(Me.tabletblF499R2cW2cGridView.F499R2cW2cIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property EntityID() As Integer
             Get
                 Try
@@ -8019,14 +5061,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2cGridView.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tabletblF499R2cW2cGridView.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property SocialSecurityNoCorr() As String
             Get
                 Try
@@ -8039,14 +5073,6 @@ Partial Public Class dsClientData
                 Me(Me.tabletblF499R2cW2cGridView.SocialSecurityNoCorrColumn) = value
             End Set
         End Property
-
-        Public Function IsSocialSecurityNoCorrNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2cW2cGridView.SocialSecurityNoCorrColumn)
-        End Function
-
-        Public Sub SetSocialSecurityNoCorrNull()
-            Me(Me.tabletblF499R2cW2cGridView.SocialSecurityNoCorrColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property CompleteName() As String
             Get
@@ -8065,10 +5091,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tabletblF499R2cW2cGridView.CompleteNameColumn)
         End Function
 
-        Public Sub SetCompleteNameNull()
-            Me(Me.tabletblF499R2cW2cGridView.CompleteNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ControlNumberCorr() As String
             Get
                 Try
@@ -8085,10 +5107,6 @@ Partial Public Class dsClientData
         Public Function IsControlNumberCorrNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2cW2cGridView.ControlNumberCorrColumn)
         End Function
-
-        Public Sub SetControlNumberCorrNull()
-            Me(Me.tabletblF499R2cW2cGridView.ControlNumberCorrColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblF499R2cW2cGridViewRowChangeEventHandler(ByVal sender As Object, ByVal e As tblF499R2cW2cGridViewRowChangeEvent)
@@ -8188,11 +5206,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property NumberOfRecordsColumn() As Global.System.Data.DataColumn
@@ -8452,340 +5465,12 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent qryElectronicFiling_W2cRowDeleting(Me, New qryElectronicFiling_W2cRowChangeEvent(CType(e.Row,qryElectronicFiling_W2cRow), e.Action))
         End Sub
-
-        Public Sub RemoveqryElectronicFiling_W2cRow(ByVal row As qryElectronicFiling_W2cRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class qryElectronicFiling_W2cRow
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableqryElectronicFiling_W2c = CType(Me.Table,qryElectronicFiling_W2cDataTable)
-        End Sub
-
-        Public Sub SetSocSecTipsFlagNull()
-            Me(Me.tableqryElectronicFiling_W2c.SocSecTipsFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncFlagNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.UncFlagColumn)
-        End Function
-
-        Public Sub SetUncFlagNull()
-            Me(Me.tableqryElectronicFiling_W2c.UncFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.WagesColumn)
-        End Function
-
-        Public Sub SetWagesNull()
-            Me(Me.tableqryElectronicFiling_W2c.WagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.CommissionsColumn)
-        End Function
-
-        Public Sub SetCommissionsNull()
-            Me(Me.tableqryElectronicFiling_W2c.CommissionsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.AllowancesColumn)
-        End Function
-
-        Public Sub SetAllowancesNull()
-            Me(Me.tableqryElectronicFiling_W2c.AllowancesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.TipsColumn)
-        End Function
-
-        Public Sub SetTipsNull()
-            Me(Me.tableqryElectronicFiling_W2c.TipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.TaxWithheldColumn)
-        End Function
-
-        Public Sub SetTaxWithheldNull()
-            Me(Me.tableqryElectronicFiling_W2c.TaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.ReimbursedExpensesColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesNull()
-            Me(Me.tableqryElectronicFiling_W2c.ReimbursedExpensesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.RetirementFundColumn)
-        End Function
-
-        Public Sub SetRetirementFundNull()
-            Me(Me.tableqryElectronicFiling_W2c.RetirementFundColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.ContCODAPlansColumn)
-        End Function
-
-        Public Sub SetContCODAPlansNull()
-            Me(Me.tableqryElectronicFiling_W2c.ContCODAPlansColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324Null() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SalActNo324Column)
-        End Function
-
-        Public Sub SetSalActNo324Null()
-            Me(Me.tableqryElectronicFiling_W2c.SalActNo324Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.CostPensionAnnuityColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityNull()
-            Me(Me.tableqryElectronicFiling_W2c.CostPensionAnnuityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SocSecWagesColumn)
-        End Function
-
-        Public Sub SetSocSecWagesNull()
-            Me(Me.tableqryElectronicFiling_W2c.SocSecWagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SocSecTaxWithheldColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldNull()
-            Me(Me.tableqryElectronicFiling_W2c.SocSecTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.MedWagesTipsColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsNull()
-            Me(Me.tableqryElectronicFiling_W2c.MedWagesTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.MedTaxWithheldColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldNull()
-            Me(Me.tableqryElectronicFiling_W2c.MedTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SocSecTipsColumn)
-        End Function
-
-        Public Sub SetSocSecTipsNull()
-            Me(Me.tableqryElectronicFiling_W2c.SocSecTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.UncSocSecTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsNull()
-            Me(Me.tableqryElectronicFiling_W2c.UncSocSecTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.UncMedTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsNull()
-            Me(Me.tableqryElectronicFiling_W2c.UncMedTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.WagesCorrColumn)
-        End Function
-
-        Public Sub SetWagesCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.WagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.CommissionsCorrColumn)
-        End Function
-
-        Public Sub SetCommissionsCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.CommissionsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.AllowancesCorrColumn)
-        End Function
-
-        Public Sub SetAllowancesCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.AllowancesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.TipsCorrColumn)
-        End Function
-
-        Public Sub SetTipsCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.TipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.TaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetTaxWithheldCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.TaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.ReimbursedExpensesCorrColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.ReimbursedExpensesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.RetirementFundCorrColumn)
-        End Function
-
-        Public Sub SetRetirementFundCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.RetirementFundCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.ContCODAPlansCorrColumn)
-        End Function
-
-        Public Sub SetContCODAPlansCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.ContCODAPlansCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNo324CorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SalActNo324CorrColumn)
-        End Function
-
-        Public Sub SetSalActNo324CorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.SalActNo324CorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.CostPensionAnnuityCorrColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.CostPensionAnnuityCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SocSecWagesCorrColumn)
-        End Function
-
-        Public Sub SetSocSecWagesCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.SocSecWagesCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SocSecTaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.SocSecTaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.MedWagesTipsCorrColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.MedWagesTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.MedTaxWithheldCorrColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.MedTaxWithheldCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.SocSecTipsCorrColumn)
-        End Function
-
-        Public Sub SetSocSecTipsCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.SocSecTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.UncSocSecTaxTipsCorrColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.UncSocSecTaxTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsCorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.UncMedTaxTipsCorrColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsCorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.UncMedTaxTipsCorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEntityIDNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.EntityIDColumn)
-        End Function
-
-        Public Sub SetEntityIDNull()
-            Me(Me.tableqryElectronicFiling_W2c.EntityIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2HIREFlagNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.F499R2W2HIREFlagColumn)
-        End Function
-
-        Public Sub SetF499R2W2HIREFlagNull()
-            Me(Me.tableqryElectronicFiling_W2c.F499R2W2HIREFlagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2HIRENull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.F499R2W2HIREColumn)
-        End Function
-
-        Public Sub SetF499R2W2HIRENull()
-            Me(Me.tableqryElectronicFiling_W2c.F499R2W2HIREColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2HIRECorrNull() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.F499R2W2HIRECorrColumn)
-        End Function
-
-        Public Sub SetF499R2W2HIRECorrNull()
-            Me(Me.tableqryElectronicFiling_W2c.F499R2W2HIRECorrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsB2010Null() As Boolean
-            Return Me.IsNull(Me.tableqryElectronicFiling_W2c.B2010Column)
-        End Function
-
-        Public Sub SetB2010Null()
-            Me(Me.tableqryElectronicFiling_W2c.B2010Column) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -8844,11 +5529,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property TotalW2Column() As Global.System.Data.DataColumn
@@ -8950,14 +5630,6 @@ Partial Public Class dsClientData
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddqrySummary_F499R3Row(ByVal TotalW2 As Double, ByVal TotalWages As Decimal, ByVal TotalCommissions As Decimal, ByVal TotalAllowances As Decimal, ByVal TotalTips As Decimal, ByVal TotalReimbursedExpenses As Decimal, ByVal TotalTaxWithheld As Decimal, ByVal TotalRetirementFund As Decimal, ByVal TotalContCODAPlans As Decimal, ByVal TotalSalActNo324 As Decimal, ByVal TotalCostPensionAnnuity As Decimal, ByVal TotalSaveDuplicate As Decimal, ByVal B113 As Integer) As qrySummary_F499R3Row
-            Dim rowqrySummary_F499R3Row As qrySummary_F499R3Row = CType(Me.NewRow,qrySummary_F499R3Row)
-            Dim columnValuesArray() As Object = New Object() {TotalW2, TotalWages, TotalCommissions, TotalAllowances, TotalTips, TotalReimbursedExpenses, TotalTaxWithheld, TotalRetirementFund, TotalContCODAPlans, TotalSalActNo324, TotalCostPensionAnnuity, TotalSaveDuplicate, B113}
-            rowqrySummary_F499R3Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowqrySummary_F499R3Row)
-            Return rowqrySummary_F499R3Row
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As qrySummary_F499R3DataTable = CType(MyBase.Clone,qrySummary_F499R3DataTable)
             cln.InitVars
@@ -9043,10 +5715,6 @@ Partial Public Class dsClientData
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent qrySummary_F499R3RowDeleting(Me, New qrySummary_F499R3RowChangeEvent(CType(e.Row,qrySummary_F499R3Row), e.Action))
-        End Sub
-
-        Public Sub RemoveqrySummary_F499R3Row(ByVal row As qrySummary_F499R3Row)
-            Me.Rows.Remove(row)
         End Sub
     End Class
 
@@ -9136,11 +5804,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
@@ -9412,193 +6075,17 @@ Partial Public Class dsClientData
     End Class
 
     Partial Public Class tblF499R2W2_NoCorrRow
-        Public Sub SetF499R2W2DatePenStartNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2DatePenStartColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2CostPensionAnnuityNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2CostPensionAnnuityColumn)
-        End Function
-
-        Public Sub SetF499R2W2CostPensionAnnuityNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2CostPensionAnnuityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2WagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2WagesColumn)
-        End Function
-
-        Public Sub SetF499R2W2WagesNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2WagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2CommissionsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2CommissionsColumn)
-        End Function
-
-        Public Sub SetF499R2W2CommissionsNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2CommissionsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2AllowancesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2AllowancesColumn)
-        End Function
-
-        Public Sub SetF499R2W2AllowancesNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2AllowancesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2TipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2TipsColumn)
-        End Function
-
-        Public Sub SetF499R2W2TipsNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2TipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2ReimbursedExpensesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2ReimbursedExpensesColumn)
-        End Function
-
-        Public Sub SetF499R2W2ReimbursedExpensesNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2ReimbursedExpensesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2TaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2TaxWithheldColumn)
-        End Function
-
-        Public Sub SetF499R2W2TaxWithheldNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2TaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2RetirementFundNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2RetirementFundColumn)
-        End Function
-
-        Public Sub SetF499R2W2RetirementFundNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2RetirementFundColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2ContCODAPlansNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2ContCODAPlansColumn)
-        End Function
-
-        Public Sub SetF499R2W2ContCODAPlansNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2ContCODAPlansColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2SocSecWagesNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2SocSecWagesColumn)
-        End Function
-
-        Public Sub SetF499R2W2SocSecWagesNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2SocSecWagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2SocSecTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2SocSecTaxWithheldColumn)
-        End Function
-
-        Public Sub SetF499R2W2SocSecTaxWithheldNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2SocSecTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2MedWagesTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2MedWagesTipsColumn)
-        End Function
-
-        Public Sub SetF499R2W2MedWagesTipsNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2MedWagesTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2SocSecTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2SocSecTipsColumn)
-        End Function
-
-        Public Sub SetF499R2W2SocSecTipsNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2SocSecTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2UncSocSecTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2UncSocSecTaxTipsColumn)
-        End Function
-
-        Public Sub SetF499R2W2UncSocSecTaxTipsNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2UncSocSecTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2UncMedTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2UncMedTaxTipsColumn)
-        End Function
-
-        Public Sub SetF499R2W2UncMedTaxTipsNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2UncMedTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2SalActNO324Null() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2SalActNO324Column)
-        End Function
-
-        Public Sub SetF499R2W2SalActNO324Null()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2SalActNO324Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2MedTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2MedTaxWithheldColumn)
-        End Function
-
-        Public Sub SetF499R2W2MedTaxWithheldNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2MedTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsOperClosingDateNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.OperClosingDateColumn)
         End Function
-
-        Public Sub SetOperClosingDateNull()
-            Me(Me.tabletblF499R2W2_NoCorr.OperClosingDateColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsTaxYearNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.TaxYearColumn)
         End Function
 
-        Public Sub SetTaxYearNull()
-            Me(Me.tabletblF499R2W2_NoCorr.TaxYearColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSelectedNull() As Boolean
             Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.SelectedColumn)
         End Function
-
-        Public Sub SetSelectedNull()
-            Me(Me.tabletblF499R2W2_NoCorr.SelectedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2HealthCoverageNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2HealthCoverageColumn)
-        End Function
-
-        Public Sub SetF499R2W2HealthCoverageNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2HealthCoverageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2ContributionsNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2ContributionsColumn)
-        End Function
-
-        Public Sub SetF499R2W2ContributionsNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2ContributionsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsF499R2W2SaveDuplicateNull() As Boolean
-            Return Me.IsNull(Me.tabletblF499R2W2_NoCorr.F499R2W2SaveDuplicateColumn)
-        End Function
-
-        Public Sub SetF499R2W2SaveDuplicateNull()
-            Me(Me.tabletblF499R2W2_NoCorr.F499R2W2SaveDuplicateColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblF499R2W2_NoCorrRowChangeEventHandler(ByVal sender As Object, ByVal e As tblF499R2W2_NoCorrRowChangeEvent)
@@ -9642,10 +6129,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent CNtoAssignDTRowDeleting(Me, New CNtoAssignDTRowChangeEvent(CType(e.Row,CNtoAssignDTRow), e.Action))
         End Sub
-
-        Public Sub RemoveCNtoAssignDTRow(ByVal row As CNtoAssignDTRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class CNtoAssignDTRow
@@ -9673,31 +6156,6 @@ Partial Public Class dsClientData
         Public Function IsControlNumberNull() As Boolean
             Return Me.IsNull(Me.tableCNtoAssignDT.ControlNumberColumn)
         End Function
-
-        Public Sub SetControlNumberNull()
-            Me(Me.tableCNtoAssignDT.ControlNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Property CNRangeID() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableCNtoAssignDT.CNRangeIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CNRangeID' in table 'CNtoAssignDT' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCNtoAssignDT.CNRangeIDColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCNRangeIDNull() As Boolean
-            Return Me.IsNull(Me.tableCNtoAssignDT.CNRangeIDColumn)
-        End Function
-
-        Public Sub SetCNRangeIDNull()
-            Me(Me.tableCNtoAssignDT.CNRangeIDColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub CNtoAssignDTRowChangeEventHandler(ByVal sender As Object, ByVal e As CNtoAssignDTRowChangeEvent)
@@ -9746,20 +6204,9 @@ Partial Public Class dsClientData
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property ControlNumberColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnControlNumber
-            End Get
-        End Property
-
-        Public ReadOnly Property CNRangeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCNRangeID
             End Get
         End Property
 
@@ -9783,14 +6230,6 @@ Partial Public Class dsClientData
         Public Overloads Sub AddCNtoAssignDT1Row(ByVal row As CNtoAssignDT1Row)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddCNtoAssignDT1Row(ByVal ControlNumber As String, ByVal CNRangeID As String) As CNtoAssignDT1Row
-            Dim rowCNtoAssignDT1Row As CNtoAssignDT1Row = CType(Me.NewRow,CNtoAssignDT1Row)
-            Dim columnValuesArray() As Object = New Object() {ControlNumber, CNRangeID}
-            rowCNtoAssignDT1Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCNtoAssignDT1Row)
-            Return rowCNtoAssignDT1Row
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CNtoAssignDT1DataTable = CType(MyBase.Clone,CNtoAssignDT1DataTable)
@@ -9845,10 +6284,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent CNtoAssignDT1RowDeleting(Me, New CNtoAssignDT1RowChangeEvent(CType(e.Row,CNtoAssignDT1Row), e.Action))
         End Sub
-
-        Public Sub RemoveCNtoAssignDT1Row(ByVal row As CNtoAssignDT1Row)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class CNtoAssignDT1Row
@@ -9876,31 +6311,6 @@ Partial Public Class dsClientData
         Public Function IsControlNumberNull() As Boolean
             Return Me.IsNull(Me.tableCNtoAssignDT1.ControlNumberColumn)
         End Function
-
-        Public Sub SetControlNumberNull()
-            Me(Me.tableCNtoAssignDT1.ControlNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Property CNRangeID() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableCNtoAssignDT1.CNRangeIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CNRangeID' in table 'CNtoAssignDT1' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCNtoAssignDT1.CNRangeIDColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCNRangeIDNull() As Boolean
-            Return Me.IsNull(Me.tableCNtoAssignDT1.CNRangeIDColumn)
-        End Function
-
-        Public Sub SetCNRangeIDNull()
-            Me(Me.tableCNtoAssignDT1.CNRangeIDColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub CNtoAssignDT1RowChangeEventHandler(ByVal sender As Object, ByVal e As CNtoAssignDT1RowChangeEvent)
@@ -9949,11 +6359,6 @@ Partial Public Class dsClientData
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property ValueColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnValue
@@ -9986,14 +6391,6 @@ Partial Public Class dsClientData
         Public Overloads Sub AddContactMethodRow(ByVal row As ContactMethodRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddContactMethodRow(ByVal Value As String, ByVal Description As String) As ContactMethodRow
-            Dim rowContactMethodRow As ContactMethodRow = CType(Me.NewRow,ContactMethodRow)
-            Dim columnValuesArray() As Object = New Object() {Value, Description}
-            rowContactMethodRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowContactMethodRow)
-            Return rowContactMethodRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ContactMethodDataTable = CType(MyBase.Clone,ContactMethodDataTable)
@@ -10048,10 +6445,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent ContactMethodRowDeleting(Me, New ContactMethodRowChangeEvent(CType(e.Row,ContactMethodRow), e.Action))
         End Sub
-
-        Public Sub RemoveContactMethodRow(ByVal row As ContactMethodRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class ContactMethodRow
@@ -10076,14 +6469,6 @@ Partial Public Class dsClientData
             End Set
         End Property
 
-        Public Function IsValueNull() As Boolean
-            Return Me.IsNull(Me.tableContactMethod.ValueColumn)
-        End Function
-
-        Public Sub SetValueNull()
-            Me(Me.tableContactMethod.ValueColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property Description() As String
             Get
                 Try
@@ -10096,14 +6481,6 @@ Partial Public Class dsClientData
                 Me(Me.tableContactMethod.DescriptionColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableContactMethod.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableContactMethod.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub ContactMethodRowChangeEventHandler(ByVal sender As Object, ByVal e As ContactMethodRowChangeEvent)
@@ -10152,11 +6529,6 @@ Partial Public Class dsClientData
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property ValueColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnValue
@@ -10189,14 +6561,6 @@ Partial Public Class dsClientData
         Public Overloads Sub AddEmployerCodeRow(ByVal row As EmployerCodeRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddEmployerCodeRow(ByVal Value As String, ByVal Description As String) As EmployerCodeRow
-            Dim rowEmployerCodeRow As EmployerCodeRow = CType(Me.NewRow,EmployerCodeRow)
-            Dim columnValuesArray() As Object = New Object() {Value, Description}
-            rowEmployerCodeRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowEmployerCodeRow)
-            Return rowEmployerCodeRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As EmployerCodeDataTable = CType(MyBase.Clone,EmployerCodeDataTable)
@@ -10250,10 +6614,6 @@ Partial Public Class dsClientData
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent EmployerCodeRowDeleting(Me, New EmployerCodeRowChangeEvent(CType(e.Row,EmployerCodeRow), e.Action))
-        End Sub
-
-        Public Sub RemoveEmployerCodeRow(ByVal row As EmployerCodeRow)
-            Me.Rows.Remove(row)
         End Sub
     End Class
 
@@ -10323,11 +6683,6 @@ Partial Public Class dsClientData
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property ValueColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnValue
@@ -10360,14 +6715,6 @@ Partial Public Class dsClientData
         Public Overloads Sub AddPreparerCodeRow(ByVal row As PreparerCodeRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddPreparerCodeRow(ByVal Value As String, ByVal Description As String) As PreparerCodeRow
-            Dim rowPreparerCodeRow As PreparerCodeRow = CType(Me.NewRow,PreparerCodeRow)
-            Dim columnValuesArray() As Object = New Object() {Value, Description}
-            rowPreparerCodeRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowPreparerCodeRow)
-            Return rowPreparerCodeRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PreparerCodeDataTable = CType(MyBase.Clone,PreparerCodeDataTable)
@@ -10422,10 +6769,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent PreparerCodeRowDeleting(Me, New PreparerCodeRowChangeEvent(CType(e.Row,PreparerCodeRow), e.Action))
         End Sub
-
-        Public Sub RemovePreparerCodeRow(ByVal row As PreparerCodeRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Public Delegate Sub PreparerCodeRowChangeEventHandler(ByVal sender As Object, ByVal e As PreparerCodeRowChangeEvent)
@@ -10475,11 +6818,6 @@ Partial Public Class dsClientData
             Me.TableName = table.TableName
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property SortSettingIDColumn() As Global.System.Data.DataColumn
@@ -10603,20 +6941,6 @@ Partial Public Class dsClientData
             MyBase.OnRowDeleting(e)
             RaiseEvent tblSortSettingsTempRowDeleting(Me, New tblSortSettingsTempRowChangeEvent(CType(e.Row,tblSortSettingsTempRow), e.Action))
         End Sub
-
-        Public Sub RemovetblSortSettingsTempRow(ByVal row As tblSortSettingsTempRow)
-            Me.Rows.Remove(row)
-        End Sub
-    End Class
-
-    Partial Public Class tblSortSettingsTempRow
-        Public Function IsSortSettingIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblSortSettingsTemp.SortSettingIDColumn)
-        End Function
-
-        Public Sub SetSortSettingIDNull()
-            Me(Me.tabletblSortSettingsTemp.SortSettingIDColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub tblSortSettingsTempRowChangeEventHandler(ByVal sender As Object, ByVal e As tblSortSettingsTempRowChangeEvent)
@@ -10660,161 +6984,13 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tableExportF499R2W2Layout.DatePenStartColumn)
         End Function
 
-        Public Sub SetDatePenStartNull()
-            Me(Me.tableExportF499R2W2Layout.DatePenStartColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCostPensionAnnuityNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.CostPensionAnnuityColumn)
-        End Function
-
-        Public Sub SetCostPensionAnnuityNull()
-            Me(Me.tableExportF499R2W2Layout.CostPensionAnnuityColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsWagesNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.WagesColumn)
-        End Function
-
-        Public Sub SetWagesNull()
-            Me(Me.tableExportF499R2W2Layout.WagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCommissionsNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.CommissionsColumn)
-        End Function
-
-        Public Sub SetCommissionsNull()
-            Me(Me.tableExportF499R2W2Layout.CommissionsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowancesNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.AllowancesColumn)
-        End Function
-
-        Public Sub SetAllowancesNull()
-            Me(Me.tableExportF499R2W2Layout.AllowancesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipsNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.TipsColumn)
-        End Function
-
-        Public Sub SetTipsNull()
-            Me(Me.tableExportF499R2W2Layout.TipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReimbursedExpensesNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.ReimbursedExpensesColumn)
-        End Function
-
-        Public Sub SetReimbursedExpensesNull()
-            Me(Me.tableExportF499R2W2Layout.ReimbursedExpensesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.TaxWithheldColumn)
-        End Function
-
-        Public Sub SetTaxWithheldNull()
-            Me(Me.tableExportF499R2W2Layout.TaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRetirementFundNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.RetirementFundColumn)
-        End Function
-
-        Public Sub SetRetirementFundNull()
-            Me(Me.tableExportF499R2W2Layout.RetirementFundColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContCODAPlansNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.ContCODAPlansColumn)
-        End Function
-
-        Public Sub SetContCODAPlansNull()
-            Me(Me.tableExportF499R2W2Layout.ContCODAPlansColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecWagesNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.SocSecWagesColumn)
-        End Function
-
-        Public Sub SetSocSecWagesNull()
-            Me(Me.tableExportF499R2W2Layout.SocSecWagesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.SocSecTaxWithheldColumn)
-        End Function
-
-        Public Sub SetSocSecTaxWithheldNull()
-            Me(Me.tableExportF499R2W2Layout.SocSecTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedWagesTipsNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.MedWagesTipsColumn)
-        End Function
-
-        Public Sub SetMedWagesTipsNull()
-            Me(Me.tableExportF499R2W2Layout.MedWagesTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSocSecTipsNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.SocSecTipsColumn)
-        End Function
-
-        Public Sub SetSocSecTipsNull()
-            Me(Me.tableExportF499R2W2Layout.SocSecTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncSocSecTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.UncSocSecTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncSocSecTaxTipsNull()
-            Me(Me.tableExportF499R2W2Layout.UncSocSecTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUncMedTaxTipsNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.UncMedTaxTipsColumn)
-        End Function
-
-        Public Sub SetUncMedTaxTipsNull()
-            Me(Me.tableExportF499R2W2Layout.UncMedTaxTipsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalActNO324Null() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.SalActNO324Column)
-        End Function
-
-        Public Sub SetSalActNO324Null()
-            Me(Me.tableExportF499R2W2Layout.SalActNO324Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedTaxWithheldNull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.MedTaxWithheldColumn)
-        End Function
-
-        Public Sub SetMedTaxWithheldNull()
-            Me(Me.tableExportF499R2W2Layout.MedTaxWithheldColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSocialSecurityNoNull() As Boolean
             Return Me.IsNull(Me.tableExportF499R2W2Layout.SocialSecurityNoColumn)
         End Function
 
-        Public Sub SetSocialSecurityNoNull()
-            Me(Me.tableExportF499R2W2Layout.SocialSecurityNoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFirstNameNull() As Boolean
             Return Me.IsNull(Me.tableExportF499R2W2Layout.FirstNameColumn)
         End Function
-
-        Public Sub SetFirstNameNull()
-            Me(Me.tableExportF499R2W2Layout.FirstNameColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property MiddleName() As String
             Get
@@ -10833,10 +7009,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tableExportF499R2W2Layout.MiddleNameColumn)
         End Function
 
-        Public Sub SetMiddleNameNull()
-            Me(Me.tableExportF499R2W2Layout.MiddleNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property LastFather() As String
             Get
                 Try
@@ -10853,10 +7025,6 @@ Partial Public Class dsClientData
         Public Function IsLastFatherNull() As Boolean
             Return Me.IsNull(Me.tableExportF499R2W2Layout.LastFatherColumn)
         End Function
-
-        Public Sub SetLastFatherNull()
-            Me(Me.tableExportF499R2W2Layout.LastFatherColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property LastMother() As String
             Get
@@ -10875,10 +7043,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tableExportF499R2W2Layout.LastMotherColumn)
         End Function
 
-        Public Sub SetLastMotherNull()
-            Me(Me.tableExportF499R2W2Layout.LastMotherColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property Address1() As String
             Get
                 Try
@@ -10895,10 +7059,6 @@ Partial Public Class dsClientData
         Public Function IsAddress1Null() As Boolean
             Return Me.IsNull(Me.tableExportF499R2W2Layout.Address1Column)
         End Function
-
-        Public Sub SetAddress1Null()
-            Me(Me.tableExportF499R2W2Layout.Address1Column) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property Address2() As String
             Get
@@ -10917,10 +7077,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tableExportF499R2W2Layout.Address2Column)
         End Function
 
-        Public Sub SetAddress2Null()
-            Me(Me.tableExportF499R2W2Layout.Address2Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property City() As String
             Get
                 Try
@@ -10937,10 +7093,6 @@ Partial Public Class dsClientData
         Public Function IsCityNull() As Boolean
             Return Me.IsNull(Me.tableExportF499R2W2Layout.CityColumn)
         End Function
-
-        Public Sub SetCityNull()
-            Me(Me.tableExportF499R2W2Layout.CityColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property State() As String
             Get
@@ -10959,10 +7111,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tableExportF499R2W2Layout.StateColumn)
         End Function
 
-        Public Sub SetStateNull()
-            Me(Me.tableExportF499R2W2Layout.StateColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property ZipCode() As String
             Get
                 Try
@@ -10980,10 +7128,6 @@ Partial Public Class dsClientData
             Return Me.IsNull(Me.tableExportF499R2W2Layout.ZipCodeColumn)
         End Function
 
-        Public Sub SetZipCodeNull()
-            Me(Me.tableExportF499R2W2Layout.ZipCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property F499R2W2HIRE() As Decimal
             Get
                 Try
@@ -10996,14 +7140,6 @@ Partial Public Class dsClientData
                 Me(Me.tableExportF499R2W2Layout.F499R2W2HIREColumn) = value
             End Set
         End Property
-
-        Public Function IsF499R2W2HIRENull() As Boolean
-            Return Me.IsNull(Me.tableExportF499R2W2Layout.F499R2W2HIREColumn)
-        End Function
-
-        Public Sub SetF499R2W2HIRENull()
-            Me(Me.tableExportF499R2W2Layout.F499R2W2HIREColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Delegate Sub ExportF499R2W2LayoutRowChangeEventHandler(ByVal sender As Object, ByVal e As ExportF499R2W2LayoutRowChangeEvent)
