@@ -850,7 +850,7 @@ Public Class ElectronicFiling
             .Append(Utilities.FillCurrency(SummaryR3.TotalContCODAPlans, 13))
             .Append(Utilities.FillCurrency(SummaryR3.TotalSalActNo324, 13))
             .Append(Utilities.FillCurrency(SummaryR3.TotalCostPensionAnnuity, 13))
-            .Append(Format(taReport2cW2c.FormCount(1), "000000000"))
+            .Append(Format(taReport2cW2c.FormCount(EntityID), "000000000"))
             .Append(Utilities.FillCurrency(SummaryR3.TotalSaveDuplicate, 13))
             .Append(Utilities.FillBlanks("", 28, " "))
         End With
