@@ -33,7 +33,7 @@ Public Class W2cFile
         For Each script In Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f)
             Sql(File.ReadAllText(script))
         Next
-        Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode, PhoneNumber, TaxYear) VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011');" &
+        Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode, PhoneNumber, TaxYear, MethodOfNotification, ContactPerson, ContactPhone, ContactEmail, PINSocSec, EmployerCode, PreparerCode, ResubIndicatorCorr, ResubWFIDCorr, PostalAddress2) VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011', 1, 'ANA', '7875550000', 'ANA@ACME.PR', 'AB12CD34', 'R', 'L', 0, '', '');" &
             "INSERT INTO tblPayrollSettings (EntityID, MaxSocialSecurity, MaxSocSecTaxWith) VALUES (1, 106800, 4485.60);")
         Connection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path)
         TaxReturn = New IELTaxReturn(Connection, IELTaxReturn.SelectedFormTypeEnum.W2)
@@ -86,6 +86,8 @@ Public Class W2cFile
     ''' <summary>Answers the open message box (Yes where offered, else OK) and closes report previews.</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim folder = FolderDialogOf(f)
+            If folder IsNot Nothing Then folder.SelectedPath = IO.Path.GetTempPath() : f.DialogResult = DialogResult.OK : Continue For
             If TypeOf f Is VALRENO.Utilities.ReportPreview Then Messages.Add(f.Text) : Previews.Add(f) : f.Close() : Continue For
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -95,6 +97,18 @@ Public Class W2cFile
             If b IsNot Nothing Then b.PerformClick() Else f.Close()
         Next
     End Sub
+
+    ''' <summary>The folder dialog a dialog window belongs to (answered with the temp folder).</summary>
+    Private Shared Function FolderDialogOf(ByVal f As Form) As FolderBrowserDialog
+        Dim t As Type = f.GetType()
+        Do While t IsNot Nothing
+            For Each fi In t.GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+                If TypeOf fi.GetValue(f) Is FolderBrowserDialog Then Return CType(fi.GetValue(f), FolderBrowserDialog)
+            Next
+            t = t.BaseType
+        Loop
+        Return Nothing
+    End Function
 
     Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))

@@ -149,4 +149,19 @@ Public Class JobTests
             Assert.Contains("581234567", lines(1))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ElectronicFileToDiskWritesW2cReportForTheSsa()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            w.AddR3AndRange()
+            Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "W2cReport_SSA.txt")
+            IO.File.Delete(file)
+            Dim frm As New frmElectronicFiling(w.TaxReturn)
+            W2cFile.Run(frm, "btnSSA_Click", Nothing, EventArgs.Empty)
+            Assert.True(frm.DialogResult = DialogResult.OK, String.Join("|", w.Messages))
+            Assert.StartsWith("RCA660123456", IO.File.ReadAllText(file))
+            IO.File.Delete(file)
+        End Using
+    End Sub
 End Class
