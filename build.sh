@@ -9,9 +9,11 @@ runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.ex
 mkdir -p tests/results
 # Forms under test need a display: use the one there is, else a private Xvfb.
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
-  trap 'kill $xvfb 2>/dev/null || true' EXIT
-  export DISPLAY=:97
+  displayfile=$(mktemp)
+  Xvfb -displayfd 9 -screen 0 1280x1024x24 9>"$displayfile" >/dev/null 2>&1 & xvfb=$!
+  trap 'kill $xvfb 2>/dev/null || true; rm -f "$displayfile"' EXIT
+  for _ in $(seq 100); do [ -s "$displayfile" ] && break; sleep 0.1; done
+  export DISPLAY=:$(head -1 "$displayfile")
 fi
 passed=0; failed=0; status=0
 for dll in out/tests/*/*.Tests.dll; do
