@@ -4,7 +4,6 @@ using System.Reflection;
 using System.Windows.Forms;
 using GarmeVel.PluginInterface3;
 using Microsoft.VisualBasic;
-using MSAccessManager;
 using GarmeVel.PluginInterface2;
 using GarmeVel.PluginInterface;
 using GarmeVel.My;
@@ -105,6 +104,14 @@ namespace GarmeVel
 			} else {
 				MyHost3.ErrorHandler.Show ( ex);
 			}
+		}
+
+		/// <summary>
+		/// Logs an error caught with its parts (message, stack, source) through the host's handler.
+		/// </summary>
+		public static void MyError(string Message, string StackTrace, string Source, Exception ex)
+		{
+			MyErrorHandler(ex);
 		}
 
 		/// <summary>

@@ -2,55 +2,6 @@ namespace GarmeVel.My {
     using System;
     
     
-    [global::System.Runtime.CompilerServices.CompilerGeneratedAttribute()]
-    [global::System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator" +
-        "", "7.0.0.0")]
-    internal sealed partial class MySettings : global::System.Configuration.ApplicationSettingsBase {
-        
-        private static MySettings defaultInstance = ((MySettings)(global::System.Configuration.ApplicationSettingsBase.Synchronized(new MySettings())));
-        
-        public static MySettings Default {
-            get {
-                return defaultInstance;
-            }
-        }
-        
-        [global::System.Configuration.ApplicationScopedSettingAttribute()]
-        [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-        [global::System.Configuration.SpecialSettingAttribute(global::System.Configuration.SpecialSetting.ConnectionString)]
-        [global::System.Configuration.DefaultSettingValueAttribute(@"Provider=Microsoft.Jet.OLEDB.4.0;Data Source=ETData.mdb;Persist Security Info=False;Jet OLEDB:Database Password=<database-password>")]
-        public string F499RConnectionString {
-            get {
-                return ((string)(this["F499RConnectionString"]));
-            }
-        }
-        
-        [global::System.Configuration.UserScopedSettingAttribute()]
-        [global::System.Configuration.DefaultSettingValueAttribute("")]
-        public string WatermarkPAY {
-            get {
-                return ((string)(this["WatermarkPAY"]));
-            }
-            set {
-                this["WatermarkPAY"] = value;
-            }
-        }
-        
-        [global::System.Configuration.UserScopedSettingAttribute()]
-        [global::System.Configuration.DefaultSettingValueAttribute("False")]
-        public bool UseWatermarkPAY {
-            get {
-                return ((bool)(this["UseWatermarkPAY"]));
-            }
-            set {
-                this["UseWatermarkPAY"] = value;
-            }
-        }
-    }
-}
-namespace GarmeVel.My {
-    
-    
     [global::Microsoft.VisualBasic.HideModuleNameAttribute()]
     [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
     [global::System.Runtime.CompilerServices.CompilerGeneratedAttribute()]

@@ -6,7 +6,7 @@ namespace GarmeVel.My
 {
 [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)]
 [System.CodeDom.Compiler.GeneratedCode("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "10.0.0.0")]
-internal sealed class MySettings : System.Configuration.ApplicationSettingsBase
+internal sealed partial class MySettings : System.Configuration.ApplicationSettingsBase
 {
 		
 	private static MySettings defaultInstance = (MySettings)(System.Configuration.ApplicationSettingsBase.Synchronized(new MySettings()));
@@ -39,6 +39,16 @@ internal sealed class MySettings : System.Configuration.ApplicationSettingsBase
 		}
 	}
 		
+	[global::System.Configuration.ApplicationScopedSettingAttribute()]
+	[global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+	[global::System.Configuration.SpecialSettingAttribute(global::System.Configuration.SpecialSetting.ConnectionString)]
+	[global::System.Configuration.DefaultSettingValueAttribute(@"Provider=Microsoft.Jet.OLEDB.4.0;Data Source=ETData.mdb;Persist Security Info=False;Jet OLEDB:Database Password=<database-password>")]
+	public string F499RConnectionString {
+	    get {
+	        return ((string)(this["F499RConnectionString"]));
+	    }
+	}
+	
 	[global::System.Configuration.ApplicationScopedSettingAttribute()]
 	[global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
 	[global::System.Configuration.DefaultSettingValueAttribute("Expert Warning!!!")]

@@ -123,14 +123,13 @@ namespace GarmeVel.PluginInterface
         {
             get
             {
-                return InformativeType.PARENT;
+                return InformativeType.Annual;
             }
         }
 
         public bool TransferInformationToReturn(PayrollTaxReturn PayrollTaxReturn, string dateFrom, string dateTo)
         {
-            // The dates are ignored; the result is only the module flag, with no data copied.
-            return modUtilities.MyTransferFromReturn;
+            return modUtilities.MyTransferInformationToReturn(dateFrom, dateTo);
         }
 
         public string Version

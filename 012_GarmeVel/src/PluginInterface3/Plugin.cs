@@ -58,7 +58,7 @@ namespace GarmeVel.PluginInterface3
         {
             get
             {
-                return IELReturnTypeEnum.PAYROLL;
+                return IELReturnTypeEnum.F499R3;
             }
         }
 
