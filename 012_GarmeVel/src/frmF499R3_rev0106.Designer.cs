@@ -255,7 +255,7 @@ namespace GarmeVel
             // F499R3AmendedCheckBox
             // 
             resources.ApplyResources(F499R3AmendedCheckBox, "F499R3AmendedCheckBox");
-            F499R3AmendedCheckBox.DataBindings.Add(new global::System.Windows.Forms.Binding("CheckState", TblF499R3BindingSource, "F499R3Amended", true));
+            F499R3AmendedCheckBox.DataBindings.Add(new global::System.Windows.Forms.Binding("Checked", TblF499R3BindingSource, "F499R3Amended", true));
             F499R3AmendedCheckBox.Name = "F499R3AmendedCheckBox";
             // 
             // F499R3OperStartingDateTextBox
