@@ -44,11 +44,11 @@ internal sealed partial class MySettings : System.Configuration.ApplicationSetti
 	[global::System.Configuration.SpecialSettingAttribute(global::System.Configuration.SpecialSetting.ConnectionString)]
 	[global::System.Configuration.DefaultSettingValueAttribute(@"Provider=Microsoft.Jet.OLEDB.4.0;Data Source=ETData.mdb;Persist Security Info=False;Jet OLEDB:Database Password=<database-password>")]
 	public string F499RConnectionString {
-	    get {
-	        return ((string)(this["F499RConnectionString"]));
-	    }
+		get {
+			return ((string)(this["F499RConnectionString"]));
+		}
 	}
-	
+		
 	[global::System.Configuration.ApplicationScopedSettingAttribute()]
 	[global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
 	[global::System.Configuration.DefaultSettingValueAttribute("Expert Warning!!!")]
