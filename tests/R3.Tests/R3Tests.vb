@@ -14,6 +14,9 @@ Public Class R3Tests
     Private ReadOnly TR As IELTaxReturn
     Private ReadOnly Host As New Form With {.Size = New Drawing.Size(900, 800)}
     Private ReadOnly Container As New Panel With {.Dock = DockStyle.Fill}
+    Private WithEvents Answerer As New Timer With {.Interval = 100}
+    Private ReadOnly Messages As New List(Of String)
+    Private Year As String = "2011"
 
     Public Sub New()
         ' The plugin shows English when the UI culture is "en".
@@ -37,9 +40,26 @@ Public Class R3Tests
         Dim plugin As IIELReturn = New PluginInterface3.Plugin()
         plugin.Host = Me
         plugin.Initialize()
+        Answerer.Start()
     End Sub
 
+    ' Answers an open message box with Yes (or OK) and keeps its text.
+    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+            Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+            Dim bs = Buttons(f).ToList()
+            Dim b = If(bs.FirstOrDefault(Function(x) x.Text.Replace("&", "") = "Yes"), bs.FirstOrDefault(Function(x) x.Text = "OK"))
+            If b IsNot Nothing Then b.PerformClick() Else f.Close()
+        Next
+    End Sub
+
+    Private Shared Function Buttons(c As Control) As IEnumerable(Of Button)
+        Return c.Controls.OfType(Of Button)().Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) Buttons(x)))
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        Answerer.Stop()
         Host.Dispose()
         Conn.Dispose()
         IO.File.Delete(File)
@@ -88,6 +108,7 @@ Public Class R3Tests
     Public Sub MenuButton_CreatesTheForm_TransfersW2Totals_AndOpensTheEditor()
         AddW2(False, 1000, 200, 50, 25, 10, 100, 30, 20, 5, 1)
         AddW2(False, 2000.5D, 0, 0, 0, 0, 150.25D, 0, 0, 0, 2)
+        Assert.Equal(IELReturnTypeEnum.F499R3, DirectCast(New PluginInterface3.Plugin(), IIELReturn).ReturnType)
         OpenFromMenu()
         Dim row = R3().Single()
         Assert.Equal({3000.5D, 200, 50, 25, 3275.5D, 10, 250.25D, 30, 20, 5, 3},
@@ -108,14 +129,21 @@ Public Class R3Tests
     End Sub
 
     <Fact>
-    Public Sub DeleteThenCreate_OneFormPerEntity()
+    Public Sub Delete_AsksTwice_ThenTheIELPanelMakesANewForm_OnePerEntity_YearsGated()
+        OpenFromMenu()
         Dim nav = OpenFromMenu()
-        nav.TblFormsTableAdapter.DeleteForm(1)
-        Assert.Equal(0, R3().Count)
-        Assert.False(nav.TblFormsTableAdapter.FormExists(1).HasValue)
-        Run(nav, "CreateForm", 1)
+        Dim id = R3().Single()("F499R3ID")
+        Assert.NotEqual(IntPtr.Zero, nav.QuartersListView.Handle)
+        nav.QuartersListView.Items("Q1").Selected = True
+        Run(nav, "DeleteQuarterButton_Click", Nothing, EventArgs.Empty)
+        Assert.Equal({"Are you sure you want to delete the Form for the year 2011?", "Once you delete this form all information will be lost. Do you want to continue?"}, Messages)
+        Assert.NotEqual(id, R3().Single()("F499R3ID"))
+        Run(nav, "AddQuarterButton_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("You can only create one form by tax year.", Messages.Last())
+        Year = "2012"
+        Run(nav, "AddQuarterButton_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("This form is not avalilable yet.", Messages.Last())
         Assert.Equal(1, R3().Count)
-        Assert.Single(Container.Controls.OfType(Of frmF499R3_rev0106)())
     End Sub
 
     <Fact>
@@ -130,20 +158,28 @@ Public Class R3Tests
     End Sub
 
     <Fact>
-    Public Sub Edit_Save_StoresTheFormAndTheAddress()
+    Public Sub Edit_CloseWithTheSavePrompt_ThenSave()
         OpenFromMenu()
         Dim frm = Editor()
         frm.F499R3OperStartingDateTextBox.Text = "03/15/2005"
-        frm.PhysicalCityTextBox.Text = "PONCE"
         frm.F499R3OperStartingDateTextBox.DataBindings(0).WriteValue()
+        frm.PhysicalCityTextBox.Text = "PONCE"
         frm.PhysicalCityTextBox.DataBindings(0).WriteValue()
-        Assert.True(CBool(Run(frm, "SaveData")))
+        frm.btnCancel.PerformClick()
+        Assert.Equal("Do you wish to save changes made?", Messages.Last())
+        Assert.Empty(Container.Controls)
         Assert.Equal("03/15/2005", R3().Single()("F499R3OperStartingDate"))
         Dim bi As New dsClientData.tblBasicInfoDataTable
         Dim ta As New dsClientDataTableAdapters.tblBasicInfoTableAdapter With {.Connection = Conn}
         ta.Fill(bi, 1)
         Assert.Equal("PONCE", bi(0)("PhysicalCity"))
-        Assert.True(frm.CloseForm())
+        OpenFromMenu()
+        frm = Editor()
+        frm.F499R3OperStartingDateTextBox.Text = "04/01/2005"
+        frm.F499R3OperStartingDateTextBox.DataBindings(0).WriteValue()
+        frm.btnSave.PerformClick()
+        Assert.Equal("Changes saved succesfully!", Messages.Last())
+        Assert.Equal("04/01/2005", R3().Single()("F499R3OperStartingDate"))
     End Sub
 
     <Theory>
@@ -232,7 +268,7 @@ Public Class R3Tests
     End Sub
     Public ReadOnly Property CurrentTaxYear As String Implements IPluginHost.CurrentTaxYear
         Get
-            Return "2011"
+            Return Year
         End Get
     End Property
 End Class
