@@ -34,7 +34,8 @@ Public Class frmLogin_Open
         strErrString = ""
 
         If intErrCount = 0 Then
-            strConnect = GetConnectionString(AppInfo.DataPath & "\" & AppInfo.LastOpen & FileExtension)
+            ' The file of the EIN entered, or when there is none the last one opened (whose EIN then fails the check).
+            strConnect = GetConnectionString(AppInfo.DataPath & "\" & IIf(IO.File.Exists(AppInfo.DataPath & "\" & txtSSN.Text & FileExtension), txtSSN.Text, AppInfo.LastOpen) & FileExtension)
             InitializeConnection(strConnect)
 
             Dim da As dsEntityInfoTableAdapters.tblBasicInfoTableAdapter
@@ -52,6 +53,8 @@ Public Class frmLogin_Open
                 If dr.CompanyIDNumber = txtSSN.Text And _
                 dr.AccessCode = txtPIN.Text Then
                     AppInfo.FormType = dr.FormType
+                    AppInfo.LastOpen = txtSSN.Text
+                    WriteDLLInfo()
                     Me.DialogResult = DialogResult.OK
                 Else
                     MsgBox(GetTextLanguage("YOU CANNOT OPEN THIS DATA FILE!  " & vbCrLf & _
