@@ -18,7 +18,7 @@ fi
 passed=0; failed=0; status=0
 for dll in out/tests/*/*.Tests.dll; do
   name=$(basename "$dll" .dll)
-  mono "$runner" "$dll" -noshadow -xml "tests/results/$name.xml" || status=1
+  mono "$runner" "$dll" -noshadow -parallel none -xml "tests/results/$name.xml" || status=1
   p=$(grep -o 'passed="[0-9]*"' "tests/results/$name.xml" | head -1 | tr -dc 0-9)
   f=$(grep -o 'failed="[0-9]*"' "tests/results/$name.xml" | head -1 | tr -dc 0-9)
   passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
