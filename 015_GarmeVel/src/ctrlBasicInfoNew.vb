@@ -73,6 +73,9 @@ Public Class ctrlBasicInfoNew
         DsEntityInfo.PreparerCode.AddPreparerCodeRow("", GetTextLanguage("SELECT ITEM", "SELECCIONE UNO"))
         DsEntityInfo.PreparerCode.AddPreparerCodeRow("A", GetTextLanguage("ACCOUNTING FIRM", "CONTABLE"))
         DsEntityInfo.PreparerCode.AddPreparerCodeRow("L", GetTextLanguage("SELF-PREPARED", "PATRONO"))
+        ' The lists are filled after their SelectedValue bindings: read the row's codes again.
+        EmployerCodeTMP.DataBindings("SelectedValue").ReadValue()
+        PreparerCodeTMP.DataBindings("SelectedValue").ReadValue()
 
         LoadForm()
 

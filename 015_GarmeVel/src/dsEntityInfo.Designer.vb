@@ -117,8 +117,8 @@ Partial Public Class dsEntityInfo
             Me.Columns.Add("ResubWFIDCorr", GetType(System.String))
             Me.Columns.Add("TaxYear", GetType(System.String))
             Me.Columns.Add("PayrollType", GetType(System.Int32))
-            Me.Columns.Add("PreparerCode", GetType(System.String))
-            Me.Columns.Add("EmployerCode", GetType(System.String))
+            Me.Columns.Add("PreparerCode", GetType(System.String)).DefaultValue = ""
+            Me.Columns.Add("EmployerCode", GetType(System.String)).DefaultValue = ""
             Me.Columns.Add("AccessCode", GetType(System.String))
             Me.Columns.Add("CompanyPostalAddress1", GetType(System.String))
             Me.Columns.Add("CompanyPostalAddress2", GetType(System.String))
