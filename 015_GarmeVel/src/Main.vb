@@ -28,6 +28,8 @@ Public Class Main
     ''' </summary>
     Public Sub OpenMain()
         Do
+            ' The plugins take their language from the UI culture ("en" or "es", AppInfo.Language).
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(AppInfo.Language)
             Dim theStart As New frmCopyRight
             If theStart.ShowDialog(Me) = DialogResult.OK Then
                 If theStart.SelectedOption = frmCopyRight.SelectedOptionEnum.Create Then
