@@ -31,8 +31,7 @@ Public Class W2File
             Sql(File.ReadAllText(script))
         Next
         Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalAddress2, PostalCity, PostalState, PostalZipCode, PhoneNumber, PINSocSec, SpecialistNumber, AccessCode, ContactPerson, ContactPhone, ContactEmail, EmployerCode, PreparerCode, OperClosingDate, ResubWFID, TaxYear) " &
-            "VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', '', 'SAN JUAN', 'PR', '00901', '7875551234', '12345678', '', '', 'ANA', '7875551234', 'a@b.pr', '', '', '', '', '2011');" &
-            "INSERT INTO tblPayrollSettings (EntityID, MaxSocialSecurity, MaxSocSecTaxWith) VALUES (1, 106800, 6621.60);")
+            "VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', '', 'SAN JUAN', 'PR', '00901', '7875551234', '12345678', '', '', 'ANA', '7875551234', 'a@b.pr', '', '', '', '', '2011');")
         Connection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path)
         TaxReturn = New IELTaxReturn(Connection, IELTaxReturn.SelectedFormTypeEnum.W2)
         Plugin.Host = Me

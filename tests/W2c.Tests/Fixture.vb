@@ -33,8 +33,7 @@ Public Class W2cFile
         For Each script In Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f)
             Sql(File.ReadAllText(script))
         Next
-        Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode, PhoneNumber, TaxYear, MethodOfNotification, ContactPerson, ContactPhone, ContactEmail, PINSocSec, EmployerCode, PreparerCode, ResubIndicatorCorr, ResubWFIDCorr, PostalAddress2) VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011', 1, 'ANA', '7875550000', 'ANA@ACME.PR', 'AB12CD34', 'R', 'L', 0, '', '');" &
-            "INSERT INTO tblPayrollSettings (EntityID, MaxSocialSecurity, MaxSocSecTaxWith) VALUES (1, 106800, 4485.60);")
+        Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode, PhoneNumber, TaxYear, MethodOfNotification, ContactPerson, ContactPhone, ContactEmail, PINSocSec, EmployerCode, PreparerCode, ResubIndicatorCorr, ResubWFIDCorr, PostalAddress2) VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011', 1, 'ANA', '7875550000', 'ANA@ACME.PR', 'AB12CD34', 'R', 'L', 0, '', '');")
         Connection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path)
         TaxReturn = New IELTaxReturn(Connection, IELTaxReturn.SelectedFormTypeEnum.W2)
         Plugin.Host = Me

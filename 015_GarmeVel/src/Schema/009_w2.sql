@@ -161,3 +161,7 @@ CREATE TABLE IF NOT EXISTS tblPayrollDetail (
     PayrollTransferedDate TEXT
 );
 
+
+-- The blank file carries the year's Social Security limits for its one entity: the W-2 checks read them
+-- through tblBasicInfo's join on tblPayrollSettings (106800 and 6.2% of it, as ValidateInfo).
+INSERT INTO tblPayrollSettings (EntityID, MaxSocialSecurity, MaxSocSecTaxWith) VALUES (1, 106800, 6621.60);
