@@ -119,7 +119,7 @@ Public Class NavigationControl
 
         End If
         If MyHostType = ReturnType.IEL Then
-            FormToolStrip.Visible = False
+            ' The Add/Delete/Transfer strip stays: under IEL it is the only way to add or delete a summary.
             ' Forms are appended after the two designer items, so index 1 is the Rev. 0808 blank
             ' item on the first call only; later calls leave the forms in place.
             If QuartersListView.Items(1).Group.Name <> "FormsGroup" Then QuartersListView.Items(1).Remove()
