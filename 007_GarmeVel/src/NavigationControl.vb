@@ -105,11 +105,11 @@ Partial Public Class NavigationControl
 
     Private Sub LoadData()
         Try
-            ' For IEL hosts a Reembolso return selects the Zc (corrections) view before the grid
+            ' For IEL hosts an F4807DC return selects the Zc (corrections) view before the grid
             ' is filled. An error in this block is reported, and the fill below still runs.
             If MyHostType = ReturnType.IEL Then
                 Select Case CType(TaxReturn, IELTaxReturn).SelectedFormType
-                    Case IELTaxReturn.SelectedFormTypeEnum.Reembolso
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4807DC
                         cmbFormType.SelectedValue = "Zc"
                 End Select
                 tblF4807DGridViewTableAdapter.Connection = Connection
@@ -1190,9 +1190,9 @@ Partial Public Class NavigationControl
             PictureBox2.Visible = False
             If ENGLanguage = False Then Me.EmployeeSearchTextBox.PromptedText = "Buscar"
 
-            ' Outside Reembolso, an IEL return with no original forms opens a blank form straight
+            ' Outside F4807DC, an IEL return with no original forms opens a blank form straight
             ' away. RowCount reflects the current filter.
-            If CType(TaxReturn, IELTaxReturn).SelectedFormType <> IELTaxReturn.SelectedFormTypeEnum.Reembolso Then
+            If CType(TaxReturn, IELTaxReturn).SelectedFormType <> IELTaxReturn.SelectedFormTypeEnum.F4807DC Then
                 If FormsDataGridView.RowCount = 0 Then
                     AddNewPayee()
                 End If
