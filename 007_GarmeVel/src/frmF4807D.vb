@@ -158,7 +158,7 @@ Public Class frmF4807D
 
     End Sub
 
-    Private Sub frmF4807D_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmF4807D_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If CloseForm() = False Then
             e.Cancel = True
         End If
@@ -237,7 +237,7 @@ Public Class frmF4807D
 
     End Sub
 
-    Private Sub When_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub When_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         SendKeys.Send(Utilities.KeyEvent(e.KeyCode))
     End Sub
 

@@ -126,7 +126,7 @@ Public Class frmPayeeSelectCorr
                 Try
                     ' Each insert runs on its own. Rows written before a failure stay in the
                     ' database, and the loop stops at the first error.
-                    TblF4807DcTableAdapter.Insert(row.F4807DID, 1, row.Name, row.SocialSecurityNo, "", row.PayeeAddress1, row.PayeeAddress2, row.PayeeCity, row.PayeeState, row.PayeeZip, row.TypeOfBusiness, row.PayeeID, row.CustomerNo, row.Line01Acc, row.Line01Tot, row.Line01Int, row.Line02Acc, row.Line02Tot, row.Line02Int, row.Line03Acc, row.Line03Tot, row.Line03Int,
+                    TblF4807DcTableAdapter.Insert(row.F4807DID, EntityID, row.Name, row.SocialSecurityNo, "", row.PayeeAddress1, row.PayeeAddress2, row.PayeeCity, row.PayeeState, row.PayeeZip, row.TypeOfBusiness, row.PayeeID, row.CustomerNo, row.Line01Acc, row.Line01Tot, row.Line01Int, row.Line02Acc, row.Line02Tot, row.Line02Int, row.Line03Acc, row.Line03Tot, row.Line03Int,
                      row.Line04Acc, row.Line04Tot, row.Line04Int, row.Line05Acc, row.Line05Tot, row.Line05Int, row.Line06Acc, row.Line06Tot, row.Line06Int, row.Line07Acc, row.Line07Tot, row.Line07Int, row.Line08Acc, row.Line08Tot, row.Line08Int, row.Line09Acc, row.Line09Tot, row.Line09Int, row.Line10Acc, row.Line10Tot, row.Line10Int, row.ControlNo, False, Date.Now.ToShortDateString)
                 Catch ex As System.Exception
                     MyErrorHandler(ex)

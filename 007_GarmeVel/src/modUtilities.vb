@@ -77,6 +77,30 @@ Module modUtilities
         End Get
     End Property
 
+    Public ReadOnly Property MyEntityID(ByVal TaxReturn As Object) As Integer
+        Get
+            If MyHostType = ReturnType.ANNUAL Then
+                Return CType(TaxReturn, AnnualTaxReturn).EntityID
+            ElseIf MyHostType = ReturnType.PARENT Then
+                Return CType(TaxReturn, InformativeTaxReturn).EntityID
+            Else
+                Return CType(TaxReturn, IELTaxReturn).EntityID
+            End If
+        End Get
+    End Property
+
+    Public ReadOnly Property MyConnection(ByVal TaxReturn As Object) As OleDbConnection
+        Get
+            If MyHostType = ReturnType.ANNUAL Then
+                Return CType(TaxReturn, AnnualTaxReturn).FileConnection
+            ElseIf MyHostType = ReturnType.PARENT Then
+                Return CType(TaxReturn, InformativeTaxReturn).FileConnection
+            Else
+                Return CType(TaxReturn, IELTaxReturn).FileConnection
+            End If
+        End Get
+    End Property
+
     Public Sub MyErrorHandler(ByVal ex As Exception)
         If MyHostType = ReturnType.ANNUAL Then
             MyHost1.ErrorHandler.Show(ex)

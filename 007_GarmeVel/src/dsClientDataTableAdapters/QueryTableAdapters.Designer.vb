@@ -158,6 +158,10 @@ Namespace dsClientDataTableAdapters
     Public Class tblPayeesTableAdapter
         Inherits QueryTableAdapter
 
+        Public Overloads Function Fill(ByVal dataTable As dsClientData.tblPayeesDataTable, ByVal EntityID As Integer) As Integer
+            Return MyBase.FillBy(dataTable, "SELECT * FROM tblPayees WHERE (EntityID = ?) ORDER BY Name", EntityID)
+        End Function
+
         Public Overloads Function FillBy(ByVal dataTable As dsClientData.tblPayeesDataTable, ByVal PayeeID As Integer) As Integer
             Return MyBase.FillBy(dataTable, "SELECT * FROM tblPayees WHERE (PayeeID = ?)", PayeeID)
         End Function
