@@ -1196,6 +1196,10 @@ Partial Public Class NavigationControl
                 If FormsDataGridView.RowCount = 0 Then
                     AddNewPayee()
                 End If
+            Else
+                ' The combo takes the corrections view only once the control has its binding
+                ' context, so LoadData's choice is made again here.
+                cmbFormType.SelectedValue = "Zc"
             End If
         End If
     End Sub

@@ -510,11 +510,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property AmendedDate() As String
             Get
-                Try 
+                If Me.IsAmendedDateNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblF4807D.AmendedDateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmendedDate' in table 'tblF4807D' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D.AmendedDateColumn) = value
@@ -529,11 +529,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line01Acc() As String
             Get
-                Try 
+                If Me.IsLine01AccNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblF4807D.Line01AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line01Acc' in table 'tblF4807D' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D.Line01AccColumn) = value
@@ -576,11 +576,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line02Acc() As String
             Get
-                Try 
+                If Me.IsLine02AccNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblF4807D.Line02AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line02Acc' in table 'tblF4807D' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D.Line02AccColumn) = value
@@ -623,11 +623,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line03Acc() As String
             Get
-                Try 
+                If Me.IsLine03AccNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblF4807D.Line03AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line03Acc' in table 'tblF4807D' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D.Line03AccColumn) = value
@@ -2197,11 +2197,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Name() As String
             Get
-                Try 
+                If Me.IsNameNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Name' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.NameColumn) = value
@@ -2216,11 +2216,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property SocialSecurityNo() As String
             Get
-                Try 
+                If Me.IsSocialSecurityNoNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.SocialSecurityNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SocialSecurityNo' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.SocialSecurityNoColumn) = value
@@ -2235,11 +2235,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PayeeCode() As String
             Get
-                Try 
+                If Me.IsPayeeCodeNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.PayeeCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCode' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.PayeeCodeColumn) = value
@@ -2254,11 +2254,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PayeeAddress1() As String
             Get
-                Try 
+                If Me.IsPayeeAddress1Null Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.PayeeAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress1' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.PayeeAddress1Column) = value
@@ -2273,11 +2273,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PayeeAddress2() As String
             Get
-                Try 
+                If Me.IsPayeeAddress2Null Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.PayeeAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress2' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.PayeeAddress2Column) = value
@@ -2292,11 +2292,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PayeeCity() As String
             Get
-                Try 
+                If Me.IsPayeeCityNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.PayeeCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCity' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.PayeeCityColumn) = value
@@ -2311,11 +2311,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PayeeState() As String
             Get
-                Try 
+                If Me.IsPayeeStateNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.PayeeStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeState' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.PayeeStateColumn) = value
@@ -2330,11 +2330,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PayeeZip() As String
             Get
-                Try 
+                If Me.IsPayeeZipNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.PayeeZipColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeZip' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.PayeeZipColumn) = value
@@ -2363,11 +2363,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CustomerNo() As String
             Get
-                Try 
+                If Me.IsCustomerNoNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.CustomerNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CustomerNo' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.CustomerNoColumn) = value
@@ -2382,11 +2382,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line01Acc() As String
             Get
-                Try 
+                If Me.IsLine01AccNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.Line01AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line01Acc' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.Line01AccColumn) = value
@@ -2429,11 +2429,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line02Acc() As String
             Get
-                Try 
+                If Me.IsLine02AccNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.Line02AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line02Acc' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.Line02AccColumn) = value
@@ -2591,11 +2591,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CompanyTaxYear() As String
             Get
-                Try 
+                If Me.IsCompanyTaxYearNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.CompanyTaxYearColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyTaxYear' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.CompanyTaxYearColumn) = value
@@ -2603,13 +2603,18 @@ Partial Public Class dsClientData
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCompanyTaxYearNull() As Boolean
+            Return Me.IsNull(Me.tabletblElectronicFiling.CompanyTaxYearColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CompanyBankAcct() As String
             Get
-                Try 
+                If Me.IsCompanyBankAcctNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.CompanyBankAcctColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyBankAcct' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.CompanyBankAcctColumn) = value
@@ -2617,13 +2622,18 @@ Partial Public Class dsClientData
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCompanyBankAcctNull() As Boolean
+            Return Me.IsNull(Me.tabletblElectronicFiling.CompanyBankAcctColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ContactPerson() As String
             Get
-                Try 
+                If Me.IsContactPersonNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.ContactPersonColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactPerson' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.ContactPersonColumn) = value
@@ -2631,13 +2641,18 @@ Partial Public Class dsClientData
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsContactPersonNull() As Boolean
+            Return Me.IsNull(Me.tabletblElectronicFiling.ContactPersonColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ContactPhone() As String
             Get
-                Try 
+                If Me.IsContactPhoneNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.ContactPhoneColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactPhone' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.ContactPhoneColumn) = value
@@ -2645,13 +2660,18 @@ Partial Public Class dsClientData
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsContactPhoneNull() As Boolean
+            Return Me.IsNull(Me.tabletblElectronicFiling.ContactPhoneColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ContactEmail() As String
             Get
-                Try 
+                If Me.IsContactEmailNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.ContactEmailColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactEmail' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.ContactEmailColumn) = value
@@ -2659,13 +2679,18 @@ Partial Public Class dsClientData
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsContactEmailNull() As Boolean
+            Return Me.IsNull(Me.tabletblElectronicFiling.ContactEmailColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CompanyPIN() As String
             Get
-                Try 
+                If Me.IsCompanyPINNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.CompanyPINColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPIN' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.CompanyPINColumn) = value
@@ -2673,18 +2698,28 @@ Partial Public Class dsClientData
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCompanyPINNull() As Boolean
+            Return Me.IsNull(Me.tabletblElectronicFiling.CompanyPINColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CompanyIndustrialCode() As String
             Get
-                Try 
+                If Me.IsCompanyIndustrialCodeNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblElectronicFiling.CompanyIndustrialCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyIndustrialCode' in table 'tblElectronicFiling' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblElectronicFiling.CompanyIndustrialCodeColumn) = value
             End Set
         End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCompanyIndustrialCodeNull() As Boolean
+            Return Me.IsNull(Me.tabletblElectronicFiling.CompanyIndustrialCodeColumn)
+        End Function
     End Class
 
     Partial Public Class tblF4807DGridViewRow
@@ -3276,11 +3311,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line02Acc() As String
             Get
-                Try 
+                If Me.IsLine02AccNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblF4807Dc.Line02AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line02Acc' in table 'tblF4807Dc' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807Dc.Line02AccColumn) = value
@@ -3428,11 +3463,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line08Acc() As String
             Get
-                Try 
+                If Me.IsLine08AccNull Then
+                    Return Nothing
+                Else
                     Return CType(Me(Me.tabletblF4807D_NoCorr.Line08AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line08Acc' in table 'tblF4807D_NoCorr' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D_NoCorr.Line08AccColumn) = value
@@ -3475,11 +3510,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line09Acc() As String
             Get
-                Try 
+                If Me.IsLine09AccNull Then
+                    Return Nothing
+                Else
                     Return CType(Me(Me.tabletblF4807D_NoCorr.Line09AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line09Acc' in table 'tblF4807D_NoCorr' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D_NoCorr.Line09AccColumn) = value
@@ -3522,11 +3557,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Line10Acc() As String
             Get
-                Try 
+                If Me.IsLine10AccNull Then
+                    Return Nothing
+                Else
                     Return CType(Me(Me.tabletblF4807D_NoCorr.Line10AccColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line10Acc' in table 'tblF4807D_NoCorr' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D_NoCorr.Line10AccColumn) = value
@@ -3569,11 +3604,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ControlNo() As String
             Get
-                Try 
+                If Me.IsControlNoNull Then
+                    Return Nothing
+                Else
                     Return CType(Me(Me.tabletblF4807D_NoCorr.ControlNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlNo' in table 'tblF4807D_NoCorr' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D_NoCorr.ControlNoColumn) = value
@@ -3616,11 +3651,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property AmendedDate() As String
             Get
-                Try 
+                If Me.IsAmendedDateNull Then
+                    Return Nothing
+                Else
                     Return CType(Me(Me.tabletblF4807D_NoCorr.AmendedDateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmendedDate' in table 'tblF4807D_NoCorr' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF4807D_NoCorr.AmendedDateColumn) = value
@@ -4488,6 +4523,11 @@ Partial Public Class dsClientData
                 Me(Me.tabletblSummary.CompanyTaxYearColumn) = value
             End Set
         End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCompanyTaxYearNull() As Boolean
+            Return Me.IsNull(Me.tabletblSummary.CompanyTaxYearColumn)
+        End Function
     End Class
 
     Partial Public Class tblRptF4807DDataTable
