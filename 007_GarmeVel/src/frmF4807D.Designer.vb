@@ -788,7 +788,7 @@ Partial Class frmF4807D
         '
         'F4807DDupCheckBox
         '
-        Me.F4807DDupCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4807DBindingSource, "F4807DDup", True))
+        Me.F4807DDupCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4807DBindingSource, "F4807DDup", True))
         resources.ApplyResources(Me.F4807DDupCheckBox, "F4807DDupCheckBox")
         Me.F4807DDupCheckBox.Name = "F4807DDupCheckBox"
         '

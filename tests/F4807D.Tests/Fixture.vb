@@ -38,8 +38,10 @@ Public Class F4807DFile
         TaxReturn = New IELTaxReturn(Connection, formType)
         Plugin.Host = Me
         Plugin.Initialize()
+        AddHandler Application.ThreadException, Sub(s, e) Messages.Add(e.Exception.ToString())
         Window.Controls.Add(Container)
         Window.Show()
+        Application.DoEvents()
         Answerer.Start()
     End Sub
 

@@ -87,6 +87,14 @@ Namespace dsClientDataTableAdapters
             Next
             da.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_" & key, Nothing) With {.SourceColumn = key, .SourceVersion = Global.System.Data.DataRowVersion.Original})
             da.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_" & key, Nothing) With {.SourceColumn = key, .SourceVersion = Global.System.Data.DataRowVersion.Original})
+            ' A Yes/No column is never empty in the company file: an unset flag is written as No.
+            For Each row As Global.System.Data.DataRow In dataTable.Rows
+                If row.RowState = Global.System.Data.DataRowState.Added OrElse row.RowState = Global.System.Data.DataRowState.Modified Then
+                    For Each col As Global.System.Data.DataColumn In dataTable.Columns
+                        If col.DataType Is GetType(Boolean) AndAlso row.IsNull(col) AndAlso Not col.ReadOnly Then row(col) = False
+                    Next
+                End If
+            Next
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Connection.State
             If ((Me.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then Me.Connection.Open()
             Try
