@@ -23,8 +23,8 @@ Public Class frmControlNumbers
     End Sub
 
     ''' <summary>
-    ''' A range is kept when both ends are nine digits and From is not above To; a new range starts
-    ''' its counter at ControlFrom.
+    ''' A range is kept when both ends are nine digits and From is not above To; a counter below the
+    ''' range (a new range's 000000000) starts at ControlFrom.
     ''' </summary>
     Friend Function SaveRanges() As Boolean
         Me.Validate()
@@ -37,7 +37,7 @@ Public Class frmControlNumbers
                 MsgBox("Each range needs a 9-digit From and To, From not above To.", MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
                 Return False
             End If
-            If row.IsControlMaxNull OrElse row.ControlMax = "" Then row.ControlMax = f
+            If row.IsControlMaxNull OrElse Val(row.ControlMax) < CLng(f) Then row.ControlMax = f
         Next
         Try
             TblControlNumbersTableAdapter.Update(DsClientData.tblControlNumbers)

@@ -95,4 +95,82 @@ Public Class JobTests
             Assert.Equal("000000101", CStr(f.Scalar("SELECT ControlMax FROM tblControlNumbers")))
         End Using
     End Sub
+
+    ''' <summary>Import: a valid row makes its payee and form, a row with a bad SSN goes to the error
+    ''' report; a second import of the same SSN reuses the payee. The batch is logged and deletable.</summary>
+    <Fact>
+    Public Sub ImportsRowsReportsErrorsAndDeletesBatch()
+        Using f As New F4807DFile
+            Dim nav = f.Nav()
+            Dim layout As New dsImport.F4807DImportLayoutDataTable
+            For Each ssn In {"584-12-3456", "12"}
+                Dim r = layout.NewF4807DImportLayoutRow
+                r.SocialSecurityNo = ssn : r.Name = "JUAN DEL PUEBLO" : r.PayeeAddress1 = "CALLE 1" : r.PayeeCity = "PONCE" : r.PayeeState = "PR" : r.PayeeZipCode = "00731"
+                r.CustomerNo = "C-100" : r.Line01Acc = "ACC-1" : r.Line01Tot = "100.50" : r.Line01Int = "2"
+                layout.Rows.Add(r)
+            Next
+            F4807DFile.Run(nav, "ProcessImportData", layout, 0)
+            layout.Rows.RemoveAt(1)
+            F4807DFile.Run(nav, "ProcessImportData", layout, 1)
+            Assert.Equal("2|1|100.5", CStr(f.Scalar("SELECT COUNT(*) || '|' || COUNT(DISTINCT PayeeID) || '|' || MAX(Line01Tot) FROM tblF4807D")))
+            Assert.Equal(1, f.Previews.Count)
+            Assert.Equal(2, Grid(nav).Count)
+            Dim batches As New frmImportBatch(f.TaxReturn)
+            Assert.Equal(2, batches.Batches.Rows.Count)
+            batches.DeleteBatch(CInt(batches.Batches.Rows(0)("ImportID")))
+            Assert.Equal("0|0", CStr(f.Scalar("SELECT (SELECT COUNT(*) FROM tblF4807D) || '|' || (SELECT COUNT(*) FROM tblPayees)")))
+        End Using
+    End Sub
+
+    ''' <summary>New forms for payees on file: one blank 480.7D per ticked payee.</summary>
+    <Fact>
+    Public Sub AddsFormsForExistingPayees()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1D, 0D)
+            Dim sel As New frmPayeeSelect(f.TaxReturn)
+            Dim ids = sel.AddForms(New List(Of Integer) From {CInt(f.Scalar("SELECT PayeeID FROM tblPayees"))})
+            Assert.Single(ids)
+            Assert.Equal(2L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807D WHERE EntityID = 1")))
+        End Using
+    End Sub
+
+    ''' <summary>Control numbers: a range needs nine-digit ends in order; numbers are assigned in the
+    ''' sort order of the settings; the reset clears the forms' numbers and restarts the range.</summary>
+    <Fact>
+    Public Sub ControlNumberRangesAssignInSortOrderAndReset()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "ZOE", 1D, 0D)
+            f.AddForm("584123457", "ANA", 1D, 0D)
+            Dim cn As New frmControlNumbers(f.TaxReturn, "480.7D")
+            Dim ds = CType(F4807DFile.Field(cn, "DsClientData"), dsClientData)
+            Dim row = ds.tblControlNumbers.NewtblControlNumbersRow
+            row.ControlFrom = "000000200" : row.ControlTo = "000000100"
+            ds.tblControlNumbers.AddtblControlNumbersRow(row)
+            Assert.False(cn.SaveRanges())
+            row.ControlTo = "000000299"
+            Assert.True(cn.SaveRanges())
+            Dim st As New frmSettings(f.TaxReturn)
+            CType(F4807DFile.Field(st, "lstSelected"), ListBox).Items.Add("Name")
+            st.SaveSettings()
+            Assert.True(New ControlNumbers(f.TaxReturn).AssignControlNumbers())
+            Assert.Equal("ANA:000000200|ZOE:000000201|000000202", CStr(f.Scalar("SELECT (SELECT group_concat(x, '|') FROM (SELECT p.Name || ':' || d.ControlNo AS x FROM tblF4807D d JOIN tblPayees p ON d.PayeeID = p.PayeeID ORDER BY p.Name)) || '|' || (SELECT ControlMax FROM tblControlNumbers)")))
+            Dim nav = f.Nav()
+            CType(F4807DFile.Field(nav, "ResetControlNumbersToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Assert.Equal("0|000000200", CStr(f.Scalar("SELECT (SELECT COUNT(ControlNo) FROM tblF4807D) || '|' || (SELECT ControlMax FROM tblControlNumbers)")))
+        End Using
+    End Sub
+
+    ''' <summary>Validation: a payee with a bad zip code or a negative amount stops the filing and shows the error report.</summary>
+    <Fact>
+    Public Sub ValidationReportsBadPayeesAndAmounts()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1D, 0D)
+            Assert.True(New ElectronicFiling(f.TaxReturn).ValidF4807D())
+            f.Sql("UPDATE tblF4807D SET Line03Tot = -5;")
+            Assert.False(New ElectronicFiling(f.TaxReturn).ValidF4807D())
+            f.Sql("UPDATE tblF4807D SET Line03Tot = 5; UPDATE tblPayees SET PayeeZip = '7';")
+            Assert.False(New ElectronicFiling(f.TaxReturn).ValidF4807D())
+            Assert.Equal(2, f.Previews.Count)
+        End Using
+    End Sub
 End Class
