@@ -56,10 +56,19 @@ Public Class F4807DFile
     ''' <summary>Stores a payee and its 480.7D with Line01 amount/interest; returns the form's ID.</summary>
     Public Function AddForm(ByVal ssn As String, ByVal name As String, ByVal amount As Decimal, ByVal interest As Decimal, Optional ByVal filed As Boolean = False) As Integer
         Sql(String.Format("INSERT INTO tblPayees (EntityID, Name, SocialSecurityNo, PayeeAddress1, PayeeAddress2, PayeeCity, PayeeState, PayeeZip) VALUES (1, '{1}', '{0}', 'CALLE 1', '', 'PONCE', 'PR', '00731');" &
-            "INSERT INTO tblF4807D (EntityID, PayeeID, CustomerNo, Line01Acc, Line01Tot, Line01Int, EFiled) VALUES (1, (SELECT MAX(PayeeID) FROM tblPayees), 'C-1', 'ACC1', {2}, {3}, {4});",
+            "INSERT INTO tblF4807D (EntityID, PayeeID, CustomerNo, Line01Acc, Line01Tot, Line01Int, EFiled) VALUES (1, (SELECT MAX(PayeeID) FROM tblPayees), 'C-100', 'ACC1', {2}, {3}, {4});",
             ssn, name, amount, interest, If(filed, -1, 0)))
         Return CInt(Scalar("SELECT MAX(F4807DID) FROM tblF4807D"))
     End Function
+
+    ''' <summary>Pumps the window's messages until the condition holds (at most 5 s).</summary>
+    Public Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until = Now.AddSeconds(5)
+        Do Until condition() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
 
     ''' <summary>Runs SQL on the file with the sqlite3 tool (test data only).</summary>
     Public Sub Sql(ByVal text As String)

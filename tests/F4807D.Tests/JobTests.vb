@@ -173,4 +173,27 @@ Public Class JobTests
             Assert.Equal(2, f.Previews.Count)
         End Using
     End Sub
+
+    ''' <summary>One form printed from its editor and deleted there; the list exported to the Excel layout.</summary>
+    <Fact>
+    Public Sub PrintsDeletesAndExports()
+        Using f As New F4807DFile
+            Dim id = f.AddForm("584123456", "JUAN DEL PUEBLO", 1200.5D, 30.25D)
+            f.AddForm("584123457", "ANA DEL PUEBLO", 10D, 0D)
+            Dim nav = f.Nav()
+            Dim xls = IO.Path.Combine(f.DataPath, "export.xls")
+            Assert.True(nav.ExportToExcel(xls))
+            Dim sheet = Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(xls))
+            Assert.Contains("ANA DEL PUEBLO", sheet)
+            Assert.Contains("584123456", sheet)
+            Dim frm As New frmF4807D(f.TaxReturn, id)
+            f.Container.Controls.Add(frm)
+            Application.DoEvents()
+            CType(F4807DFile.Field(frm, "btnPrint"), Button).PerformClick()
+            F4807DFile.WaitFor(Function() f.Previews.Count > 0)
+            Assert.Equal({"F480.7D"}, f.Previews.ToArray())
+            CType(F4807DFile.Field(frm, "btnDelete"), Button).PerformClick()
+            Assert.Equal(1L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807D")))
+        End Using
+    End Sub
 End Class
