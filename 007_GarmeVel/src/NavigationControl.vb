@@ -693,12 +693,13 @@ Partial Public Class NavigationControl
 
                 Try
 
+                    tblF4807DTableAdapter.FillBlanks(Me.DsClientData.tblF4807D, EntityID)
                     ProgDialog.progressMax = 2 + Me.DsClientData.tblF4807D.Rows.Count
                     ProgDialog.Show()
                     ProgDialog.IncreaseProgress()
 
-                    ' Each row held in tblF4807D is passed to DeleteForm. Its progress maximum is
-                    ' that row count plus two.
+                    ' Each blank form (all amounts zero) is passed to DeleteForm. Its progress
+                    ' maximum is that row count plus two.
                     For Each rowa As dsClientData.tblF4807DRow In Me.DsClientData.tblF4807D.Rows
                         ProgDialog.IncreaseProgress()
                         tblF4807DTableAdapter.DeleteForm(rowa.F4807DID)

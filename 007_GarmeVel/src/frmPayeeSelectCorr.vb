@@ -165,28 +165,6 @@ Public Class frmPayeeSelectCorr
         Me.PayeeCityDataGridViewTextBoxColumn.Visible = viewDetails
         Me.PayeeStateDataGridViewTextBoxColumn.Visible = viewDetails
         Me.PayeeZipDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.AcctNumberDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.OptFormDistDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.OptPlanDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid1DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid2DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid3DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid4DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid5DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid6DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid7DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid8DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid9DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid10DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid11DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid14EDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid12DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid13DataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid14ADataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid14BDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid14CDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.Paid14DDataGridViewTextBoxColumn.Visible = viewDetails
-        Me.DistributionCodeDataGridViewTextBoxColumn.Visible = viewDetails
     End Sub
 
     Private Function GetTextLanguage(ByVal parEnglishText As String, ByVal parSpanishText As String) As String

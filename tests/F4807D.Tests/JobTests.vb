@@ -196,4 +196,26 @@ Public Class JobTests
             Assert.Equal(1L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807D")))
         End Using
     End Sub
+
+    ''' <summary>The list: select all, print the payee copies, delete blank forms, delete the selected ones.</summary>
+    <Fact>
+    Public Sub ListPrintsAndDeletes()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1200.5D, 30.25D)
+            f.AddForm("584123457", "ANA DEL PUEBLO", 0D, 0D)
+            Dim nav = f.Nav()
+            CType(F4807DFile.Field(nav, "btnSelectAll"), Button).PerformClick()
+            CType(F4807DFile.Field(nav, "PayeesCopyToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            F4807DFile.WaitFor(Function() f.Previews.Count > 0)
+            Assert.Equal({"F480.7D"}, f.Previews.ToArray())
+            CType(F4807DFile.Field(nav, "DeleteBlankToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Assert.Equal("JUAN DEL PUEBLO", CStr(f.Scalar("SELECT group_concat(p.Name) FROM tblF4807D d JOIN tblPayees p ON d.PayeeID = p.PayeeID")))
+            For i = 1 To 2 ' the button toggles; the grid was reloaded with nothing ticked
+                CType(F4807DFile.Field(nav, "btnSelectAll"), Button).PerformClick()
+            Next
+            CType(F4807DFile.Field(nav, "DeleteSelectedFormsToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807D")))
+            Assert.Equal(0, Grid(nav).Count)
+        End Using
+    End Sub
 End Class

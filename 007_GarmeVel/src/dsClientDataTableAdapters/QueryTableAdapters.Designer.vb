@@ -113,6 +113,12 @@ Namespace dsClientDataTableAdapters
             Return Me.FillBy(dataTable, "SELECT * FROM tblF4807D WHERE (F4807DID = ?)", F4807DID)
         End Function
 
+        '''<summary>The entity's unfiled forms whose twenty amounts are all zero.</summary>
+        Public Function FillBlanks(ByVal dataTable As dsClientData.tblF4807DDataTable, ByVal EntityID As Integer) As Integer
+            Dim amounts As String = String.Join(" + ", Enumerable.Range(1, 10).Select(Function(i) String.Format("IFNULL(Line{0:00}Tot, 0) + IFNULL(Line{0:00}Int, 0)", i)))
+            Return Me.FillBy(dataTable, "SELECT * FROM tblF4807D WHERE (EntityID = ?) AND (EFiled = 0) AND (" & amounts & " = 0)", EntityID)
+        End Function
+
         Public Overloads Function Update(ByVal dataTable As dsClientData.tblF4807DDataTable) As Integer
             Return Me.UpdateTable(dataTable, "tblF4807D", "F4807DID")
         End Function
