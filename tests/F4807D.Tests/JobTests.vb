@@ -15,9 +15,11 @@ Public Class JobTests
     Public Sub RegistersAndListsOriginalsAndCorrections()
         Using f As New F4807DFile
             Assert.Equal(GarmeVel.PluginInterface3.IELReturnTypeEnum.F4807D, f.Plugin.ReturnType)
+            Dim nav = f.Nav()
+            Assert.IsType(Of frmF4807D)(f.Container.Controls(0))
             Dim id = f.AddForm("584123456", "JUAN DEL PUEBLO", 100D, 5D)
             f.Sql("INSERT INTO tblF4807Dc (F4807DID, EntityID, Name, SocialSecurityNo) VALUES (" & id & ", 1, 'JUAN DEL PUEBLO', '584123456');")
-            Dim nav = f.Nav()
+            F4807DFile.Run(nav, "LoadData")
             Assert.Equal({1, 2}, Grid(nav).Select(Function(r) r.OrigAmend).OrderBy(Function(x) x).ToArray())
             Assert.Equal(1, CType(F4807DFile.Field(nav, "FormsDataGridView"), DataGridView).RowCount)
         End Using
@@ -216,6 +218,25 @@ Public Class JobTests
             CType(F4807DFile.Field(nav, "DeleteSelectedFormsToolStripMenuItem"), ToolStripMenuItem).PerformClick()
             Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807D")))
             Assert.Equal(0, Grid(nav).Count)
+        End Using
+    End Sub
+
+    ''' <summary>Record rules: a form whose amounts are all zero is void (X), a correction amended (A),
+    ''' and any correction makes the 480.5 summary amended.</summary>
+    <Fact>
+    Public Sub RecordsMarkVoidAndAmendedForms()
+        Using f As New F4807DFile
+            Dim id = f.AddForm("584123456", "JUAN DEL PUEBLO", 3D, 0D)
+            f.AddForm("584123457", "ANA DEL PUEBLO", 0D, 0D)
+            f.Sql("INSERT INTO tblF4807Dc (F4807DID, EntityID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, Line01Tot, AmendedDate) " &
+                  "SELECT F4807DID, 1, 'JUANA DEL PUEBLO', '584123456', 'CALLE 1', 'PONCE', 'PR', '00731', 7, '03/01/2012' FROM tblF4807D WHERE F4807DID = " & id & ";" &
+                  "INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7D', '000000100', '000000199', '000000100', 1);" &
+                  "UPDATE tblF4807Dc SET ControlNo = '000000050';")
+            Dim t7d As String = Nothing, t5 As String = Nothing
+            Assert.True(New ElectronicFiling(f.TaxReturn).CreateDiskIEL(t7d, t5))
+            Dim codes = t7d.Split({vbCr(0), vbLf(0)}, StringSplitOptions.RemoveEmptyEntries).Select(Function(r) r.Substring(14, 1) & r.Substring(40, 4)).OrderBy(Function(x) x)
+            Assert.Equal({"AJUAN", "XANA "}, codes.ToArray())
+            Assert.Equal("A", t5.Substring(14, 1))
         End Using
     End Sub
 End Class
