@@ -660,7 +660,12 @@ Public Class frmMainMenu
         Dim strFile As String
 
         Dim tr As New IELTaxReturn(Conn, IELTaxReturn.SelectedFormTypeEnum.W2)
-        strData = PS.W2.Instance.GetElectronicFileData(tr)
+        ' A plugin that throws cancels the file, as in the internet filing.
+        Try
+            strData = PS.W2.Instance.GetElectronicFileData(tr)
+        Catch ex As Exception
+            Return False
+        End Try
 
         ' The plugin returns the text "False" instead of file data when it cancels.
         If strData = "False" Then
@@ -754,7 +759,12 @@ Public Class frmMainMenu
         Dim strFile As String
 
         Dim tr As New IELTaxReturn(Conn, IELTaxReturn.SelectedFormTypeEnum.W2)
-        strData = PS.W2c.Instance.GetElectronicFileData(tr)
+        ' A plugin that throws cancels the file, as in the internet filing.
+        Try
+            strData = PS.W2c.Instance.GetElectronicFileData(tr)
+        Catch ex As Exception
+            Return False
+        End Try
 
         If strData = "False" Then
             Return False
@@ -855,6 +865,7 @@ Public Class frmMainMenu
                 Return False
             End If
         Catch ex As Exception
+            frmStatus.Close()
             Return False
         End Try
 
@@ -1055,6 +1066,7 @@ Public Class frmMainMenu
                 Return False
             End If
         Catch ex As Exception
+            frmStatus.Close()
             Return False
         End Try
 
