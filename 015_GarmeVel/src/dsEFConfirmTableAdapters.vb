@@ -24,11 +24,11 @@ Namespace dsEFConfirmTableAdapters
         End Function
     End Class
 
-    ''' <summary>Reads the confirmations with their date as text (tblEFConfirmationSummaries).</summary>
+    ''' <summary>Reads every filing with its status (tblEFConfirmationSummaries); the DataSet computes ConfirmationDateStr.</summary>
     Partial Public Class tblEFConfirmationSummariesTableAdapter
         Inherits Global.System.ComponentModel.Component
 
-        Private _adapter As New Global.System.Data.OleDb.OleDbDataAdapter(New Global.System.Data.OleDb.OleDbCommand("SELECT ConfirmationDate, ConfirmationStatus, AmendedForms, TotalRecords, FormType, ConfirmationNumber, ConfirmationID, ConfirmationDateStr FROM tblEFConfirmationSummaries"))
+        Private _adapter As New Global.System.Data.OleDb.OleDbDataAdapter(New Global.System.Data.OleDb.OleDbCommand("SELECT ConfirmationDate, ConfirmationStatus, AmendedForms, TotalRecords, FormType, ConfirmationNumber, ConfirmationID FROM tblEFConfirmationSummaries"))
 
         Friend Property Connection() As Global.System.Data.OleDb.OleDbConnection
             Get

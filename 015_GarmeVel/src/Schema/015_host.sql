@@ -93,8 +93,7 @@ CREATE VIEW tblEFConfirmationForms AS
     FROM tblEFConfirmation c INNER JOIN qryLastInternetEF q ON c.ConfirmationID = q.ConfirmationID;
 
 CREATE VIEW tblEFConfirmationSummaries AS
-    SELECT ConfirmationDate, ConfirmationStatus, AmendedForms, TotalRecords, FormType, ConfirmationNumber, ConfirmationID,
-           strftime('%m/%d/%Y', ConfirmationDate) AS ConfirmationDateStr
+    SELECT ConfirmationDate, ConfirmationStatus, AmendedForms, TotalRecords, FormType, ConfirmationNumber, ConfirmationID
     FROM tblEFConfirmation;
 
 -- Read by the host (menu counts, DeleteEmployeesNotInW2, filing marks); owned by the plugins.
