@@ -209,6 +209,8 @@ Public Class frmF4807Dc
             If MyHostType = ReturnType.IEL Then
                 F4807CAmendedCheckBox.Checked = True
                 AmendedDateTextBox.Text = Date.Now.ToShortDateString
+                ' The box is hidden, so its binding never writes the date: the row takes it here.
+                CType(tblF4807DcBindingSource.Current, DataRowView)("AmendedDate") = AmendedDateTextBox.Text
             End If
             ' Pending edits in the bound controls must be committed to the row before Update, or
             ' the field being edited is not written.
