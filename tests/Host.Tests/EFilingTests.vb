@@ -59,7 +59,6 @@ Public Class EFilingTests
     ''' <summary>A W-2c of a filed W-2 (and the filed 499R-3 it needs), as plugin 008's editor stores it.</summary>
     Private Sub AddW2c()
         Sql("INSERT INTO tblF499R3 (EntityID, F499R3NumberStatements, F499R3OperStartingDate, F499R3Amended) VALUES (1, 1, '01/01/2011', 0)")
-        Sql("INSERT INTO tblPayrollSettings (EntityID, MaxSocialSecurity, MaxSocSecTaxWith) VALUES (1, 106800, 4485.60)")
         Sql("INSERT INTO tblF499R2cW2c (EntityID, EmployeeID, F499R2W2ID, SocialSecurityNo, SocialSecurityNoCorr, FirstName, FirstNameCorr, MiddleName, MiddleNameCorr, LastMother, Address2Corr, LastFather, LastFatherCorr, LastMotherCorr, CompleteName, Address1Corr, CityCorr, StateCorr, ZipCodeCorr, ControlNumber, " &
             "Wages, WagesFlag, WagesCorr, WagesDiff, TotalWages, TotalWagesCorr, SocSecWages, SocSecWagesCorr, MedWagesTips, MedWagesTipsCorr, PayYearCorr, SignatureTitle, SignatureDate, ReasonsChange) VALUES " &
             "(1, 1, 1, '581234567', '581234567', 'JUAN', 'JUAN', '', '', 'RIVERA', '', 'TORRES', 'TORRES', 'RIVERA', 'JUAN TORRES RIVERA', 'CALLE 1', 'SAN JUAN', 'PR', '00901', '000000001', 1000, 1, 1200, 200, 1000, 1200, 1000, 1000, 1000, 1000, '2011', 'PRESIDENT', '01/15/2012', 'WAGES')")
