@@ -11,6 +11,8 @@ Module modStart
         Application.EnableVisualStyles()
         GetDLLInfo()
         MyErrorHandler = New ErrorHandler
+        ' An error no handler caught: .NET offers to continue, Mono ends the program; the error handler shows it and the program goes on.
+        AddHandler Application.ThreadException, Sub(sender, e) MyErrorHandler.Show(e.Exception)
         PS = New PluginServices
         PS.FindPlugins(GetApplicationPath())
         frmMain = My.Forms.Main
