@@ -58,7 +58,7 @@ Public Class NavigationControl
     ''' </summary>
     Private Sub LoadData(ByVal EntityID As Integer)
         Dim items As ListViewItem
-        For Each items In QuartersListView.Items
+        For Each items In QuartersListView.Items.Cast(Of ListViewItem).ToList()
             If items.Group.Name = "FormsGroup" Then
                 QuartersListView.Items.Remove(items)
             End If
@@ -119,10 +119,10 @@ Public Class NavigationControl
 
         End If
         If MyHostType = ReturnType.IEL Then
-            FormToolStrip.Visible = False
+            ' The Add/Delete/Transfer strip stays: under IEL it is the only way to add or delete a summary.
             ' Forms are appended after the two designer items, so index 1 is the Rev. 0808 blank
-            ' item. Every further call would remove whatever item then sits at index 1.
-            QuartersListView.Items(1).Remove()
+            ' item on the first call only; later calls leave the forms in place.
+            If QuartersListView.Items(1).Group.Name <> "FormsGroup" Then QuartersListView.Items(1).Remove()
             BasicSearchPanel.Visible = False
             NavigateBarCaption1.Visible = False
         End If
@@ -216,7 +216,8 @@ Public Class NavigationControl
     End Sub
 
     Private Sub QuartersListView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuartersListView.DoubleClick
-        If MyHostType <> ReturnType.IEL Then
+        ' Under IEL only the forms transfer on a double-click; the blank return it keeps listed opens as elsewhere.
+        If MyHostType <> ReturnType.IEL OrElse (QuartersListView.SelectedItems.Count > 0 AndAlso QuartersListView.SelectedItems(0).Group.Name <> "FormsGroup") Then
             Dim TemplatePath As String
             If MyHostType = ReturnType.ANNUAL Then
                 ' Replace changes every "ANN" in the path, so an application path ending in "\ANN"
