@@ -82,9 +82,9 @@ Public Class Plugin
         End Get
     End Property
 
-    Public ReadOnly Property ReturnType() As GarmeVel.AnnualType Implements AnnualReturn.ReturnType
+    Public ReadOnly Property ReturnType() As AnnualType Implements AnnualReturn.ReturnType
         Get
-            Return GarmeVel.AnnualType.InformativeReturn
+            Return AnnualType.InformativeReturn
         End Get
     End Property
 
