@@ -2,6 +2,13 @@ Imports GarmeVel
 Imports GarmeVel.PluginInterface3
 Imports Xunit
 
+Public Module Ui
+    ''' <summary>Runs a button's or menu item's Click handler (PerformClick depends on Mono having mapped the window).</summary>
+    Public Sub Click(ByVal target As Object, ByVal handler As String)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
+    End Sub
+End Module
+
 ''' <summary>One test per job, through the plugin's own code on a company file; then the rules.</summary>
 Public Class JobTests
 
@@ -64,7 +71,7 @@ Public Class JobTests
             Dim frm As New frmF4807C(f.TaxReturn)
             f.Container.Controls.Add(frm)
             Fill(frm, "581234567")
-            frm.btnSave.PerformClick()
+            Click(frm, "btnSave_Click")
             Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")))
             Dim id = CInt(f.Scalar("SELECT F4807CID FROM tblF4807C"))
             ' Line 12 and 15E are the sum of 15A-15D.
@@ -79,7 +86,7 @@ Public Class JobTests
             again.Paid13NumericTextBox.Value = 2000D
             again.Paid4NumericTextBox.Value = 400D
             Leave(again)
-            again.btnSave.PerformClick()
+            Click(again, "btnSave_Click")
             Assert.Equal(2000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807C WHERE F4807CID = " & id)))
         End Using
     End Sub
@@ -91,7 +98,7 @@ Public Class JobTests
             f.Container.Controls.Add(frm)
             Fill(frm, "581234567")
             frm.Paid4NumericTextBox.Value = 150D
-            frm.btnSave.PerformClick()
+            Click(frm, "btnSave_Click")
             Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C")))
         End Using
     End Sub
@@ -104,7 +111,7 @@ Public Class JobTests
             For Each id In {filed, open}
                 Dim frm As New frmF4807C(f.TaxReturn, id)
                 f.Container.Controls.Add(frm)
-                frm.btnDelete.PerformClick()
+                Click(frm, "btnDelete_Click")
             Next
             Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807C")))
         End Using
@@ -130,10 +137,6 @@ End Class
 
 ''' <summary>The list's other jobs: corrections, import, control numbers.</summary>
 Public Class ListJobTests
-
-    Private Shared Sub Click(ByVal target As Object, ByVal handler As String)
-        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub Correction_IsAddedForFiledOriginalsOnly()
