@@ -114,7 +114,7 @@ Public Class frmPayeeSelect
                 Dim ID As Long = cmd.ExecuteScalar
                 CloseAllOpenedForms(TaxReturn)
                 Dim frm As New frmF4807C(TaxReturn, CInt(ID))
-                frm.Show()
+                OpenaForm(TaxReturn, frm)
                 Me.DialogResult = DialogResult.OK
                 Me.Close()
             Else
