@@ -187,4 +187,17 @@ Public Class ListJobTests
             Assert.Equal("100", f.Scalar("SELECT ControlMax FROM tblControlNumbers"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Validate_ReportsOnlyFormsInError()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Click(nav, "Validate4807CToolStripMenuItem_Click")
+            Assert.Contains(f.Messages, Function(m) m.Contains("successfully validated"))
+            f.Sql("UPDATE tblPayees SET PayeeZip = '9';")
+            Click(nav, "Validate4807CToolStripMenuItem_Click")
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+        End Using
+    End Sub
 End Class

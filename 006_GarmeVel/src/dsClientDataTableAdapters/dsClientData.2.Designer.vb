@@ -195,7 +195,7 @@ Namespace dsClientDataTableAdapters
                 "BasicInfo.ContactEmail, tblBasicInfo.CompanyPIN, tblBasicInfo.CompanyIndustrialCo"& _ 
                 "de, qryF4807C_Corr.AmendedDate, qryF4807C_Corr.Paid14, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         qryF4"& _ 
                 "807C_Corr.Paid15A, qryF4807C_Corr.Paid15B, qryF4807C_Corr.Paid15C, qryF4807C_Corr"& _ 
-                ".Paid15D, qryF4807C_Corr.Paid15E" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM            (qryF4807C_Corr INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         "& _ 
+                ".Paid15D, qryF4807C_Corr.Paid15E" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM            (qryF4807C_ElectronicFiling AS qryF4807C_Corr INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         "& _ 
                 "tblBasicInfo ON qryF4807C_Corr.EntityID = tblBasicInfo.EntityID)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE        (qryF4807C_Co"& _ 
                 "rr.EntityID = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
