@@ -47,9 +47,9 @@ Public Class Plugin
         My.Settings.Reload()
     End Sub
 
-    Public ReadOnly Property ReturnType() As ETSettingsType.IELReturnTypeEnum Implements IIELReturn.ReturnType
+    Public ReadOnly Property ReturnType() As IELReturnTypeEnum Implements IIELReturn.ReturnType
         Get
-            Return IELReturnTypeEnum.Other
+            Return IELReturnTypeEnum.F48030
         End Get
     End Property
 

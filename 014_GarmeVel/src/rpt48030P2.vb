@@ -1,0 +1,38 @@
+Option Strict Off
+Option Explicit On
+
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>The 480.30 report, page 2, over the return's data set (tblRptF48030).</summary>
+Public Class rpt48030P2
+    Inherits ReportClass
+
+    Public Sub New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "rpt48030P2.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "GarmeVel.rpt48030P2.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+End Class
