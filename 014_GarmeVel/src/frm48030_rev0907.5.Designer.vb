@@ -3181,7 +3181,6 @@ Partial Class frm48030_rev0907
         '
         Me.TblMunicipalCodesBindingSource.DataMember = "tblMunicipalCodes"
         Me.TblMunicipalCodesBindingSource.DataSource = Me.DsClientData
-        Me.TblMunicipalCodesBindingSource.Sort = "MunName"
         '
         'tblF48030PartITableAdapter
         '

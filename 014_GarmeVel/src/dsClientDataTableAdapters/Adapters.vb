@@ -90,9 +90,9 @@ Namespace dsClientDataTableAdapters
             End Try
         End Function
 
-        ''' <summary>The typed table's columns, as a select list.</summary>
+        ''' <summary>The typed table's columns, as a select list (EntityID1 is the entity's id again, as the joins named it).</summary>
         Friend Function ColumnList(ByVal dataTable As Global.System.Data.DataTable) As String
-            Return String.Join(", ", dataTable.Columns.Cast(Of Global.System.Data.DataColumn)().Where(Function(c) c.Expression = "").Select(Function(c) c.ColumnName))
+            Return String.Join(", ", dataTable.Columns.Cast(Of Global.System.Data.DataColumn)().Where(Function(c) c.Expression = "").Select(Function(c) If(c.ColumnName = "EntityID1", "EntityID AS EntityID1", c.ColumnName)))
         End Function
 
         ''' <summary>
@@ -100,7 +100,7 @@ Namespace dsClientDataTableAdapters
         ''' the other columns of the typed table are the ones written.
         ''' </summary>
         Friend Function Update(ByVal conn As OleDbConnection, ByVal dataTable As Global.System.Data.DataTable, ByVal dbTable As String, ByVal keyColumn As String, ByVal ParamArray skip() As String) As Integer
-            Dim names As String() = dataTable.Columns.Cast(Of Global.System.Data.DataColumn)().Where(Function(c) c.Expression = "" AndAlso c.ColumnName <> keyColumn AndAlso Not skip.Contains(c.ColumnName)).Select(Function(c) c.ColumnName).ToArray()
+            Dim names As String() = dataTable.Columns.Cast(Of Global.System.Data.DataColumn)().Where(Function(c) c.Expression = "" AndAlso c.ColumnName <> keyColumn AndAlso c.ColumnName <> "EntityID1" AndAlso Not skip.Contains(c.ColumnName)).Select(Function(c) c.ColumnName).ToArray()
             Dim da As New OleDbDataAdapter()
             da.UpdateCommand = New OleDbCommand("UPDATE " & dbTable & " SET " & String.Join(", ", names.Select(Function(n) n & " = ?")) & " WHERE (" & keyColumn & " = ?)", conn)
             For Each n As String In names
@@ -113,6 +113,13 @@ Namespace dsClientDataTableAdapters
             Next
             da.DeleteCommand = New OleDbCommand("DELETE FROM " & dbTable & " WHERE (" & keyColumn & " = ?)", conn)
             da.DeleteCommand.Parameters.Add(New OleDbParameter("Original_" & keyColumn, Nothing) With {.SourceColumn = keyColumn, .SourceVersion = Global.System.Data.DataRowVersion.Original})
+            ' A new row's unset amounts and flags are written as the file's defaults (0, False), not as Null.
+            For Each r As Global.System.Data.DataRow In dataTable.Rows
+                If r.RowState <> Global.System.Data.DataRowState.Added Then Continue For
+                For Each c As Global.System.Data.DataColumn In dataTable.Columns
+                    If c.Expression = "" AndAlso r.IsNull(c) AndAlso (c.DataType Is GetType(Decimal) OrElse c.DataType Is GetType(Boolean)) Then r(c) = Convert.ChangeType(0, c.DataType)
+                Next
+            Next
             Return da.Update(dataTable)
         End Function
     End Module
@@ -264,11 +271,11 @@ Namespace dsClientDataTableAdapters
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsClientData.tblF48030PartIDataTable, ByVal EntityID As Integer) As Integer
             If (Me.ClearBeforeFill = True) Then dataTable.Clear()
-            Return AdapterKit.Fill(Me.Connection, dataTable, "SELECT " & AdapterKit.ColumnList(New dsClientData.tblF48030PartIDataTable).Replace("EntityID1", "EntityID AS EntityID1") & " FROM tblF48030 WHERE (EntityID = ?)", New Object() {EntityID})
+            Return AdapterKit.Fill(Me.Connection, dataTable, "SELECT " & AdapterKit.ColumnList(New dsClientData.tblF48030PartIDataTable) & " FROM tblF48030 WHERE (EntityID = ?)", New Object() {EntityID})
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsClientData.tblF48030PartIDataTable) As Integer
-            Return AdapterKit.Update(Me.Connection, dataTable, "tblF48030", "F48030ID", "EntityID1")
+            Return AdapterKit.Update(Me.Connection, dataTable, "tblF48030", "F48030ID")
         End Function
     End Class
 

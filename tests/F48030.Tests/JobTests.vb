@@ -1,0 +1,129 @@
+Imports GarmeVel
+Imports Xunit
+
+''' <summary>
+''' The 480.30 jobs as the main menu's button runs them: the side panel on the company file (which
+''' under IEL transfers the stored 480.6C and opens the form), the editor, the other transfers, the
+''' electronic file and the print.
+''' </summary>
+Public Class JobTests
+
+    Private Shared Function Nav(ByVal f As F48030File) As NavigationControl
+        Return f.Nav()
+    End Function
+
+    Private Shared Function Form(ByVal f As F48030File) As frm48030_rev0907
+        Return f.Container.Controls.OfType(Of frm48030_rev0907)().Single()
+    End Function
+
+    Private Shared Function Box(ByVal frm As frm48030_rev0907, ByVal name As String) As Control
+        Return CType(F48030File.Field(frm, name), Control)
+    End Function
+
+    Private Shared Function Row(ByVal frm As frm48030_rev0907, ByVal part As String) As DataRowView
+        Return CType(CType(F48030File.Field(frm, part & "BindingSource"), BindingSource).Current, DataRowView)
+    End Function
+
+    <Fact>
+    Public Sub RegistersCreatesOpensAndDeletesTheForm()
+        Using f As New F48030File
+            Assert.Equal(GarmeVel.PluginInterface3.IELReturnTypeEnum.F48030, f.Plugin.ReturnType)
+            Dim nv = Nav(f)
+            Assert.Contains("There are no returns to transfer.", f.Messages)
+            F48030File.Run(nv, "AddQuarterButton_Click", nv, EventArgs.Empty)
+            Assert.Equal(1L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF48030 WHERE EntityID = 1")))
+            Assert.IsType(Of frm48030_rev0907)(f.Container.Controls(0))
+            F48030File.Run(nv, "AddQuarterButton_Click", nv, EventArgs.Empty)
+            Assert.Contains("You can only create one form by tax year.", f.Messages)
+            nv.Visible = True
+            Dim lv = CType(F48030File.Field(nv, "QuartersListView"), ListView)
+            lv.Items.Cast(Of ListViewItem).First(Function(i) i.Name = "Q1").Selected = True
+            F48030File.Run(nv, "DeleteQuarterButton_Click", nv, EventArgs.Empty)
+            Assert.True(0L = Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF48030")), String.Join("/", f.Messages))
+        End Using
+    End Sub
+
+    ''' <summary>Under IEL the panel transfers the 480.6C (type 5) sums and opens the form on them.</summary>
+    <Fact>
+    Public Sub OpensFilledFromTheStored4806C()
+        Using f As New F48030File
+            f.Add4806("5", 100D, 10D)
+            f.Add4806("5", 50D, 5D)
+            f.Add4806("3", 999D, 99D)
+            Nav(f)
+            Dim frm = Form(f)
+            Assert.Equal({150D, 1650D}, {"F48030_C1_L01", "F48030_C1_Total"}.Select(Function(c) CDec(Row(frm, "tblF48030PartI")(c))))
+            ' Under IEL column 5 (deposited) is left for the user.
+            Assert.Equal("15|0", CStr(f.Scalar("SELECT F48030_C2_L11 || '|' || F48030_C5_L11 FROM tblF48030")))
+        End Using
+    End Sub
+
+    ''' <summary>Edits compute (C4 = C2 - C3, excess/deficiency, totals, monthly difference, amount due), validate and save.</summary>
+    <Fact>
+    Public Sub EditsComputesValidatesAndSaves()
+        Using f As New F48030File
+            f.Sql("INSERT INTO tblF48030 (EntityID) VALUES (1);")
+            Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(frm)
+            Dim p1 = Row(frm, "tblF48030PartI")
+            Dim p2 = Row(frm, "tblF48030PartII")
+            p1("F48030_C1_L01") = 1000D : p1("F48030_C2_L01") = 100D : p1("F48030_C3_L01") = 30D : p1("F48030_C5_L01") = 60D
+            p2("TaxPaid01") = 1000D : p2("TaxWith01") = 100D : p2("TaxDep01") = 60D
+            F48030File.Run(frm, "ComputeForm")
+            Assert.Equal({70D, 0D, 10D, 1000D, 40D, 10D, 0D}, {p1("F48030_C4_L01"), p1("F48030_C6_L01"), p1("F48030_C7_L01"), p1("F48030_C1_Total"), p2("Diff01"), p2("AmountToPaid"), p2("CreditForward")}.Select(Function(x) CDec(x)))
+            p1("F48030_C3_L01") = 50D
+            F48030File.Run(frm, "ComputeForm")
+            Assert.Equal({0D, 10D}, {p2("AmountToPaid"), p2("CreditForward")}.Select(Function(x) CDec(x)))
+            Assert.False(CBool(F48030File.Run(frm, "SaveData")))
+            Assert.NotEqual("", CType(F48030File.Field(frm, "CEGerror"), ErrorProvider).GetError(Box(frm, "F48030TypeOfIndustryTextBox")))
+            Box(frm, "F48030TypeOfIndustryTextBox").Text = "CONSULTING"
+            Box(frm, "CompanyPhysicalAddress1TextBox").Text = "CALLE 1"
+            Box(frm, "CompanyPostalCityTextBox").Text = "SAN JUAN"
+            Box(frm, "CompanyPostalStateTextBox").Text = "PR"
+            Box(frm, "CompanyPostalZipMaskedTextBox").Text = "00901"
+            CType(F48030File.Field(frm, "RadioButtonExt2"), RadioButton).Checked = True
+            Box(frm, "CompanyIndustrialCodeTextBox").Text = "5400"
+            CType(Box(frm, "CompanyMuninIDComboBox"), ComboBox).SelectedValue = 65
+            Assert.True(CBool(F48030File.Run(frm, "SaveData")))
+            Assert.Equal("CONSULTING|2|70|10|65", CStr(f.Scalar("SELECT F48030TypeOfIndustry || '|' || ChangeOfAddress || '|' || F48030_C4_L01 || '|' || CreditForward || '|' || CompanyMuninID FROM tblF48030, tblBasicInfo")))
+            Dim again As New frm48030_rev0907(f.TaxReturn, 1)
+            Assert.Equal("CONSULTING", Box(again, "F48030TypeOfIndustryTextBox").Text)
+        End Using
+    End Sub
+
+    ''' <summary>The transfer from transactions puts each payment line's and each month's sums in place of what was there.</summary>
+    <Fact>
+    Public Sub TransfersFromTransactions()
+        Using f As New F48030File
+            f.Sql("INSERT INTO tblF48030 (EntityID, F48030_C1_L05) VALUES (1, 77);" &
+                  "INSERT INTO tblTypeOfPmtInfo (TypeOfPmtID, LineNumberC) VALUES (1, 2), (2, 4);" &
+                  "INSERT INTO tblTransactions (TransID, EntityID, PayeeID, TransDate) VALUES (1, 1, 1, '2011-03-05'), (2, 1, 1, '2011-07-01');" &
+                  "INSERT INTO tblTransDetail (TransID, TypeOfPmtID, AmountBilled, AmountWithheld) VALUES (1, 1, 200, 40), (2, 1, 100, 20), (2, 2, 10, 2);")
+            ' The menu item shows under the withholding host only, which hands an InformativeTaxReturn.
+            modUtilities.MyHostType = modUtilities.ReturnType.PARENT
+            Try
+                Assert.True(TransferFromTransactions(New InformativeTaxReturn(f.Path) With {.EntityID = 1}))
+            Finally
+                modUtilities.MyHostType = modUtilities.ReturnType.IEL
+            End Try
+            Assert.Equal("300|60|10|0|200|40|110", CStr(f.Scalar("SELECT F48030_C1_L02 || '|' || F48030_C5_L02 || '|' || F48030_C1_L04 || '|' || F48030_C1_L05 || '|' || TaxPaid03 || '|' || TaxDep03 || '|' || TaxPaid07 FROM tblF48030")))
+        End Using
+    End Sub
+
+    ''' <summary>Validation reports a form whose parts disagree; the electronic file is F48030Y11.txt of fixed-width records.</summary>
+    <Fact>
+    Public Sub ValidatesAndWritesTheElectronicFile()
+        Using f As New F48030File
+            f.Sql("UPDATE tblBasicInfo SET CompanyPhysicalAddress1 = 'CALLE 1', CompanyMuninID = 65, CompanyIndustrialCode = '5400' WHERE EntityID = 1;" &
+                  "INSERT INTO tblF48030 (EntityID, F48030TypeOfIndustry, ChangeOfAddress, F48030_C1_L01, F48030_C1_Total, TaxPaid01, TaxPaidTotal) VALUES (1, 'CONSULTING', 2, 100, 100, 100, 100);")
+            Dim ef As New ElectronicFiling(f.TaxReturn)
+            Assert.True(ef.ValidF48030)
+            Dim text As String = ef.CreateDiskIEL
+            Assert.False(String.IsNullOrEmpty(text))
+            Assert.NotEqual(0L, Convert.ToInt64(f.Scalar("SELECT EFiled FROM tblF48030")))
+            f.Sql("UPDATE tblF48030 SET TaxPaidTotal = 5;")
+            Assert.False(ef.ValidF48030)
+        End Using
+    End Sub
+
+End Class
