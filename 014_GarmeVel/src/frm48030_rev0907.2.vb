@@ -53,6 +53,7 @@ Partial Public Class frm48030_rev0907
         ' The municipal codes come from an embedded XML resource, not from the client file
         ' connection.
         Me.DsClientData.tblMunicipalCodes.ReadXml(New XmlTextReader(New System.IO.StringReader(My.Resources.MunicipalCodes)))
+        Me.TblMunicipalCodesBindingSource.ResetBindings(False)
 
         'Applying the settings to controls
         Me.Font = My.Settings.DefaultFont

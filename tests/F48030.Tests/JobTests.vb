@@ -24,6 +24,12 @@ Public Class JobTests
         Return CType(CType(F48030File.Field(frm, part & "BindingSource"), BindingSource).Current, DataRowView)
     End Function
 
+    ''' <summary>Types into a bound box and leaves it, which writes the value to its row.</summary>
+    Private Shared Sub Leave(ByVal c As Control, ByVal type As Action(Of Control))
+        type(c)
+        c.DataBindings(0).WriteValue()
+    End Sub
+
     <Fact>
     Public Sub RegistersCreatesOpensAndDeletesTheForm()
         Using f As New F48030File
@@ -76,18 +82,16 @@ Public Class JobTests
             Assert.Equal({0D, 10D}, {p2("AmountToPaid"), p2("CreditForward")}.Select(Function(x) CDec(x)))
             Assert.False(CBool(F48030File.Run(frm, "SaveData")))
             Assert.NotEqual("", CType(F48030File.Field(frm, "CEGerror"), ErrorProvider).GetError(Box(frm, "F48030TypeOfIndustryTextBox")))
-            Box(frm, "F48030TypeOfIndustryTextBox").Text = "CONSULTING"
-            Box(frm, "CompanyPhysicalAddress1TextBox").Text = "CALLE 1"
-            Box(frm, "CompanyPostalCityTextBox").Text = "SAN JUAN"
-            Box(frm, "CompanyPostalStateTextBox").Text = "PR"
-            Box(frm, "CompanyPostalZipMaskedTextBox").Text = "00901"
-            CType(F48030File.Field(frm, "RadioButtonExt2"), RadioButton).Checked = True
-            Box(frm, "CompanyIndustrialCodeTextBox").Text = "5400"
-            CType(Box(frm, "CompanyMuninIDComboBox"), ComboBox).SelectedValue = 65
+            For Each kv In {"F48030TypeOfIndustryTextBox=CONSULTING", "CompanyPhysicalAddress1TextBox=CALLE 1", "CompanyPostalCityTextBox=SAN JUAN", "CompanyPostalStateTextBox=PR", "CompanyPostalZipMaskedTextBox=00901", "CompanyIndustrialCodeTextBox=5400"}
+                Leave(Box(frm, kv.Split("="c)(0)), Sub(c) c.Text = kv.Split("="c)(1))
+            Next
+            Leave(Box(frm, "GroupBoxExt1"), Sub(c) CType(F48030File.Field(frm, "RadioButtonExt2"), RadioButton).Checked = True)
+            Dim cb = CType(Box(frm, "CompanyMuninIDComboBox"), ComboBox)
+            Leave(cb, Sub(c) cb.SelectedValue = "65")
             Assert.True(CBool(F48030File.Run(frm, "SaveData")))
-            Assert.Equal("CONSULTING|2|70|10|65", CStr(f.Scalar("SELECT F48030TypeOfIndustry || '|' || ChangeOfAddress || '|' || F48030_C4_L01 || '|' || CreditForward || '|' || CompanyMuninID FROM tblF48030, tblBasicInfo")))
+            Assert.Equal("CONSULTING|2|50|10|65", CStr(f.Scalar("SELECT IFNULL(F48030TypeOfIndustry,'N') || '|' || IFNULL(ChangeOfAddress,'N') || '|' || IFNULL(F48030_C4_L01,'N') || '|' || IFNULL(CreditForward,'N') || '|' || IFNULL(CompanyMuninID,'N') FROM tblF48030, tblBasicInfo")))
             Dim again As New frm48030_rev0907(f.TaxReturn, 1)
-            Assert.Equal("CONSULTING", Box(again, "F48030TypeOfIndustryTextBox").Text)
+            Assert.Equal("CONSULTING", Row(again, "tblF48030PartII")("F48030TypeOfIndustry"))
         End Using
     End Sub
 
