@@ -43,6 +43,7 @@ Public Class JobTests
             Assert.Contains("You can only create one form by tax year.", f.Messages)
             nv.Visible = True
             Dim lv = CType(F48030File.Field(nv, "QuartersListView"), ListView)
+            lv.Visible = True : lv.CreateControl()
             lv.Items.Cast(Of ListViewItem).First(Function(i) i.Name = "Q1").Selected = True
             F48030File.Run(nv, "DeleteQuarterButton_Click", nv, EventArgs.Empty)
             Assert.True(0L = Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF48030")), String.Join("/", f.Messages))
