@@ -131,4 +131,26 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Under IEL the PDF carries the e-filed signature when every 480.6C is filed, else the watermark; the page reports preview.</summary>
+    <Fact>
+    Public Sub PrintsThePdfAndTheReports()
+        Using f As New F48030File
+            f.Add4806("5", 100D, 10D)
+            f.Sql("UPDATE tblBasicInfo SET CompanyMuninID = 65 WHERE EntityID = 1;" &
+                  "INSERT INTO tblF48030 (EntityID, F48030_C1_L01, F48030_C1_Total) VALUES (1, 100, 100);")
+            Dim print As New Printpdf(f.TaxReturn)
+            Dim doc = CType(F48030File.Run(print, "PrintDocument", 1), VALRENO.Utilities.PDFClass.PrintDocumentInfo)
+            Dim par = Function(k As String) doc.parameters.LastOrDefault(Function(p) p.Key = k).Value
+            Assert.EndsWith("F48030_rev2311.pdf", doc.template)
+            Assert.Equal({"66-0123456", "65", "Filed and signed electronically"}, {"CompanyIDNumber1", "MunicipalCode", "EFSigned"}.Select(par))
+            f.Add4806("5", 1D, 1D, False)
+            doc = CType(F48030File.Run(print, "PrintDocument", 1), VALRENO.Utilities.PDFClass.PrintDocumentInfo)
+            Assert.Equal("NOT FILED ELECTRONICALLY", par("WatermarkIEL"))
+            Dim nv = f.Nav()
+            nv.PrintReport(1)
+            nv.PrintReport(2)
+            Assert.Equal(2, Application.OpenForms.Cast(Of Form).Count(Function(x) x.GetType().Name = "ReportPreview"))
+        End Using
+    End Sub
+
 End Class
