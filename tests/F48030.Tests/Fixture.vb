@@ -123,6 +123,8 @@ Public Class F48030File
     ''' <summary>Answers the open message box (Yes where offered, else OK).</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim folder = FolderDialogOf(f)
+            If folder IsNot Nothing Then folder.SelectedPath = IO.Path.GetTempPath() : f.DialogResult = DialogResult.OK : Continue For
             If f.GetType().Name = "ReportPreview" Then Messages.Add("Report " & f.Text) : f.Close() : Continue For
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -132,6 +134,18 @@ Public Class F48030File
             If b IsNot Nothing Then b.PerformClick() Else f.Close()
         Next
     End Sub
+
+    ''' <summary>The folder dialog a dialog window belongs to (answered with the temp folder).</summary>
+    Private Shared Function FolderDialogOf(ByVal f As Form) As FolderBrowserDialog
+        Dim t As Type = f.GetType()
+        Do While t IsNot Nothing
+            For Each fi In t.GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+                If TypeOf fi.GetValue(f) Is FolderBrowserDialog Then Return CType(fi.GetValue(f), FolderBrowserDialog)
+            Next
+            t = t.BaseType
+        Loop
+        Return Nothing
+    End Function
 
     Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))

@@ -123,8 +123,13 @@ Public Class JobTests
                   "INSERT INTO tblF48030 (EntityID, F48030TypeOfIndustry, ChangeOfAddress, F48030_C1_L01, F48030_C1_Total, TaxPaid01, TaxPaidTotal) VALUES (1, 'CONSULTING', 2, 100, 100, 100, 100);")
             Dim ef As New ElectronicFiling(f.TaxReturn)
             Assert.True(ef.ValidF48030)
-            Dim text As String = ef.CreateDiskIEL
-            Assert.False(String.IsNullOrEmpty(text))
+            Dim disk = IO.Path.Combine(IO.Path.GetTempPath(), "F48030Y11.txt")
+            IO.File.Delete(disk)
+            Assert.True(ef.CreateDisk)
+            Dim record = IO.File.ReadAllLines(disk)(0)
+            ' Blank, employer number zeros, 2 blanks, "9", "1", O(riginal)/A(mended), 2 blanks, tax year.
+            Assert.Equal(" 000000000  91O  2011", record.Substring(0, 21))
+            Assert.StartsWith(record, ef.CreateDiskIEL)
             Assert.NotEqual(0L, Convert.ToInt64(f.Scalar("SELECT EFiled FROM tblF48030")))
             f.Sql("UPDATE tblF48030 SET TaxPaidTotal = 5;")
             Assert.False(ef.ValidF48030)
