@@ -324,7 +324,7 @@ Partial Class frm48030_rev0907
         '
         Me.CollapsablePanel1.AnimationRate = 20
         Me.CollapsablePanel1.BackColor = System.Drawing.Color.Transparent
-        Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel4)
         Me.CollapsablePanel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.CollapsablePanel1.HeaderIndent = 0
         Me.CollapsablePanel1.HeaderText = "Basic Information"
@@ -338,7 +338,7 @@ Partial Class frm48030_rev0907
         Me.CollapsablePanel1.ShowHelp = False
         Me.CollapsablePanel1.Size = New System.Drawing.Size(880, 200)
         Me.CollapsablePanel1.TabIndex = 0
-        Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel4)
+        Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel1)
         '
         'TableLayoutPanel1
         '
@@ -451,13 +451,13 @@ Partial Class frm48030_rev0907
         Me.GroupBoxExt1.Controls.Add(Me.RadioButtonExt6)
         Me.GroupBoxExt1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.tblF48030PartIIBindingSource, "ChangeOfAddress", True))
         Me.GroupBoxExt1.Name = "GroupBoxExt1"
-        Me.GroupBoxExt1.Size = New System.Drawing.Size(150, 38)
+        Me.GroupBoxExt1.Size = New System.Drawing.Size(155, 38)
         Me.GroupBoxExt1.TabIndex = 8
         Me.GroupBoxExt1.TabStop = False
         '
         'RadioButtonExt1
         '
-        Me.RadioButtonExt1.AutoSize = True
+        Me.RadioButtonExt1.Size = New System.Drawing.Size(60, 18)
         Me.RadioButtonExt1.Location = New System.Drawing.Point(8, 14)
         Me.RadioButtonExt1.Name = "RadioButtonExt1"
         Me.RadioButtonExt1.TabIndex = 9
@@ -467,8 +467,8 @@ Partial Class frm48030_rev0907
         '
         'RadioButtonExt2
         '
-        Me.RadioButtonExt2.AutoSize = True
-        Me.RadioButtonExt2.Location = New System.Drawing.Point(70, 14)
+        Me.RadioButtonExt2.Size = New System.Drawing.Size(60, 18)
+        Me.RadioButtonExt2.Location = New System.Drawing.Point(80, 14)
         Me.RadioButtonExt2.Name = "RadioButtonExt2"
         Me.RadioButtonExt2.TabIndex = 10
         Me.RadioButtonExt2.Text = "No"
@@ -477,8 +477,8 @@ Partial Class frm48030_rev0907
         '
         'RadioButtonExt6
         '
-        Me.RadioButtonExt6.AutoSize = True
-        Me.RadioButtonExt6.Location = New System.Drawing.Point(120, 14)
+        Me.RadioButtonExt6.Size = New System.Drawing.Size(60, 18)
+        Me.RadioButtonExt6.Location = New System.Drawing.Point(140, 14)
         Me.RadioButtonExt6.Name = "RadioButtonExt6"
         Me.RadioButtonExt6.TabIndex = 11
         Me.RadioButtonExt6.Text = "None"
@@ -600,7 +600,7 @@ Partial Class frm48030_rev0907
         Me.CompanyMuninIDComboBox.DisplayMember = "MunName"
         Me.CompanyMuninIDComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CompanyMuninIDComboBox.Name = "CompanyMuninIDComboBox"
-        Me.CompanyMuninIDComboBox.Size = New System.Drawing.Size(200, 21)
+        Me.CompanyMuninIDComboBox.Size = New System.Drawing.Size(250, 21)
         Me.CompanyMuninIDComboBox.TabIndex = 25
         Me.CompanyMuninIDComboBox.ValueMember = "MunID"
         '
@@ -620,7 +620,7 @@ Partial Class frm48030_rev0907
         Me.CollapsablePanel2.Name = "CollapsablePanel2"
         Me.CollapsablePanel2.ShowEffect = False
         Me.CollapsablePanel2.ShowHelp = False
-        Me.CollapsablePanel2.Size = New System.Drawing.Size(880, 380)
+        Me.CollapsablePanel2.Size = New System.Drawing.Size(880, 420)
         Me.CollapsablePanel2.TabIndex = 26
         '
         'TableLayoutPanel2
@@ -750,6 +750,7 @@ Partial Class frm48030_rev0907
         Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 26.0!))
         Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 26.0!))
         Me.TableLayoutPanel2.TabIndex = 27
+        Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Left
         '
         'Label1
         '
@@ -2116,7 +2117,7 @@ Partial Class frm48030_rev0907
         Me.CollapsablePanel3.Name = "CollapsablePanel3"
         Me.CollapsablePanel3.ShowEffect = False
         Me.CollapsablePanel3.ShowHelp = False
-        Me.CollapsablePanel3.Size = New System.Drawing.Size(880, 460)
+        Me.CollapsablePanel3.Size = New System.Drawing.Size(880, 490)
         Me.CollapsablePanel3.TabIndex = 126
         '
         'TableLayoutPanel3
@@ -2218,6 +2219,7 @@ Partial Class frm48030_rev0907
         Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 26.0!))
         Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 26.0!))
         Me.TableLayoutPanel3.TabIndex = 127
+        Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Left
         '
         'Label22
         '
