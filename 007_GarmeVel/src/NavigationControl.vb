@@ -105,11 +105,11 @@ Partial Public Class NavigationControl
 
     Private Sub LoadData()
         Try
-            ' For IEL hosts a Reembolso return selects the Zc (corrections) view before the grid
+            ' For IEL hosts an F4807DC return selects the Zc (corrections) view before the grid
             ' is filled. An error in this block is reported, and the fill below still runs.
             If MyHostType = ReturnType.IEL Then
                 Select Case CType(TaxReturn, IELTaxReturn).SelectedFormType
-                    Case IELTaxReturn.SelectedFormTypeEnum.Reembolso
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4807DC
                         cmbFormType.SelectedValue = "Zc"
                 End Select
                 tblF4807DGridViewTableAdapter.Connection = Connection
@@ -693,12 +693,13 @@ Partial Public Class NavigationControl
 
                 Try
 
+                    tblF4807DTableAdapter.FillBlanks(Me.DsClientData.tblF4807D, EntityID)
                     ProgDialog.progressMax = 2 + Me.DsClientData.tblF4807D.Rows.Count
                     ProgDialog.Show()
                     ProgDialog.IncreaseProgress()
 
-                    ' Each row held in tblF4807D is passed to DeleteForm. Its progress maximum is
-                    ' that row count plus two.
+                    ' Each blank form (all amounts zero) is passed to DeleteForm. Its progress
+                    ' maximum is that row count plus two.
                     For Each rowa As dsClientData.tblF4807DRow In Me.DsClientData.tblF4807D.Rows
                         ProgDialog.IncreaseProgress()
                         tblF4807DTableAdapter.DeleteForm(rowa.F4807DID)
@@ -1190,12 +1191,16 @@ Partial Public Class NavigationControl
             PictureBox2.Visible = False
             If ENGLanguage = False Then Me.EmployeeSearchTextBox.PromptedText = "Buscar"
 
-            ' Outside Reembolso, an IEL return with no original forms opens a blank form straight
+            ' Outside F4807DC, an IEL return with no original forms opens a blank form straight
             ' away. RowCount reflects the current filter.
-            If CType(TaxReturn, IELTaxReturn).SelectedFormType <> IELTaxReturn.SelectedFormTypeEnum.Reembolso Then
+            If CType(TaxReturn, IELTaxReturn).SelectedFormType <> IELTaxReturn.SelectedFormTypeEnum.F4807DC Then
                 If FormsDataGridView.RowCount = 0 Then
                     AddNewPayee()
                 End If
+            Else
+                ' The combo takes the corrections view only once the control has its binding
+                ' context, so LoadData's choice is made again here.
+                cmbFormType.SelectedValue = "Zc"
             End If
         End If
     End Sub
