@@ -168,8 +168,9 @@ CREATE TABLE IF NOT EXISTS tblSelectedSpecialist (
     SpecialistSocialSecurity TEXT
 );
 
--- Transactions paid to nonresidents (480.6C) as the transfer from transactions reads them: each
--- detail's payment type gives its 480.30 line (LineNumberC).
+-- Transactions as the transfer from transactions reads them (the same tables as 004's script):
+-- each detail's payment type gives its 480.30 line (LineNumberC; payments that are not 480.6C have
+-- none).
 CREATE TABLE IF NOT EXISTS tblTransactions (
     TransID INTEGER PRIMARY KEY AUTOINCREMENT,
     EntityID INTEGER,
@@ -190,7 +191,8 @@ CREATE TABLE IF NOT EXISTS tblTransDetail (
 CREATE TABLE IF NOT EXISTS tblTypeOfPmtInfo (
     TypeOfPmtID INTEGER PRIMARY KEY,
     TypeOfPmtDescription TEXT,
-    LineNumberC INTEGER
+    LineNumberC INTEGER,
+    LineNumberB INTEGER
 );
 
 -- The entity's 480.6C transactions by 480.30 line (Part I) and by month (Part II).
@@ -199,7 +201,7 @@ CREATE VIEW qryF4806C_Detail_Part1 AS
            SUM(tblTransDetail.AmountBilled) AS AmountBilled, SUM(tblTransDetail.AmountWithheld) AS AmountWithheld
     FROM (tblTransactions INNER JOIN tblTransDetail ON tblTransactions.TransID = tblTransDetail.TransID)
          INNER JOIN tblTypeOfPmtInfo ON tblTransDetail.TypeOfPmtID = tblTypeOfPmtInfo.TypeOfPmtID
-    WHERE tblTransactions.Include <> 0 AND tblTransactions.TransVoid = 0
+    WHERE tblTransactions.Include <> 0 AND tblTransactions.TransVoid = 0 AND tblTypeOfPmtInfo.LineNumberC IS NOT NULL
     GROUP BY tblTransactions.EntityID, tblTypeOfPmtInfo.LineNumberC;
 
 CREATE VIEW qryF4806C_Detail_Part2 AS
@@ -207,5 +209,5 @@ CREATE VIEW qryF4806C_Detail_Part2 AS
            SUM(tblTransDetail.AmountBilled) AS AmountBilled, SUM(tblTransDetail.AmountWithheld) AS AmountWithheld
     FROM (tblTransactions INNER JOIN tblTransDetail ON tblTransactions.TransID = tblTransDetail.TransID)
          INNER JOIN tblTypeOfPmtInfo ON tblTransDetail.TypeOfPmtID = tblTypeOfPmtInfo.TypeOfPmtID
-    WHERE tblTransactions.Include <> 0 AND tblTransactions.TransVoid = 0
+    WHERE tblTransactions.Include <> 0 AND tblTransactions.TransVoid = 0 AND tblTypeOfPmtInfo.LineNumberC IS NOT NULL
     GROUP BY tblTransactions.EntityID, CAST(strftime('%m', tblTransactions.TransDate) AS INTEGER);
