@@ -154,7 +154,8 @@ Public Class JobTests
             Dim nv = f.Nav()
             nv.PrintReport(1)
             nv.PrintReport(2)
-            Assert.Equal(2, Application.OpenForms.Cast(Of Form).Count(Function(x) x.GetType().Name = "ReportPreview"))
+            For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
+            Assert.Equal(2, f.Messages.Where(Function(m) m.StartsWith("Report ")).Count())
         End Using
     End Sub
 
