@@ -29,18 +29,18 @@ Partial Public Class frm48030_rev0907
             Dim myAnnualReturn As GarmeVel.AnnualTaxReturn
             myAnnualReturn = theTaxReturn
             Connection = myAnnualReturn.FileConnection
-            EntityID = myAnnualReturn.EntityID
+            Me.EntityID = myAnnualReturn.EntityID
         ElseIf MyHostType = ReturnType.PARENT Then
             Dim myInfReturn As GarmeVel.InformativeTaxReturn
             myInfReturn = theTaxReturn
             Connection = myInfReturn.FileConnection
-            EntityID = myInfReturn.EntityID
+            Me.EntityID = myInfReturn.EntityID
         Else
 
             Dim myIELReturn As GarmeVel.IELTaxReturn
             myIELReturn = theTaxReturn
             Connection = myIELReturn.FileConnection
-            EntityID = myIELReturn.EntityID
+            Me.EntityID = myIELReturn.EntityID
 
             ' Only IEL returns read the UI culture. The other return types keep the English
             ' default.

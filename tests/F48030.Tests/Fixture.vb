@@ -21,6 +21,8 @@ Public Class F48030File
     Public ReadOnly Window As New Form With {.Width = 900, .Height = 700}
     Public ReadOnly Messages As New List(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 100}
+    ''' <summary>Answers the program's own dialogs (pickers) when a test sets it.</summary>
+    Public Dialog As Action(Of Form)
 
     Private Const Paid As String = "F4806Paid01 CURRENCY, F4806Paid02 CURRENCY, F4806Paid03 CURRENCY, F4806Paid04 CURRENCY, F4806Paid05 CURRENCY, F4806Paid06 CURRENCY, F4806Paid07 CURRENCY, F4806Paid08 CURRENCY, F4806Paid09 CURRENCY, F4806Paid10 CURRENCY, F4806Paid11 CURRENCY, " &
         "F4806With01 CURRENCY, F4806With02 CURRENCY, F4806With03 CURRENCY, F4806With04 CURRENCY, F4806With05 CURRENCY, F4806With06 CURRENCY, F4806With07 CURRENCY, F4806With08 CURRENCY, F4806With09 CURRENCY, F4806With10 CURRENCY, F4806With11 CURRENCY, EFiled BIT NOT NULL DEFAULT 0, EFiledDate DATETIME, AmendedDate TEXT"
@@ -123,6 +125,7 @@ Public Class F48030File
     ''' <summary>Answers the open message box (Yes where offered, else OK).</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Dialog IsNot Nothing AndAlso Not f.GetType().FullName.Contains("MessageBox") AndAlso f.Modal Then Dialog(f) : Continue For
             Dim folder = FolderDialogOf(f)
             If folder IsNot Nothing Then folder.SelectedPath = IO.Path.GetTempPath() : f.DialogResult = DialogResult.OK : Continue For
             If f.GetType().Name = "ReportPreview" Then Messages.Add("Report " & f.Text) : f.Close() : Continue For

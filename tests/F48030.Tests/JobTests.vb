@@ -159,4 +159,29 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The industrial-code picker lists the codes of the chosen group; the amended date comes from the calendar, and only while amended.</summary>
+    <Fact>
+    Public Sub PicksTheIndustrialCodeAndTheAmendedDate()
+        Using f As New F48030File
+            f.Sql("INSERT INTO tblF48030 (EntityID) VALUES (1);")
+            Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(frm)
+            f.Dialog = Sub(d)
+                           If TypeOf d Is frmIndustrialCodes Then
+                               CType(F48030File.Field(d, "cmbParent"), ComboBox).SelectedValue = 54
+                               CType(F48030File.Field(d, "cmd"), Button).PerformClick()
+                           Else
+                               d.Controls.OfType(Of MonthCalendar)().Single().SetDate(New Date(2012, 3, 15))
+                               CType(d.AcceptButton, Button).PerformClick()
+                           End If
+                       End Sub
+            F48030File.Run(frm, "lblIndustrialCode_Click", frm, EventArgs.Empty)
+            Assert.Equal("5400", Box(frm, "CompanyIndustrialCodeTextBox").Text)
+            Assert.False(Box(frm, "btnAmendedDate").Visible)
+            CType(Box(frm, "AmendedCheckBox"), CheckBox).Checked = True
+            F48030File.Run(frm, "btnAmendedDate_Click", frm, EventArgs.Empty)
+            Assert.Equal("03/15/2012", Box(frm, "AmendedDateTextBox").Text)
+        End Using
+    End Sub
+
 End Class
