@@ -184,4 +184,21 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The blank forms open from the program's Templates folder.</summary>
+    <Fact>
+    Public Sub PrintsBlankForms()
+        Using f As New F48030File
+            f.Template("F48030_rev2311.pdf", "CompanyName")
+            f.Template("F48030_rev0907.pdf", "CompanyName")
+            Dim nv = f.Nav()
+            F48030File.Run(nv, "PrintBlankToolStripMenuItem_Click", nv, EventArgs.Empty)
+            Assert.Contains("F48030_rev2311.pdf", F48030File.LastPdfText())
+            Dim lv = CType(F48030File.Field(nv, "QuartersListView"), ListView)
+            nv.Visible = True : lv.Visible = True : lv.CreateControl()
+            lv.Items(1).Selected = True : Threading.Thread.Sleep(1100)
+            F48030File.Run(nv, "QuartersListView_DoubleClick", nv, EventArgs.Empty)
+            Assert.Contains("F48030_rev0907.pdf", F48030File.LastPdfText())
+        End Using
+    End Sub
+
 End Class
