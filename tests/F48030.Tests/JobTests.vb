@@ -201,4 +201,32 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>With the settings file asking for it, the PDF carries the preparer's file and the selected specialist's registration.</summary>
+    <Fact>
+    Public Sub PrintsThePreparerAndTheSpecialist()
+        Dim cwd = Environment.CurrentDirectory
+        Dim dir = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "f48030set_" & Guid.NewGuid().ToString("N"))).FullName
+        Environment.CurrentDirectory = dir
+        Try
+            Using f As New F48030File
+                f.Sql("UPDATE tblBasicInfo SET CompanyMuninID = 65; INSERT INTO tblF48030 (EntityID) VALUES (1); INSERT INTO tblSelectedSpecialist (SpecialistFullName, SpecialistSocialSecurity) VALUES ('ANA RIVERA', '123456789');")
+                Dim prep As New ETSettingsType.PreparerFile
+                prep.Load(IO.Path.Combine(dir, "preparer.set"))
+                prep.SettingsInfo.OrganizationName = "TAX CO"
+                prep.SettingsInfo.SpecialistsInfo.Add(New ETSettingsType.SpecialistInfo With {.SpecialistName = "ANA RIVERA", .SpecialistPTIN = "123456789", .SpecialistRegisterNumber = "R-77"})
+                Assert.True(prep.Save())
+                Dim info As New ETSettingsType.InformativeSettingsFile
+                info.Load("2011")
+                info.SettingsInfo.PreparerInformation.PrintPrerarerInfo = True
+                info.SettingsInfo.PreparerInformation.PreparerInfoLocation = IO.Path.Combine(dir, "preparer.set")
+                Assert.True(info.Save())
+                Dim doc = CType(F48030File.Run(New Printpdf(f.TaxReturn), "PrintDocument", 1), VALRENO.Utilities.PDFClass.PrintDocumentInfo)
+                Assert.Equal({"ANA RIVERA", "TAX CO", "R-77"}, {"PrepName", "OrganizationName", "RegistrationNum"}.Select(Function(k) doc.parameters.LastOrDefault(Function(p) p.Key = k).Value))
+            End Using
+        Finally
+            Environment.CurrentDirectory = cwd
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
 End Class
