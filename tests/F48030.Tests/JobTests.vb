@@ -204,9 +204,8 @@ Public Class JobTests
     ''' <summary>With the settings file asking for it, the PDF carries the preparer's file and the selected specialist's registration.</summary>
     <Fact>
     Public Sub PrintsThePreparerAndTheSpecialist()
-        Dim cwd = Environment.CurrentDirectory
         Dim dir = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "f48030set_" & Guid.NewGuid().ToString("N"))).FullName
-        Environment.CurrentDirectory = dir
+        Dim setFile As String = Nothing, before As Byte() = Nothing
         Try
             Using f As New F48030File
                 f.Sql("UPDATE tblBasicInfo SET CompanyMuninID = 65; INSERT INTO tblF48030 (EntityID) VALUES (1); INSERT INTO tblSelectedSpecialist (SpecialistFullName, SpecialistSocialSecurity) VALUES ('ANA RIVERA', '123456789');")
@@ -215,6 +214,8 @@ Public Class JobTests
                 prep.SettingsInfo.OrganizationName = "TAX CO"
                 prep.SettingsInfo.SpecialistsInfo.Add(New ETSettingsType.SpecialistInfo With {.SpecialistName = "ANA RIVERA", .SpecialistPTIN = "123456789", .SpecialistRegisterNumber = "R-77"})
                 Assert.True(prep.Save())
+                setFile = ETSettingsType.SettingsFileMethods.GetSettingsPath("2011", ETSettingsType.SettingsFileMethods.BraroRix.Informative)
+                If IO.File.Exists(setFile) Then before = IO.File.ReadAllBytes(setFile)
                 Dim info As New ETSettingsType.InformativeSettingsFile
                 info.Load("2011")
                 info.SettingsInfo.PreparerInformation.PrintPrerarerInfo = True
@@ -224,7 +225,8 @@ Public Class JobTests
                 Assert.Equal({"ANA RIVERA", "TAX CO", "R-77"}, {"PrepName", "OrganizationName", "RegistrationNum"}.Select(Function(k) doc.parameters.LastOrDefault(Function(p) p.Key = k).Value))
             End Using
         Finally
-            Environment.CurrentDirectory = cwd
+            ' The settings file is the user's: put back what was there.
+            If before IsNot Nothing Then IO.File.WriteAllBytes(setFile, before) Else If setFile IsNot Nothing Then IO.File.Delete(setFile)
             IO.Directory.Delete(dir, True)
         End Try
     End Sub
