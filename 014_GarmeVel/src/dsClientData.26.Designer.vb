@@ -5125,7 +5125,7 @@ Partial Public Class dsClientData
             Me.columnMunCode = MyBase.Columns("MunCode")
         End Sub
         Private Sub InitClass()
-            Me.columnMunID = MyBase.Columns.Add("MunID", GetType(System.String))
+            Me.columnMunID = MyBase.Columns.Add("MunID", GetType(System.Int32))
             Me.columnMunCode = MyBase.Columns.Add("MunCode", GetType(System.String))
             MyBase.Columns.Add("MunName", GetType(System.String))
         End Sub
@@ -5163,21 +5163,18 @@ Partial Public Class dsClientData
             MyBase.New(rb)
             Me.tabletblMunicipalCodes = CType(Me.Table,tblMunicipalCodesDataTable)
         End Sub
-        Public Property MunID() As String
+        Public Property MunID() As Integer
             Get
-                If Me.IsMunIDNull Then
-                    Return String.Empty
-                Else
-                    Return CType(Me(Me.tabletblMunicipalCodes.MunIDColumn),String)
-                End If
+                Try
+                    Return CType(Me(Me.tabletblMunicipalCodes.MunIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MunID' in table 'tblMunicipalCodes' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tabletblMunicipalCodes.MunIDColumn) = value
             End Set
         End Property
-        Public Function IsMunIDNull() As Boolean
-            Return Me.IsNull(Me.tabletblMunicipalCodes.MunIDColumn)
-        End Function
         Public Property MunCode() As String
             Get
                 If Me.IsMunCodeNull Then

@@ -122,6 +122,9 @@ Partial Public Class frm48030_rev0907
 
     Private Sub frm48030_rev0907_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' The municipal list is bound by now: show the company's municipality in it.
+        Me.TblBasicInfoBindingSource.ResetCurrentItem()
+
         ComputeForm()
 
     End Sub
@@ -285,7 +288,7 @@ Partial Public Class frm48030_rev0907
 
         sError = ""
 
-        If Me.CompanyMuninIDComboBox.SelectedValue = "" Then
+        If CStr(Me.CompanyMuninIDComboBox.SelectedValue) = "" Then
             errCount += 1
             sError = GetTextLanguage("Please include the municipal code.", "Favor de incluir el código municipal.")
         End If

@@ -88,11 +88,13 @@ Public Class JobTests
             Next
             Leave(Box(frm, "GroupBoxExt1"), Sub(c) CType(F48030File.Field(frm, "RadioButtonExt2"), RadioButton).Checked = True)
             Dim cb = CType(Box(frm, "CompanyMuninIDComboBox"), ComboBox)
-            Leave(cb, Sub(c) cb.SelectedValue = "65")
+            Leave(cb, Sub(c) cb.SelectedValue = 65)
             Assert.True(CBool(F48030File.Run(frm, "SaveData")))
             Assert.Equal("CONSULTING|2|50|10|65", CStr(f.Scalar("SELECT IFNULL(F48030TypeOfIndustry,'N') || '|' || IFNULL(ChangeOfAddress,'N') || '|' || IFNULL(F48030_C4_L01,'N') || '|' || IFNULL(CreditForward,'N') || '|' || IFNULL(CompanyMuninID,'N') FROM tblF48030, tblBasicInfo")))
             Dim again As New frm48030_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(again)
             Assert.Equal("CONSULTING", Row(again, "tblF48030PartII")("F48030TypeOfIndustry"))
+            Assert.Equal("San Juan", Box(again, "CompanyMuninIDComboBox").Text)
         End Using
     End Sub
 
