@@ -29,18 +29,18 @@ Partial Public Class frm48030_rev0907
             Dim myAnnualReturn As GarmeVel.AnnualTaxReturn
             myAnnualReturn = theTaxReturn
             Connection = myAnnualReturn.FileConnection
-            EntityID = myAnnualReturn.EntityID
+            Me.EntityID = myAnnualReturn.EntityID
         ElseIf MyHostType = ReturnType.PARENT Then
             Dim myInfReturn As GarmeVel.InformativeTaxReturn
             myInfReturn = theTaxReturn
             Connection = myInfReturn.FileConnection
-            EntityID = myInfReturn.EntityID
+            Me.EntityID = myInfReturn.EntityID
         Else
 
             Dim myIELReturn As GarmeVel.IELTaxReturn
             myIELReturn = theTaxReturn
             Connection = myIELReturn.FileConnection
-            EntityID = myIELReturn.EntityID
+            Me.EntityID = myIELReturn.EntityID
 
             ' Only IEL returns read the UI culture. The other return types keep the English
             ' default.
@@ -53,6 +53,7 @@ Partial Public Class frm48030_rev0907
         ' The municipal codes come from an embedded XML resource, not from the client file
         ' connection.
         Me.DsClientData.tblMunicipalCodes.ReadXml(New XmlTextReader(New System.IO.StringReader(My.Resources.MunicipalCodes)))
+        Me.TblMunicipalCodesBindingSource.ResetBindings(False)
 
         'Applying the settings to controls
         Me.Font = My.Settings.DefaultFont
@@ -120,6 +121,9 @@ Partial Public Class frm48030_rev0907
 #Region "Event Handlers"
 
     Private Sub frm48030_rev0907_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' The municipal list is bound by now: show the company's municipality in it.
+        Me.TblBasicInfoBindingSource.ResetCurrentItem()
 
         ComputeForm()
 
@@ -284,7 +288,7 @@ Partial Public Class frm48030_rev0907
 
         sError = ""
 
-        If Me.CompanyMuninIDComboBox.SelectedValue = "" Then
+        If CStr(Me.CompanyMuninIDComboBox.SelectedValue) = "" Then
             errCount += 1
             sError = GetTextLanguage("Please include the municipal code.", "Favor de incluir el código municipal.")
         End If
