@@ -40,7 +40,7 @@ Namespace PluginInterface
 
         Public Function FileConsistency(ByVal InformativeTaxReturn As GarmeVel.InformativeTaxReturn) As Boolean Implements WithholdingReturn.FileConsistency
             '*** QUESTION: Is this check the same for INDIVIDUAL and COMPANY return types?
-            Dim db As VALRENOConnection = InformativeTaxReturn.FileConnection
+            Dim db As OleDbConnection = InformativeTaxReturn.FileConnection
             ' The check gets only the file connection, while IsEmpty also passes the EntityID.
             FileConsistency = GarmeVel.modUtilities.MyFileConsistency(db)
 

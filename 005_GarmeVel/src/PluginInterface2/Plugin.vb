@@ -39,7 +39,7 @@ Namespace PluginInterface2
 
         Public Function FileConsistency(ByVal AnnualTaxReturn As GarmeVel.AnnualTaxReturn) As Boolean Implements AnnualReturn.FileConsistency
             '*** QUESTION: Is this check the same for INDIVIDUAL and COMPANY return types?
-            Dim db As VALRENOConnection = AnnualTaxReturn.FileConnection
+            Dim db As OleDbConnection = AnnualTaxReturn.FileConnection
             FileConsistency = GarmeVel.modUtilities.MyFileConsistency(db)
         End Function
 
