@@ -148,15 +148,15 @@ Partial Public Class NavigationControl
             ' cmbFormType.SelectedValue.
             With CType(TaxReturn, IELTaxReturn)
                 Select Case .SelectedFormType
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069A
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806A
                         cmbFormType.SelectedValue = "2"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069B
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806B
                         cmbFormType.SelectedValue = "3"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069C
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806C
                         cmbFormType.SelectedValue = "5"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069D
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806D
                         cmbFormType.SelectedValue = "X"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Ac
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Ac
                         ' A correction form cannot take new or imported payees. The add button is
                         ' replaced by the correction add button.
                         cmbFormType.SelectedValue = "2c"
@@ -166,21 +166,21 @@ Partial Public Class NavigationControl
                         ImportSplitButton2.Visible = False
                         AddSplitButton1.Visible = False
                         AddCorrToolStripButton1.Visible = True
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Bc
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Bc
                         cmbFormType.SelectedValue = "3c"
                         btnDeleteCorr.Visible = False
                         ImportLayoutToolStripMenuItem.Visible = False
                         ImportSplitButton2.Visible = False
                         AddSplitButton1.Visible = False
                         AddCorrToolStripButton1.Visible = True
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Cc
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Cc
                         cmbFormType.SelectedValue = "5c"
                         btnDeleteCorr.Visible = False
                         ImportLayoutToolStripMenuItem.Visible = False
                         ImportSplitButton2.Visible = False
                         AddSplitButton1.Visible = False
                         AddCorrToolStripButton1.Visible = True
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Dc
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Dc
                         cmbFormType.SelectedValue = "Xc"
                         btnDeleteCorr.Visible = False
                         ImportLayoutToolStripMenuItem.Visible = False

@@ -43,6 +43,17 @@ Partial Public Class dsClientData
         Private columnF4806Paid11 As Global.System.Data.DataColumn
         Private columnF4806With11 As Global.System.Data.DataColumn
         Private columnBankAnswer As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblF4806X"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property F4806XIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnF4806XID
@@ -272,6 +283,9 @@ Partial Public Class dsClientData
         Public Event tblF4806XRowChanged As tblF4806XRowChangeEventHandler
         Public Event tblF4806XRowDeleting As tblF4806XRowChangeEventHandler
         Public Event tblF4806XRowDeleted As tblF4806XRowChangeEventHandler
+        Public Overloads Sub AddtblF4806XRow(ByVal row As tblF4806XRow)
+            Me.Rows.Add(row)
+        End Sub
     End Class
     Partial Public Class tblF4806XRow
         Public Function IsF4806XIDNull() As Boolean
@@ -1549,6 +1563,12 @@ Partial Public Class dsClientData
         Private columnFieldName As Global.System.Data.DataColumn
         Private columnSortOrder As Global.System.Data.DataColumn
         Private columnDescription As Global.System.Data.DataColumn
+        Public Overloads Function AddtblSortSettingsRow(ByVal SortSettingID As Integer, ByVal TableName As String, ByVal FieldName As String, ByVal SortOrder As Integer, ByVal Description As String) As tblSortSettingsRow
+            Dim row As tblSortSettingsRow = CType(Me.NewRow,tblSortSettingsRow)
+            row.ItemArray = New Object() {SortSettingID, TableName, FieldName, SortOrder, Description}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "tblSortSettings"
@@ -1790,6 +1810,12 @@ Partial Public Class dsClientData
         Private columnControlTo As Global.System.Data.DataColumn
         Private columnControlMax As Global.System.Data.DataColumn
         Private columnControlForm As Global.System.Data.DataColumn
+        Public Overloads Function AddtblControlNumbersRow(ByVal ControlFormID As Integer, ByVal EntityID As Integer, ByVal ControlFrom As String, ByVal ControlTo As String, ByVal ControlMax As String, ByVal ControlForm As String) As tblControlNumbersRow
+            Dim row As tblControlNumbersRow = CType(Me.NewRow,tblControlNumbersRow)
+            row.ItemArray = New Object() {ControlFormID, EntityID, ControlFrom, ControlTo, ControlMax, ControlForm}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "tblControlNumbers"
@@ -2050,6 +2076,17 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class tblF4806X_rptDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblF4806X_rpt"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property EntityIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnEntityID
@@ -4274,6 +4311,17 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class qryF4806C_TransferDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "qryF4806C_Transfer"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property PayeeIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPayeeID
@@ -5211,6 +5259,12 @@ Partial Public Class dsClientData
         Inherits Global.System.Data.TypedTableBase(Of tblF4806BCaptionRow)
         Private columnCaptionNumber As Global.System.Data.DataColumn
         Private columnCaptionDescription As Global.System.Data.DataColumn
+        Public Overloads Function AddtblF4806BCaptionRow(ByVal CaptionNumber As Integer, ByVal CaptionDescription As String) As tblF4806BCaptionRow
+            Dim row As tblF4806BCaptionRow = CType(Me.NewRow,tblF4806BCaptionRow)
+            row.ItemArray = New Object() {CaptionNumber, CaptionDescription}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "tblF4806BCaption"
@@ -5334,6 +5388,12 @@ Partial Public Class dsClientData
         Inherits Global.System.Data.TypedTableBase(Of tblF4806CCaptionRow)
         Private columnCaptionNumber As Global.System.Data.DataColumn
         Private columnCaptionDescription As Global.System.Data.DataColumn
+        Public Overloads Function AddtblF4806CCaptionRow(ByVal CaptionNumber As Integer, ByVal CaptionDescription As String) As tblF4806CCaptionRow
+            Dim row As tblF4806CCaptionRow = CType(Me.NewRow,tblF4806CCaptionRow)
+            row.ItemArray = New Object() {CaptionNumber, CaptionDescription}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "tblF4806CCaption"
@@ -5457,6 +5517,12 @@ Partial Public Class dsClientData
         Inherits Global.System.Data.TypedTableBase(Of tblF4806DCaptionRow)
         Private columnCaptionNumber As Global.System.Data.DataColumn
         Private columnCaptionDescription As Global.System.Data.DataColumn
+        Public Overloads Function AddtblF4806DCaptionRow(ByVal CaptionNumber As Integer, ByVal CaptionDescription As String) As tblF4806DCaptionRow
+            Dim row As tblF4806DCaptionRow = CType(Me.NewRow,tblF4806DCaptionRow)
+            row.ItemArray = New Object() {CaptionNumber, CaptionDescription}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "tblF4806DCaption"
@@ -5577,6 +5643,17 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class tblElectronicFilingLogDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblElectronicFilingLog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property EFIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnEFID
@@ -5690,6 +5767,17 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class tblF4806B1DataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblF4806B1"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property F4806B1IDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnF4806B1ID
@@ -6334,6 +6422,9 @@ Partial Public Class dsClientData
         Public Event tblF4806B1RowChanged As tblF4806B1RowChangeEventHandler
         Public Event tblF4806B1RowDeleting As tblF4806B1RowChangeEventHandler
         Public Event tblF4806B1RowDeleted As tblF4806B1RowChangeEventHandler
+        Public Overloads Sub AddtblF4806B1Row(ByVal row As tblF4806B1Row)
+            Me.Rows.Add(row)
+        End Sub
         Public Sub RemovetblF4806B1Row(ByVal row As tblF4806B1Row)
             Me.Rows.Remove(row)
         End Sub
@@ -7050,6 +7141,17 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class tblF48030DataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblF48030"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property F48030IDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnF48030ID
@@ -7739,6 +7841,9 @@ Partial Public Class dsClientData
         Public Event tblF48030RowChanged As tblF48030RowChangeEventHandler
         Public Event tblF48030RowDeleting As tblF48030RowChangeEventHandler
         Public Event tblF48030RowDeleted As tblF48030RowChangeEventHandler
+        Public Overloads Sub AddtblF48030Row(ByVal row As tblF48030Row)
+            Me.Rows.Add(row)
+        End Sub
     End Class
     Partial Public Class tblF48030Row
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8857,6 +8962,17 @@ Partial Public Class dsClientData
         Private columnF4806DLine9D As Global.System.Data.DataColumn
         Private columnF4806Paid11 As Global.System.Data.DataColumn
         Private columnF4806With11 As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblF4806X_NoCorr"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property PayeeIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPayeeID
@@ -9999,6 +10115,12 @@ Partial Public Class dsClientData
     End Class
     Partial Public Class qryF4806B_TransDataTable
         Inherits Global.System.Data.TypedTableBase(Of qryF4806B_TransRow)
+        Public Overloads Function AddqryF4806B_TransRow() As qryF4806B_TransRow
+            Dim row As qryF4806B_TransRow = CType(Me.NewRow,qryF4806B_TransRow)
+            row.ItemArray = New Object() {}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "qryF4806B_Trans"
@@ -10098,6 +10220,17 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class qryF4806C_TransDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "qryF4806C_Trans"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property TransIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTransID
@@ -10212,6 +10345,10 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class tblTransactionsDataTable
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property TransIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTransID
@@ -10416,6 +10553,17 @@ Partial Public Class dsClientData
         Private columnF4806XAmended As Global.System.Data.DataColumn
         Private columnF4806Paid11 As Global.System.Data.DataColumn
         Private columnF4806With11 As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblF4806XValidation"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property F4806XIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnF4806XID
@@ -11616,6 +11764,17 @@ Partial Public Class dsClientData
         Private columnControlNumber As Global.System.Data.DataColumn
         Private columnF4806XAmended As Global.System.Data.DataColumn
         Private columnAmendedDate As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblElectronicFiling"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property CompanyNameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCompanyName
@@ -12284,6 +12443,12 @@ Partial Public Class dsClientData
         Inherits Global.System.Data.TypedTableBase(Of FormTypesRow)
         Private columnFormType As Global.System.Data.DataColumn
         Private columnDescription As Global.System.Data.DataColumn
+        Public Overloads Function AddFormTypesRow(ByVal FormType As String, ByVal Description As String) As FormTypesRow
+            Dim row As FormTypesRow = CType(Me.NewRow,FormTypesRow)
+            row.ItemArray = New Object() {FormType, Description}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "FormTypes"
@@ -12438,6 +12603,12 @@ Partial Public Class dsClientData
         Inherits Global.System.Data.TypedTableBase(Of CNtoAssignDTRow)
         Private columnControlNumber As Global.System.Data.DataColumn
         Private columnCNRangeID As Global.System.Data.DataColumn
+        Public Overloads Function AddCNtoAssignDTRow(ByVal ControlNumber As String, ByVal CNRangeID As String) As CNtoAssignDTRow
+            Dim row As CNtoAssignDTRow = CType(Me.NewRow,CNtoAssignDTRow)
+            row.ItemArray = New Object() {ControlNumber, CNRangeID}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "CNtoAssignDT"
@@ -12595,6 +12766,12 @@ Partial Public Class dsClientData
         Private columnFieldName As Global.System.Data.DataColumn
         Private columnSortOrder As Global.System.Data.DataColumn
         Private columnDescription As Global.System.Data.DataColumn
+        Public Overloads Function AddtblSortSettingsTempRow(ByVal SortSettingID As String, ByVal TableName As String, ByVal FieldName As String, ByVal SortOrder As String, ByVal Description As String) As tblSortSettingsTempRow
+            Dim row As tblSortSettingsTempRow = CType(Me.NewRow,tblSortSettingsTempRow)
+            row.ItemArray = New Object() {SortSettingID, TableName, FieldName, SortOrder, Description}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "tblSortSettingsTemp"
@@ -12824,6 +13001,17 @@ Partial Public Class dsClientData
         End Property
     End Class
     Partial Public Class tblTypeOfBusinessDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblTypeOfBusiness"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property TypeOfBusinessIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTypeOfBusinessID
@@ -12912,4 +13100,11 @@ Partial Public Class dsClientData
             End Get
         End Property
     End Class
+End Class
+Partial Public Class dsClientData
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
 End Class
