@@ -1,4 +1,4 @@
-Option Explicit On
+﻿Option Explicit On
 Imports VALRENO.Utilities.MSAccess
 Imports VALRENO.Utilities.eTaxes
 Imports System.Xml
@@ -67,9 +67,9 @@ Partial Public Class NavigationControl
         CloseAllOpenedForms(TaxReturn)
 
         If MyHostType = ReturnType.IEL Then
-            ' In IEL mode, adding is blocked once the number of rows with Select set reaches
+            ' In IEL mode, adding is blocked once the number of original returns reaches
             ' MAX_RECORDS (249).
-            If (From c As dsClientData.tblF4806XGridViewRow In DsClientData.tblF4806XGridView Where c.Select).Count >= MAX_RECORDS Then
+            If (From c As dsClientData.tblF4806XGridViewRow In DsClientData.tblF4806XGridView Where c.OrigAmend = 1).Count >= MAX_RECORDS Then
                 MsgBox("Usted ha llegado al máximo de records permitidos.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Aviso al Usuario")
                 Exit Function
             End If

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+﻿Imports System.Data.OleDb
 
 Imports VALRENO.Utilities
 
@@ -15,7 +15,7 @@ Partial Public Class NavigationControl
         'Handle already reaching max records allowed for IEL.
         Dim intPayeeCount As Integer = (From DataRow In DsClientData.tblF4806XGridView
                                        Where _
-                                           DataRow.FederalTaxId = cmbPrincipal.SelectedValue).Count
+                                           DataRow.OrigAmend = 1).Count
         ' The cap counts the principal's existing records plus every incoming row, including rows
         ' that would later fail validation. It aborts before the log row or anything else is
         ' written.

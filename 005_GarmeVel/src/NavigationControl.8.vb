@@ -16,7 +16,7 @@ Partial Public Class NavigationControl
         Other
     End Enum
 
-    Private Sub PrintHaciendasCopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintHaciendasCopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintHaciendasCopyToolStripMenuItem.Click, PrintHaciendasCopyToolStripMenuItem2.Click
 
         ' Counts every row in the grid, selected or not, so six listed forms block this print.
         If FormsDataGridView.Rows.Count > 5 Then
@@ -125,7 +125,7 @@ Partial Public Class NavigationControl
     ''' Same as the handler above but with no row limit, and selected rows are marked EFiled unless
     ''' the host is IEL.
     ''' </summary>
-    Private Sub PrintHaciendasCopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintHaciendasCopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintHaciendasCopyToolStripMenuItem1.Click
         FormsDataGridView.EndEdit()
         Dim Report = New Printpdf
         Dim dsTemp As New dsClientData
@@ -204,7 +204,7 @@ Partial Public Class NavigationControl
 
     End Sub
 
-    Private Sub NavigationControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NavigationControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' On IEL hosts an empty grid gets one blank payee row at load.
         If MyHostType = ReturnType.IEL Then
             If FormsDataGridView.RowCount = 0 Then
