@@ -775,43 +775,45 @@ Namespace dsClientDataTableAdapters
         End Sub
 
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(5) {}
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(6) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand("SELECT * FROM tblPayees WHERE PayeeID = ?", Me.Connection)
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand("SELECT PayeeID FROM tblPayees WHERE EntityID = ? AND SocialSecurityNo = ?", Me.Connection)
+            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand("SELECT * FROM tblPayees WHERE EntityID = ? ORDER BY Name", Me.Connection)
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand("SELECT Engaged FROM tblPayees WHERE PayeeID = ?", Me.Connection)
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(3) = New Global.System.Data.OleDb.OleDbCommand("SELECT PayeeID FROM tblPayees WHERE SocialSecurityNo = ? AND PayeeID <> ? AND EntityID = ?", Me.Connection)
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand("SELECT PayeeID FROM tblPayees WHERE EntityID = ? AND SocialSecurityNo = ?", Me.Connection)
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(3) = New Global.System.Data.OleDb.OleDbCommand("SELECT Engaged FROM tblPayees WHERE PayeeID = ?", Me.Connection)
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand("SELECT tblPayees.PayeeID FROM tblPayees INNER JOIN tblF4806X ON tblPayees.PayeeID = tblF4806X.PayeeID WHERE tblPayees.SocialSecurityNo = ? AND tblPayees.PayeeID <> ? AND tblPayees.EntityID = ? AND tblF4806X.F4806XID <> ?", Me.Connection)
+            Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand("SELECT PayeeID FROM tblPayees WHERE SocialSecurityNo = ? AND PayeeID <> ? AND EntityID = ?", Me.Connection)
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("F4806XID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5) = New Global.System.Data.OleDb.OleDbCommand("INSERT INTO tblPayees (EntityID, Name, SocialSecurityNo, PayeeCode, PayeeAddress1, PayeeAddress2, PayeeCity, PayeeState, PayeeZip, PayeePhone, TypeOfBusiness, TypeOfWithholding, TypeOfEntity, Engaged, Residency, Citizenship, PayeeActive, ImportID, CreatedDateTime) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Me.Connection)
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Name", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(5) = New Global.System.Data.OleDb.OleDbCommand("SELECT tblPayees.PayeeID FROM tblPayees INNER JOIN tblF4806X ON tblPayees.PayeeID = tblF4806X.PayeeID WHERE tblPayees.SocialSecurityNo = ? AND tblPayees.PayeeID <> ? AND tblPayees.EntityID = ? AND tblF4806X.F4806XID <> ?", Me.Connection)
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeCode", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeAddress1", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeAddress2", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeCity", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeState", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeZip", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeePhone", Global.System.Data.OleDb.OleDbType.VarWChar))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TypeOfBusiness", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TypeOfWithholding", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TypeOfEntity", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Engaged", Global.System.Data.OleDb.OleDbType.[Boolean]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Residency", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Citizenship", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeActive", Global.System.Data.OleDb.OleDbType.[Boolean]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CreatedDateTime", Global.System.Data.OleDb.OleDbType.[Date]))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("F4806XID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6) = New Global.System.Data.OleDb.OleDbCommand("INSERT INTO tblPayees (EntityID, Name, SocialSecurityNo, PayeeCode, PayeeAddress1, PayeeAddress2, PayeeCity, PayeeState, PayeeZip, PayeePhone, TypeOfBusiness, TypeOfWithholding, TypeOfEntity, Engaged, Residency, Citizenship, PayeeActive, ImportID, CreatedDateTime) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Me.Connection)
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Name", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeCode", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeAddress1", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeAddress2", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeCity", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeState", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeZip", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeePhone", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TypeOfBusiness", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TypeOfWithholding", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TypeOfEntity", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Engaged", Global.System.Data.OleDb.OleDbType.[Boolean]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Residency", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Citizenship", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeActive", Global.System.Data.OleDb.OleDbType.[Boolean]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CreatedDateTime", Global.System.Data.OleDb.OleDbType.[Date]))
         End Sub
 
         Public Overloads Overridable Function FillBy(ByVal dataTable As dsClientData.tblPayeesDataTable, ByVal PayeeID As Integer) As Integer
@@ -824,8 +826,18 @@ Namespace dsClientDataTableAdapters
             Return Me.Adapter.Fill(dataTable)
         End Function
 
-        Public Overloads Overridable Function GetPayeeID(ByVal EntityID As Integer, ByVal SocialSecurityNo As String) As Object
+        Public Overloads Overridable Function FillByEntity(ByVal dataTable As dsClientData.tblPayeesDataTable, ByVal EntityID As Integer) As Integer
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(1)
+            command.Parameters(0).Value = Me.ParamValue(EntityID)
+            Me.Adapter.SelectCommand = command
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+
+        Public Overloads Overridable Function GetPayeeID(ByVal EntityID As Integer, ByVal SocialSecurityNo As String) As Object
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(2)
             command.Parameters(0).Value = Me.ParamValue(EntityID)
             command.Parameters(1).Value = Me.ParamValue(SocialSecurityNo)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
@@ -846,7 +858,7 @@ Namespace dsClientDataTableAdapters
         End Function
 
         Public Overloads Overridable Function GetEngagedStatus(ByVal PayeeID As Integer) As Object
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(2)
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(3)
             command.Parameters(0).Value = Me.ParamValue(PayeeID)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
@@ -866,7 +878,7 @@ Namespace dsClientDataTableAdapters
         End Function
 
         Public Overloads Overridable Function CheckIfSSNExists(ByVal SocialSecurityNo As String, ByVal PayeeID As Integer, ByVal EntityID As Integer) As Object
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(3)
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
             command.Parameters(0).Value = Me.ParamValue(SocialSecurityNo)
             command.Parameters(1).Value = Me.ParamValue(PayeeID)
             command.Parameters(2).Value = Me.ParamValue(EntityID)
@@ -888,7 +900,7 @@ Namespace dsClientDataTableAdapters
         End Function
 
         Public Overloads Overridable Function CheckIfSSNExistsExcludeID(ByVal SocialSecurityNo As String, ByVal PayeeID As Integer, ByVal EntityID As Integer, ByVal F4806XID As Integer) As Object
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(5)
             command.Parameters(0).Value = Me.ParamValue(SocialSecurityNo)
             command.Parameters(1).Value = Me.ParamValue(PayeeID)
             command.Parameters(2).Value = Me.ParamValue(EntityID)
@@ -911,7 +923,7 @@ Namespace dsClientDataTableAdapters
         End Function
 
         Public Overloads Overridable Function Insert(ByVal EntityID As Integer, ByVal Name As String, ByVal SocialSecurityNo As String, ByVal PayeeCode As String, ByVal PayeeAddress1 As String, ByVal PayeeAddress2 As String, ByVal PayeeCity As String, ByVal PayeeState As String, ByVal PayeeZip As String, ByVal PayeePhone As String, ByVal TypeOfBusiness As Integer, ByVal TypeOfWithholding As Integer, ByVal TypeOfEntity As Integer, ByVal Engaged As Boolean, ByVal Residency As Integer, ByVal Citizenship As Integer, ByVal PayeeActive As Boolean, ByVal ImportID As Integer, ByVal CreatedDateTime As Date) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(5)
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(6)
             command.Parameters(0).Value = Me.ParamValue(EntityID)
             command.Parameters(1).Value = Me.ParamValue(Name)
             command.Parameters(2).Value = Me.ParamValue(SocialSecurityNo)
@@ -1873,7 +1885,7 @@ Namespace dsClientDataTableAdapters
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand("SELECT * FROM tblControlNumbers WHERE ControlForm = ? AND EntityID = ?", Me.Connection)
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ControlForm", Global.System.Data.OleDb.OleDbType.VarWChar))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand("DELETE FROM tblControlNumbers WHERE ControlForm = ?", Me.Connection)
+            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand("UPDATE tblControlNumbers SET ControlMax = ControlFrom WHERE ControlForm = ?", Me.Connection)
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ControlForm", Global.System.Data.OleDb.OleDbType.VarWChar))
         End Sub
 
@@ -2855,7 +2867,7 @@ Namespace dsImportTableAdapters
         End Sub
 
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(5) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand("INSERT INTO tblImportLog (ImportType, ImportCount, ImportDateTime) VALUES (?, ?, ?)", Me.Connection)
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportType", Global.System.Data.OleDb.OleDbType.VarWChar))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportCount", Global.System.Data.OleDb.OleDbType.[Integer]))
@@ -2865,6 +2877,14 @@ Namespace dsImportTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportCount", Global.System.Data.OleDb.OleDbType.[Integer]))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportDateTime", Global.System.Data.OleDb.OleDbType.[Date]))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand("SELECT * FROM tblImportLog WHERE ImportType = ? ORDER BY ImportID", Me.Connection)
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportType", Global.System.Data.OleDb.OleDbType.VarWChar))
+            Me._commandCollection(3) = New Global.System.Data.OleDb.OleDbCommand("DELETE FROM tblF4806X WHERE ImportID = ?", Me.Connection)
+            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand("DELETE FROM tblPayees WHERE ImportID = ? AND PayeeID NOT IN (SELECT PayeeID FROM tblF4806X)", Me.Connection)
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportID", Global.System.Data.OleDb.OleDbType.[Integer]))
+            Me._commandCollection(5) = New Global.System.Data.OleDb.OleDbCommand("DELETE FROM tblImportLog WHERE ImportID = ?", Me.Connection)
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ImportID", Global.System.Data.OleDb.OleDbType.[Integer]))
         End Sub
 
         Public Overloads Overridable Function Insert(ByVal ImportType As String, ByVal ImportCount As Integer, ByVal ImportDateTime As Date) As Integer
@@ -2895,6 +2915,76 @@ Namespace dsImportTableAdapters
             command.Parameters(1).Value = Me.ParamValue(ImportCount)
             command.Parameters(2).Value = Me.ParamValue(ImportDateTime)
             command.Parameters(3).Value = Me.ParamValue(ImportID)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Try
+                Dim returnValue As Object = command.ExecuteNonQuery
+                If ((returnValue Is Nothing) OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                    Return Nothing
+                End If
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsImport.tblImportLogDataTable, ByVal ImportType As String) As Integer
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(2)
+            command.Parameters(0).Value = Me.ParamValue(ImportType)
+            Me.Adapter.SelectCommand = command
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+
+        Public Overloads Overridable Function DeleteF4806XBatch(ByVal ImportID As Integer) As Integer
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(3)
+            command.Parameters(0).Value = Me.ParamValue(ImportID)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Try
+                Dim returnValue As Object = command.ExecuteNonQuery
+                If ((returnValue Is Nothing) OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                    Return Nothing
+                End If
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+        End Function
+
+        Public Overloads Overridable Function DeletePayeesBatch(ByVal ImportID As Integer) As Integer
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
+            command.Parameters(0).Value = Me.ParamValue(ImportID)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Try
+                Dim returnValue As Object = command.ExecuteNonQuery
+                If ((returnValue Is Nothing) OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                    Return Nothing
+                End If
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+        End Function
+
+        Public Overloads Overridable Function DeleteBatch(ByVal ImportID As Integer) As Integer
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(5)
+            command.Parameters(0).Value = Me.ParamValue(ImportID)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
                 command.Connection.Open
