@@ -1,4 +1,4 @@
-Imports VALRENO.Data
+﻿Imports VALRENO.Data
 Imports ETXLib11
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
@@ -103,7 +103,9 @@ Partial Public Class NavigationControl
             DsClientData.FormTypes.AddFormTypesRow(dRow)
 
         End If
-
+        ' The list binds to FormTypes when its BindingContext changes; this control is on no form
+        ' yet, so it is given its own here for SelectedValue below and in LoadData.
+        cmbFormType.BindingContext = Me.BindingContext
 
         ' An IEL host fixes the form type from the return itself. The type picker and the
         ' payee-level options are hidden, so the user cannot leave that form.
