@@ -223,7 +223,7 @@ Partial Class frmF4806A_v11
         '
         'BankAnswerCheckBox
         '
-        Me.BankAnswerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "BankAnswer", True))
+        Me.BankAnswerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "BankAnswer", True))
         resources.ApplyResources(Me.BankAnswerCheckBox, "BankAnswerCheckBox")
         Me.BankAnswerCheckBox.Name = "BankAnswerCheckBox"
         Me.BankAnswerCheckBox.UseVisualStyleBackColor = True
@@ -308,7 +308,7 @@ Partial Class frmF4806A_v11
         '
         'F4806XAmendedCheckBox
         '
-        Me.F4806XAmendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806XAmended", True))
+        Me.F4806XAmendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806XAmended", True))
         resources.ApplyResources(Me.F4806XAmendedCheckBox, "F4806XAmendedCheckBox")
         Me.F4806XAmendedCheckBox.Name = "F4806XAmendedCheckBox"
         Me.F4806XAmendedCheckBox.TabStop = False
@@ -320,7 +320,7 @@ Partial Class frmF4806A_v11
         '
         'F4806XDuplicateCheckBox
         '
-        Me.F4806XDuplicateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806XDuplicate", True))
+        Me.F4806XDuplicateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806XDuplicate", True))
         resources.ApplyResources(Me.F4806XDuplicateCheckBox, "F4806XDuplicateCheckBox")
         Me.F4806XDuplicateCheckBox.Name = "F4806XDuplicateCheckBox"
         Me.F4806XDuplicateCheckBox.TabStop = False

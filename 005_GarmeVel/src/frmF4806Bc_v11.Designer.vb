@@ -799,7 +799,7 @@ Partial Class frmF4806Bc_v11
         '
         'BankAnswerCheckBox
         '
-        Me.BankAnswerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "BankAnswer", True))
+        Me.BankAnswerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "BankAnswer", True))
         resources.ApplyResources(Me.BankAnswerCheckBox, "BankAnswerCheckBox")
         Me.BankAnswerCheckBox.Name = "BankAnswerCheckBox"
         Me.BankAnswerCheckBox.UseVisualStyleBackColor = True

@@ -431,21 +431,21 @@ Partial Class frmF4806D_v10
         'F4806DLine8ACheckBox
         '
         resources.ApplyResources(Me.F4806DLine8ACheckBox, "F4806DLine8ACheckBox")
-        Me.F4806DLine8ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806DLine8A", True))
+        Me.F4806DLine8ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806DLine8A", True))
         Me.F4806DLine8ACheckBox.Name = "F4806DLine8ACheckBox"
         Me.F4806DLine8ACheckBox.UseVisualStyleBackColor = True
         '
         'F4806DLine8BCheckBox
         '
         resources.ApplyResources(Me.F4806DLine8BCheckBox, "F4806DLine8BCheckBox")
-        Me.F4806DLine8BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806DLine8B", True))
+        Me.F4806DLine8BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806DLine8B", True))
         Me.F4806DLine8BCheckBox.Name = "F4806DLine8BCheckBox"
         Me.F4806DLine8BCheckBox.UseVisualStyleBackColor = True
         '
         'F4806DLine8CCheckBox
         '
         resources.ApplyResources(Me.F4806DLine8CCheckBox, "F4806DLine8CCheckBox")
-        Me.F4806DLine8CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806DLine8C", True))
+        Me.F4806DLine8CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806DLine8C", True))
         Me.F4806DLine8CCheckBox.Name = "F4806DLine8CCheckBox"
         Me.F4806DLine8CCheckBox.UseVisualStyleBackColor = True
         '
@@ -490,27 +490,27 @@ Partial Class frmF4806D_v10
         'F4806DLine9ACheckBox
         '
         resources.ApplyResources(Me.F4806DLine9ACheckBox, "F4806DLine9ACheckBox")
-        Me.F4806DLine9ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806DLine9A", True))
+        Me.F4806DLine9ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806DLine9A", True))
         Me.F4806DLine9ACheckBox.Name = "F4806DLine9ACheckBox"
         Me.F4806DLine9ACheckBox.UseVisualStyleBackColor = True
         '
         'F4806DLine9BCheckBox
         '
         resources.ApplyResources(Me.F4806DLine9BCheckBox, "F4806DLine9BCheckBox")
-        Me.F4806DLine9BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806DLine9B", True))
+        Me.F4806DLine9BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806DLine9B", True))
         Me.F4806DLine9BCheckBox.Name = "F4806DLine9BCheckBox"
         Me.F4806DLine9BCheckBox.UseVisualStyleBackColor = True
         '
         'F4806DLine9CCheckBox
         '
         resources.ApplyResources(Me.F4806DLine9CCheckBox, "F4806DLine9CCheckBox")
-        Me.F4806DLine9CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806DLine9C", True))
+        Me.F4806DLine9CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806DLine9C", True))
         Me.F4806DLine9CCheckBox.Name = "F4806DLine9CCheckBox"
         Me.F4806DLine9CCheckBox.UseVisualStyleBackColor = True
         '
         'F4806DLine9DCheckBox
         '
-        Me.F4806DLine9DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806DLine9D", True))
+        Me.F4806DLine9DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806DLine9D", True))
         resources.ApplyResources(Me.F4806DLine9DCheckBox, "F4806DLine9DCheckBox")
         Me.F4806DLine9DCheckBox.Name = "F4806DLine9DCheckBox"
         Me.F4806DLine9DCheckBox.UseVisualStyleBackColor = True
@@ -563,7 +563,7 @@ Partial Class frmF4806D_v10
         '
         'BankAnswerCheckBox
         '
-        Me.BankAnswerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "BankAnswer", True))
+        Me.BankAnswerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "BankAnswer", True))
         resources.ApplyResources(Me.BankAnswerCheckBox, "BankAnswerCheckBox")
         Me.BankAnswerCheckBox.Name = "BankAnswerCheckBox"
         Me.BankAnswerCheckBox.UseVisualStyleBackColor = True
@@ -685,7 +685,7 @@ Partial Class frmF4806D_v10
         '
         'F4806XAmendedCheckBox
         '
-        Me.F4806XAmendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806XAmended", True))
+        Me.F4806XAmendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806XAmended", True))
         resources.ApplyResources(Me.F4806XAmendedCheckBox, "F4806XAmendedCheckBox")
         Me.F4806XAmendedCheckBox.Name = "F4806XAmendedCheckBox"
         '
@@ -696,7 +696,7 @@ Partial Class frmF4806D_v10
         '
         'F4806XDuplicateCheckBox
         '
-        Me.F4806XDuplicateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblF4806XBindingSource, "F4806XDuplicate", True))
+        Me.F4806XDuplicateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblF4806XBindingSource, "F4806XDuplicate", True))
         resources.ApplyResources(Me.F4806XDuplicateCheckBox, "F4806XDuplicateCheckBox")
         Me.F4806XDuplicateCheckBox.Name = "F4806XDuplicateCheckBox"
         Me.F4806XDuplicateCheckBox.TabStop = False
