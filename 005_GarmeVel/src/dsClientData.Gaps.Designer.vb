@@ -464,11 +464,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X.ControlNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlNumber' in table 'tblF4806X' is DBNull.", e)
-                End Try
+                If Me.IsControlNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X.ControlNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X.ControlNumberColumn) = value
@@ -572,11 +571,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property AmendedDate() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X.AmendedDateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmendedDate' in table 'tblF4806X' is DBNull.", e)
-                End Try
+                If Me.IsAmendedDateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X.AmendedDateColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X.AmendedDateColumn) = value
@@ -855,11 +853,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property Name() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Name' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.NameColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayees.NameColumn) = value
@@ -873,11 +870,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property SocialSecurityNo() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.SocialSecurityNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SocialSecurityNo' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsSocialSecurityNoNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.SocialSecurityNoColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayees.SocialSecurityNoColumn) = value
@@ -891,11 +887,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeeCode() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.PayeeCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCode' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCodeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.PayeeCodeColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayees.PayeeCodeColumn) = value
@@ -909,11 +904,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeeAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.PayeeAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress1' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.PayeeAddress1Column),String)
             End Get
             Set
                 Me(Me.tabletblPayees.PayeeAddress1Column) = value
@@ -927,11 +921,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeeAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.PayeeAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress2' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.PayeeAddress2Column),String)
             End Get
             Set
                 Me(Me.tabletblPayees.PayeeAddress2Column) = value
@@ -945,11 +938,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeeCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.PayeeCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCity' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.PayeeCityColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayees.PayeeCityColumn) = value
@@ -963,11 +955,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeeState() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.PayeeStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeState' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsPayeeStateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.PayeeStateColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayees.PayeeStateColumn) = value
@@ -981,11 +972,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeeZip() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.PayeeZipColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeZip' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsPayeeZipNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.PayeeZipColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayees.PayeeZipColumn) = value
@@ -999,11 +989,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeePhone() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayees.PayeePhoneColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeePhone' in table 'tblPayees' is DBNull.", e)
-                End Try
+                If Me.IsPayeePhoneNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayees.PayeePhoneColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayees.PayeePhoneColumn) = value
@@ -1246,11 +1235,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property AcctNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayeesAccts.AcctNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcctNumber' in table 'tblPayeesAccts' is DBNull.", e)
-                End Try
+                If Me.IsAcctNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayeesAccts.AcctNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayeesAccts.AcctNumberColumn) = value
@@ -1264,11 +1252,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property AcctDesc() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblPayeesAccts.AcctDescColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcctDesc' in table 'tblPayeesAccts' is DBNull.", e)
-                End Try
+                If Me.IsAcctDescNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblPayeesAccts.AcctDescColumn),String)
             End Get
             Set
                 Me(Me.tabletblPayeesAccts.AcctDescColumn) = value
@@ -1356,11 +1343,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property Name() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Name' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.NameColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.NameColumn) = value
@@ -1374,11 +1360,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property SocialSecurityNo() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.SocialSecurityNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SocialSecurityNo' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsSocialSecurityNoNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.SocialSecurityNoColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.SocialSecurityNoColumn) = value
@@ -1392,11 +1377,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property PayeeCode() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.PayeeCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCode' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCodeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.PayeeCodeColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.PayeeCodeColumn) = value
@@ -1410,11 +1394,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property F4806XType() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.F4806XTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806XType' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsF4806XTypeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.F4806XTypeColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.F4806XTypeColumn) = value
@@ -1428,11 +1411,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.ControlNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlNumber' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsControlNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.ControlNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.ControlNumberColumn) = value
@@ -1446,11 +1428,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property AcctNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.AcctNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcctNumber' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsAcctNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.AcctNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.AcctNumberColumn) = value
@@ -1464,11 +1445,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property AcctDesc() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.AcctDescColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcctDesc' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsAcctDescNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.AcctDescColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.AcctDescColumn) = value
@@ -1518,11 +1498,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property Amended() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XGridView.AmendedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Amended' in table 'tblF4806XGridView' is DBNull.", e)
-                End Try
+                If Me.IsAmendedNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XGridView.AmendedColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XGridView.AmendedColumn) = value
@@ -1710,11 +1689,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TableName() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettings.TableNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TableName' in table 'tblSortSettings' is DBNull.", e)
-                End Try
+                If Me.IsTableNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettings.TableNameColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettings.TableNameColumn) = value
@@ -1728,11 +1706,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property FieldName() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettings.FieldNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FieldName' in table 'tblSortSettings' is DBNull.", e)
-                End Try
+                If Me.IsFieldNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettings.FieldNameColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettings.FieldNameColumn) = value
@@ -1764,11 +1741,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property Description() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettings.DescriptionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Description' in table 'tblSortSettings' is DBNull.", e)
-                End Try
+                If Me.IsDescriptionNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettings.DescriptionColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettings.DescriptionColumn) = value
@@ -1983,11 +1959,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlFrom() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblControlNumbers.ControlFromColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlFrom' in table 'tblControlNumbers' is DBNull.", e)
-                End Try
+                If Me.IsControlFromNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblControlNumbers.ControlFromColumn),String)
             End Get
             Set
                 Me(Me.tabletblControlNumbers.ControlFromColumn) = value
@@ -2001,11 +1976,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlTo() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblControlNumbers.ControlToColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlTo' in table 'tblControlNumbers' is DBNull.", e)
-                End Try
+                If Me.IsControlToNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblControlNumbers.ControlToColumn),String)
             End Get
             Set
                 Me(Me.tabletblControlNumbers.ControlToColumn) = value
@@ -2019,11 +1993,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlMax() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblControlNumbers.ControlMaxColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlMax' in table 'tblControlNumbers' is DBNull.", e)
-                End Try
+                If Me.IsControlMaxNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblControlNumbers.ControlMaxColumn),String)
             End Get
             Set
                 Me(Me.tabletblControlNumbers.ControlMaxColumn) = value
@@ -2037,11 +2010,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlForm() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblControlNumbers.ControlFormColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlForm' in table 'tblControlNumbers' is DBNull.", e)
-                End Try
+                If Me.IsControlFormNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblControlNumbers.ControlFormColumn),String)
             End Get
             Set
                 Me(Me.tabletblControlNumbers.ControlFormColumn) = value
@@ -2288,11 +2260,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyName() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyName' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyNameColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyNameColumn) = value
@@ -2306,11 +2277,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyIDNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyIDNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyIDNumber' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyIDNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyIDNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyIDNumberColumn) = value
@@ -2324,11 +2294,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalAddress1' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalAddress1Column),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyPostalAddress1Column) = value
@@ -2342,11 +2311,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalAddress2' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalAddress2Column),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyPostalAddress2Column) = value
@@ -2360,11 +2328,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalCity' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalCityColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyPostalCityColumn) = value
@@ -2378,11 +2345,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalState() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalState' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalStateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalStateColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyPostalStateColumn) = value
@@ -2396,11 +2362,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalZip() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalZipColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalZip' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalZipNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyPostalZipColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyPostalZipColumn) = value
@@ -2414,11 +2379,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPhone() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyPhoneColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPhone' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPhoneNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyPhoneColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyPhoneColumn) = value
@@ -2450,11 +2414,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyTaxYear() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyTaxYearColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyTaxYear' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyTaxYearNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyTaxYearColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyTaxYearColumn) = value
@@ -2468,11 +2431,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyBankAcct() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyBankAcctColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyBankAcct' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyBankAcctNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyBankAcctColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyBankAcctColumn) = value
@@ -2486,11 +2448,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ContactPerson() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.ContactPersonColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactPerson' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsContactPersonNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.ContactPersonColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.ContactPersonColumn) = value
@@ -2504,11 +2465,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ContactPhone() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.ContactPhoneColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactPhone' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsContactPhoneNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.ContactPhoneColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.ContactPhoneColumn) = value
@@ -2522,11 +2482,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ContactEmail() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.ContactEmailColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactEmail' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsContactEmailNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.ContactEmailColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.ContactEmailColumn) = value
@@ -2540,11 +2499,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPIN() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyPINColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPIN' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPINNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyPINColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyPINColumn) = value
@@ -2558,11 +2516,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyIndustrialCode() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.CompanyIndustrialCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyIndustrialCode' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsCompanyIndustrialCodeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.CompanyIndustrialCodeColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.CompanyIndustrialCodeColumn) = value
@@ -2594,11 +2551,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property Name() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Name' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.NameColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.NameColumn) = value
@@ -3014,11 +2970,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.ControlNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlNumber' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsControlNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.ControlNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.ControlNumberColumn) = value
@@ -3086,11 +3041,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property AmendedDate() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_rpt.AmendedDateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmendedDate' in table 'tblF4806X_rpt' is DBNull.", e)
-                End Try
+                If Me.IsAmendedDateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_rpt.AmendedDateColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_rpt.AmendedDateColumn) = value
@@ -3151,11 +3105,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyName() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyName' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyNameColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyNameColumn) = value
@@ -3169,11 +3122,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyIDNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyIDNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyIDNumber' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyIDNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyIDNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyIDNumberColumn) = value
@@ -3187,11 +3139,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPostalAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalAddress1' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPostalAddress1Column),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPostalAddress1Column) = value
@@ -3205,11 +3156,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPostalAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalAddress2' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPostalAddress2Column),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPostalAddress2Column) = value
@@ -3223,11 +3173,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPostalCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalCity' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPostalCityColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPostalCityColumn) = value
@@ -3241,11 +3190,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalState() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPostalStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalState' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalStateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPostalStateColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPostalStateColumn) = value
@@ -3259,11 +3207,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalZip() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPostalZipColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalZip' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalZipNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPostalZipColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPostalZipColumn) = value
@@ -3277,11 +3224,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPhysicalAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPhysicalAddress1' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPhysicalAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalAddress1Column),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPhysicalAddress1Column) = value
@@ -3295,11 +3241,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPhysicalAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPhysicalAddress2' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPhysicalAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalAddress2Column),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPhysicalAddress2Column) = value
@@ -3313,11 +3258,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPhysicalCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPhysicalCity' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPhysicalCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalCityColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPhysicalCityColumn) = value
@@ -3331,11 +3275,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPhysicalState() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPhysicalState' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPhysicalStateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalStateColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPhysicalStateColumn) = value
@@ -3349,11 +3292,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPhysicalZip() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalZipColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPhysicalZip' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPhysicalZipNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPhysicalZipColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPhysicalZipColumn) = value
@@ -3367,11 +3309,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPhone() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPhoneColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPhone' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPhoneNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPhoneColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPhoneColumn) = value
@@ -3403,11 +3344,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyTaxYear() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyTaxYearColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyTaxYear' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyTaxYearNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyTaxYearColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyTaxYearColumn) = value
@@ -3421,11 +3361,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyBankAcct() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyBankAcctColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyBankAcct' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyBankAcctNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyBankAcctColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyBankAcctColumn) = value
@@ -3439,11 +3378,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ContactPerson() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.ContactPersonColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactPerson' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsContactPersonNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.ContactPersonColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.ContactPersonColumn) = value
@@ -3457,11 +3395,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ContactPhone() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.ContactPhoneColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactPhone' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsContactPhoneNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.ContactPhoneColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.ContactPhoneColumn) = value
@@ -3502,11 +3439,10 @@ Partial Public Class dsClientData
         End Property
         Public Property ContactEmail() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.ContactEmailColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContactEmail' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsContactEmailNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.ContactEmailColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.ContactEmailColumn) = value
@@ -3514,11 +3450,10 @@ Partial Public Class dsClientData
         End Property
         Public Property CompanyPIN() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyPINColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPIN' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPINNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyPINColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyPINColumn) = value
@@ -3538,11 +3473,10 @@ Partial Public Class dsClientData
         End Property
         Public Property CompanyIndustrialCode() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblBasicInfo.CompanyIndustrialCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyIndustrialCode' in table 'tblBasicInfo' is DBNull.", e)
-                End Try
+                If Me.IsCompanyIndustrialCodeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblBasicInfo.CompanyIndustrialCodeColumn),String)
             End Get
             Set
                 Me(Me.tabletblBasicInfo.CompanyIndustrialCodeColumn) = value
@@ -3832,11 +3766,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TransDate() As String
             Get
-                Try
-                    Return CType(Me(Me.tableqryF4806A_Transfer.TransDateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TransDate' in table 'qryF4806A_Transfer' is DBNull.", e)
-                End Try
+                If Me.IsTransDateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableqryF4806A_Transfer.TransDateColumn),String)
             End Get
             Set
                 Me(Me.tableqryF4806A_Transfer.TransDateColumn) = value
@@ -8860,11 +8793,10 @@ Partial Public Class dsClientData
         End Property
         Public Property F48030TypeOfIndustry() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF48030.F48030TypeOfIndustryColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F48030TypeOfIndustry' in table 'tblF48030' is DBNull.", e)
-                End Try
+                If Me.IsF48030TypeOfIndustryNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF48030.F48030TypeOfIndustryColumn),String)
             End Get
             Set
                 Me(Me.tabletblF48030.F48030TypeOfIndustryColumn) = value
@@ -9410,11 +9342,10 @@ Partial Public Class dsClientData
         End Property
         Public Property AcctNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806X_NoCorr.AcctNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcctNumber' in table 'tblF4806X_NoCorr' is DBNull.", e)
-                End Try
+                If Me.IsAcctNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806X_NoCorr.AcctNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806X_NoCorr.AcctNumberColumn) = value
@@ -9821,11 +9752,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TypeOfWithholding() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblExportWithAmended.TypeOfWithholdingColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TypeOfWithholding' in table 'tblExportWithAmended' is DBNull.", e)
-                End Try
+                If Me.IsTypeOfWithholdingNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblExportWithAmended.TypeOfWithholdingColumn),String)
             End Get
             Set
                 Me(Me.tabletblExportWithAmended.TypeOfWithholdingColumn) = value
@@ -9833,11 +9763,10 @@ Partial Public Class dsClientData
         End Property
         Public Property Name() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblExportWithAmended.NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Name' in table 'tblExportWithAmended' is DBNull.", e)
-                End Try
+                If Me.IsNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblExportWithAmended.NameColumn),String)
             End Get
             Set
                 Me(Me.tabletblExportWithAmended.NameColumn) = value
@@ -9845,11 +9774,10 @@ Partial Public Class dsClientData
         End Property
         Public Property SocialSecurityNo() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblExportWithAmended.SocialSecurityNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SocialSecurityNo' in table 'tblExportWithAmended' is DBNull.", e)
-                End Try
+                If Me.IsSocialSecurityNoNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblExportWithAmended.SocialSecurityNoColumn),String)
             End Get
             Set
                 Me(Me.tabletblExportWithAmended.SocialSecurityNoColumn) = value
@@ -9857,11 +9785,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeCode() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblExportWithAmended.PayeeCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCode' in table 'tblExportWithAmended' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCodeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblExportWithAmended.PayeeCodeColumn),String)
             End Get
             Set
                 Me(Me.tabletblExportWithAmended.PayeeCodeColumn) = value
@@ -9869,11 +9796,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblExportWithAmended.PayeeAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress1' in table 'tblExportWithAmended' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblExportWithAmended.PayeeAddress1Column),String)
             End Get
             Set
                 Me(Me.tabletblExportWithAmended.PayeeAddress1Column) = value
@@ -9881,11 +9807,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblExportWithAmended.PayeeAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress2' in table 'tblExportWithAmended' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblExportWithAmended.PayeeAddress2Column),String)
             End Get
             Set
                 Me(Me.tabletblExportWithAmended.PayeeAddress2Column) = value
@@ -9893,11 +9818,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblExportWithAmended.PayeeCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCity' in table 'tblExportWithAmended' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblExportWithAmended.PayeeCityColumn),String)
             End Get
             Set
                 Me(Me.tabletblExportWithAmended.PayeeCityColumn) = value
@@ -10075,11 +9999,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TransID() As String
             Get
-                Try
-                    Return CType(Me(Me.tableqryF4806A_Trans.TransIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TransID' in table 'qryF4806A_Trans' is DBNull.", e)
-                End Try
+                If Me.IsTransIDNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableqryF4806A_Trans.TransIDColumn),String)
             End Get
             Set
                 Me(Me.tableqryF4806A_Trans.TransIDColumn) = value
@@ -10440,11 +10363,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TransID() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblTransactions.TransIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TransID' in table 'tblTransactions' is DBNull.", e)
-                End Try
+                If Me.IsTransIDNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblTransactions.TransIDColumn),String)
             End Get
             Set
                 Me(Me.tabletblTransactions.TransIDColumn) = value
@@ -10458,11 +10380,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TransTranferedDate() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblTransactions.TransTranferedDateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TransTranferedDate' in table 'tblTransactions' is DBNull.", e)
-                End Try
+                If Me.IsTransTranferedDateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblTransactions.TransTranferedDateColumn),String)
             End Get
             Set
                 Me(Me.tabletblTransactions.TransTranferedDateColumn) = value
@@ -10476,11 +10397,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TransTransfered() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblTransactions.TransTransferedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TransTransfered' in table 'tblTransactions' is DBNull.", e)
-                End Try
+                If Me.IsTransTransferedNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblTransactions.TransTransferedColumn),String)
             End Get
             Set
                 Me(Me.tabletblTransactions.TransTransferedColumn) = value
@@ -10766,11 +10686,10 @@ Partial Public Class dsClientData
         End Property
         Public Property F4806XType() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.F4806XTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806XType' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsF4806XTypeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.F4806XTypeColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.F4806XTypeColumn) = value
@@ -10778,11 +10697,10 @@ Partial Public Class dsClientData
         End Property
         Public Property Name() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Name' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.NameColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.NameColumn) = value
@@ -10790,11 +10708,10 @@ Partial Public Class dsClientData
         End Property
         Public Property SocialSecurityNo() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.SocialSecurityNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SocialSecurityNo' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsSocialSecurityNoNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.SocialSecurityNoColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.SocialSecurityNoColumn) = value
@@ -10802,11 +10719,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeCode() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.PayeeCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCode' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCodeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.PayeeCodeColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.PayeeCodeColumn) = value
@@ -10814,11 +10730,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.PayeeAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress1' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.PayeeAddress1Column),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.PayeeAddress1Column) = value
@@ -10826,11 +10741,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.PayeeAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress2' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.PayeeAddress2Column),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.PayeeAddress2Column) = value
@@ -10838,11 +10752,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.PayeeCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCity' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.PayeeCityColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.PayeeCityColumn) = value
@@ -10850,11 +10763,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeState() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.PayeeStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeState' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsPayeeStateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.PayeeStateColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.PayeeStateColumn) = value
@@ -10862,11 +10774,10 @@ Partial Public Class dsClientData
         End Property
         Public Property PayeeZip() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.PayeeZipColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeZip' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsPayeeZipNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.PayeeZipColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.PayeeZipColumn) = value
@@ -10886,11 +10797,10 @@ Partial Public Class dsClientData
         End Property
         Public Property BankAcctNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblF4806XValidation.BankAcctNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BankAcctNumber' in table 'tblF4806XValidation' is DBNull.", e)
-                End Try
+                If Me.IsBankAcctNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblF4806XValidation.BankAcctNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblF4806XValidation.BankAcctNumberColumn) = value
@@ -11082,11 +10992,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyName() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyName' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyNameColumn),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyNameColumn) = value
@@ -11100,11 +11009,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyIDNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyIDNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyIDNumber' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyIDNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyIDNumberColumn),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyIDNumberColumn) = value
@@ -11118,11 +11026,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyPostalAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalAddress1' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyPostalAddress1Column),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyPostalAddress1Column) = value
@@ -11136,11 +11043,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyPostalAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalAddress2' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyPostalAddress2Column),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyPostalAddress2Column) = value
@@ -11154,11 +11060,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyPostalCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalCity' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyPostalCityColumn),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyPostalCityColumn) = value
@@ -11172,11 +11077,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalState() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyPostalStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalState' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalStateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyPostalStateColumn),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyPostalStateColumn) = value
@@ -11190,11 +11094,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyPostalZip() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyPostalZipColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalZip' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyPostalZipNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyPostalZipColumn),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyPostalZipColumn) = value
@@ -11208,11 +11111,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CompanyTaxYear() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.CompanyTaxYearColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyTaxYear' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsCompanyTaxYearNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.CompanyTaxYearColumn),String)
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyTaxYearColumn) = value
@@ -11640,11 +11542,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property F4806XType() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSummary.F4806XTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806XType' in table 'tblSummary' is DBNull.", e)
-                End Try
+                If Me.IsF4806XTypeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSummary.F4806XTypeColumn),String)
             End Get
             Set
                 Me(Me.tabletblSummary.F4806XTypeColumn) = value
@@ -12543,11 +12444,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property FormType() As String
             Get
-                Try
-                    Return CType(Me(Me.tableFormTypes.FormTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FormType' in table 'FormTypes' is DBNull.", e)
-                End Try
+                If Me.IsFormTypeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableFormTypes.FormTypeColumn),String)
             End Get
             Set
                 Me(Me.tableFormTypes.FormTypeColumn) = value
@@ -12561,11 +12461,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property Description() As String
             Get
-                Try
-                    Return CType(Me(Me.tableFormTypes.DescriptionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Description' in table 'FormTypes' is DBNull.", e)
-                End Try
+                If Me.IsDescriptionNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableFormTypes.DescriptionColumn),String)
             End Get
             Set
                 Me(Me.tableFormTypes.DescriptionColumn) = value
@@ -12703,11 +12602,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property ControlNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tableCNtoAssignDT.ControlNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ControlNumber' in table 'CNtoAssignDT' is DBNull.", e)
-                End Try
+                If Me.IsControlNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableCNtoAssignDT.ControlNumberColumn),String)
             End Get
             Set
                 Me(Me.tableCNtoAssignDT.ControlNumberColumn) = value
@@ -12721,11 +12619,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property CNRangeID() As String
             Get
-                Try
-                    Return CType(Me(Me.tableCNtoAssignDT.CNRangeIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CNRangeID' in table 'CNtoAssignDT' is DBNull.", e)
-                End Try
+                If Me.IsCNRangeIDNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableCNtoAssignDT.CNRangeIDColumn),String)
             End Get
             Set
                 Me(Me.tableCNtoAssignDT.CNRangeIDColumn) = value
@@ -12890,11 +12787,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property SortSettingID() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettingsTemp.SortSettingIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SortSettingID' in table 'tblSortSettingsTemp' is DBNull.", e)
-                End Try
+                If Me.IsSortSettingIDNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettingsTemp.SortSettingIDColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettingsTemp.SortSettingIDColumn) = value
@@ -12908,11 +12804,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TableName() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettingsTemp.TableNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TableName' in table 'tblSortSettingsTemp' is DBNull.", e)
-                End Try
+                If Me.IsTableNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettingsTemp.TableNameColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettingsTemp.TableNameColumn) = value
@@ -12926,11 +12821,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property FieldName() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettingsTemp.FieldNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FieldName' in table 'tblSortSettingsTemp' is DBNull.", e)
-                End Try
+                If Me.IsFieldNameNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettingsTemp.FieldNameColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettingsTemp.FieldNameColumn) = value
@@ -12944,11 +12838,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property SortOrder() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettingsTemp.SortOrderColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SortOrder' in table 'tblSortSettingsTemp' is DBNull.", e)
-                End Try
+                If Me.IsSortOrderNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettingsTemp.SortOrderColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettingsTemp.SortOrderColumn) = value
@@ -12962,11 +12855,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property Description() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblSortSettingsTemp.DescriptionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Description' in table 'tblSortSettingsTemp' is DBNull.", e)
-                End Try
+                If Me.IsDescriptionNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblSortSettingsTemp.DescriptionColumn),String)
             End Get
             Set
                 Me(Me.tabletblSortSettingsTemp.DescriptionColumn) = value
@@ -13062,11 +12954,10 @@ Partial Public Class dsClientData
         End Sub
         Public Property TypeOfBusinessDesc() As String
             Get
-                Try
-                    Return CType(Me(Me.tabletblTypeOfBusiness.TypeOfBusinessDescColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TypeOfBusinessDesc' in table 'tblTypeOfBusiness' is DBNull.", e)
-                End Try
+                If Me.IsTypeOfBusinessDescNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tabletblTypeOfBusiness.TypeOfBusinessDescColumn),String)
             End Get
             Set
                 Me(Me.tabletblTypeOfBusiness.TypeOfBusinessDescColumn) = value

@@ -306,11 +306,10 @@ Partial Public Class dsImport
         End Sub
         Public Property PayeeAddress1() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.PayeeAddress1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress1' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress1Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.PayeeAddress1Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.PayeeAddress1Column) = value
@@ -324,11 +323,10 @@ Partial Public Class dsImport
         End Sub
         Public Property PayeeAddress2() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.PayeeAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeAddress2' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsPayeeAddress2Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.PayeeAddress2Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.PayeeAddress2Column) = value
@@ -342,11 +340,10 @@ Partial Public Class dsImport
         End Sub
         Public Property PayeeCity() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.PayeeCityColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeCity' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsPayeeCityNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.PayeeCityColumn),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.PayeeCityColumn) = value
@@ -360,11 +357,10 @@ Partial Public Class dsImport
         End Sub
         Public Property PayeeState() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.PayeeStateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeState' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsPayeeStateNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.PayeeStateColumn),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.PayeeStateColumn) = value
@@ -378,11 +374,10 @@ Partial Public Class dsImport
         End Sub
         Public Property PayeeZipCode() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.PayeeZipCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayeeZipCode' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsPayeeZipCodeNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.PayeeZipCodeColumn),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.PayeeZipCodeColumn) = value
@@ -396,11 +391,10 @@ Partial Public Class dsImport
         End Sub
         Public Property BankAccountNumber() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.BankAccountNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BankAccountNumber' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsBankAccountNumberNull Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.BankAccountNumberColumn),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.BankAccountNumberColumn) = value
@@ -414,11 +408,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid01() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid01Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid01' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid01Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid01Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid01Column) = value
@@ -432,11 +425,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid02() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid02Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid02' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid02Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid02Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid02Column) = value
@@ -450,11 +442,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid03() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid03Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid03' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid03Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid03Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid03Column) = value
@@ -468,11 +459,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid04() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid04Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid04' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid04Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid04Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid04Column) = value
@@ -486,11 +476,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid05() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid05Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid05' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid05Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid05Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid05Column) = value
@@ -504,11 +493,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid06() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid06Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid06' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid06Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid06Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid06Column) = value
@@ -522,11 +510,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid07() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid07Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid07' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid07Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid07Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid07Column) = value
@@ -540,11 +527,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid08() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid08Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid08' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid08Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid08Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid08Column) = value
@@ -558,11 +544,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid09() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid09Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid09' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid09Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid09Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid09Column) = value
@@ -576,11 +561,10 @@ Partial Public Class dsImport
         End Sub
         Public Property F4806Paid10() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid10Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid10' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid10Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid10Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid10Column) = value
@@ -591,11 +575,10 @@ Partial Public Class dsImport
         End Function
         Public Property F4806Paid11() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Paid11Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Paid11' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Paid11Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Paid11Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Paid11Column) = value
@@ -603,11 +586,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With01() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With01Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With01' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With01Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With01Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With01Column) = value
@@ -615,11 +597,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With02() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With02Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With02' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With02Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With02Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With02Column) = value
@@ -627,11 +608,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With03() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With03Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With03' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With03Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With03Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With03Column) = value
@@ -639,11 +619,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With04() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With04Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With04' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With04Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With04Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With04Column) = value
@@ -651,11 +630,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With05() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With05Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With05' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With05Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With05Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With05Column) = value
@@ -663,11 +641,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With06() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With06Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With06' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With06Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With06Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With06Column) = value
@@ -675,11 +652,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With07() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With07Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With07' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With07Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With07Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With07Column) = value
@@ -687,11 +663,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With08() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With08Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With08' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With08Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With08Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With08Column) = value
@@ -699,11 +674,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With09() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With09Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With09' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With09Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With09Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With09Column) = value
@@ -711,11 +685,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With10() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With10Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With10' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With10Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With10Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With10Column) = value
@@ -723,11 +696,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806With11() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806With11Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806With11' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806With11Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806With11Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806With11Column) = value
@@ -735,11 +707,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806Line8() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Line8Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Line8' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Line8Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Line8Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Line8Column) = value
@@ -747,11 +718,10 @@ Partial Public Class dsImport
         End Property
         Public Property F4806Line9() As String
             Get
-                Try
-                    Return CType(Me(Me.tableF4806XImportLayout.F4806Line9Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F4806Line9' in table 'F4806XImportLayout' is DBNull.", e)
-                End Try
+                If Me.IsF4806Line9Null Then
+                    Return String.Empty
+                End If
+                Return CType(Me(Me.tableF4806XImportLayout.F4806Line9Column),String)
             End Get
             Set
                 Me(Me.tableF4806XImportLayout.F4806Line9Column) = value
@@ -993,6 +963,12 @@ Partial Public Class dsImport
         Private columnImportType As Global.System.Data.DataColumn
         Private columnImportCount As Global.System.Data.DataColumn
         Private columnImportDateTime As Global.System.Data.DataColumn
+        Public Overloads Function AddtblImportLogRow(ByVal ImportID As Integer, ByVal ImportType As String, ByVal ImportCount As Integer, ByVal ImportDateTime As Date) As tblImportLogRow
+            Dim row As tblImportLogRow = CType(Me.NewRow,tblImportLogRow)
+            row.ItemArray = New Object() {ImportID, ImportType, ImportCount, ImportDateTime}
+            Me.Rows.Add(row)
+            Return row
+        End Function
         Public Sub New()
             MyBase.New
             Me.TableName = "tblImportLog"

@@ -48,4 +48,22 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The host's e-filing call: control numbers assigned from the range, a 2500-character 480.6A record and the 480.5 summary.</summary>
+    <Fact>
+    Public Sub GivesTheElectronicFileTextsOfTheReturns()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            f.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, '480.6A', '1000', '1999', '1000');")
+            Dim a, b, c, d As Boolean
+            Dim ta, tb, tc, td, t5 As String
+            a = True
+            Assert.True(f.Plugin.GetElectronicFileData4806X(f.TaxReturn, a, b, c, d, ta, tb, tc, td, t5), String.Join("|", f.Messages))
+            Assert.Equal("000001000", f.Scalar("SELECT ControlNumber FROM tblF4806X"))
+            Dim rec = ta.TrimEnd(ChrW(13), ChrW(10)).Split(ChrW(10))
+            Assert.Equal(2500, rec(0).TrimEnd(ChrW(13)).Length)
+            Assert.Contains("581234567", ta)
+            Assert.False(String.IsNullOrEmpty(t5))
+        End Using
+    End Sub
+
 End Class
