@@ -66,4 +66,22 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Blank returns go; of the selected ones, a filed return stays and the user is told why.</summary>
+    <Fact>
+    Public Sub DeletesBlankAndSelectedReturnsButNotFiledOnes()
+        Using f As New F4806XFile
+            f.Add4806("2", 0, 0)
+            f.Add4806("2", 100, 0)
+            f.Add4806("2", 200, 0)
+            f.Sql("UPDATE tblF4806X SET EFiled = -1 WHERE F4806XID = 3;")
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "DeleteBlankToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal(2L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4806X")))
+            F4806XFile.Run(nav, "btnSelectAll_Click", nav, EventArgs.Empty)
+            F4806XFile.Run(nav, "DeleteSelectedToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal(3L, CLng(f.Scalar("SELECT F4806XID FROM tblF4806X")))
+            Assert.Contains(f.Messages, Function(m) m.Contains("already submited electronically") OrElse m.Contains("radicadas"))
+        End Using
+    End Sub
+
 End Class
