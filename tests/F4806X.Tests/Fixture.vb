@@ -86,6 +86,10 @@ Public Class F4806XFile
     ''' <summary>Answers the open message box (Yes where offered, else OK).</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "ReportPreview" Then
+                Messages.Add("Report: " & f.Text)
+                f.Close()
+            End If
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))

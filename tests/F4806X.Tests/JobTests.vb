@@ -84,4 +84,20 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Validate: a clean 480.6A passes; a payee with a short social security number gives the error report instead.</summary>
+    <Fact>
+    Public Sub ValidatesReturnsIntoAnErrorReport()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Contains(f.Messages, Function(m) m.Contains("no error founds on your 480.6A"))
+            f.Messages.Clear()
+            f.Sql("UPDATE tblPayees SET SocialSecurityNo = '58123';")
+            F4806XFile.Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+            Assert.DoesNotContain(f.Messages, Function(m) m.Contains("no error founds"))
+        End Using
+    End Sub
+
 End Class
