@@ -35,7 +35,7 @@ Public Class frmBankAccounts
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
         Try
-            Me.Validate()
+            TblPayeesAcctsDataGridView.EndEdit()
             TblPayeesAcctsTableAdapter.Update(DsClientData.tblPayeesAccts)
             Me.DialogResult = DialogResult.OK
         Catch ex As Exception

@@ -46,7 +46,7 @@ Public Class frmControlNumbers
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
-        Me.Validate()
+        TblControlNumbersDataGridView.EndEdit()
         For Each row As dsClientData.tblControlNumbersRow In DsClientData.tblControlNumbers.Rows
             If row.RowState = DataRowState.Deleted Then Continue For
             If row.IsControlFromNull OrElse row.IsControlToNull OrElse Not IsNumeric(row.ControlFrom) OrElse Not IsNumeric(row.ControlTo) OrElse CLng(row.ControlFrom) > CLng(row.ControlTo) Then

@@ -100,4 +100,27 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A range entered in the control-number dialog numbers the returns; reset clears them and rewinds the range.</summary>
+    <Fact>
+    Public Sub EntersAssignsAndResetsControlNumbers()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            Dim frm As New frmControlNumbers(f.TaxReturn, "2")
+            Dim cn = CType(F4806XFile.Field(frm, "DsClientData"), dsClientData).tblControlNumbers
+            Dim r = cn.NewtblControlNumbersRow()
+            r.ControlFrom = "900" : r.ControlTo = "100"
+            cn.AddtblControlNumbersRow(r)
+            F4806XFile.Run(frm, "btnSave_Click", frm, EventArgs.Empty)
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblControlNumbers")))
+            r.ControlFrom = "500" : r.ControlTo = "599"
+            F4806XFile.Run(frm, "btnSave_Click", frm, EventArgs.Empty)
+            Assert.Equal("480.6A|500", f.Scalar("SELECT ControlForm || '|' || ControlMax FROM tblControlNumbers WHERE EntityID = 1"))
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "SetControlNumbersToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal("000000500", f.Scalar("SELECT ControlNumber FROM tblF4806X"))
+            F4806XFile.Run(nav, "ResetControlNumbersToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal("|500", f.Scalar("SELECT x.ControlNumber || '|' || c.ControlMax FROM tblF4806X x, tblControlNumbers c"))
+        End Using
+    End Sub
+
 End Class
