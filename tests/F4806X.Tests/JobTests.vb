@@ -123,4 +123,26 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A filed return is picked for correction; the correction copies it and opens in the 480.6A correction editor.</summary>
+    <Fact>
+    Public Sub AddsAndOpensACorrectionOfAFiledReturn()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806Ac)
+            f.Add4806("2", 100, 0, "000000500")
+            f.Add4806("2", 200, 0)
+            f.Sql("UPDATE tblF4806X SET EFiled = -1 WHERE F4806XID = 1;")
+            Dim sel As New frmPayeeSelectCorr(f.TaxReturn, "2")
+            Dim rows = CType(F4806XFile.Field(sel, "DsClientData"), dsClientData).tblF4806X_NoCorr
+            Assert.Equal(1, rows.Count)
+            rows(0).Selected = True
+            F4806XFile.Run(sel, "btnAdd_Click", sel, EventArgs.Empty)
+            Assert.Equal("JUAN DEL PUEBLO|000000500|100", f.Scalar("SELECT Name || '|' || ControlNumber || '|' || CAST(F4806Paid01 AS INTEGER) FROM tblF4806XC WHERE F4806XID = 1"))
+            Dim nav = f.Nav()
+            Dim grid = CType(F4806XFile.Field(nav, "TblF4806XGridViewBindingSource"), BindingSource)
+            Assert.Equal(1, grid.Count)
+            Dim ed As New frmF4806AC_v11(f.TaxReturn, CInt(CType(grid(0), DataRowView)("F4806XID")))
+            f.Container.Controls.Add(ed)
+            Assert.Equal("JUAN DEL PUEBLO", CType(F4806XFile.Field(ed, "NameTextBox"), Control).Text)
+        End Using
+    End Sub
+
 End Class
