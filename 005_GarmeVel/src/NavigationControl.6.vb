@@ -390,13 +390,13 @@ Partial Public Class NavigationControl
             Dim decPaidAmount As Decimal = 0
             Dim decOtherAmount As Decimal = 0
             Select Case drP1.TypeOfWithholding.ToUpper
-                Case "A"
+                Case "2"
                     decPaidAmount = decPaidAmount + drP1.F4806Paid05
                     decOtherAmount = decOtherAmount + drP1.F4806Paid06
-                Case "B"
+                Case "3"
                     decPaidAmount = decPaidAmount + drP1.F4806Paid05
                     decOtherAmount = decOtherAmount + drP1.F4806Paid06
-                Case "C"
+                Case "5"
                     decPaidAmount = decPaidAmount + drP1.F4806Paid04
                     decOtherAmount = decOtherAmount + drP1.F4806Paid07
                 Case Else

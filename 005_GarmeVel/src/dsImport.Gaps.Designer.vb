@@ -35,6 +35,17 @@ Partial Public Class dsImport
         Private columnF4806With11 As Global.System.Data.DataColumn
         Private columnF4806Line8 As Global.System.Data.DataColumn
         Private columnF4806Line9 As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "F4806XImportLayout"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+        End Sub
         Public ReadOnly Property TypeOfWithholdingColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTypeOfWithholding

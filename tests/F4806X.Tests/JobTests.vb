@@ -145,4 +145,29 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number goes to the error report.</summary>
+    <Fact>
+    Public Sub ImportsGoodLinesAndReportsBadOnes()
+        Using f As New F4806XFile
+            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
+            Dim data As New dsImport.F4806XImportLayoutDataTable
+            For Each ssn In {"582345678", "123"}
+                Dim r = data.NewF4806XImportLayoutRow()
+                For Each c As DataColumn In data.Columns
+                    r(c) = If(c.ColumnName.StartsWith("F4806"), "0", "")
+                Next
+                r.TypeOfWithholding = "A" : r.TypeOfBusiness = "1" : r.SocialSecurityNo = ssn : r.Name = "PEDRO PAN"
+                r.PayeeAddress1 = "CALLE 3" : r.PayeeCity = "MAYAGUEZ" : r.PayeeState = "PR" : r.PayeeZipCode = "00680"
+                r.BankAccountNumber = "777" : r.F4806Paid05 = "250.505"
+                data.AddF4806XImportLayoutRow(r)
+            Next
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "ProcessPayeeImportData", data, 1)
+            Assert.Equal("582345678|777|2", f.Scalar("SELECT p.SocialSecurityNo || '|' || a.AcctNumber || '|' || x.F4806XType FROM (tblF4806X x INNER JOIN tblPayees p ON x.PayeeID = p.PayeeID) INNER JOIN tblPayeesAccts a ON x.BanckAccountID = a.AcctID"))
+            Assert.Equal(250.51D, CDec(f.Scalar("SELECT F4806Paid05 FROM tblF4806X")))
+            Assert.Equal("480.6A|1", f.Scalar("SELECT l.ImportType || '|' || l.ImportCount FROM tblImportLog l INNER JOIN tblF4806X x ON x.ImportID = l.ImportID"))
+            Assert.True(CBool(f.Reports.Single().Select("SocialSecurityNo = '123'").Single()("SocialSecurityNoFlag")))
+        End Using
+    End Sub
+
 End Class
