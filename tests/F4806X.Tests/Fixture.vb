@@ -18,7 +18,7 @@ Public Class F4806XFile
     Public ReadOnly Container As New Panel With {.Dock = DockStyle.Fill}
     Public ReadOnly Window As New Form With {.Width = 900, .Height = 700}
     Public ReadOnly Messages As New List(Of String)
-    Public ReadOnly Reports As New List(Of DataTable)
+    Public ReadOnly Reports As New List(Of DataSet)
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
     Public Sub New(Optional ByVal formType As IELTaxReturn.SelectedFormTypeEnum = IELTaxReturn.SelectedFormTypeEnum.F4806A)
@@ -88,9 +88,9 @@ Public Class F4806XFile
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "ReportPreview" Then
-                Messages.Add("Report: " & f.Text)
                 Dim rep = CType(f.GetType().GetProperty("Report").GetValue(f), CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                Reports.Add(rep.DataSource.Tables(0))
+                Messages.Add("Report: " & f.Text & " " & rep.GetType().Name)
+                Reports.Add(rep.DataSource)
                 f.Close()
             End If
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For

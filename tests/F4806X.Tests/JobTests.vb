@@ -166,8 +166,25 @@ Public Class JobTests
             Assert.Equal("582345678|777|2", f.Scalar("SELECT p.SocialSecurityNo || '|' || a.AcctNumber || '|' || x.F4806XType FROM (tblF4806X x INNER JOIN tblPayees p ON x.PayeeID = p.PayeeID) INNER JOIN tblPayeesAccts a ON x.BanckAccountID = a.AcctID"))
             Assert.Equal(250.51D, CDec(f.Scalar("SELECT F4806Paid05 FROM tblF4806X")))
             Assert.Equal("480.6A|1", f.Scalar("SELECT l.ImportType || '|' || l.ImportCount FROM tblImportLog l INNER JOIN tblF4806X x ON x.ImportID = l.ImportID"))
-            Assert.True(CBool(f.Reports.Single().Select("SocialSecurityNo = '123'").Single()("SocialSecurityNoFlag")))
+            Assert.True(CBool(f.Reports.Single().Tables(0).Select("SocialSecurityNo = '123'").Single()("SocialSecurityNoFlag")))
         End Using
     End Sub
 
+    ''' <summary>Payee copies of the selected returns go to the report preview with the company's details.</summary>
+    <Fact>
+    Public Sub PrintsPayeeCopiesOfTheSelectedReturns()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            f.Add4806("2", 200, 0)
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "btnPrint_Click", nav, EventArgs.Empty)
+            Assert.Contains(f.Messages, Function(m) m.Contains("select at least one form") OrElse m.Contains("al menos una forma"))
+            F4806XFile.Run(nav, "btnSelectAll_Click", nav, EventArgs.Empty)
+            F4806XFile.Run(nav, "btnPrint_Click", nav, EventArgs.Empty)
+            Assert.StartsWith("rpt4806A", f.Messages.Last().Split(" "c).Last())
+            Dim rows = f.Reports.Single().Tables("tblF4806X_rpt").Rows
+            Assert.Equal(2, rows.Count)
+            Assert.Equal("ACME INC|JUAN DEL PUEBLO", rows(0)("CompanyName") & "|" & rows(0)("Name"))
+        End Using
+    End Sub
 End Class
