@@ -19,6 +19,7 @@ Public Class F4806XFile
     Public ReadOnly Window As New Form With {.Width = 900, .Height = 700}
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Reports As New List(Of DataSet)
+    Private ReadOnly Seen As New HashSet(Of Form)
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
     Public Sub New(Optional ByVal formType As IELTaxReturn.SelectedFormTypeEnum = IELTaxReturn.SelectedFormTypeEnum.F4806A)
@@ -87,7 +88,8 @@ Public Class F4806XFile
     ''' <summary>Answers the open message box (Yes where offered, else OK).</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "ReportPreview" Then
+            If f.GetType().Name = "ReportPreview" AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
+                Seen.Add(f)
                 Dim rep = CType(f.GetType().GetProperty("Report").GetValue(f), CrystalDecisions.CrystalReports.Engine.ReportDocument)
                 Messages.Add("Report: " & f.Text & " " & rep.GetType().Name)
                 Reports.Add(rep.DataSource)
@@ -106,8 +108,21 @@ Public Class F4806XFile
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
+    ''' <summary>Lets the answerer see a report preview opened without waiting (up to 3 seconds).</summary>
+    Public Function WaitReport() As DataSet
+        Dim until = Date.Now.AddSeconds(3)
+        Do While Reports.Count = 0 AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return Reports.Single()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Answerer.Stop()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "ReportPreview").ToList()
+            f.Close()
+        Next
         Window.Dispose()
         Connection.Close()
         File.Delete(Path)

@@ -181,8 +181,8 @@ Public Class JobTests
             Assert.Contains(f.Messages, Function(m) m.Contains("select at least one form") OrElse m.Contains("al menos una forma"))
             F4806XFile.Run(nav, "btnSelectAll_Click", nav, EventArgs.Empty)
             F4806XFile.Run(nav, "btnPrint_Click", nav, EventArgs.Empty)
+            Dim rows = f.WaitReport().Tables("tblF4806X_rpt").Rows
             Assert.StartsWith("rpt4806A", f.Messages.Last().Split(" "c).Last())
-            Dim rows = f.Reports.Single().Tables("tblF4806X_rpt").Rows
             Assert.Equal(2, rows.Count)
             Assert.Equal("ACME INC|JUAN DEL PUEBLO", rows(0)("CompanyName") & "|" & rows(0)("Name"))
         End Using
