@@ -187,4 +187,41 @@ Public Class JobTests
             Assert.Equal("ACME INC|JUAN DEL PUEBLO", rows(0)("CompanyName") & "|" & rows(0)("Name"))
         End Using
     End Sub
+
+    ''' <summary>Add from existing payees: a blank return for each ticked payee on its first account, none twice.</summary>
+    <Fact>
+    Public Sub AddsBlankReturnsForChosenPayees()
+        Using f As New F4806XFile
+            Dim frm As New frmPayeeSelect(f.TaxReturn, "3")
+            frm.Show()
+            Dim grid = CType(F4806XFile.Field(frm, "TblPayeesDataGridView"), DataGridView)
+            grid.Rows(0).Cells("optSelect").Value = True
+            F4806XFile.Run(frm, "btnAdd_Click", frm, EventArgs.Empty)
+            F4806XFile.Run(frm, "btnAdd_Click", frm, EventArgs.Empty)
+            Assert.Equal("3|1|1", f.Scalar("SELECT F4806XType || '|' || PayeeID || '|' || BanckAccountID FROM tblF4806X"))
+            Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4806X")))
+        End Using
+    End Sub
+
+    ''' <summary>Bank accounts of a payee are added in their dialog; deleting an import batch removes its returns and log row.</summary>
+    <Fact>
+    Public Sub KeepsBankAccountsAndImportBatches()
+        Using f As New F4806XFile
+            Dim ba As New frmBankAccounts(f.TaxReturn, 1)
+            Dim accts = CType(F4806XFile.Field(ba, "DsClientData"), dsClientData).tblPayeesAccts
+            accts.AddtblPayeesAcctsRow(accts.NewtblPayeesAcctsRow())
+            accts(1).AcctNumber = "999"
+            F4806XFile.Run(ba, "btnSave_Click", ba, EventArgs.Empty)
+            Assert.Equal(1L, CLng(f.Scalar("SELECT PayeeID FROM tblPayeesAccts WHERE AcctNumber = '999'")))
+            f.Sql("INSERT INTO tblImportLog (ImportID, ImportType, ImportCount) VALUES (7, '480.6A', 1);")
+            f.Add4806("2", 100, 0)
+            f.Sql("UPDATE tblF4806X SET ImportID = 7;")
+            Dim batches As New frmImportBatch(f.TaxReturn, "480.6A")
+            batches.Show()
+            CType(F4806XFile.Field(batches, "TblImportLogDataGridView"), DataGridView).Rows(0).Selected = True
+            F4806XFile.Run(batches, "btnDelete_Click", batches, EventArgs.Empty)
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4806X")) + CLng(f.Scalar("SELECT COUNT(*) FROM tblImportLog")))
+        End Using
+    End Sub
+
 End Class
