@@ -109,13 +109,13 @@ Public Class F4806XFile
     End Function
 
     ''' <summary>Lets the answerer see a report preview opened without waiting (up to 3 seconds).</summary>
-    Public Function WaitReport() As DataSet
+    Public Function WaitReport(Optional ByVal count As Integer = 1) As DataSet
         Dim until = Date.Now.AddSeconds(3)
-        Do While Reports.Count = 0 AndAlso Date.Now < until
+        Do While Reports.Count < count AndAlso Date.Now < until
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
-        Return Reports.Single()
+        Return Reports(count - 1)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

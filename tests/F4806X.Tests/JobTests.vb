@@ -170,9 +170,9 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>Payee copies of the selected returns go to the report preview with the company's details.</summary>
+    ''' <summary>Payee and payer copies of the selected returns go to the report preview with the company's details.</summary>
     <Fact>
-    Public Sub PrintsPayeeCopiesOfTheSelectedReturns()
+    Public Sub PrintsPayeeAndPayerCopiesOfTheSelectedReturns()
         Using f As New F4806XFile
             f.Add4806("2", 100, 0)
             f.Add4806("2", 200, 0)
@@ -185,6 +185,9 @@ Public Class JobTests
             Assert.StartsWith("rpt4806A", f.Messages.Last().Split(" "c).Last())
             Assert.Equal(2, rows.Count)
             Assert.Equal("ACME INC|JUAN DEL PUEBLO", rows(0)("CompanyName") & "|" & rows(0)("Name"))
+            F4806XFile.Run(nav, "PrintPayerCopyToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal(2, f.WaitReport(2).Tables("tblF4806X_rpt").Rows.Count)
+            Assert.Equal("rpt4806ADup", f.Messages.Last().Split(" "c).Last())
         End Using
     End Sub
 
