@@ -94,7 +94,7 @@ Public Class ControlNumbers
 
             theCNProperty = theForm
 
-            theSortOrder = GetSortSettings(theForm)
+            theSortOrder = GetSortSettings(FormType)
             ' Ranges are read in ControlFrom order, so lower ranges are used up before higher
             ' ones.
             Dim str2Select As String = "SELECT * FROM tblControlNumbers WHERE ControlForm='" & theForm & "' AND EntityID=" & EntityID & "  ORDER BY ControlFrom; "
@@ -319,7 +319,7 @@ Public Class ControlNumbers
             End Select
 
             theCNProperty = theForm
-            theSortOrder = GetSortSettings(theForm)
+            theSortOrder = GetSortSettings(FormType)
             oProgressBar.IncreaseProgress()
 
             Dim str2Select As String = "SELECT * FROM tblControlNumbers WHERE ControlForm='" & theForm & "' AND entityID= " & EntityID & " ORDER BY ControlFrom; "

@@ -1468,7 +1468,7 @@ Public Class ElectronicFiling
                 processCounter += 1
             End If
             If Not ValidAmountsPaid(dr.F4806With01, dr.F4806With02, dr.F4806With03, dr.F4806With04, dr.F4806With05, dr.F4806With06, dr.F4806With07, _
-                    dr.F4806With08, dr.F4806With09, dr.F4806With10, dr.F4806Paid11) And Not dr.F4806XAmended = True Then
+                    dr.F4806With08, dr.F4806With09, dr.F4806With10, dr.F4806With11) And Not dr.F4806XAmended = True Then
                 rowError.F4806With01Flag = True
                 rowError.F4806With02Flag = True
                 rowError.F4806With03Flag = True
