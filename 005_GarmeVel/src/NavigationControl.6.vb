@@ -141,30 +141,31 @@ Partial Public Class NavigationControl
 
 
             ' Each amount is rounded to 2 decimals using the configured rounding behaviour. For
-            ' example, 10.005 becomes 10.00 or 10.01 depending on RoundBehaviorINFO.
-            drP1.F4806Paid01 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid01), 2)
-            drP1.F4806Paid02 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid02), 2)
-            drP1.F4806Paid03 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid03), 2)
-            drP1.F4806Paid04 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid04), 2)
-            drP1.F4806Paid05 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid05), 2)
-            drP1.F4806Paid06 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid06), 2)
-            drP1.F4806Paid07 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid07), 2)
-            drP1.F4806Paid08 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid08), 2)
-            drP1.F4806Paid09 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid09), 2)
-            drP1.F4806Paid10 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid10), 2)
-            drP1.F4806Paid11 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806Paid11), 2)
+            ' example, 10.005 becomes 10.00 or 10.01 depending on RoundBehaviorINFO. One that is no
+            ' number is left as it is for the checks below to flag.
+            drP1.F4806Paid01 = RoundAmount(drP1.F4806Paid01)
+            drP1.F4806Paid02 = RoundAmount(drP1.F4806Paid02)
+            drP1.F4806Paid03 = RoundAmount(drP1.F4806Paid03)
+            drP1.F4806Paid04 = RoundAmount(drP1.F4806Paid04)
+            drP1.F4806Paid05 = RoundAmount(drP1.F4806Paid05)
+            drP1.F4806Paid06 = RoundAmount(drP1.F4806Paid06)
+            drP1.F4806Paid07 = RoundAmount(drP1.F4806Paid07)
+            drP1.F4806Paid08 = RoundAmount(drP1.F4806Paid08)
+            drP1.F4806Paid09 = RoundAmount(drP1.F4806Paid09)
+            drP1.F4806Paid10 = RoundAmount(drP1.F4806Paid10)
+            drP1.F4806Paid11 = RoundAmount(drP1.F4806Paid11)
 
-            drP1.F4806With01 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With01), 2)
-            drP1.F4806With02 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With02), 2)
-            drP1.F4806With03 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With03), 2)
-            drP1.F4806With04 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With04), 2)
-            drP1.F4806With05 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With05), 2)
-            drP1.F4806With06 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With06), 2)
-            drP1.F4806With07 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With07), 2)
-            drP1.F4806With08 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With08), 2)
-            drP1.F4806With09 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With09), 2)
-            drP1.F4806With10 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With10), 2)
-            drP1.F4806With11 = ef.Round(My.Settings.RoundBehaviorINFO, Decimal.Parse(drP1.F4806With11), 2)
+            drP1.F4806With01 = RoundAmount(drP1.F4806With01)
+            drP1.F4806With02 = RoundAmount(drP1.F4806With02)
+            drP1.F4806With03 = RoundAmount(drP1.F4806With03)
+            drP1.F4806With04 = RoundAmount(drP1.F4806With04)
+            drP1.F4806With05 = RoundAmount(drP1.F4806With05)
+            drP1.F4806With06 = RoundAmount(drP1.F4806With06)
+            drP1.F4806With07 = RoundAmount(drP1.F4806With07)
+            drP1.F4806With08 = RoundAmount(drP1.F4806With08)
+            drP1.F4806With09 = RoundAmount(drP1.F4806With09)
+            drP1.F4806With10 = RoundAmount(drP1.F4806With10)
+            drP1.F4806With11 = RoundAmount(drP1.F4806With11)
 
             newdr.SocialSecurityNo = drP1.SocialSecurityNo
             ' ErrorFlag counts failed checks. Only whether it is above zero matters, so one field
@@ -954,5 +955,13 @@ Partial Public Class NavigationControl
         LoadData(EntityID)
 
     End Sub
+
+    ''' <summary>An amount of the import rounded to 2 decimals by RoundBehaviorINFO (10.005 gives 10.00 or
+    ''' 10.01); text that is no number is returned as it is.</summary>
+    Private Function RoundAmount(ByVal amount As String) As String
+        Dim value As Decimal
+        If Not Decimal.TryParse(amount, value) Then Return amount
+        Return New VALRENO.Utilities.Functions().Round(My.Settings.RoundBehaviorINFO, value, 2)
+    End Function
 
 End Class

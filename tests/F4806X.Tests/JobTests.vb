@@ -145,7 +145,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number goes to the error report.</summary>
+    ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number and an amount that is no number goes to the error report.</summary>
     <Fact>
     Public Sub ImportsGoodLinesAndReportsBadOnes()
         Using f As New F4806XFile
@@ -158,7 +158,7 @@ Public Class JobTests
                 Next
                 r.TypeOfWithholding = "A" : r.TypeOfBusiness = "1" : r.SocialSecurityNo = ssn : r.Name = "PEDRO PAN"
                 r.PayeeAddress1 = "CALLE 3" : r.PayeeCity = "MAYAGUEZ" : r.PayeeState = "PR" : r.PayeeZipCode = "00680"
-                r.BankAccountNumber = "777" : r.F4806Paid05 = "250.505"
+                r.BankAccountNumber = "777" : r.F4806Paid05 = "250.505" : r.F4806With01 = If(ssn = "123", "x", "0")
                 data.AddF4806XImportLayoutRow(r)
             Next
             Dim nav = f.Nav()
@@ -166,7 +166,8 @@ Public Class JobTests
             Assert.Equal("582345678|777|2", f.Scalar("SELECT p.SocialSecurityNo || '|' || a.AcctNumber || '|' || x.F4806XType FROM (tblF4806X x INNER JOIN tblPayees p ON x.PayeeID = p.PayeeID) INNER JOIN tblPayeesAccts a ON x.BanckAccountID = a.AcctID"))
             Assert.Equal(250.51D, CDec(f.Scalar("SELECT F4806Paid05 FROM tblF4806X")))
             Assert.Equal("480.6A|1", f.Scalar("SELECT l.ImportType || '|' || l.ImportCount FROM tblImportLog l INNER JOIN tblF4806X x ON x.ImportID = l.ImportID"))
-            Assert.True(CBool(f.Reports.Single().Tables(0).Select("SocialSecurityNo = '123'").Single()("SocialSecurityNoFlag")))
+            Dim bad = f.Reports.Single().Tables(0).Select("SocialSecurityNo = '123'").Single()
+            Assert.True(CBool(bad("SocialSecurityNoFlag")) And CBool(bad("F4806With01Flag")))
         End Using
     End Sub
 
