@@ -353,7 +353,7 @@ Partial Public Class NavigationControl
 
             'Validate the type of business.
 
-            If drP1.TypeOfBusiness > 0 And drP1.TypeOfBusiness < 7 Then
+            If Val(drP1.TypeOfBusiness) > 0 And Val(drP1.TypeOfBusiness) < 7 Then
             Else
                 ' Type of business must be 1 through 6. Anything else lands here.
                 newdr.TypeOfBusinessFlag = True

@@ -145,7 +145,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number and an amount that is no number goes to the error report.</summary>
+    ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number, an amount that is no number and no type of business goes to the error report.</summary>
     <Fact>
     Public Sub ImportsGoodLinesAndReportsBadOnes()
         Using f As New F4806XFile
@@ -156,9 +156,9 @@ Public Class JobTests
                 For Each c As DataColumn In data.Columns
                     r(c) = If(c.ColumnName.StartsWith("F4806"), "0", "")
                 Next
-                r.TypeOfWithholding = "A" : r.TypeOfBusiness = "1" : r.SocialSecurityNo = ssn : r.Name = "PEDRO PAN"
+                r.TypeOfWithholding = "A" : r.SocialSecurityNo = ssn : r.Name = "PEDRO PAN"
                 r.PayeeAddress1 = "CALLE 3" : r.PayeeCity = "MAYAGUEZ" : r.PayeeState = "PR" : r.PayeeZipCode = "00680"
-                r.BankAccountNumber = "777" : r.F4806Paid05 = "250.505" : r.F4806With01 = If(ssn = "123", "x", "0")
+                r.BankAccountNumber = "777" : r.F4806Paid05 = "250.505" : r.F4806With01 = If(ssn = "123", "x", "0") : r.TypeOfBusiness = If(ssn = "123", "", "1")
                 data.AddF4806XImportLayoutRow(r)
             Next
             Dim nav = f.Nav()
@@ -167,7 +167,7 @@ Public Class JobTests
             Assert.Equal(250.51D, CDec(f.Scalar("SELECT F4806Paid05 FROM tblF4806X")))
             Assert.Equal("480.6A|1", f.Scalar("SELECT l.ImportType || '|' || l.ImportCount FROM tblImportLog l INNER JOIN tblF4806X x ON x.ImportID = l.ImportID"))
             Dim bad = f.Reports.Single().Tables(0).Select("SocialSecurityNo = '123'").Single()
-            Assert.True(CBool(bad("SocialSecurityNoFlag")) And CBool(bad("F4806With01Flag")))
+            Assert.True(CBool(bad("SocialSecurityNoFlag")) And CBool(bad("F4806With01Flag")) And CBool(bad("TypeOfBusinessFlag")))
         End Using
     End Sub
 
