@@ -228,4 +228,16 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The import template the panel saves is a workbook whose columns the Excel import accepts.</summary>
+    <Fact>
+    Public Sub ImportTemplatePassesTheExcelImportLayoutCheck()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+        IO.File.WriteAllBytes(file, GarmeVel.My.Resources.Import_4806X_rev_20080124)
+        Dim excel As New VALRENO.Utilities.ImportFromExcel(Nothing, VALRENO.Utilities.HDR.Yes)
+        excel.ImportData(file)
+        Assert.True(excel.Imported)
+        Assert.True(excel.IsValidLayout(New dsImport.F4806XImportLayoutDataTable), excel.MissingColumns)
+        IO.File.Delete(file)
+    End Sub
+
 End Class
