@@ -24,25 +24,28 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>Add from the panel opens a blank 480.6A; the entered payee and amounts are saved and read back by the editor.</summary>
-    <Fact>
-    Public Sub AddsSavesAndReopensAReturn()
-        Using f As New F4806XFile
+    ''' <summary>Add from the panel opens the blank form's editor; the entered payee and amounts are saved and read back.</summary>
+    <Theory>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806A, "2")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B, "3")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806C, "5")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806D, "X")>
+    Public Sub AddsSavesAndReopensAReturn(ByVal form As IELTaxReturn.SelectedFormTypeEnum, ByVal type As String)
+        Using f As New F4806XFile(form)
             f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
             Dim nav = f.Nav()
             F4806XFile.Run(nav, "AddBlankPayee")
-            Dim frm = CType(f.Container.Controls(0), frmF4806A_v11)
-            For Each pair In {"SocialSecurityNo=581234567", "Name=MARIA LOPEZ", "PayeeAddress1=CALLE 2", "PayeeCity=CAGUAS", "PayeeState=PR", "PayeeZip=00725", "F4806Paid01Numeric=1500.50"}
+            Dim frm = f.Container.Controls(0)
+            ' 480.6C withholds 20% or 29% of a payment.
+            For Each pair In {"SocialSecurityNo=581234567", "Name=MARIA LOPEZ", "PayeeAddress1=CALLE 2", "PayeeCity=CAGUAS", "PayeeState=PR", "PayeeZip=00725", "F4806Paid01Numeric=1500.50"}.Concat(If(type = "5", {"F4806With01Numeric=300.10"}, {}))
                 Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0) & "TextBox"), Control)
                 c.Text = pair.Split("="c)(1)
                 c.DataBindings(0).WriteValue()
             Next
             Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
             Dim id = CInt(f.Scalar("SELECT F4806XID FROM tblF4806X"))
-            Assert.Equal("2", f.Scalar("SELECT F4806XType FROM tblF4806X"))
-            Assert.Equal(1500.5D, CDec(f.Scalar("SELECT F4806Paid01 FROM tblF4806X")))
-            Assert.Equal("MARIA LOPEZ", f.Scalar("SELECT p.Name FROM tblPayees p INNER JOIN tblF4806X x ON x.PayeeID = p.PayeeID"))
-            Dim again As New frmF4806A_v11(f.TaxReturn, id)
+            Assert.Equal(type & "|1500.5|MARIA LOPEZ", f.Scalar("SELECT x.F4806XType || '|' || x.F4806Paid01 || '|' || p.Name FROM tblPayees p INNER JOIN tblF4806X x ON x.PayeeID = p.PayeeID"))
+            Dim again = CType(Activator.CreateInstance(frm.GetType(), f.TaxReturn, id), Control)
             f.Container.Controls.Add(again)
             Assert.Equal("MARIA LOPEZ", CType(F4806XFile.Field(again, "NameTextBox"), Control).Text)
         End Using
