@@ -314,6 +314,7 @@ Public Class frmF4806A_v11
             Else
                 SocialSecurityNoTextBox.Mask = "00-0000000"
             End If
+            SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
         Catch ex As Exception
             ErrorHandler(ex)
         End Try

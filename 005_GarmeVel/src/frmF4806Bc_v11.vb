@@ -11,7 +11,7 @@ Public Class frmF4806Bc_v11
     Public theF4806XID As Integer
     Private thePayeeID As Integer
     Private Efiled As Boolean = False
-    Private ThisFormF4806XType As String = "3"
+    Protected ThisFormF4806XType As String = "3"
     Private FormDeleted As Boolean = False
 
     Public Event OnSaveData()
@@ -131,6 +131,7 @@ Public Class frmF4806Bc_v11
             Else
                 Me.SocialSecurityNoTextBox.Mask = "00-0000000"
             End If
+            SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
 
         Catch ex As Exception
             ErrorHandler(ex)
@@ -152,7 +153,7 @@ Public Class frmF4806Bc_v11
 
     End Function
 
-    Private Function ValidateData() As Boolean
+    Protected Overridable Function ValidateData() As Boolean
 
         Dim TotalNotValid As Integer = 0
         Dim theErrMsg As String = ""
@@ -562,7 +563,7 @@ Public Class frmF4806Bc_v11
                 theDs.tblF4806X_rpt(0).EFiled = True
             End If
             TblBasicInfoTableAdapter.Fill(theDs.tblBasicInfo, EntityID)
-            myprint.Print(theDs, "3")
+            myprint.Print(theDs, ThisFormF4806XType)
         End If
     End Sub
 
@@ -603,6 +604,7 @@ Public Class frmF4806Bc_v11
         Else
             Me.SocialSecurityNoTextBox.Mask = "00-0000000"
         End If
+        SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
     End Sub
 
     Private Sub btnAmendedDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmendedDate.Click

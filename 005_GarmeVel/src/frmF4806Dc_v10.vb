@@ -132,6 +132,7 @@ Public Class frmF4806Dc_v10
             Else
                 SocialSecurityNoTextBox.Mask = "00-0000000"
             End If
+            SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
         Catch ex As Exception
             ErrorHandler(ex)
         End Try
@@ -481,6 +482,7 @@ Public Class frmF4806Dc_v10
         Else
             SocialSecurityNoTextBox.Mask = "00-0000000"
         End If
+        SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
     End Sub
 #End Region
 

@@ -76,7 +76,11 @@ Public Class F4806XFile
     End Sub
 
     Public Shared Function Run(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
-        Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static).Invoke(target, args)
+        Dim t = target.GetType()
+        Do While t.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static) Is Nothing
+            t = t.BaseType
+        Loop
+        Return t.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static).Invoke(target, args)
     End Function
 
     Public Shared Function Field(ByVal target As Object, ByVal name As String) As Object
@@ -115,6 +119,7 @@ Public Class F4806XFile
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
+        If Reports.Count < count Then Throw New Exception("No report: " & String.Join(" | ", Messages))
         Return Reports(count - 1)
     End Function
 

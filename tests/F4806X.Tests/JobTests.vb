@@ -126,7 +126,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>A filed return is picked for correction; the correction copies it and opens in the 480.6A correction editor.</summary>
+    ''' <summary>A filed return is picked for correction; the correction copies it, opens in the 480.6A correction editor and prints on the 480.6A report.</summary>
     <Fact>
     Public Sub AddsAndOpensACorrectionOfAFiledReturn()
         Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806Ac)
@@ -145,6 +145,9 @@ Public Class JobTests
             Dim ed As New frmF4806AC_v11(f.TaxReturn, CInt(CType(grid(0), DataRowView)("F4806XID")))
             f.Container.Controls.Add(ed)
             Assert.Equal("JUAN DEL PUEBLO", CType(F4806XFile.Field(ed, "NameTextBox"), Control).Text)
+            F4806XFile.Run(ed, "btnPrint_Click", ed, EventArgs.Empty)
+            Assert.Equal(1, f.WaitReport().Tables("tblF4806X_rpt").Rows.Count)
+            Assert.StartsWith("rpt4806A", f.Messages.Last().Split(" "c).Last())
         End Using
     End Sub
 
