@@ -1,0 +1,203 @@
+Imports GarmeVel
+Imports GarmeVel.PluginInterface3
+Imports Xunit
+
+Public Module Ui
+    ''' <summary>Runs a button's or menu item's Click handler (PerformClick depends on Mono having mapped the window).</summary>
+    Public Sub Click(ByVal target As Object, ByVal handler As String)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
+    End Sub
+End Module
+
+''' <summary>One test per job, through the plugin's own code on a company file; then the rules.</summary>
+Public Class JobTests
+
+    <Fact>
+    Public Sub Registers_AsTheF4807CPlugin()
+        ' What the host's FindPlugins does: every public IIELReturn class of the assembly.
+        Dim found = GetType(GarmeVel.PluginInterface3.Plugin).Assembly.GetExportedTypes().Where(Function(t) GetType(IIELReturn).IsAssignableFrom(t)).ToList()
+        Assert.Single(found)
+        Assert.Equal(IELReturnTypeEnum.F4807C, CType(Activator.CreateInstance(found(0)), IIELReturn).ReturnType)
+    End Sub
+
+    <Fact>
+    Public Sub List_ShowsOriginalsAndCorrections()
+        Using f As New F4807CFile
+            Dim id = f.AddForm("581234567")
+            f.AddForm("581234568", "ANA LOPEZ")
+            f.Sql("INSERT INTO tblF4807Cc (F4807CID, PayeeID, Name, SocialSecurityNo, BankAcctNumber, ControlNumber) VALUES (" & id & ", 1, 'JUAN DEL PUEBLO', '581234567', '', '000000101');")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Dim rows = nav.DsClientData.tblF4807CGridView
+            Assert.Equal(2, rows.Select("OrigAmend = 1").Length)
+            Assert.Equal("000000101", rows.Select("OrigAmend = 2").Single()("ControlNo"))
+        End Using
+    End Sub
+
+    Private Shared Sub Fill(ByVal frm As frmF4807C, ByVal ssn As String)
+        frm.SocialSecurityNoMaskedTextBox.Text = ssn
+        frm.NameTextBox.Text = "JUAN DEL PUEBLO"
+        frm.PayeeAddress1TextBox.Text = "CALLE LUNA 1"
+        frm.PayeeCityTextBox.Text = "SAN JUAN"
+        frm.PayeeStateTextBox.Text = "PR"
+        frm.PayeeZipMaskedTextBox.Text = "00901"
+        frm.rblTotal.Checked = True
+        frm.rblPrivate.Checked = True
+        frm.optA.Checked = True
+        frm.Paid13NumericTextBox.Value = 1000D
+        frm.Paid4NumericTextBox.Value = 200D
+        frm.Paid14ANumericTextBox.Value = 10D
+        frm.Paid14BNumericTextBox.Value = 5D
+        Leave(frm)
+    End Sub
+
+    ''' <summary>Leaving each box, as the user does: validates it and writes it to the bound row.</summary>
+    Private Shared Sub Leave(ByVal frm As Control)
+        CType(frm, ContainerControl).ValidateChildren(ValidationConstraints.None)
+        WriteBindings(frm)
+    End Sub
+
+    Private Shared Sub WriteBindings(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+        For Each child As Control In c.Controls
+            WriteBindings(child)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NewForm_SavesComputesTotalsAndReopens()
+        Using f As New F4807CFile
+            Dim frm As New frmF4807C(f.TaxReturn)
+            f.Container.Controls.Add(frm)
+            Fill(frm, "581234567")
+            Click(frm, "btnSave_Click")
+            Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")))
+            Dim id = CInt(f.Scalar("SELECT F4807CID FROM tblF4807C"))
+            ' Line 12 and 15E are the sum of 15A-15D.
+            Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
+            Assert.Equal(15D, CDec(f.Scalar("SELECT Paid15E FROM tblF4807C")))
+            Assert.Equal("A", f.Scalar("SELECT DistributionCode FROM tblF4807C"))
+            ' Reopen with the bank account the payee got, edit and save again.
+            f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '12345'); UPDATE tblF4807C SET AccountID = last_insert_rowid();")
+            Dim again As New frmF4807C(f.TaxReturn, id)
+            f.Container.Controls.Add(again)
+            Assert.Equal("JUAN DEL PUEBLO", again.NameTextBox.Text)
+            again.Paid13NumericTextBox.Value = 2000D
+            again.Paid4NumericTextBox.Value = 400D
+            Leave(again)
+            Click(again, "btnSave_Click")
+            Assert.Equal(2000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807C WHERE F4807CID = " & id)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewForm_WithholdingBelowRate_IsNotSaved()
+        Using f As New F4807CFile
+            Dim frm As New frmF4807C(f.TaxReturn)
+            f.Container.Controls.Add(frm)
+            Fill(frm, "581234567")
+            frm.Paid4NumericTextBox.Value = 150D
+            Click(frm, "btnSave_Click")
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Delete_IsRefusedOnceFiled()
+        Using f As New F4807CFile
+            Dim filed = f.AddForm("581234567", filed:=-1)
+            Dim open = f.AddForm("581234568", "ANA LOPEZ")
+            For Each id In {filed, open}
+                Dim frm As New frmF4807C(f.TaxReturn, id)
+                f.Container.Controls.Add(frm)
+                Click(frm, "btnDelete_Click")
+            Next
+            Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807C")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GetElectronicFileData4806X_GivesTheRecordsAndMarksFiled()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '100', '199', '100', 1);")
+            Dim f4807c As String = Nothing, f4805 As String = Nothing
+            Assert.True(f.Plugin.GetElectronicFileData4806X(f.TaxReturn, False, False, False, False, Nothing, Nothing, Nothing, f4807c, f4805))
+            Dim record = f4807c.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Single()
+            Assert.Equal(2500, record.Length)
+            Assert.Contains("000000100", record)
+            Assert.Contains("581234567", record)
+            Assert.Equal("A", record.Substring(526, 1))
+            Assert.Equal("0000000001", f4805.Substring(158, 10))
+            Assert.True(CBool(f.Scalar("SELECT EFiled FROM tblF4807C")))
+        End Using
+    End Sub
+End Class
+
+''' <summary>The list's other jobs: corrections, import, control numbers.</summary>
+Public Class ListJobTests
+
+    <Fact>
+    Public Sub Correction_IsAddedForFiledOriginalsOnly()
+        Using f As New F4807CFile(IELTaxReturn.SelectedFormTypeEnum.F4807Cc)
+            Dim filed = f.AddForm("581234567", filed:=-1)
+            f.AddForm("581234568", "ANA LOPEZ")
+            Dim pick As New frmPayeeSelectCorr(f.TaxReturn)
+            Assert.Equal(1, pick.DsClientData.tblF4807C_NoCorr.Count)
+            Click(pick, "btnSelectAll_Click")
+            Click(pick, "btnAdd_Click")
+            Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807Cc")))
+            Assert.Equal(1000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807Cc")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Import_AddsValidRowsAndReportsTheOthers()
+        Using f As New F4807CFile
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Dim data As New dsImport.F4807CImportLayoutDataTable
+            For Each zip In {"00901", "9"}
+                Dim r = data.NewF4807CImportLayoutRow()
+                r.SocialSecurityNo = If(zip = "9", "581234568", "581234567") : r.Name = "JUAN DEL PUEBLO" : r.PayeeAddress1 = "CALLE LUNA 1"
+                r.PayeeCity = "SAN JUAN" : r.PayeeState = "PR" : r.PayeeZipCode = zip : r.BankAccountNumber = "12345"
+                r.TypeOfFormDist = "L" : r.TypeOfPlan = "P" : r.DistributionCode = "a" : r.Paid13 = "1000" : r.Paid4 = "200" : r.Paid15A = "10" : r.Paid15B = "5"
+                data.AddF4807CImportLayoutRow(r)
+            Next
+            nav.GetType().GetMethod("ProcessImportData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(nav, {data, 0})
+            Assert.Equal("A|15|15|12345|2", f.Scalar("SELECT DistributionCode || '|' || Paid12 || '|' || Paid15E || '|' || AcctNumber || '|' || optPlan FROM tblF4807C INNER JOIN tblPayeesAccts ON AccountID = AcctID"))
+            Assert.Equal(1L, CLng(f.Scalar("SELECT ImportCount FROM tblImportLog")))
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ControlNumbers_AreAssignedInSortOrderAndReset()
+        Using f As New F4807CFile
+            f.AddForm("581234568", "BETO")
+            f.AddForm("581234567", "ANA")
+            f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '100', '199', '100', 1);" &
+                  "INSERT INTO tblSortSettings (TableName, FieldName, SortOrder) VALUES ('480.7C', 'Name', 1);")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Click(nav, "AssignControlNumbersToolStripMenuItem_Click")
+            Assert.Equal("000000100", f.Scalar("SELECT ControlNo FROM tblF4807C INNER JOIN tblPayees ON tblF4807C.PayeeID = tblPayees.PayeeID WHERE Name = 'ANA'"))
+            Assert.Equal("000000102", f.Scalar("SELECT ControlMax FROM tblControlNumbers"))
+            Click(nav, "ResetControlNumbersToolStripMenuItem_Click")
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C WHERE ControlNo <> ''")))
+            Assert.Equal("100", f.Scalar("SELECT ControlMax FROM tblControlNumbers"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Validate_ReportsOnlyFormsInError()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            Click(nav, "Validate4807CToolStripMenuItem_Click")
+            Assert.Contains(f.Messages, Function(m) m.Contains("successfully validated"))
+            f.Sql("UPDATE tblPayees SET PayeeZip = '9';")
+            Click(nav, "Validate4807CToolStripMenuItem_Click")
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+        End Using
+    End Sub
+End Class
