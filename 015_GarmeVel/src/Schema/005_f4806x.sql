@@ -1,38 +1,8 @@
 -- 480.6A/B/C/D and corrections (005_GarmeVel): returns (F4806XType "2" A, "3" B, "5" C, "X" D), corrections,
--- payees and their bank accounts, captions, the import and e-filing logs, and the saved queries of
+-- captions, the import and e-filing logs (payees and their bank accounts, tblPayees and tblPayeesAccts,
+-- are 006's script's), and the saved queries of
 -- QueryScripts.vb the plugin reads (qryF4806X_Corr/_NoCorr/_ElectronicFiling), plus the host's
 -- qryElectronicFiling_F4806{A-D}_Union. 480.5 (003) reads tblF4806X, tblF4806XC and qryF4806X_ElectronicFiling.
-CREATE TABLE IF NOT EXISTS tblPayees (
-    PayeeID INTEGER PRIMARY KEY AUTOINCREMENT,
-    EntityID INTEGER,
-    Name TEXT,
-    SocialSecurityNo TEXT,
-    PayeeCode TEXT,
-    PayeeAddress1 TEXT,
-    PayeeAddress2 TEXT,
-    PayeeCity TEXT,
-    PayeeState TEXT,
-    PayeeZip TEXT,
-    PayeePhone TEXT,
-    TypeOfBusiness INTEGER DEFAULT 0,
-    TypeOfWithholding INTEGER DEFAULT 0,
-    TypeOfEntity INTEGER DEFAULT 0,
-    Engaged BIT NOT NULL DEFAULT 0,
-    Residency INTEGER DEFAULT 0,
-    Citizenship INTEGER DEFAULT 0,
-    PayeeActive BIT NOT NULL DEFAULT -1,
-    ImportID INTEGER DEFAULT 0,
-    CreatedDateTime DATETIME
-);
-
-CREATE TABLE IF NOT EXISTS tblPayeesAccts (
-    AcctID INTEGER PRIMARY KEY AUTOINCREMENT,
-    PayeeID INTEGER,
-    AcctNumber TEXT,
-    AcctDesc TEXT,
-    IsNew BIT NOT NULL DEFAULT 0
-);
-
 CREATE TABLE tblF4806X (
     F4806XID INTEGER PRIMARY KEY AUTOINCREMENT,
     EntityID INTEGER,
