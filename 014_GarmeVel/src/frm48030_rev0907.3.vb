@@ -84,6 +84,9 @@ Partial Public Class frm48030_rev0907
         ' Math.Abs turns the negative balance into a positive credit, so -100 is carried forward
         ' as 100.
         drF48030PartII.CreditForward = Me.Utilities.Round(My.Settings.RoundBehaviorINFO, IIf(TaxDue > 0D, 0, Math.Abs(TaxDue)), 2)
+        ' Mono's binding does not repaint the boxes when the row is set directly: read the new values.
+        For Each b As Binding In Me.BindingContext(Me.tblF48030PartIBindingSource).Bindings : b.ReadValue() : Next
+        For Each b As Binding In Me.BindingContext(Me.tblF48030PartIIBindingSource).Bindings : b.ReadValue() : Next
 
     End Sub
 
