@@ -4423,11 +4423,11 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CompanyPostalAddress2() As String
             Get
-                Try 
+                If Me.IsCompanyPostalAddress2Null Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblSummary.CompanyPostalAddress2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyPostalAddress2' in table 'tblSummary' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblSummary.CompanyPostalAddress2Column) = value
