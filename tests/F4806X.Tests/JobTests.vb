@@ -62,6 +62,8 @@ Public Class JobTests
             a = True
             Assert.True(f.Plugin.GetElectronicFileData4806X(f.TaxReturn, a, b, c, d, ta, tb, tc, td, t5), String.Join("|", f.Messages))
             Assert.Equal("000001000", f.Scalar("SELECT ControlNumber FROM tblF4806X"))
+            ' Filed as Jet's True, which the menu's counts and the corrections lists look for.
+            Assert.Equal(-1L, CLng(f.Scalar("SELECT EFiled FROM tblF4806X")))
             Dim rec = ta.TrimEnd(ChrW(13), ChrW(10)).Split(ChrW(10))
             Assert.Equal(2500, rec(0).TrimEnd(ChrW(13)).Length)
             Assert.Contains("581234567", ta)
