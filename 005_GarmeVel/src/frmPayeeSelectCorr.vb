@@ -148,6 +148,9 @@ Public Class frmPayeeSelectCorr
 
     Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
+        ' Mono leaves the last ticked box in the grid's edit: commit it to the row first.
+        Me.TblPayeesDataGridView.EndEdit() : Me.TblF4806X_NoCorrBindingSource.EndEdit()
+
         ' This reads the table rather than the filtered view, so checked rows hidden by the
         ' current search are still corrected.
         Dim theSelectedRows As dsClientData.tblF4806X_NoCorrRow() = Me.DsClientData.tblF4806X_NoCorr.Select("Selected=True")
