@@ -267,7 +267,7 @@ Public Class NavigationControl
         MyInfo = New VALRENO.Utilities.PDFClass.PrintDocumentInfo
         MyInfo.data = New DataTable
         MyInfo.data.Rows.Add(MyInfo.data.NewRow)
-        MyInfo.template = folder + "\F48030_rev07.pdf"
+        MyInfo.template = folder + "\F4806B1_rev2311.pdf"
         document = New VALRENO.Utilities.PDFClass.PDFManager
         document.AddDocument(MyInfo)
         If Not document.returnedException Is Nothing Then MyErrorHandler(document.returnedException)

@@ -271,3 +271,8 @@ Public Class Printpdf
 #End Region
 
 End Class
+Public Enum PDFAction
+    Print
+    Preview
+    Save
+End Enum

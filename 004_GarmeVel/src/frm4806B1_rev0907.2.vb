@@ -130,7 +130,7 @@ Partial Public Class frm4806B1_rev0907
         If Not CloseForm() Then Exit Sub
         ' Finds this control in the return's container by its Name, so Name must match the key it
         ' was added under.
-        CType(MyTaxReturnContainer(TaxReturn), TableLayoutPanel).Controls(Me.Name).Dispose()
+        MyTaxReturnContainer(TaxReturn).Controls(Me.Name).Dispose()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

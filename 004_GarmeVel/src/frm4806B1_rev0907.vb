@@ -35,13 +35,13 @@ Partial Public Class frm4806B1_rev0907
         ' Add any initialization after the InitializeComponent() call.
         If MyHostType = ReturnType.ANNUAL Then
             Me.Connection = CType(theTaxReturn, AnnualTaxReturn).FileConnection
-            EntityID = CType(theTaxReturn, AnnualTaxReturn).EntityID
+            Me.EntityID = CType(theTaxReturn, AnnualTaxReturn).EntityID
         ElseIf MyHostType = ReturnType.PARENT Then
             Me.Connection = CType(theTaxReturn, InformativeTaxReturn).FileConnection
-            EntityID = CType(theTaxReturn, InformativeTaxReturn).EntityID
+            Me.EntityID = CType(theTaxReturn, InformativeTaxReturn).EntityID
         Else
             Me.Connection = CType(theTaxReturn, IELTaxReturn).FileConnection
-            EntityID = CType(theTaxReturn, IELTaxReturn).EntityID
+            Me.EntityID = CType(theTaxReturn, IELTaxReturn).EntityID
             CollapsablePanel4.Visible = False
             Label2.Visible = False
             chkOrigAmended.Height = 0
@@ -53,7 +53,7 @@ Partial Public Class frm4806B1_rev0907
         End If
 
         'Load the data
-        LoadData(EntityID)
+        LoadData(Me.EntityID)
 
         Dim xmlr As System.IO.StringReader = _
            New System.IO.StringReader(My.Resources.MunicipalCodes)
