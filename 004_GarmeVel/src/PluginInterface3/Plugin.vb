@@ -67,7 +67,7 @@ Namespace PluginInterface3
 
         Public ReadOnly Property ReturnType() As IELReturnTypeEnum Implements IIELReturn.ReturnType
             Get
-                Return 5
+                Return IELReturnTypeEnum.F4806B1
             End Get
         End Property
 

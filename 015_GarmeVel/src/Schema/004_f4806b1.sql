@@ -150,3 +150,47 @@ CREATE TABLE IF NOT EXISTS tblElectronicFilingLog (
     EFBy INTEGER,
     EFForm TEXT
 );
+
+-- Transactions as the transfer from transactions reads them (the same tables as 014's script,
+-- which runs later and keeps these): each detail's payment type gives its 480.6B.1 line
+-- (LineNumberB; payments that are not 480.6B have none).
+CREATE TABLE IF NOT EXISTS tblTransactions (
+    TransID INTEGER PRIMARY KEY AUTOINCREMENT,
+    EntityID INTEGER,
+    PayeeID INTEGER,
+    TransDate DATETIME,
+    Include BIT NOT NULL DEFAULT -1,
+    TransVoid BIT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE IF NOT EXISTS tblTransDetail (
+    TransDetailID INTEGER PRIMARY KEY AUTOINCREMENT,
+    TransID INTEGER,
+    TypeOfPmtID INTEGER,
+    AmountBilled CURRENCY DEFAULT 0,
+    AmountWithheld CURRENCY DEFAULT 0
+);
+
+CREATE TABLE IF NOT EXISTS tblTypeOfPmtInfo (
+    TypeOfPmtID INTEGER PRIMARY KEY,
+    TypeOfPmtDescription TEXT,
+    LineNumberC INTEGER,
+    LineNumberB INTEGER
+);
+
+-- The entity's 480.6B transactions by 480.6B.1 line (Part 1) and by month (Part 2).
+CREATE VIEW qryF4806B_Detail_Part1 AS
+    SELECT tblTransactions.EntityID, tblTypeOfPmtInfo.LineNumberB AS CaptionNumber,
+           SUM(tblTransDetail.AmountBilled) AS AmountBilled, SUM(tblTransDetail.AmountWithheld) AS AmountWithheld
+    FROM (tblTransactions INNER JOIN tblTransDetail ON tblTransactions.TransID = tblTransDetail.TransID)
+         INNER JOIN tblTypeOfPmtInfo ON tblTransDetail.TypeOfPmtID = tblTypeOfPmtInfo.TypeOfPmtID
+    WHERE tblTransactions.Include <> 0 AND tblTransactions.TransVoid = 0 AND tblTypeOfPmtInfo.LineNumberB IS NOT NULL
+    GROUP BY tblTransactions.EntityID, tblTypeOfPmtInfo.LineNumberB;
+
+CREATE VIEW qryF4806B_Detail_Part2 AS
+    SELECT tblTransactions.EntityID, CAST(strftime('%m', tblTransactions.TransDate) AS INTEGER) AS TransMonth,
+           SUM(tblTransDetail.AmountBilled) AS AmountBilled, SUM(tblTransDetail.AmountWithheld) AS AmountWithheld
+    FROM (tblTransactions INNER JOIN tblTransDetail ON tblTransactions.TransID = tblTransDetail.TransID)
+         INNER JOIN tblTypeOfPmtInfo ON tblTransDetail.TypeOfPmtID = tblTypeOfPmtInfo.TypeOfPmtID
+    WHERE tblTransactions.Include <> 0 AND tblTransactions.TransVoid = 0 AND tblTypeOfPmtInfo.LineNumberB IS NOT NULL
+    GROUP BY tblTransactions.EntityID, CAST(strftime('%m', tblTransactions.TransDate) AS INTEGER);
