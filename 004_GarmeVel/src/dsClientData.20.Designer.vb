@@ -710,6 +710,15 @@ Partial Public Class dsClientData
             End If
             Me.EndInit()
         End Sub
+        Public Function NewtblRptF4806B1Row() As tblRptF4806B1Row
+            Return CType(Me.NewRow, tblRptF4806B1Row)
+        End Function
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblRptF4806B1Row(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblRptF4806B1Row)
+        End Function
         Friend Sub InitExpressions()
             Me.F4806B1_C1_TotalColumn.Expression = "F4806B1_C1_L01+F4806B1_C1_L02+F4806B1_C1_L03+F4806B1_C1_L04+F4806B1_C1_L05+F4806B1_C1_L06+F4806B1_C1_L07+F4806B1_C1_L08+F4806B1_C1_L09+F4806B1_C1_L10"
             Me.F4806B1_C2_TotalColumn.Expression = "F4806B1_C2_L01+F4806B1_C2_L02+F4806B1_C2_L03+F4806B1_C2_L04+F4806B1_C2_L05+F4806B1_C2_L06+F4806B1_C2_L07+F4806B1_C2_L08+F4806B1_C2_L09+F4806B1_C2_L10"

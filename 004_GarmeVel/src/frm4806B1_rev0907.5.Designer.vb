@@ -503,7 +503,7 @@ Partial Class frm4806B1_rev0907
         '
         Me.CompanyIndustrialCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblBasicInfoBindingSource, "CompanyIndustrialCode", True))
         Me.CompanyIndustrialCodeTextBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.CompanyIndustrialCodeTextBox.MaxLength = 6
+        Me.CompanyIndustrialCodeTextBox.MaxLength = 4
         Me.CompanyIndustrialCodeTextBox.Name = "CompanyIndustrialCodeTextBox"
         Me.CompanyIndustrialCodeTextBox.TabIndex = 7
         '
