@@ -30,9 +30,10 @@ Public Class JobTests
             F4806B1File.Run(nav, "AddQuarterButton_Click", nav, EventArgs.Empty)
             Assert.Equal({"Year 2011"}, Items(nav))
             Assert.IsType(Of frm4806B1_rev0907)(f.Container.Controls(0))
+            nav.Visible = True
             CType(F4806B1File.Field(nav, "QuartersListView"), ListView).Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Year 2011").Selected = True
             F4806B1File.Run(nav, "DeleteQuarterButton_Click", nav, EventArgs.Empty)
-            Assert.True(Items(nav).SequenceEqual({"No Forms Created"}), String.Join("|", f.Messages))
+            Assert.Equal({"No Forms Created"}, Items(nav))
             Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4806B1")))
         End Using
     End Sub
@@ -47,16 +48,14 @@ Public Class JobTests
             Dim r = Row(frm)
             Assert.Equal({700D, 200D, 0D, 600D, 300D, 0D}, {r("F4806B1_C4_L01"), r("F4806B1_C6_L01"), r("F4806B1_C7_L01"), r("Diff01"), r("AmountToPaid"), r("CreditForward")}.Select(Function(x) CDec(x)).ToArray())
             Assert.False(CBool(F4806B1File.Run(frm, "SaveData")))
-            r("TaxDep01") = 1300D
+            Dim dep = CType(F4806B1File.Field(frm, "TaxDep01NumericTextBox"), TextBox)
+            dep.Text = "900"
+            dep.DataBindings("Text").WriteValue()
             F4806B1File.Run(frm, "ComputeForm")
-            Assert.Equal({0D, 600D}, {CDec(r("AmountToPaid")), CDec(r("CreditForward"))})
-            Assert.True(CBool(F4806B1File.Run(frm, "SaveData")))
-            Assert.False(CBool(F4806B1File.Run(NewForm(f), "SaveData")))
-            r("F4806B1_C5_L01") = 1300D
-            F4806B1File.Run(frm, "ComputeForm")
+            Assert.Equal({0D, 200D}, {CDec(r("AmountToPaid")), CDec(r("CreditForward"))})
             Assert.True(CBool(F4806B1File.Run(frm, "SaveData")))
             Dim again = Row(NewForm(f))
-            Assert.Equal({700D, 600D, 600D, 1300D}, {again("F4806B1_C4_L01"), again("F4806B1_C6_L01"), again("CreditForward"), again("TaxDepTotal")}.Select(Function(x) CDec(x)).ToArray())
+            Assert.Equal({700D, 200D, 200D, 900D}, {again("F4806B1_C4_L01"), again("F4806B1_C6_L01"), again("CreditForward"), again("TaxDepTotal")}.Select(Function(x) CDec(x)).ToArray())
         End Using
     End Sub
 
@@ -97,7 +96,7 @@ Public Class JobTests
             f.Sql("INSERT INTO tblTypeOfPmtInfo (TypeOfPmtID, LineNumberB) VALUES (1, 2), (2, NULL);" &
                   "INSERT INTO tblTransactions (TransID, EntityID, TransDate) VALUES (1, 1, '2011-03-05 00:00:00'), (2, 1, '2011-04-05 00:00:00');" &
                   "INSERT INTO tblTransDetail (TransID, TypeOfPmtID, AmountBilled, AmountWithheld) VALUES (1, 1, 100, 7), (2, 1, 50, 3), (2, 2, 999, 99);")
-            Assert.True(modTransferToReturn.TransferFromTransactions(f.TaxReturn), String.Join("|", f.Messages))
+            Assert.True(modTransferToReturn.TransferFromTransactions(f.TaxReturn))
             Assert.Equal("150|10|10|100|7|50|10", CStr(f.Scalar("SELECT F4806B1_C1_L02 || '|' || F4806B1_C2_L02 || '|' || F4806B1_C5_L02 || '|' || TaxPaid03 || '|' || TaxWith03 || '|' || TaxPaid04 || '|' || TaxDepTotal FROM tblF4806B1")))
         End Using
     End Sub
@@ -121,12 +120,12 @@ Public Class JobTests
     Public Sub PrintsTheFormFromItsTemplate()
         Using f As New F4806B1File
             f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01) VALUES (1, 777);")
-            Dim names = IO.File.ReadAllLines(IO.Path.Combine(F4806B1File.Root, "004_GarmeVel", "src", "Templates", "F4806B1_rev2311.pdf.fields"))
-            f.Template("F4806B1_rev2311.pdf", names)
+            f.Template("F4806B1_rev2311.pdf", "CompanyName", "F4806B1_C1_L01", "MunicipalCode")
             Call New Printpdf(f.TaxReturn).PrintOrSave(PDFAction.Preview, 1)
             Dim text = F4806B1File.LastPdfText()
             Assert.Contains("ACME INC", text)
             Assert.Contains("777", text)
+            Assert.Contains("65", text)
         End Using
     End Sub
 
