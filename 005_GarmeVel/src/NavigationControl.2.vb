@@ -1,4 +1,4 @@
-Imports VALRENO.Data
+﻿Imports VALRENO.Data
 Imports ETXLib11
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
@@ -103,7 +103,9 @@ Partial Public Class NavigationControl
             DsClientData.FormTypes.AddFormTypesRow(dRow)
 
         End If
-
+        ' The list binds to FormTypes when its BindingContext changes; this control is on no form
+        ' yet, so it is given its own here for SelectedValue below and in LoadData.
+        cmbFormType.BindingContext = Me.BindingContext
 
         ' An IEL host fixes the form type from the return itself. The type picker and the
         ' payee-level options are hidden, so the user cannot leave that form.
@@ -148,15 +150,15 @@ Partial Public Class NavigationControl
             ' cmbFormType.SelectedValue.
             With CType(TaxReturn, IELTaxReturn)
                 Select Case .SelectedFormType
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069A
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806A
                         cmbFormType.SelectedValue = "2"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069B
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806B
                         cmbFormType.SelectedValue = "3"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069C
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806C
                         cmbFormType.SelectedValue = "5"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069D
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806D
                         cmbFormType.SelectedValue = "X"
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Ac
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Ac
                         ' A correction form cannot take new or imported payees. The add button is
                         ' replaced by the correction add button.
                         cmbFormType.SelectedValue = "2c"
@@ -166,21 +168,21 @@ Partial Public Class NavigationControl
                         ImportSplitButton2.Visible = False
                         AddSplitButton1.Visible = False
                         AddCorrToolStripButton1.Visible = True
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Bc
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Bc
                         cmbFormType.SelectedValue = "3c"
                         btnDeleteCorr.Visible = False
                         ImportLayoutToolStripMenuItem.Visible = False
                         ImportSplitButton2.Visible = False
                         AddSplitButton1.Visible = False
                         AddCorrToolStripButton1.Visible = True
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Cc
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Cc
                         cmbFormType.SelectedValue = "5c"
                         btnDeleteCorr.Visible = False
                         ImportLayoutToolStripMenuItem.Visible = False
                         ImportSplitButton2.Visible = False
                         AddSplitButton1.Visible = False
                         AddCorrToolStripButton1.Visible = True
-                    Case IELTaxReturn.SelectedFormTypeEnum.Form48069Dc
+                    Case IELTaxReturn.SelectedFormTypeEnum.F4806Dc
                         cmbFormType.SelectedValue = "Xc"
                         btnDeleteCorr.Visible = False
                         ImportLayoutToolStripMenuItem.Visible = False

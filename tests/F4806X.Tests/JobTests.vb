@@ -1,0 +1,249 @@
+Imports GarmeVel
+Imports Xunit
+
+''' <summary>
+''' The 480.6A-D jobs as the main menu's buttons run them: the plugin's side panel on the company
+''' file, the editors, the e-filing texts.
+''' </summary>
+Public Class JobTests
+
+    <Fact>
+    Public Sub RegistersAndListsReturnsOfTheChosenForm()
+        Using f As New F4806XFile
+            Assert.Equal(GarmeVel.PluginInterface3.IELReturnTypeEnum.F4806X, f.Plugin.ReturnType)
+            f.Add4806("2", 100, 0)
+            f.Add4806("2", 200, 0)
+            f.Add4806("3", 300, 30)
+            f.Sql("INSERT INTO tblF4806XC (F4806XID, F4806XType, PayeeID, Name, SocialSecurityNo) VALUES (1, '2', 1, 'JUAN DEL PUEBLO', '581234567');")
+            Dim nav = f.Nav()
+            Dim grid = CType(F4806XFile.Field(nav, "TblF4806XGridViewBindingSource"), BindingSource)
+            Assert.Equal(2, grid.Count)
+            Assert.Equal("JUAN DEL PUEBLO", CType(grid(0), DataRowView)("Name"))
+            Assert.Equal(4, CType(F4806XFile.Field(nav, "DsClientData"), dsClientData).tblF4806XGridView.Count)
+            Assert.Empty(f.Messages)
+        End Using
+    End Sub
+
+    ''' <summary>Add from the panel opens the blank form's editor; the entered payee and amounts are saved and read back.</summary>
+    <Theory>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806A, "2")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B, "3")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806C, "5")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806D, "X")>
+    Public Sub AddsSavesAndReopensAReturn(ByVal form As IELTaxReturn.SelectedFormTypeEnum, ByVal type As String)
+        Using f As New F4806XFile(form)
+            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "AddBlankPayee")
+            Dim frm = f.Container.Controls(0)
+            ' 480.6C withholds 20% or 29% of a payment.
+            For Each pair In {"SocialSecurityNo=581234567", "Name=MARIA LOPEZ", "PayeeAddress1=CALLE 2", "PayeeCity=CAGUAS", "PayeeState=PR", "PayeeZip=00725", "F4806Paid01Numeric=1500.50"}.Concat(If(type = "5", {"F4806With01Numeric=300.10"}, {}))
+                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0) & "TextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            Dim id = CInt(f.Scalar("SELECT F4806XID FROM tblF4806X"))
+            Assert.Equal(type & "|1500.5|MARIA LOPEZ", f.Scalar("SELECT x.F4806XType || '|' || x.F4806Paid01 || '|' || p.Name FROM tblPayees p INNER JOIN tblF4806X x ON x.PayeeID = p.PayeeID"))
+            Dim again = CType(Activator.CreateInstance(frm.GetType(), f.TaxReturn, id), Control)
+            f.Container.Controls.Add(again)
+            Assert.Equal("MARIA LOPEZ", CType(F4806XFile.Field(again, "NameTextBox"), Control).Text)
+        End Using
+    End Sub
+
+    ''' <summary>The host's e-filing call: control numbers assigned from the range, a 2500-character 480.6A record and the 480.5 summary.</summary>
+    <Fact>
+    Public Sub GivesTheElectronicFileTextsOfTheReturns()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            f.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, '480.6A', '1000', '1999', '1000');")
+            Dim a, b, c, d As Boolean
+            Dim ta, tb, tc, td, t5 As String
+            a = True
+            Assert.True(f.Plugin.GetElectronicFileData4806X(f.TaxReturn, a, b, c, d, ta, tb, tc, td, t5), String.Join("|", f.Messages))
+            Assert.Equal("000001000", f.Scalar("SELECT ControlNumber FROM tblF4806X"))
+            Dim rec = ta.TrimEnd(ChrW(13), ChrW(10)).Split(ChrW(10))
+            Assert.Equal(2500, rec(0).TrimEnd(ChrW(13)).Length)
+            Assert.Contains("581234567", ta)
+            Assert.False(String.IsNullOrEmpty(t5))
+        End Using
+    End Sub
+
+    ''' <summary>Blank returns go; of the selected ones, a filed return stays and the user is told why.</summary>
+    <Fact>
+    Public Sub DeletesBlankAndSelectedReturnsButNotFiledOnes()
+        Using f As New F4806XFile
+            f.Add4806("2", 0, 0)
+            f.Add4806("2", 100, 0)
+            f.Add4806("2", 200, 0)
+            f.Sql("UPDATE tblF4806X SET EFiled = -1 WHERE F4806XID = 3;")
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "DeleteBlankToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal(2L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4806X")))
+            F4806XFile.Run(nav, "btnSelectAll_Click", nav, EventArgs.Empty)
+            F4806XFile.Run(nav, "DeleteSelectedToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal(3L, CLng(f.Scalar("SELECT F4806XID FROM tblF4806X")))
+            Assert.Contains(f.Messages, Function(m) m.Contains("already submited electronically") OrElse m.Contains("radicadas"))
+        End Using
+    End Sub
+
+    ''' <summary>Validate: a clean 480.6A passes; a payee with a short social security number gives the error report instead.</summary>
+    <Fact>
+    Public Sub ValidatesReturnsIntoAnErrorReport()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Contains(f.Messages, Function(m) m.Contains("no error founds on your 480.6A"))
+            f.Messages.Clear()
+            f.Sql("UPDATE tblPayees SET SocialSecurityNo = '58123';")
+            F4806XFile.Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+            Assert.DoesNotContain(f.Messages, Function(m) m.Contains("no error founds"))
+        End Using
+    End Sub
+
+    ''' <summary>A range entered in the control-number dialog numbers the returns; reset clears them and rewinds the range.</summary>
+    <Fact>
+    Public Sub EntersAssignsAndResetsControlNumbers()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            Dim frm As New frmControlNumbers(f.TaxReturn, "2")
+            Dim cn = CType(F4806XFile.Field(frm, "DsClientData"), dsClientData).tblControlNumbers
+            Dim r = cn.NewtblControlNumbersRow()
+            r.ControlFrom = "900" : r.ControlTo = "100"
+            cn.AddtblControlNumbersRow(r)
+            F4806XFile.Run(frm, "btnSave_Click", frm, EventArgs.Empty)
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblControlNumbers")))
+            r.ControlFrom = "500" : r.ControlTo = "599"
+            F4806XFile.Run(frm, "btnSave_Click", frm, EventArgs.Empty)
+            Assert.Equal("480.6A|500", f.Scalar("SELECT ControlForm || '|' || ControlMax FROM tblControlNumbers WHERE EntityID = 1"))
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "SetControlNumbersToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal("000000500", f.Scalar("SELECT ControlNumber FROM tblF4806X"))
+            F4806XFile.Run(nav, "ResetControlNumbersToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal("|500", f.Scalar("SELECT x.ControlNumber || '|' || c.ControlMax FROM tblF4806X x, tblControlNumbers c"))
+        End Using
+    End Sub
+
+    ''' <summary>A filed return is picked for correction; the correction copies it, opens in the 480.6A correction editor and prints on the 480.6A report.</summary>
+    <Fact>
+    Public Sub AddsAndOpensACorrectionOfAFiledReturn()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806Ac)
+            f.Add4806("2", 100, 0, "000000500")
+            f.Add4806("2", 200, 0)
+            f.Sql("UPDATE tblF4806X SET EFiled = -1 WHERE F4806XID = 1;")
+            Dim sel As New frmPayeeSelectCorr(f.TaxReturn, "2")
+            Dim rows = CType(F4806XFile.Field(sel, "DsClientData"), dsClientData).tblF4806X_NoCorr
+            Assert.Equal(1, rows.Count)
+            rows(0).Selected = True
+            F4806XFile.Run(sel, "btnAdd_Click", sel, EventArgs.Empty)
+            Assert.Equal("JUAN DEL PUEBLO|000000500|100", f.Scalar("SELECT Name || '|' || ControlNumber || '|' || CAST(F4806Paid01 AS INTEGER) FROM tblF4806XC WHERE F4806XID = 1"))
+            Dim nav = f.Nav()
+            Dim grid = CType(F4806XFile.Field(nav, "TblF4806XGridViewBindingSource"), BindingSource)
+            Assert.Equal(1, grid.Count)
+            Dim ed As New frmF4806AC_v11(f.TaxReturn, CInt(CType(grid(0), DataRowView)("F4806XID")))
+            f.Container.Controls.Add(ed)
+            Assert.Equal("JUAN DEL PUEBLO", CType(F4806XFile.Field(ed, "NameTextBox"), Control).Text)
+            F4806XFile.Run(ed, "btnPrint_Click", ed, EventArgs.Empty)
+            Assert.Equal(1, f.WaitReport().Tables("tblF4806X_rpt").Rows.Count)
+            Assert.StartsWith("rpt4806A", f.Messages.Last().Split(" "c).Last())
+        End Using
+    End Sub
+
+    ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number, an amount that is no number and no type of business goes to the error report.</summary>
+    <Fact>
+    Public Sub ImportsGoodLinesAndReportsBadOnes()
+        Using f As New F4806XFile
+            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
+            Dim data As New dsImport.F4806XImportLayoutDataTable
+            For Each ssn In {"582345678", "123"}
+                Dim r = data.NewF4806XImportLayoutRow()
+                For Each c As DataColumn In data.Columns
+                    r(c) = If(c.ColumnName.StartsWith("F4806"), "0", "")
+                Next
+                r.TypeOfWithholding = "A" : r.SocialSecurityNo = ssn : r.Name = "PEDRO PAN"
+                r.PayeeAddress1 = "CALLE 3" : r.PayeeCity = "MAYAGUEZ" : r.PayeeState = "PR" : r.PayeeZipCode = "00680"
+                r.BankAccountNumber = "777" : r.F4806Paid05 = "250.505" : r.F4806With01 = If(ssn = "123", "x", "0") : r.TypeOfBusiness = If(ssn = "123", "", "1")
+                data.AddF4806XImportLayoutRow(r)
+            Next
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "ProcessPayeeImportData", data, 1)
+            Assert.Equal("582345678|777|2", f.Scalar("SELECT p.SocialSecurityNo || '|' || a.AcctNumber || '|' || x.F4806XType FROM (tblF4806X x INNER JOIN tblPayees p ON x.PayeeID = p.PayeeID) INNER JOIN tblPayeesAccts a ON x.BanckAccountID = a.AcctID"))
+            Assert.Equal(250.51D, CDec(f.Scalar("SELECT F4806Paid05 FROM tblF4806X")))
+            Assert.Equal("480.6A|1", f.Scalar("SELECT l.ImportType || '|' || l.ImportCount FROM tblImportLog l INNER JOIN tblF4806X x ON x.ImportID = l.ImportID"))
+            Dim bad = f.Reports.Single().Tables(0).Select("SocialSecurityNo = '123'").Single()
+            Assert.True(CBool(bad("SocialSecurityNoFlag")) And CBool(bad("F4806With01Flag")) And CBool(bad("TypeOfBusinessFlag")))
+        End Using
+    End Sub
+
+    ''' <summary>Payee and payer copies of the selected returns go to the report preview with the company's details.</summary>
+    <Fact>
+    Public Sub PrintsPayeeAndPayerCopiesOfTheSelectedReturns()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            f.Add4806("2", 200, 0)
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "btnPrint_Click", nav, EventArgs.Empty)
+            Assert.Contains(f.Messages, Function(m) m.Contains("select at least one form") OrElse m.Contains("al menos una forma"))
+            F4806XFile.Run(nav, "btnSelectAll_Click", nav, EventArgs.Empty)
+            F4806XFile.Run(nav, "btnPrint_Click", nav, EventArgs.Empty)
+            Dim rows = f.WaitReport().Tables("tblF4806X_rpt").Rows
+            Assert.StartsWith("rpt4806A", f.Messages.Last().Split(" "c).Last())
+            Assert.Equal(2, rows.Count)
+            Assert.Equal("ACME INC|JUAN DEL PUEBLO", rows(0)("CompanyName") & "|" & rows(0)("Name"))
+            F4806XFile.Run(nav, "PrintPayerCopyToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Assert.Equal(2, f.WaitReport(2).Tables("tblF4806X_rpt").Rows.Count)
+            Assert.Equal("rpt4806ADup", f.Messages.Last().Split(" "c).Last())
+        End Using
+    End Sub
+
+    ''' <summary>Add from existing payees: a blank return for each ticked payee on its first account, none twice.</summary>
+    <Fact>
+    Public Sub AddsBlankReturnsForChosenPayees()
+        Using f As New F4806XFile
+            Dim frm As New frmPayeeSelect(f.TaxReturn, "3")
+            frm.Show()
+            Dim grid = CType(F4806XFile.Field(frm, "TblPayeesDataGridView"), DataGridView)
+            grid.Rows(0).Cells("optSelect").Value = True
+            F4806XFile.Run(frm, "btnAdd_Click", frm, EventArgs.Empty)
+            F4806XFile.Run(frm, "btnAdd_Click", frm, EventArgs.Empty)
+            Assert.Equal("3|1|1", f.Scalar("SELECT F4806XType || '|' || PayeeID || '|' || BanckAccountID FROM tblF4806X"))
+            Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4806X")))
+        End Using
+    End Sub
+
+    ''' <summary>Bank accounts of a payee are added in their dialog; deleting an import batch removes its returns and log row.</summary>
+    <Fact>
+    Public Sub KeepsBankAccountsAndImportBatches()
+        Using f As New F4806XFile
+            Dim ba As New frmBankAccounts(f.TaxReturn, 1)
+            Dim accts = CType(F4806XFile.Field(ba, "DsClientData"), dsClientData).tblPayeesAccts
+            accts.AddtblPayeesAcctsRow(accts.NewtblPayeesAcctsRow())
+            accts(1).AcctNumber = "999"
+            F4806XFile.Run(ba, "btnSave_Click", ba, EventArgs.Empty)
+            Assert.Equal(1L, CLng(f.Scalar("SELECT PayeeID FROM tblPayeesAccts WHERE AcctNumber = '999'")))
+            f.Sql("INSERT INTO tblImportLog (ImportID, ImportType, ImportCount) VALUES (7, '480.6A', 1);")
+            f.Add4806("2", 100, 0)
+            f.Sql("UPDATE tblF4806X SET ImportID = 7;")
+            Dim batches As New frmImportBatch(f.TaxReturn, "480.6A")
+            batches.Show()
+            CType(F4806XFile.Field(batches, "TblImportLogDataGridView"), DataGridView).Rows(0).Selected = True
+            F4806XFile.Run(batches, "btnDelete_Click", batches, EventArgs.Empty)
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4806X")) + CLng(f.Scalar("SELECT COUNT(*) FROM tblImportLog")))
+        End Using
+    End Sub
+
+    ''' <summary>The import template the panel saves is a workbook whose columns the Excel import accepts.</summary>
+    <Fact>
+    Public Sub ImportTemplatePassesTheExcelImportLayoutCheck()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+        IO.File.WriteAllBytes(file, GarmeVel.My.Resources.Import_4806X_rev_20080124)
+        Dim excel As New VALRENO.Utilities.ImportFromExcel(Nothing, VALRENO.Utilities.HDR.Yes)
+        excel.ImportData(file)
+        Assert.True(excel.Imported)
+        Assert.True(excel.IsValidLayout(New dsImport.F4806XImportLayoutDataTable), excel.MissingColumns)
+        IO.File.Delete(file)
+    End Sub
+
+End Class
