@@ -271,8 +271,3 @@ Public Class Printpdf
 #End Region
 
 End Class
-Public Enum PDFAction
-    Print
-    Preview
-    Save
-End Enum
