@@ -336,7 +336,7 @@ Partial Class frm4806B1_rev0907
         Me.CollapsablePanel1.Name = "CollapsablePanel1"
         Me.CollapsablePanel1.ShowEffect = False
         Me.CollapsablePanel1.ShowHelp = False
-        Me.CollapsablePanel1.Size = New System.Drawing.Size(900, 225)
+        Me.CollapsablePanel1.Size = New System.Drawing.Size(900, 244)
         '
         'TableLayoutPanel1
         '
@@ -595,7 +595,7 @@ Partial Class frm4806B1_rev0907
         Me.CollapsablePanel2.Name = "CollapsablePanel2"
         Me.CollapsablePanel2.ShowEffect = False
         Me.CollapsablePanel2.ShowHelp = False
-        Me.CollapsablePanel2.Size = New System.Drawing.Size(900, 341)
+        Me.CollapsablePanel2.Size = New System.Drawing.Size(900, 360)
         '
         'TableLayoutPanel2
         '
@@ -1923,7 +1923,7 @@ Partial Class frm4806B1_rev0907
         Me.CollapsablePanel3.Name = "CollapsablePanel3"
         Me.CollapsablePanel3.ShowEffect = False
         Me.CollapsablePanel3.ShowHelp = False
-        Me.CollapsablePanel3.Size = New System.Drawing.Size(900, 471)
+        Me.CollapsablePanel3.Size = New System.Drawing.Size(900, 490)
         '
         'TableLayoutPanel3
         '
@@ -2950,7 +2950,7 @@ Partial Class frm4806B1_rev0907
         Me.CollapsablePanel4.Name = "CollapsablePanel4"
         Me.CollapsablePanel4.ShowEffect = False
         Me.CollapsablePanel4.ShowHelp = False
-        Me.CollapsablePanel4.Size = New System.Drawing.Size(900, 85)
+        Me.CollapsablePanel4.Size = New System.Drawing.Size(900, 104)
         '
         'TableLayoutPanel5
         '
