@@ -1267,6 +1267,9 @@ Partial Public Class NavigationControl
             If Not (theReturn.SelectedFormType = IELTaxReturn.SelectedFormTypeEnum.F4807Cc) AndAlso _
                 Me.FormsDataGridView.RowCount = 0 Then
                 Me.AddNewPayee()
+            ElseIf theReturn.SelectedFormType = IELTaxReturn.SelectedFormTypeEnum.F4807Cc Then
+                ' Mono drops the constructor's choice of the combo: LoadData's "Yc" is made again here.
+                Me.cmbFormType.SelectedValue = "Yc"
             End If
         End If
     End Sub

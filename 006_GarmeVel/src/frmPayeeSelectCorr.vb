@@ -112,6 +112,8 @@ Public Class frmPayeeSelectCorr
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' Mono leaves the last ticked box in the grid's edit: commit it to the row first.
+        Me.TblPayeesDataGridView.EndEdit() : Me.TblF4807C_NoCorrBindingSource.EndEdit()
         Dim selectedRows() As dsClientData.tblF4807C_NoCorrRow
         ' Checked rows hidden by the current filter are included.
         selectedRows = DsClientData.tblF4807C_NoCorr.Select("Selected=True")

@@ -145,10 +145,21 @@ Public Class ListJobTests
             f.AddForm("581234568", "ANA LOPEZ")
             Dim pick As New frmPayeeSelectCorr(f.TaxReturn)
             Assert.Equal(1, pick.DsClientData.tblF4807C_NoCorr.Count)
-            Click(pick, "btnSelectAll_Click")
+            pick.Show()
+            ' The tick is left in the grid's edit, as Mono leaves the last one clicked.
+            pick.TblPayeesDataGridView.CurrentCell = pick.TblPayeesDataGridView(pick.optSelect.Index, 0)
+            pick.TblPayeesDataGridView.BeginEdit(False)
+            CType(pick.TblPayeesDataGridView.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+            pick.TblPayeesDataGridView.NotifyCurrentCellDirty(True)
             Click(pick, "btnAdd_Click")
             Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807Cc")))
             Assert.Equal(1000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807Cc")))
+            ' The corrections choice opens the list on the corrections, whose Add is the picker's.
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            f.Container.Controls.Add(nav)
+            Assert.Equal("Yc", CStr(nav.cmbFormType.SelectedValue))
+            Assert.Equal(1, nav.FormsDataGridView.RowCount)
+            Assert.True(nav.AddCorrButton.Available And Not nav.AddButton.Available)
         End Using
     End Sub
 
