@@ -103,6 +103,8 @@ Public Class frmPayeeSelectCorr
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' Mono leaves the last ticked box in the grid's edit: commit it to the row first.
+        Me.TblPayeesDataGridView.EndEdit() : Me.TblF4807D_NoCorrBindingSource.EndEdit()
 
         Dim TblF4807D_NoCorr() As dsClientData.tblF4807D_NoCorrRow
         ' Rows checked but hidden by the current filter are still included.

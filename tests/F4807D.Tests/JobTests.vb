@@ -31,7 +31,12 @@ Public Class JobTests
         Using f As New F4807DFile(IELTaxReturn.SelectedFormTypeEnum.F4807DC)
             Dim id = f.AddForm("584123456", "JUAN DEL PUEBLO", 100D, 5D, True)
             Dim sel As New frmPayeeSelectCorr(f.TaxReturn)
-            CType(F4807DFile.Field(sel, "DsClientData"), dsClientData).tblF4807D_NoCorr(0).Selected = True
+            sel.Show()
+            ' The tick is left in the grid's edit, as Mono leaves the last one clicked.
+            sel.TblPayeesDataGridView.CurrentCell = sel.TblPayeesDataGridView(sel.optSelect.Index, 0)
+            sel.TblPayeesDataGridView.BeginEdit(False)
+            CType(sel.TblPayeesDataGridView.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+            sel.TblPayeesDataGridView.NotifyCurrentCellDirty(True)
             F4807DFile.Run(sel, "btnAdd_Click", sel, EventArgs.Empty)
             Assert.Equal(1L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807Dc WHERE EntityID = 1 AND F4807DID = " & id)))
             Dim nav = f.Nav()
