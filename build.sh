@@ -13,9 +13,15 @@ if [ -z "${DISPLAY:-}" ]; then xrun=(xvfb-run -a -s "-screen 0 1280x1024x24"); f
 passed=0; failed=0; status=0
 for dll in out/tests/*/*.Tests.dll; do
   name=$(basename "$dll" .dll)
-  "${xrun[@]}" mono "$runner" "$dll" -noshadow -parallel none -xml "tests/results/$name.xml" || status=1
-  p=$(grep -o 'passed="[0-9]*"' "tests/results/$name.xml" | head -1 | tr -dc 0-9)
-  f=$(grep -o 'failed="[0-9]*"' "tests/results/$name.xml" | head -1 | tr -dc 0-9)
+  rc=0; "${xrun[@]}" mono "$runner" "$dll" -noshadow -parallel none -xml "tests/results/$name.xml" || rc=$?
+  # Mono's WinForms (libgdiplus) now and then aborts the runner itself: run that assembly once more.
+  if [ $rc -gt 1 ]; then
+    echo "$name: the test runner crashed (exit $rc); running it once more"
+    rc=0; "${xrun[@]}" mono "$runner" "$dll" -noshadow -parallel none -xml "tests/results/$name.xml" || rc=$?
+  fi
+  [ $rc -eq 0 ] || status=1
+  p=$(grep -o 'passed="[0-9]*"' "tests/results/$name.xml" 2>/dev/null | head -1 | tr -dc 0-9 || true)
+  f=$(grep -o 'failed="[0-9]*"' "tests/results/$name.xml" 2>/dev/null | head -1 | tr -dc 0-9 || true)
   passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
 done
 echo "Tests: $passed passed, $failed failed"
