@@ -92,6 +92,8 @@ Partial Public Class frm4806B1_rev0907
             .CreditForward = IIf(.TaxWithTotal < .TaxDepTotal + TotalCredits, Math.Abs(.TaxDepTotal + TotalCredits - .TaxWithTotal), 0)
 
         End With
+        ' Mono's binding does not repaint the boxes when the row is set directly: read the new values.
+        For Each b As Binding In Me.TblF4806B1BindingSource.CurrencyManager.Bindings : b.ReadValue() : Next
 
     End Sub
 

@@ -52,8 +52,6 @@ Public Class JobTests
             dep.Text = "900"
             dep.DataBindings("Text").WriteValue()
             F4806B1File.Run(frm, "ComputeForm")
-            ' Mono's binding leaves the boxes of columns the code computed until the bindings are reset.
-            CType(F4806B1File.Field(frm, "TblF4806B1BindingSource"), BindingSource).ResetBindings(False)
             Assert.Equal({0D, 200D}, {CDec(r("AmountToPaid")), CDec(r("CreditForward"))})
             Assert.True(CBool(F4806B1File.Run(frm, "SaveData")))
             Dim again = Row(NewForm(f))
