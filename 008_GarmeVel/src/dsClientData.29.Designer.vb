@@ -5796,6 +5796,14 @@ Partial Public Class dsClientData
             Me.TableName = "tblF499R2W2_NoCorr"
             Me.BeginInit
             Me.InitClass
+            ' The adapter's select names seven columns the code hides; they are held under those
+            ' names as written. Amounts the select leaves out read 0.
+            For Each hidden As String In {"F483U5I4CktDdrOlbma", "F410W0R6ZmbKpnUnyAqhgptuz", "F480X4N4XszGqoIexf", "F458F4L0AgbNqkNaqHxgTzpt", "F402J6M5OhlGujZpsTmdw", "F489A8K3VwvDzeQU241", "F414T4P7KzwPqlZxdjmkyj"}
+                MyBase.Columns.Add(hidden, GetType(Decimal))
+            Next
+            For Each column As Global.System.Data.DataColumn In MyBase.Columns
+                If column.DataType Is GetType(Decimal) Then column.DefaultValue = 0D
+            Next
             Me.EndInit
         End Sub
 

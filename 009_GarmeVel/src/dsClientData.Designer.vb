@@ -4061,6 +4061,14 @@ Partial Public Class dsClientData
             MyBase.Columns.Add(Me.columnOperClosingDate)
             Me.columnPhoneNumber = New Global.System.Data.DataColumn("PhoneNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPhoneNumber)
+            ' The report adapter's selects name seven columns the code hides; they are held under
+            ' those names as written. Amounts a select leaves out read 0.
+            For Each hidden As String In {"F483U5I4CktDdrOlbma", "F410W0R6ZmbKpnUnyAqhgptuz", "F480X4N4XszGqoIexf", "F458F4L0AgbNqkNaqHxgTzpt", "F402J6M5OhlGujZpsTmdw", "F489A8K3VwvDzeQU241", "F414T4P7KzwPqlZxdjmkyj"}
+                MyBase.Columns.Add(hidden, GetType(Decimal))
+            Next
+            For Each column As Global.System.Data.DataColumn In MyBase.Columns
+                If column.DataType Is GetType(Decimal) Then column.DefaultValue = 0D
+            Next
         End Sub
 
                 Public Function NewtblRptF499R2W2Row() As tblRptF499R2W2Row
@@ -4141,6 +4149,7 @@ Partial Public Class dsClientData
 
                 Public Property F499R2W2ControlNumber() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.F499R2W2ControlNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.F499R2W2ControlNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4167,6 +4176,7 @@ Partial Public Class dsClientData
 
                 Public Property F499R2W2DatePenStart() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.F499R2W2DatePenStartColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.F499R2W2DatePenStartColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4401,6 +4411,7 @@ Partial Public Class dsClientData
 
                 Public Property GroupCode() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.GroupCodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.GroupCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4531,6 +4542,7 @@ Partial Public Class dsClientData
 
                 Public Property SocialSecurityNo() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.SocialSecurityNoColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.SocialSecurityNoColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4544,6 +4556,7 @@ Partial Public Class dsClientData
 
                 Public Property EmployeeNumber() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.EmployeeNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.EmployeeNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4557,6 +4570,7 @@ Partial Public Class dsClientData
 
                 Public Property FirstName() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.FirstNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.FirstNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4570,6 +4584,7 @@ Partial Public Class dsClientData
 
                 Public Property MiddleName() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.MiddleNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.MiddleNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4583,6 +4598,7 @@ Partial Public Class dsClientData
 
                 Public Property LastFather() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.LastFatherColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.LastFatherColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4596,6 +4612,7 @@ Partial Public Class dsClientData
 
                 Public Property LastMother() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.LastMotherColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.LastMotherColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4609,6 +4626,7 @@ Partial Public Class dsClientData
 
                 Public Property Address1() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.Address1Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.Address1Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -4622,6 +4640,7 @@ Partial Public Class dsClientData
 
                 Public Property Address2() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.Address2Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.Address2Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -4635,6 +4654,7 @@ Partial Public Class dsClientData
 
                 Public Property City() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.CityColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.CityColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4648,6 +4668,7 @@ Partial Public Class dsClientData
 
                 Public Property State() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.StateColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.StateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4661,6 +4682,7 @@ Partial Public Class dsClientData
 
                 Public Property ZipCode() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.ZipCodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.ZipCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4674,6 +4696,7 @@ Partial Public Class dsClientData
 
                 Public Property PayrollGroupName() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.PayrollGroupNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.PayrollGroupNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4687,6 +4710,7 @@ Partial Public Class dsClientData
 
                 Public Property CompanyName() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.CompanyNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.CompanyNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4700,6 +4724,7 @@ Partial Public Class dsClientData
 
                 Public Property CompanyIDNumber() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.CompanyIDNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.CompanyIDNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4713,6 +4738,7 @@ Partial Public Class dsClientData
 
                 Public Property EmployerAccountNum() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.EmployerAccountNumColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.EmployerAccountNumColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4726,6 +4752,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalAddress1() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.PostalAddress1Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.PostalAddress1Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -4739,6 +4766,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalAddress2() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.PostalAddress2Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.PostalAddress2Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -4752,6 +4780,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalCity() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.PostalCityColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.PostalCityColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4765,6 +4794,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalState() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.PostalStateColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.PostalStateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4778,6 +4808,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalZipCode() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.PostalZipCodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.PostalZipCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4791,6 +4822,7 @@ Partial Public Class dsClientData
 
                 Public Property LastName() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.LastNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.LastNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4817,6 +4849,7 @@ Partial Public Class dsClientData
 
                 Public Property OperClosingDate() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.OperClosingDateColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.OperClosingDateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -4830,6 +4863,7 @@ Partial Public Class dsClientData
 
                 Public Property PhoneNumber() As String
             Get
+                If Me.IsNull(Me.tabletblRptF499R2W2.PhoneNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblRptF499R2W2.PhoneNumberColumn),String)
                 Catch e As Global.System.InvalidCastException

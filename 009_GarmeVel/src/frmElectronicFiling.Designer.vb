@@ -28,7 +28,7 @@ Partial Class frmElectronicFiling
         Me.lblDestination.Location = New System.Drawing.Point(12, 12)
         Me.lblDestination.Name = "lblDestination"
         Me.lblDestination.Size = New System.Drawing.Size(360, 20)
-        Me.lblDestination.Text = "Create the W-2 electronic file for:"
+        Me.lblDestination.Text = "Create the electronic file for:"
         '
         'btnSSA
         '
@@ -36,7 +36,7 @@ Partial Class frmElectronicFiling
         Me.btnSSA.Name = "btnSSA"
         Me.btnSSA.Size = New System.Drawing.Size(360, 30)
         Me.btnSSA.TabIndex = 0
-        Me.btnSSA.Text = "Social Security Administration (W2Report_SSA.txt)"
+        Me.btnSSA.Text = "Social Security Administration"
         '
         'btnHacienda
         '
@@ -44,7 +44,7 @@ Partial Class frmElectronicFiling
         Me.btnHacienda.Name = "btnHacienda"
         Me.btnHacienda.Size = New System.Drawing.Size(360, 30)
         Me.btnHacienda.TabIndex = 1
-        Me.btnHacienda.Text = "Department of the Treasury (W2Report.txt)"
+        Me.btnHacienda.Text = "Department of the Treasury"
         '
         'btnClose
         '

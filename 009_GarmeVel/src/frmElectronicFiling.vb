@@ -1,6 +1,7 @@
 ''' <summary>
-''' Chooses the destination of the electronic file written to disk: W2Report_SSA.txt for the
-''' Social Security Administration or W2Report.txt for the Department of the Treasury.
+''' Chooses the destination of the electronic file written to disk: W2Report_SSA.txt (W-2c plugin:
+''' W2cReport_SSA.txt) for the Social Security Administration or W2Report.txt (W2cReport.txt) for the
+''' Department of the Treasury. The W-2c plugin compiles this same file.
 ''' </summary>
 Public Class frmElectronicFiling
     Private TaxReturn As Object

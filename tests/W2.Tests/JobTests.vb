@@ -218,39 +218,21 @@ Public Class JobTests
     End Sub
 
     ''' <summary>
-    ''' The e-file text the host's filing sends: records of 512 characters (filing itself stops at
-    ''' ValidateW2, whose query reads the hidden column names).
+    ''' The host's W-2 filing: validation (its query names the seven hidden columns, held in the file),
+    ''' control numbers, records of 512 characters, the forms marked filed.
     ''' </summary>
     <Fact>
-    Public Sub ElectronicFileRecordsHaveTheirLayouts()
+    Public Sub GetElectronicFileDataWritesTheRecordsAndMarksTheFormsFiled()
         Using w As New W2File
             w.AddW2("581234567", "TORRES", 1000.5D)
             w.AddW2("582345678", "ORTIZ", 2000)
-            Dim ds As New dsClientData
-            Dim bi As New dsClientDataTableAdapters.tblBasicInfoTableAdapter With {.Connection = w.Connection}
-            Dim sums As New dsClientDataTableAdapters.tblSumF499R2W2TableAdapter With {.Connection = w.Connection}
-            bi.Fill(ds.tblBasicInfo, 1)
-            sums.Fill(ds.tblSumF499R2W2, 1)
-            Dim rw = ds.tblRptF499R2W2.NewtblRptF499R2W2Row()
-            For Each c As DataColumn In ds.tblRptF499R2W2.Columns
-                If c.DataType Is GetType(String) Then rw(c) = "" Else If c.DataType Is GetType(Decimal) Then rw(c) = 0D
-            Next
-            rw.SocialSecurityNo = "581234567" : rw.FirstName = "JUAN" : rw.LastName = "TORRES RIVERA" : rw.F499R2W2SocSecWages = 1000.5D
-            ds.tblRptF499R2W2.AddtblRptF499R2W2Row(rw)
-            Dim ef As New ElectronicFiling(w.TaxReturn)
-            Dim text As New Text.StringBuilder
-            ef.GetType().GetField("theFileString", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(ef, text)
-            For Each record In {"RA", "RE", "RW", "RO", "RS", "RT", "RU", "RV", "RF"}
-                Dim arg As Object = If("RW RO RS".Contains(record), rw, If(record = "RA" OrElse record = "RE", CObj(ds.tblBasicInfo(0)), ds.tblSumF499R2W2(0)))
-                Run(ef, "LoadW2" & record & "_Specification", If(record = "RV", {ds.tblBasicInfo(0), arg}, {arg}))
-                text.AppendLine()
-            Next
-            Dim lines = text.ToString().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-            Assert.Equal(9, lines.Length)
+            w.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000199', '000000100');")
+            Dim lines = w.Plugin.GetElectronicFileData(w.TaxReturn).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+            Assert.Equal("RA RE RW RO RS RW RO RS RT RU RV RF", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
             Assert.All(lines, Sub(l) Assert.Equal(512, l.Length))
             Assert.StartsWith("RW581234567JUAN", lines(2))
             Assert.Equal("00000100050", lines(2).Substring(209, 11))
-            Assert.StartsWith("RT0000002", lines(5))
+            Assert.Equal(2L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2 WHERE Efiled = -1 AND F499R2W2ControlNumber <> ''")))
         End Using
     End Sub
 

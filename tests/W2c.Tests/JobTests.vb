@@ -33,21 +33,22 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The list holds the e-filed W-2s (its select names the seven hidden columns, held in the file
+    ''' and read as 0); a correction's original boxes come from the W-2, those the select leaves out as 0.
+    ''' </summary>
     <Fact>
     Public Sub CreatesACorrectionForEachTickedFiledW2()
         Using w As New W2cFile
+            w.Sql("INSERT INTO tblEmployees (EmployeeID, EntityID, SocialSecurityNo, FirstName, MiddleName, LastFather, LastMother, Address1, Address2, City, State, ZipCode) VALUES (7, 1, '581234567', 'ANA', 'M', 'RIVERA', '', 'CALLE 1', '', 'SAN JUAN', 'PR', '00901');" &
+                  "INSERT INTO tblF499R2W2 (F499R2W2ID, EntityID, F499R2W2EmployeeID, F499R2W2ControlNumber, F499R2W2DatePenStart, F499R2W2Wages, F499R2W2Commissions, F499R2W2Tips, F499R2W2SocSecWages, Efiled) VALUES (9, 1, 7, '000000005', '', 1000, 200, 50, 1250, -1);")
             Dim f As New frmEmployeeSelect(w.TaxReturn)
             Dim t = f.DsClientData.tblF499R2W2_NoCorr
-            Dim r = t.NewtblF499R2W2_NoCorrRow()
-            For Each c As DataColumn In t.Columns
-                r(c) = If(c.DataType Is GetType(String), CObj(""), If(c.DataType Is GetType(Boolean), CObj(False), Convert.ChangeType(0, c.DataType)))
-            Next
-            r.EmployeeID = 7 : r.F499R2W2ID = 9 : r.SocialSecurityNo = "581234567" : r.FirstName = "ANA" : r.MiddleName = "M" : r.LastFather = "RIVERA"
-            r.F499R2W2Wages = 1000 : r.F499R2W2Commissions = 200 : r.F499R2W2Tips = 50 : r("Selected") = True
-            t.AddtblF499R2W2_NoCorrRow(r)
+            Assert.Equal(0D, t.Single()("F483U5I4CktDdrOlbma"))
+            t(0)("Selected") = True
             W2cFile.Run(f, "btnAdd_Click", Nothing, EventArgs.Empty)
-            Assert.Equal(DialogResult.OK, f.DialogResult)
-            Assert.Equal("ANA M. RIVERA|1250|1000|9", w.Scalar("SELECT CompleteName || '|' || TotalWages || '|' || Wages || '|' || F499R2W2ID FROM tblF499R2cW2c"))
+            Assert.True(DialogResult.OK = f.DialogResult, String.Join("|", w.Messages))
+            Assert.Equal("ANA M. RIVERA|1250|1000|9|0", w.Scalar("SELECT CompleteName || '|' || TotalWages || '|' || Wages || '|' || F499R2W2ID || '|' || SocSecWages FROM tblF499R2cW2c"))
         End Using
     End Sub
 

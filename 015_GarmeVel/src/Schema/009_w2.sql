@@ -73,7 +73,16 @@ CREATE TABLE IF NOT EXISTS tblF499R2W2 (
     F499R2W2HealthCoverage CURRENCY DEFAULT 0,
     F499R2W2Contributions CURRENCY DEFAULT 0,
     F499R2W2SaveDuplicate CURRENCY DEFAULT 0,
-    NoTaxWithheld BIT NOT NULL DEFAULT 0
+    NoTaxWithheld BIT NOT NULL DEFAULT 0,
+    -- Seven columns under the names the code hides (the report and no-correction adapters select
+    -- them): kept as written, never read for another column; 0 unless something writes them.
+    F483U5I4CktDdrOlbma CURRENCY DEFAULT 0,
+    F410W0R6ZmbKpnUnyAqhgptuz CURRENCY DEFAULT 0,
+    F480X4N4XszGqoIexf CURRENCY DEFAULT 0,
+    F458F4L0AgbNqkNaqHxgTzpt CURRENCY DEFAULT 0,
+    F402J6M5OhlGujZpsTmdw CURRENCY DEFAULT 0,
+    F489A8K3VwvDzeQU241 CURRENCY DEFAULT 0,
+    F414T4P7KzwPqlZxdjmkyj CURRENCY DEFAULT 0
 );
 
 CREATE TABLE IF NOT EXISTS tblSortSettings (
