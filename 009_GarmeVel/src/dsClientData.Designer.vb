@@ -2672,6 +2672,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalAddress2() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PostalAddress2Column) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PostalAddress2Column),String)
                 Catch e As Global.System.InvalidCastException
