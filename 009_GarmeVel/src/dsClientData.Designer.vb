@@ -2594,6 +2594,7 @@ Partial Public Class dsClientData
 
                 Public Property CompanyName() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.CompanyNameColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.CompanyNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2607,6 +2608,7 @@ Partial Public Class dsClientData
 
                 Public Property BusinessName() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.BusinessNameColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.BusinessNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2620,6 +2622,7 @@ Partial Public Class dsClientData
 
                 Public Property CompanyIDNumber() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.CompanyIDNumberColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.CompanyIDNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2633,6 +2636,7 @@ Partial Public Class dsClientData
 
                 Public Property EmployerAccountNum() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.EmployerAccountNumColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.EmployerAccountNumColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2646,6 +2650,7 @@ Partial Public Class dsClientData
 
                 Public Property ChofferAccountNum() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.ChofferAccountNumColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.ChofferAccountNumColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2659,6 +2664,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalAddress1() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PostalAddress1Column) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PostalAddress1Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -2686,6 +2692,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalCity() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PostalCityColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PostalCityColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2699,6 +2706,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalState() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PostalStateColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PostalStateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2712,6 +2720,7 @@ Partial Public Class dsClientData
 
                 Public Property PostalZipCode() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PostalZipCodeColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PostalZipCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2725,6 +2734,7 @@ Partial Public Class dsClientData
 
                 Public Property PhysicalAddress1() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PhysicalAddress1Column) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PhysicalAddress1Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -2738,6 +2748,7 @@ Partial Public Class dsClientData
 
                 Public Property PhysicalAddress2() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PhysicalAddress2Column) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PhysicalAddress2Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -2751,6 +2762,7 @@ Partial Public Class dsClientData
 
                 Public Property PhysicalCity() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PhysicalCityColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PhysicalCityColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2764,6 +2776,7 @@ Partial Public Class dsClientData
 
                 Public Property PhysicalState() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PhysicalStateColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PhysicalStateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2777,6 +2790,7 @@ Partial Public Class dsClientData
 
                 Public Property PhysicalZipCode() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PhysicalZipCodeColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PhysicalZipCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2790,6 +2804,7 @@ Partial Public Class dsClientData
 
                 Public Property PhoneNumber() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PhoneNumberColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PhoneNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2816,6 +2831,7 @@ Partial Public Class dsClientData
 
                 Public Property IndustrialCode() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.IndustrialCodeColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.IndustrialCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2829,6 +2845,7 @@ Partial Public Class dsClientData
 
                 Public Property ContactPerson() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.ContactPersonColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.ContactPersonColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2842,6 +2859,7 @@ Partial Public Class dsClientData
 
                 Public Property ContactPhone() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.ContactPhoneColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.ContactPhoneColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2855,6 +2873,7 @@ Partial Public Class dsClientData
 
                 Public Property ContactEmail() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.ContactEmailColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.ContactEmailColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2868,6 +2887,7 @@ Partial Public Class dsClientData
 
                 Public Property SpecialistNumber() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.SpecialistNumberColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.SpecialistNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2881,6 +2901,7 @@ Partial Public Class dsClientData
 
                 Public Property PINSocSec() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PINSocSecColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PINSocSecColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2907,6 +2928,7 @@ Partial Public Class dsClientData
 
                 Public Property OperClosingDate() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.OperClosingDateColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.OperClosingDateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2959,6 +2981,7 @@ Partial Public Class dsClientData
 
                 Public Property ResubWFID() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.ResubWFIDColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.ResubWFIDColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2972,6 +2995,7 @@ Partial Public Class dsClientData
 
                 Public Property TaxYear() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.TaxYearColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.TaxYearColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -2998,6 +3022,7 @@ Partial Public Class dsClientData
 
                 Public Property PreparerCode() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.PreparerCodeColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.PreparerCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -3011,6 +3036,7 @@ Partial Public Class dsClientData
 
                 Public Property EmployerCode() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.EmployerCodeColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.EmployerCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -3024,6 +3050,7 @@ Partial Public Class dsClientData
 
                 Public Property AccessCode() As String
             Get
+                If Me.IsNull(Me.tabletblBasicInfo.AccessCodeColumn) Then Return String.Empty
                 Try 
                     Return CType(Me(Me.tabletblBasicInfo.AccessCodeColumn),String)
                 Catch e As Global.System.InvalidCastException

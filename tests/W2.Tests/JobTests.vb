@@ -219,14 +219,14 @@ Public Class JobTests
 
     ''' <summary>
     ''' The host's W-2 filing: validation (its query names the seven hidden columns, held in the file),
-    ''' control numbers, records of 512 characters (no second address line), the forms marked filed.
+    ''' control numbers, records of 512 characters (no second address line, no e-mail), the forms marked filed.
     ''' </summary>
     <Fact>
     Public Sub GetElectronicFileDataWritesTheRecordsAndMarksTheFormsFiled()
         Using w As New W2File
             w.AddW2("581234567", "TORRES", 1000.5D)
             w.AddW2("582345678", "ORTIZ", 2000)
-            w.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000199', '000000100');UPDATE tblBasicInfo SET PostalAddress2 = NULL;")
+            w.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000199', '000000100');UPDATE tblBasicInfo SET PostalAddress2 = NULL, ContactEmail = NULL;")
             Dim lines = w.Plugin.GetElectronicFileData(w.TaxReturn).Split({vbCrLf, vbLf}, StringSplitOptions.None)
             Assert.Equal("RA RE RW RO RS RW RO RS RT RU RV RF", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
             Assert.All(lines, Sub(l) Assert.Equal(512, l.Length))
