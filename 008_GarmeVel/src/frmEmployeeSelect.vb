@@ -98,6 +98,9 @@ Public Class frmEmployeeSelect
 
         Dim foundRows() As dsClientData.tblF499R2W2_NoCorrRow
 
+        ' Mono leaves the last ticked box in the grid's edit: commit it to the row first.
+        Me.TblPayeesDataGridView.EndEdit() : Me.TblF499R2W2NoCorrBindingSource.EndEdit()
+
         ' This selects from the DataTable, not the BindingSource, so checked rows hidden by the
         ' search filter are still corrected.
         foundRows = DsClientData.tblF499R2W2_NoCorr.Select("Selected=True")

@@ -45,7 +45,12 @@ Public Class JobTests
             Dim f As New frmEmployeeSelect(w.TaxReturn)
             Dim t = f.DsClientData.tblF499R2W2_NoCorr
             Assert.Equal(0D, t.Single()("F483U5I4CktDdrOlbma"))
-            t(0)("Selected") = True
+            f.Show()
+            ' The tick is left in the grid's edit, as Mono leaves the last one clicked.
+            Dim g = f.TblPayeesDataGridView
+            g.CurrentCell = g(0, 0) : g.BeginEdit(False)
+            CType(g.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+            g.NotifyCurrentCellDirty(True)
             W2cFile.Run(f, "btnAdd_Click", Nothing, EventArgs.Empty)
             Assert.True(DialogResult.OK = f.DialogResult, String.Join("|", w.Messages))
             Assert.Equal("ANA M. RIVERA|1250|1000|9|0", w.Scalar("SELECT CompleteName || '|' || TotalWages || '|' || Wages || '|' || F499R2W2ID || '|' || SocSecWages FROM tblF499R2cW2c"))
