@@ -197,6 +197,9 @@ Partial Public Class frmF499R2C_rev0911
       drF499R2cW2c.UncMedTaxTipsCorr = 0.0
     End If
 
+    ' Mono's binding does not repaint the boxes when the row is set directly: read the new values.
+    For Each b As Binding In Me.tblF499R2cW2cBindingSource.CurrencyManager.Bindings : b.ReadValue() : Next
+
   End Sub
 
   Private Function SaveData() As Boolean

@@ -153,6 +153,8 @@ Partial Public Class frmF499R2C_rev0911
                      F499R2W2SavingsCorrNumericTextBox.Validating, _
                      F499R2W2HealthDiffNumericTextBox.Validating, _
                      F499R2W2HealthCorrNumericTextBox.Validating
+        ' Mono pushes the box's text to the row only after this handler: push it first.
+        If CType(sender, Control).DataBindings("Text") IsNot Nothing Then CType(sender, Control).DataBindings("Text").WriteValue()
         ComputeForm()
     End Sub
     Private Sub SocSecIncorrFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocSecIncorrFlagCheckBox.CheckedChanged

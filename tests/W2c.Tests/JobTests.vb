@@ -64,10 +64,9 @@ Public Class JobTests
             Dim frm As New frmF499R2C_rev0911(w.TaxReturn, id)
             w.Container.Controls.Add(frm)
             frm.WagesCorrNumericTextBox.Text = "1,500.00"
-            frm.WagesCorrNumericTextBox.DataBindings("Text").WriteValue()
             W2cFile.Run(frm, "NumericTextBox_Validating", frm.WagesCorrNumericTextBox, New System.ComponentModel.CancelEventArgs)
             W2cFile.Run(frm, "btnSave_Click", Nothing, EventArgs.Empty)
-            Assert.True(500D = CDec(w.Scalar("SELECT WagesDiff FROM tblF499R2cW2c")), String.Join("|", w.Messages))
+            Assert.True("500|1500|1,500.00" = CStr(w.Scalar("SELECT WagesDiff || '|' || TotalWagesCorr FROM tblF499R2cW2c")) & "|" & frm.TotalWagesCorrNumericTextBox.Text, String.Join("|", w.Messages))
         End Using
     End Sub
 
