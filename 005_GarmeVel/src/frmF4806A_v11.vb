@@ -373,6 +373,7 @@ Public Class frmF4806A_v11
                 Dim dt As New System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", TblPayeesTableAdapter.Connection)
                 Dim NewId As Int64 = dt.ExecuteScalar
                 e.Row(DsClientData.tblPayees.PayeeIDColumn.ColumnName) = NewId
+                e.Row.AcceptChanges()
                 thePayeeID = NewId
             End If
         End If
@@ -386,6 +387,7 @@ Public Class frmF4806A_v11
                 Dim dt As New System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", TblF4806XTableAdapter.Connection)
                 Dim NewId As Int64 = dt.ExecuteScalar
                 e.Row(DsClientData.tblF4806X.F4806XIDColumn.ColumnName) = NewId
+                e.Row.AcceptChanges()
                 theF4806XID = NewId
             End If
         End If

@@ -329,6 +329,7 @@ Public Class frmF4806B_v11
                 Dim cmd As New OleDb.OleDbCommand("SELECT @@IDENTITY", TblPayeesTableAdapter.Connection)
                 Dim ID As Long = cmd.ExecuteScalar
                 e.Row(DsClientData.tblPayees.PayeeIDColumn.ColumnName) = ID
+                e.Row.AcceptChanges()
                 ' SaveData copies this ID into the form row's PayeeID. The payee must therefore be
                 ' updated before the form row.
                 thePayeeID = ID
@@ -347,6 +348,7 @@ Public Class frmF4806B_v11
                 Dim cmd As New OleDb.OleDbCommand("SELECT @@IDENTITY", TblF4806XTableAdapter.Connection)
                 Dim ID As Long = cmd.ExecuteScalar
                 e.Row(DsClientData.tblF4806X.F4806XIDColumn.ColumnName) = ID
+                e.Row.AcceptChanges()
                 theF4806XID = ID
             End If
         End If

@@ -347,6 +347,7 @@ Public Class frmF4806C_v11
                 Dim newCMD As OleDbCommand = New OleDbCommand(SQL, Me.TblPayeesTableAdapter.Connection)
                 Dim keyFK As Long = newCMD.ExecuteScalar()
                 e.Row.Item(Me.DsClientData.tblPayees.PayeeIDColumn.ColumnName) = keyFK
+                e.Row.AcceptChanges()
                 ' SaveData reads thePayeeID right after the payee update to link the form row, so
                 ' the payee must always be written before the form.
                 thePayeeID = keyFK
@@ -362,6 +363,7 @@ Public Class frmF4806C_v11
                 Dim newCMD As OleDbCommand = New OleDbCommand(SQL, Me.TblF4806XTableAdapter.Connection)
                 Dim keyFK As Long = newCMD.ExecuteScalar()
                 e.Row.Item(Me.DsClientData.tblF4806X.F4806XIDColumn.ColumnName) = keyFK
+                e.Row.AcceptChanges()
                 theF4806XID = keyFK
             End If
         End If

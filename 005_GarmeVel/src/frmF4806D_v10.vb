@@ -343,6 +343,7 @@ Public Class frmF4806D_v10
                 Dim cmd As New OleDbCommand("SELECT @@IDENTITY", TblPayeesTableAdapter.Connection)
                 Dim myID As Long = CLng(cmd.ExecuteScalar())
                 e.Row(DsClientData.tblPayees.PayeeIDColumn.ColumnName) = myID
+                e.Row.AcceptChanges()
                 thePayeeID = CInt(myID)
             End If
         End If
@@ -358,6 +359,7 @@ Public Class frmF4806D_v10
                 Dim cmd As New OleDbCommand("SELECT @@IDENTITY", TblF4806XTableAdapter.Connection)
                 Dim myID As Long = CLng(cmd.ExecuteScalar())
                 e.Row(DsClientData.tblF4806X.F4806XIDColumn.ColumnName) = myID
+                e.Row.AcceptChanges()
                 theF4806XID = CInt(myID)
             End If
         End If

@@ -43,6 +43,9 @@ Public Class JobTests
                 c.DataBindings(0).WriteValue()
             Next
             Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            ' Once saved, leaving the editor asks nothing.
+            Assert.True(CBool(F4806XFile.Run(frm, "CloseForm")))
+            Assert.DoesNotContain(f.Messages, Function(m) m.Contains("save changes") OrElse m.Contains("guardar los cambios"))
             Dim id = CInt(f.Scalar("SELECT F4806XID FROM tblF4806X"))
             Assert.Equal(type & "|1500.5|MARIA LOPEZ", f.Scalar("SELECT x.F4806XType || '|' || x.F4806Paid01 || '|' || p.Name FROM tblPayees p INNER JOIN tblF4806X x ON x.PayeeID = p.PayeeID"))
             Dim again = CType(Activator.CreateInstance(frm.GetType(), f.TaxReturn, id), Control)
