@@ -20,11 +20,15 @@ Public Class frmExport
 
         TaxReturn = theTaxReturn
 
-        ' The host type decides which class theTaxReturn is cast to, so an annual host must pass
-        ' an AnnualTaxReturn and any other host an InformativeTaxReturn, or the assignment throws.
+        ' The host type decides which class theTaxReturn is cast to: an AnnualTaxReturn, an
+        ' IELTaxReturn or, from any other host, an InformativeTaxReturn.
         If MyHostType = ReturnType.ANNUAL Then
             Dim TR As AnnualTaxReturn
             TR = theTaxReturn
+            Connection = TR.FileConnection
+            EntityID = TR.EntityID
+        ElseIf MyHostType = ReturnType.IEL Then
+            Dim TR As IELTaxReturn = theTaxReturn
             Connection = TR.FileConnection
             EntityID = TR.EntityID
         Else

@@ -239,6 +239,20 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Export to Excel under this host: the 480.6A return lands on the F4806A sheet of a copy of the template.</summary>
+    <Fact>
+    Public Sub ExportsTheReturnsToAWorkbook()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+            Assert.True(CBool(F4806XFile.Run(New frmExport(f.TaxReturn), "ExportToExcel", file)), String.Join("|", f.Messages))
+            Dim excel As New VALRENO.Utilities.ImportFromExcel(Nothing, VALRENO.Utilities.HDR.Yes)
+            excel.ImportData(file)
+            Assert.Equal("581234567", excel.theData.Rows(0)("SocialSecurityNo"))
+            IO.File.Delete(file)
+        End Using
+    End Sub
+
     ''' <summary>The import template the panel saves is a workbook whose columns the Excel import accepts.</summary>
     <Fact>
     Public Sub ImportTemplatePassesTheExcelImportLayoutCheck()
