@@ -36,6 +36,8 @@ Public Class frmBankAccounts
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
         Try
             TblPayeesAcctsDataGridView.EndEdit()
+            ' The row being typed stays pending in the grid's binding until committed here.
+            BindingContext(DsClientData.tblPayeesAccts).EndCurrentEdit()
             TblPayeesAcctsTableAdapter.Update(DsClientData.tblPayeesAccts)
             Me.DialogResult = DialogResult.OK
         Catch ex As Exception

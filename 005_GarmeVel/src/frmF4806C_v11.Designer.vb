@@ -689,7 +689,7 @@ Partial Class frmF4806C_v11
         Me.TableLayoutPanel1.Controls.Add(Me.Label21, 8, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.F4806XDuplicateCheckBox, 7, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Label20, 5, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.SocialSecurityNoTextBox, 2, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.SocialSecurityNoTextBox, 3, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.ControlNumberTextBox, 7, 6)
         Me.TableLayoutPanel1.MaximumSize = New System.Drawing.Size(650, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"

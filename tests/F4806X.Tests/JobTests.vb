@@ -223,9 +223,12 @@ Public Class JobTests
     Public Sub KeepsBankAccountsAndImportBatches()
         Using f As New F4806XFile
             Dim ba As New frmBankAccounts(f.TaxReturn, 1)
-            Dim accts = CType(F4806XFile.Field(ba, "DsClientData"), dsClientData).tblPayeesAccts
-            accts.AddtblPayeesAcctsRow(accts.NewtblPayeesAcctsRow())
-            accts(1).AcctNumber = "999"
+            ba.Show()
+            ' Typed into the grid's new row, still being edited when Save is pressed.
+            Dim g = CType(F4806XFile.Field(ba, "TblPayeesAcctsDataGridView"), DataGridView)
+            g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+            g.BeginEdit(False)
+            g.EditingControl.Text = "999"
             F4806XFile.Run(ba, "btnSave_Click", ba, EventArgs.Empty)
             Assert.Equal(1L, CLng(f.Scalar("SELECT PayeeID FROM tblPayeesAccts WHERE AcctNumber = '999'")))
             f.Sql("INSERT INTO tblImportLog (ImportID, ImportType, ImportCount) VALUES (7, '480.6A', 1);")
