@@ -54,6 +54,21 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>In the 480.6B and C editors the social security box stands right of its label and the zip box inside the payee table.</summary>
+    <Theory>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B)>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806C)>
+    Public Sub PayeeBoxesShowWhole(ByVal form As IELTaxReturn.SelectedFormTypeEnum)
+        Using f As New F4806XFile(form)
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = f.Container.Controls(0)
+            Dim ssn = CType(F4806XFile.Field(frm, "SocialSecurityNoTextBox"), Control)
+            Dim zip = CType(F4806XFile.Field(frm, "PayeeZipTextBox"), Control)
+            Assert.True(ssn.Left >= CType(F4806XFile.Field(frm, "Label9"), Control).Right AndAlso ssn.Top > 0, ssn.Bounds.ToString())
+            Assert.True(zip.Right <= zip.Parent.Width, zip.Bounds.ToString() & " in " & zip.Parent.Width)
+        End Using
+    End Sub
+
     ''' <summary>The host's e-filing call: control numbers assigned from the range, a 2500-character 480.6A record and the 480.5 summary.</summary>
     <Fact>
     Public Sub GivesTheElectronicFileTextsOfTheReturns()
