@@ -678,7 +678,7 @@ Partial Class frmF4806Cc_v11
         Me.TableLayoutPanel1.Controls.Add(Me.PayeeStateTextBox, 6, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.Label7, 5, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.Label31, 5, 6)
-        Me.TableLayoutPanel1.Controls.Add(Me.SocialSecurityNoTextBox, 2, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.SocialSecurityNoTextBox, 3, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.Label21, 5, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.F4806XAmendedCheckBox, 6, 0)
         Me.TableLayoutPanel1.MaximumSize = New System.Drawing.Size(650, 0)
