@@ -171,6 +171,27 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A correction of a filed 480.6C is edited in its editor and saved.</summary>
+    <Fact>
+    Public Sub SavesAnEditedCorrectionOfA480_6C()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806Cc)
+            f.Add4806("5", 0, 0, "000000500")
+            f.Sql("UPDATE tblF4806X SET EFiled = -1;")
+            Dim sel As New frmPayeeSelectCorr(f.TaxReturn, "5")
+            CType(F4806XFile.Field(sel, "DsClientData"), dsClientData).tblF4806X_NoCorr(0).Selected = True
+            F4806XFile.Run(sel, "btnAdd_Click", sel, EventArgs.Empty)
+            Dim ed As New frmF4806Cc_v11(f.TaxReturn, CInt(f.Scalar("SELECT F4806XID FROM tblF4806XC")))
+            f.Container.Controls.Add(ed)
+            For Each pair In {"F4806Paid01=1200", "F4806With01=240"}
+                Dim c = CType(F4806XFile.Field(ed, pair.Split("="c)(0) & "NumericTextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Assert.True(CBool(F4806XFile.Run(ed, "SaveData")), String.Join("|", f.Messages))
+            Assert.Equal(1200D, CDec(f.Scalar("SELECT F4806Paid01 FROM tblF4806XC")))
+        End Using
+    End Sub
+
     ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number, an amount that is no number and no type of business goes to the error report.</summary>
     <Fact>
     Public Sub ImportsGoodLinesAndReportsBadOnes()

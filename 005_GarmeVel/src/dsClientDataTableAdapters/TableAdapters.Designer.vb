@@ -502,8 +502,15 @@ Namespace dsClientDataTableAdapters
             Me._adapter.SelectCommand = New Global.System.Data.OleDb.OleDbCommand("SELECT * FROM tblF4806XC", Me.Connection)
             Dim builder As New Global.System.Data.OleDb.OleDbCommandBuilder(Me._adapter)
             Me._adapter.InsertCommand = builder.GetInsertCommand
-            Me._adapter.UpdateCommand = builder.GetUpdateCommand
-            Me._adapter.DeleteCommand = builder.GetDeleteCommand
+            ' Updates and deletes go by the key: the command builder typed this table's text columns as amounts.
+            Dim cols = (From c As Global.System.Data.DataColumn In New Global.GarmeVel.dsClientData.tblF4806XCDataTable().Columns Where c.ColumnName <> "F4806XcID").ToList()
+            Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand("UPDATE tblF4806XC SET " & String.Join(", ", cols.Select(Function(c) c.ColumnName & " = ?")) & " WHERE F4806XcID = ?", Me.Connection)
+            Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand("DELETE FROM tblF4806XC WHERE F4806XcID = ?", Me.Connection)
+            For Each c In cols
+                Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter(c.ColumnName, If(c.DataType Is GetType(Decimal), Global.System.Data.OleDb.OleDbType.Currency, If(c.DataType Is GetType(Boolean), Global.System.Data.OleDb.OleDbType.[Boolean], If(c.DataType Is GetType(Date), Global.System.Data.OleDb.OleDbType.[Date], If(c.DataType Is GetType(Integer), Global.System.Data.OleDb.OleDbType.[Integer], Global.System.Data.OleDb.OleDbType.VarWChar))))) With {.SourceColumn = c.ColumnName})
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("F4806XcID", Global.System.Data.OleDb.OleDbType.[Integer]) With {.SourceColumn = "F4806XcID", .SourceVersion = Global.System.Data.DataRowVersion.Original})
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("F4806XcID", Global.System.Data.OleDb.OleDbType.[Integer]) With {.SourceColumn = "F4806XcID", .SourceVersion = Global.System.Data.DataRowVersion.Original})
         End Sub
 
         Private Sub InitCommandCollection()
