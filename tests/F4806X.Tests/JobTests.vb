@@ -54,10 +54,11 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>In the 480.6B and C editors the social security box stands right of its label and the zip box inside the payee table.</summary>
+    ''' <summary>In the 480.6B, C and D editors the social security box stands right of its label and the zip box inside the payee table.</summary>
     <Theory>
     <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B)>
     <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806C)>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806D)>
     Public Sub PayeeBoxesShowWhole(ByVal form As IELTaxReturn.SelectedFormTypeEnum)
         Using f As New F4806XFile(form)
             F4806XFile.Run(f.Nav(), "AddBlankPayee")
