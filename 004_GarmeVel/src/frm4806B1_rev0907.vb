@@ -377,9 +377,9 @@ Partial Public Class frm4806B1_rev0907
         ' trigger the save prompt.
         Dim rowView As System.Data.DataRowView = CType(TblF4806B1BindingSource.Current, DataRowView)
         If Utilities.DataRowChanged(rowView.Row) Then
-            ' The user is asked only when the row differs from the stored values and is also new
-            ' or still being edited.
-            If rowView.IsNew Or rowView.IsEdit Then
+            ' The user is asked only when the row differs from the stored values and is new, still
+            ' being edited, or holds edits ComputeForm has already committed (its EndEdit ends the edit).
+            If rowView.IsNew Or rowView.IsEdit Or rowView.Row.RowState <> DataRowState.Unchanged Then
                 'this is so that we only save if the data has actually changed from what is in the DB
                 Dim response As MsgBoxResult
                 ' OkCancel (1) Or AbortRetryIgnore (2) gives 3, the same value as YesNoCancel.

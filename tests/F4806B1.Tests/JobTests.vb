@@ -59,6 +59,21 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Under IEL the edit is saved when the host closes the window (Validating; ComputeForm has ended the row's edit).</summary>
+    <Fact>
+    Public Sub KeepsAnEditWhenTheHostClosesTheForm()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, F4806B1_C2_L01, F4806B1_C5_L01, TaxPaid01, TaxWith01, TaxDep01, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 5000, 1000, 1000, 5000, 1000, 1000, 2, 'SERVICES');")
+            Dim frm = NewForm(f)
+            Dim c3 = CType(F4806B1File.Field(frm, "F4806B1_C3_L01NumericTextBox"), Control)
+            Application.DoEvents()
+            c3.Focus() : c3.Text = "10" : Application.DoEvents()
+            CType(F4806B1File.Field(frm, "F4806B1_C5_L01NumericTextBox"), Control).Focus() : Application.DoEvents()
+            f.Window.Close() : Application.DoEvents()
+            Assert.Equal("10|990|10", CStr(f.Scalar("SELECT CAST(F4806B1_C3_L01 AS INTEGER) || '|' || CAST(F4806B1_C4_L01 AS INTEGER) || '|' || CAST(F4806B1_C6_L01 AS INTEGER) FROM tblF4806B1")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ValidationNamesEachMissingField()
         Using f As New F4806B1File
