@@ -85,6 +85,9 @@ Public Class NavigationControl
         ' For an IEL host this runs on every reload, including after a delete. The form opens only
         ' when TransferFromReturns returns True.
         If MyHostType = ReturnType.IEL AndAlso TransferFromReturns(Me.TaxReturn) Then
+            ' As on every other opening, open forms are closed first: the host reads RelatedControl twice,
+            ' and the first panel's form, left behind the second, asked to save on Show.
+            CloseAllOpenedForms(Me.TaxReturn)
             Dim Form As New frm4806B1_rev0907(Me.TaxReturn, Me.EntityID)
             OpenaForm(Me.TaxReturn, Form)
         End If

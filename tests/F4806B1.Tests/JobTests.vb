@@ -98,8 +98,8 @@ Public Class JobTests
             f.Add4806("3", 10D, 1D)
             f.Add4806("3", 5D, 2D)
             f.Add4806("2", 100D, 100D)
-            f.Nav()
-            Assert.IsType(Of frm4806B1_rev0907)(f.Container.Controls(0))
+            f.Nav() : f.Nav() ' the host reads RelatedControl twice
+            Assert.IsType(Of frm4806B1_rev0907)(Assert.Single(f.Container.Controls.Cast(Of Control)))
             Assert.Equal("15|3|15|3|0", CStr(f.Scalar("SELECT F4806B1_C1_L01 || '|' || F4806B1_C2_L01 || '|' || F4806B1_C1_L10 || '|' || F4806B1_C2_L10 || '|' || F4806B1_C5_L01 FROM tblF4806B1")))
         End Using
     End Sub
