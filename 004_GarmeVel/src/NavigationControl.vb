@@ -85,10 +85,13 @@ Public Class NavigationControl
         ' For an IEL host this runs on every reload, including after a delete. The form opens only
         ' when TransferFromReturns returns True.
         If MyHostType = ReturnType.IEL AndAlso TransferFromReturns(Me.TaxReturn) Then
-            ' As on every other opening, open forms are closed first: the host reads RelatedControl twice,
-            ' and the first panel's form, left behind the second, asked to save on Show.
+            ' As on every other opening, open forms are closed first (the host reads RelatedControl twice,
+            ' which left two forms, one behind the other).
             CloseAllOpenedForms(Me.TaxReturn)
             Dim Form As New frm4806B1_rev0907(Me.TaxReturn, Me.EntityID)
+            ' The columns the form computes from the transferred ones are stored with them, so only the
+            ' user's own edits make it ask to save.
+            Form.TblF4806B1TableAdapter.Update(Form.DsClientData.tblF4806B1)
             OpenaForm(Me.TaxReturn, Form)
         End If
 

@@ -100,7 +100,7 @@ Public Class JobTests
             f.Add4806("2", 100D, 100D)
             f.Nav() : f.Nav() ' the host reads RelatedControl twice
             Assert.IsType(Of frm4806B1_rev0907)(Assert.Single(f.Container.Controls.Cast(Of Control)))
-            Assert.Equal("15|3|15|3|0", CStr(f.Scalar("SELECT F4806B1_C1_L01 || '|' || F4806B1_C2_L01 || '|' || F4806B1_C1_L10 || '|' || F4806B1_C2_L10 || '|' || F4806B1_C5_L01 FROM tblF4806B1")))
+            Assert.Equal("15|3|15|3|0|3", CStr(f.Scalar("SELECT F4806B1_C1_L01 || '|' || F4806B1_C2_L01 || '|' || F4806B1_C1_L10 || '|' || F4806B1_C2_L10 || '|' || F4806B1_C5_L01 || '|' || F4806B1_C7_L01 FROM tblF4806B1")))
         End Using
     End Sub
 
