@@ -110,6 +110,8 @@ Partial Public Class frm48030_rev0907
         ' The current text goes in as the starting value, and the box is then overwritten with
         ' whatever the calendar returns.
         AmendedDateTextBox.Text = CalendarUC.OpenCalendar(AmendedDateTextBox.Text, Nothing)
+        ' Set from code, the box never validates, so its value is written to the row here.
+        AmendedDateTextBox.DataBindings("Text").WriteValue()
 
     End Sub
 
@@ -147,6 +149,7 @@ Partial Public Class frm48030_rev0907
             ' OK with no industry chosen returns an empty string, which clears any code already
             ' here. Cancel leaves the code as it was.
             CompanyIndustrialCodeTextBox.Text = frm.GetIndustrialCode
+            CompanyIndustrialCodeTextBox.DataBindings("Text").WriteValue()
         End If
 
     End Sub
@@ -162,6 +165,7 @@ Partial Public Class frm48030_rev0907
 
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             CompanyIndustrialCodeTextBox.Text = frm.GetIndustrialCode
+            CompanyIndustrialCodeTextBox.DataBindings("Text").WriteValue()
         End If
 
     End Sub

@@ -168,6 +168,8 @@ Public Class JobTests
             f.Sql("INSERT INTO tblF48030 (EntityID) VALUES (1);")
             Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
             f.Container.Controls.Add(frm)
+            ' The IEL host hides the amended date; the other hosts show (and bind) it.
+            Box(frm, "AmendedDateTextBox").Visible = True
             f.Dialog = Sub(d)
                            If TypeOf d Is frmIndustrialCodes Then
                                CType(F48030File.Field(d, "cmbParent"), ComboBox).SelectedValue = 54
@@ -179,10 +181,12 @@ Public Class JobTests
                        End Sub
             F48030File.Run(frm, "lblIndustrialCode_Click", frm, EventArgs.Empty)
             Assert.Equal("5400", Box(frm, "CompanyIndustrialCodeTextBox").Text)
+            Assert.Equal("5400", Row(frm, "TblBasicInfo")("CompanyIndustrialCode"))
             Assert.False(Box(frm, "btnAmendedDate").Visible)
             CType(Box(frm, "AmendedCheckBox"), CheckBox).Checked = True
             F48030File.Run(frm, "btnAmendedDate_Click", frm, EventArgs.Empty)
             Assert.Equal("03/15/2012", Box(frm, "AmendedDateTextBox").Text)
+            Assert.Equal("03/15/2012", Row(frm, "tblF48030PartI")("AmendedDate").ToString())
         End Using
     End Sub
 
