@@ -435,6 +435,16 @@ Partial Public Class frm48030_rev0907
         Dim drv1 As DataRowView = Me.tblF48030PartIBindingSource.Current
         Dim drv2 As DataRowView = Me.tblF48030PartIIBindingSource.Current
 
+        ' Mono validates this panel before the box being edited (the host closing it): that box's
+        ' edit is written to its row and computed first, as its own Validated would have done.
+        If Me.ActiveControl IsNot Nothing AndAlso Me.ActiveControl.DataBindings.Count > 0 Then
+            Me.ActiveControl.DataBindings(0).WriteValue()
+            ComputeForm()
+        End If
+        ' .NET keeps the bound rows in edit; Mono writes to them outside an edit, so they are put in
+        ' edit here for the check below.
+        drv1.BeginEdit() : drv2.BeginEdit()
+
         If (Utilities.DataRowChanged(drv1.Row)) Then
             If drv1.IsNew Or drv1.IsEdit Or drv2.IsNew Or drv2.IsEdit Then
 

@@ -237,4 +237,22 @@ Public Class JobTests
         End Try
     End Sub
 
+    ''' <summary>An edit still in its box when the host closes the window asks to be saved and is saved.</summary>
+    <Fact>
+    Public Sub SavesAnEditWhenTheHostCloses()
+        Using f As New F48030File
+            f.Sql("UPDATE tblBasicInfo SET CompanyPhysicalAddress1 = 'CALLE 1', CompanyMuninID = 65, CompanyIndustrialCode = '5400' WHERE EntityID = 1;" &
+                  "INSERT INTO tblF48030 (EntityID, F48030TypeOfIndustry, ChangeOfAddress, F48030_C1_L01, F48030_C1_Total, TaxPaid01, TaxPaidTotal) VALUES (1, 'CONSULTING', 2, 100, 100, 100, 100);")
+            Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(frm)
+            Dim tb = Box(frm, "F48030_C3_L01NumericTextBox")
+            f.Window.Activate()
+            For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
+            tb.Focus() : tb.Text = "7"
+            f.Window.Close()
+            Assert.Contains("Do you wish to save changes made?", f.Messages)
+            Assert.Equal(7D, CDec(f.Scalar("SELECT F48030_C3_L01 FROM tblF48030")))
+        End Using
+    End Sub
+
 End Class
