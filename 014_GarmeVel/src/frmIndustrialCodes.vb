@@ -66,6 +66,9 @@ Public Class frmIndustrialCodes
 
             Me.ParentBindingSource.DataMember = "tblIndustrialCodesParent_SPA"
             Me.ChildBindingSource.DataMember = "tblIndustrialCodesChild_SPA"
+            ' Mono drops the sort when the list is changed, so it is set again.
+            Me.ParentBindingSource.Sort = "ParentDesc"
+            Me.ChildBindingSource.Sort = "IndDesc"
 
         End If
 

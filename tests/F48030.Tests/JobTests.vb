@@ -170,9 +170,11 @@ Public Class JobTests
             f.Container.Controls.Add(frm)
             ' The IEL host hides the amended date; the other hosts show (and bind) it.
             Box(frm, "AmendedDateTextBox").Visible = True
+            Dim first As String = Nothing
             f.Dialog = Sub(d)
                            If TypeOf d Is frmIndustrialCodes Then
                                CType(F48030File.Field(d, "cmbParent"), ComboBox).SelectedValue = 54
+                               first = CType(F48030File.Field(d, "cmbParent"), ComboBox).GetItemText(CType(F48030File.Field(d, "cmbParent"), ComboBox).Items(0))
                                CType(F48030File.Field(d, "cmd"), Button).PerformClick()
                            Else
                                d.Controls.OfType(Of MonthCalendar)().Single().SetDate(New Date(2012, 3, 15))
@@ -181,6 +183,7 @@ Public Class JobTests
                        End Sub
             F48030File.Run(frm, "lblIndustrialCode_Click", frm, EventArgs.Empty)
             Assert.Equal("5400", Box(frm, "CompanyIndustrialCodeTextBox").Text)
+            Assert.Equal("Administración pública", first)
             Assert.Equal("5400", Row(frm, "TblBasicInfo")("CompanyIndustrialCode"))
             Assert.False(Box(frm, "btnAmendedDate").Visible)
             CType(Box(frm, "AmendedCheckBox"), CheckBox).Checked = True
