@@ -437,13 +437,16 @@ Partial Public Class frm48030_rev0907
 
         ' Mono validates this panel before the box being edited (the host closing it): that box's
         ' edit is written to its row and computed first, as its own Validated would have done.
-        If Me.ActiveControl IsNot Nothing AndAlso Me.ActiveControl.DataBindings.Count > 0 Then
-            Me.ActiveControl.DataBindings(0).WriteValue()
-            ComputeForm()
+        ' .NET keeps the bound rows in edit; Mono writes to them outside an edit, so once the user
+        ' has worked in the panel they are put in edit for the check below. (Mono also validates
+        ' the panel while its window opens, before anything in it has focus: that asks nothing.)
+        If Me.ActiveControl IsNot Nothing Then
+            If Me.ActiveControl.DataBindings.Count > 0 Then
+                Me.ActiveControl.DataBindings(0).WriteValue()
+                ComputeForm()
+            End If
+            drv1.BeginEdit() : drv2.BeginEdit()
         End If
-        ' .NET keeps the bound rows in edit; Mono writes to them outside an edit, so they are put in
-        ' edit here for the check below.
-        drv1.BeginEdit() : drv2.BeginEdit()
 
         If (Utilities.DataRowChanged(drv1.Row)) Then
             If drv1.IsNew Or drv1.IsEdit Or drv2.IsNew Or drv2.IsEdit Then

@@ -248,6 +248,10 @@ Public Class JobTests
                   "INSERT INTO tblF48030 (EntityID, F48030TypeOfIndustry, ChangeOfAddress, F48030_C1_L01, F48030_C1_Total, TaxPaid01, TaxPaidTotal) VALUES (1, 'CONSULTING', 2, 100, 100, 100, 100);")
             Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
             f.Container.Controls.Add(frm)
+            ' Validated while its window opens, before it has focus, the panel asks nothing.
+            Row(frm, "tblF48030PartI")("F48030_C3_L02") = 1D
+            Assert.True(CBool(F48030File.Run(frm, "CloseForm")))
+            Assert.Empty(f.Messages)
             Dim tb = Box(frm, "F48030_C3_L01NumericTextBox")
             f.Window.Activate()
             For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
