@@ -1,52 +1,74 @@
 ' An example of the maker's two other hosts, doing their part and no more: the withholding host
 ' (PluginInterface: WithholdingReturn, or InformativeReturn on a PayrollTaxReturn) and the annual host
-' (PluginInterface2: AnnualReturn). For each entry class of a plugin it creates a blank data file,
-' hands the plugin a host and the return, and calls its lifecycle members.
-'   mono HostExample.exe <plugin .dll> [folder for the data files]
+' (PluginInterface2: AnnualReturn). It creates one blank data file per host, then for each entry class
+' of the plugins given hands the plugin a host and the return, and calls its lifecycle members. The
+' plugins share their host's data file, as in those hosts, so a plugin's transfer reads what an earlier
+' plugin on the command line created (480.30's reads 480.6X's returns).
+'   mono HostExample.exe <plugin .dll> [<plugin .dll> ...] [folder for the data files]
 Public Module HostExample
 
     Public Const TaxYear As String = "2011"
 
+    Private ReadOnly Opened As New Dictionary(Of String, PayrollTaxReturn)
+
     Sub Main(ByVal args() As String)
-        Dim folder As String = If(args.Length > 1, args(1), Path.GetTempPath())
-        For Each entry As Type In Reflection.Assembly.LoadFrom(args(0)).GetExportedTypes()
-            If entry.IsAbstract Then Continue For
-            Dim plugin As Object = Nothing
-            If GetType(WithholdingReturn).IsAssignableFrom(entry) OrElse GetType(InformativeReturn).IsAssignableFrom(entry) OrElse GetType(AnnualReturn).IsAssignableFrom(entry) Then
-                plugin = Activator.CreateInstance(entry)
-            End If
-            If TypeOf plugin Is WithholdingReturn Then RunWithholding(plugin, folder)
-            If TypeOf plugin Is InformativeReturn Then RunInformative(plugin, folder)
-            If TypeOf plugin Is AnnualReturn Then RunAnnual(plugin, folder)
+        Dim folder As String = If(Directory.Exists(args.Last()), args.Last(), Path.GetTempPath())
+        For Each plugin As String In args.Where(Function(a) a.EndsWith(".dll", StringComparison.OrdinalIgnoreCase))
+            Dim found As Boolean = False
+            For Each entry As Type In Reflection.Assembly.LoadFrom(plugin).GetExportedTypes()
+                If entry.IsAbstract Then Continue For
+                Dim instance As Object = Nothing
+                If GetType(WithholdingReturn).IsAssignableFrom(entry) OrElse GetType(InformativeReturn).IsAssignableFrom(entry) OrElse GetType(AnnualReturn).IsAssignableFrom(entry) Then
+                    instance = Activator.CreateInstance(entry)
+                    found = True
+                End If
+                If TypeOf instance Is WithholdingReturn Then RunWithholding(instance, folder)
+                If TypeOf instance Is InformativeReturn Then RunInformative(instance, folder)
+                If TypeOf instance Is AnnualReturn Then RunAnnual(instance, folder)
+            Next
+            If Not found Then Console.WriteLine("{0}: no entry class for these hosts", Path.GetFileName(plugin))
+        Next
+        For Each taxReturn As PayrollTaxReturn In Opened.Values
+            taxReturn.CloseConnection()
         Next
     End Sub
 
     ''' <summary>
-    ''' The host's own tables (employees and payrolls), which the plugins' transfers read. Their shapes are
-    ''' those of the program's schema scripts (Schema\*.sql next to this program).
+    ''' The payroll and annual hosts' own tables (employees and payrolls), which the plugins' transfers
+    ''' read. Their shapes are those of the program's schema scripts (Schema\*.sql next to this program).
     ''' </summary>
     Public ReadOnly HostTables() As String = {"tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail"}
 
     ''' <summary>
-    ''' Creates a data file for the return (replacing one left from an earlier run) holding only the host's
-    ''' own tables (the schema scripts are SQLite SQL, run on the file as such), and opens it.
+    ''' The withholding host's own payees and its saved queries by form line, from the schema scripts; its
+    ''' payments ledger, which they and the 480.6X saved queries read, is WithholdingHost.sql next to this program.
     ''' </summary>
-    Public Function OpenBlank(Of T As PayrollTaxReturn)(ByVal taxReturn As T) As T
+    Public ReadOnly WithholdingTables() As String = {"tblPayees", "tblPayeesAccts", "qryF4806B_Detail_Part1", "qryF4806B_Detail_Part2", "qryF4806C_Detail_Part1", "qryF4806C_Detail_Part2"}
+
+    ''' <summary>
+    ''' Creates a data file for the return (replacing one left from an earlier run) holding only the host's
+    ''' own tables and saved queries (the scripts are SQLite SQL, run on the file as such), and opens it.
+    ''' </summary>
+    Public Function OpenBlank(Of T As PayrollTaxReturn)(ByVal taxReturn As T, Optional ByVal objects() As String = Nothing, Optional ByVal ownScript As String = Nothing) As T
         If File.Exists(taxReturn.FilePath) Then File.Delete(taxReturn.FilePath)
         Dim manager As New VALRENO.Utilities.MdbManagement
         If Not manager.CreateMDBFile(taxReturn.ConnectionString) Then Throw New IOException("Cannot create " & taxReturn.FilePath)
-        Dim created As New List(Of String)
+        Dim wanted As New List(Of String)(If(objects, HostTables))
+        Dim own As String = If(ownScript Is Nothing, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ownScript))
+        Dim scripts As New List(Of String)
+        If own IsNot Nothing Then scripts.Add(own)
+        scripts.AddRange(Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema"), "*.sql").OrderBy(Function(f) f, StringComparer.Ordinal))
         Dim sqlite As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & taxReturn.FilePath)
         sqlite.Open()
-        For Each script As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema"), "*.sql").OrderBy(Function(f) f, StringComparer.Ordinal)
+        For Each script As String In scripts
             Dim text As String = String.Join(vbLf, File.ReadAllLines(script).Where(Function(l) Not l.TrimStart().StartsWith("--")))
             For Each statement As String In text.Split(";"c)
-                Dim table As Match = Regex.Match(statement, "^\s*CREATE\s+TABLE\s+(IF\s+NOT\s+EXISTS\s+)?(\w+)", RegexOptions.IgnoreCase)
-                If table.Success AndAlso HostTables.Contains(table.Groups(2).Value) AndAlso Not created.Contains(table.Groups(2).Value) Then
+                Dim table As Match = Regex.Match(statement, "^\s*CREATE\s+(TABLE|VIEW)\s+(IF\s+NOT\s+EXISTS\s+)?(\w+)", RegexOptions.IgnoreCase)
+                If table.Success AndAlso (script = own OrElse wanted.Contains(table.Groups(3).Value)) Then
                     Using command As New Mono.Data.Sqlite.SqliteCommand(statement, sqlite)
                         command.ExecuteNonQuery()
                     End Using
-                    created.Add(table.Groups(2).Value)
+                    wanted.Remove(table.Groups(3).Value)
                 End If
             Next
         Next
@@ -56,71 +78,79 @@ Public Module HostExample
         Return taxReturn
     End Function
 
-    Private Function DataFile(ByVal folder As String, ByVal entry As Object, ByVal host As String) As String
-        Return Path.Combine(folder, entry.GetType().Assembly.GetName().Name & "." & host & ".dat")
+    ''' <summary>The host's data file for this run: created blank on first use, then shared by the plugins.</summary>
+    Private Function DataFile(Of T As PayrollTaxReturn)(ByVal folder As String, ByVal host As String, ByVal create As Func(Of String, T), Optional ByVal objects() As String = Nothing, Optional ByVal ownScript As String = Nothing) As T
+        If Not Opened.ContainsKey(host) Then Opened(host) = OpenBlank(create(Path.Combine(folder, host & ".dat")), objects, ownScript)
+        Return DirectCast(Opened(host), T)
     End Function
 
-    Private Sub Show(ByVal member As String, ByVal value As Object)
-        Console.WriteLine("  {0,-28} {1}", member, value)
+    ''' <summary>Calls one member and shows what it gives, or what it threw (the run goes on with the next).</summary>
+    Private Sub Show(ByVal member As String, ByVal value As Func(Of Object))
+        Dim result As Object
+        Try
+            result = value()
+        Catch ex As Exception
+            result = "threw " & ex.GetType().Name & ": " & ex.Message
+        End Try
+        Console.WriteLine("  {0,-28} {1}", member, result)
     End Sub
 
     Public Sub RunWithholding(ByVal plugin As WithholdingReturn, ByVal folder As String)
-        Dim taxReturn As InformativeTaxReturn = OpenBlank(New InformativeTaxReturn(DataFile(folder, plugin, "Withholding")))
+        Dim taxReturn As InformativeTaxReturn = DataFile(folder, "Withholding", Function(f) New InformativeTaxReturn(f), WithholdingTables, "WithholdingHost.sql")
         plugin.Host = New WithholdingHost(folder)
         plugin.Initialize()
         Console.WriteLine("{0} through WithholdingReturn, data file {1}", plugin.GetType().FullName, taxReturn.FilePath)
-        Show("Name / Version", plugin.Name & " " & plugin.Version)
-        Show("Description", plugin.Description)
-        Show("ReturnGroup / ReturnType", plugin.ReturnGroup & " / " & plugin.ReturnType.ToString())
-        Show("ActivationCode", plugin.ActivationCode)
-        Show("NextExpirationDate", plugin.NextExpirationDate)
-        Show("RemainingDays", plugin.RemainingDays)
-        Show("CreateStructure", plugin.CreateStructure(taxReturn))
-        Show("FileConsistency", plugin.FileConsistency(taxReturn))
-        Show("IsEmpty", plugin.IsEmpty(taxReturn))
-        Show("TransferFromReturn", plugin.TransferFromReturn)
-        Show("TransferInformationToReturn", plugin.TransferInformationToReturn(taxReturn, "01/01/" & TaxYear, "12/31/" & TaxYear))
-        Show("RelatedControl", plugin.RelatedControl(taxReturn).GetType().FullName)
+        Show("Name / Version", Function() plugin.Name & " " & plugin.Version)
+        Show("Description", Function() plugin.Description)
+        Show("ReturnGroup / ReturnType", Function() plugin.ReturnGroup & " / " & plugin.ReturnType.ToString())
+        Show("ActivationCode", Function() plugin.ActivationCode)
+        Show("NextExpirationDate", Function() plugin.NextExpirationDate)
+        Show("RemainingDays", Function() plugin.RemainingDays)
+        Show("CreateStructure", Function() plugin.CreateStructure(taxReturn))
+        Show("FileConsistency", Function() plugin.FileConsistency(taxReturn))
+        Show("IsEmpty", Function() plugin.IsEmpty(taxReturn))
+        Show("TransferFromReturn", Function() plugin.TransferFromReturn)
+        Show("TransferInformationToReturn", Function() plugin.TransferInformationToReturn(taxReturn, "01/01/" & TaxYear, "12/31/" & TaxYear))
+        Show("RelatedControl", Function() plugin.RelatedControl(taxReturn).GetType().FullName)
         plugin.Dispose()
-        taxReturn.CloseConnection()
     End Sub
 
     Public Sub RunInformative(ByVal plugin As InformativeReturn, ByVal folder As String)
-        Dim taxReturn As PayrollTaxReturn = OpenBlank(New PayrollTaxReturn(DataFile(folder, plugin, "Payroll")))
+        Dim taxReturn As PayrollTaxReturn = DataFile(folder, "Payroll", Function(f) New PayrollTaxReturn(f))
         plugin.Host = New WithholdingHost(folder)
         plugin.Initialize()
         Console.WriteLine("{0} through InformativeReturn, data file {1}", plugin.GetType().FullName, taxReturn.FilePath)
-        Show("Name / Version", plugin.Name & " " & plugin.Version)
-        Show("Description", plugin.Description)
-        Show("ReturnGroup / ReturnType", plugin.ReturnGroup & " / " & plugin.ReturnType.ToString())
-        Show("ActivationCode", plugin.ActivationCode)
-        Show("NextExpirationDate", plugin.NextExpirationDate)
-        Show("RemainingDays", plugin.RemainingDays)
-        Show("CreateStructure", plugin.CreateStructure(taxReturn))
-        Show("FileConsistency", plugin.FileConsistency(taxReturn))
-        Show("IsEmpty", plugin.IsEmpty(taxReturn))
-        Show("TransferFromReturn", plugin.TransferFromReturn)
-        Show("TransferInformationToReturn", plugin.TransferInformationToReturn(taxReturn, "01/01/" & TaxYear, "12/31/" & TaxYear))
-        Show("RelatedControl", plugin.RelatedControl(taxReturn).GetType().FullName)
+        Show("Name / Version", Function() plugin.Name & " " & plugin.Version)
+        Show("Description", Function() plugin.Description)
+        Show("ReturnGroup / ReturnType", Function() plugin.ReturnGroup & " / " & plugin.ReturnType.ToString())
+        Show("ActivationCode", Function() plugin.ActivationCode)
+        Show("NextExpirationDate", Function() plugin.NextExpirationDate)
+        Show("RemainingDays", Function() plugin.RemainingDays)
+        Show("CreateStructure", Function() plugin.CreateStructure(taxReturn))
+        Show("FileConsistency", Function() plugin.FileConsistency(taxReturn))
+        Show("IsEmpty", Function() plugin.IsEmpty(taxReturn))
+        Dim previous As PayrollTaxReturn = DataFile(folder, "Payroll" & (CInt(TaxYear) - 1), Function(f) New PayrollTaxReturn(f))
+        Show("ConvertFromPreviousYear", Function() plugin.ConvertFromPreviousYear(taxReturn, previous.FileConnection, New VALRENO.Utilities.ProgressBar("Converting", 0, 100, 1)))
+        Show("TransferFromReturn", Function() plugin.TransferFromReturn)
+        Show("TransferInformationToReturn", Function() plugin.TransferInformationToReturn(taxReturn, "01/01/" & TaxYear, "12/31/" & TaxYear))
+        Show("RelatedControl", Function() plugin.RelatedControl(taxReturn).GetType().FullName)
         plugin.Dispose()
-        taxReturn.CloseConnection()
     End Sub
 
     Public Sub RunAnnual(ByVal plugin As AnnualReturn, ByVal folder As String)
-        Dim taxReturn As AnnualTaxReturn = OpenBlank(New AnnualTaxReturn(DataFile(folder, plugin, "Annual")))
+        Dim taxReturn As AnnualTaxReturn = DataFile(folder, "Annual", Function(f) New AnnualTaxReturn(f))
         plugin.Host = New AnnualHost(folder)
         plugin.Initialize(True)
         Console.WriteLine("{0} through AnnualReturn, data file {1}", plugin.GetType().FullName, taxReturn.FilePath)
-        Show("Name / Version", plugin.Name & " " & plugin.Version)
-        Show("Description", plugin.Description)
-        Show("ReturnGroup / ReturnType", plugin.ReturnGroup & " / " & plugin.ReturnType.ToString())
-        Show("ActivationCode", plugin.ActivationCode)
-        Show("CreateStructure", plugin.CreateStructure(taxReturn))
-        Show("FileConsistency", plugin.FileConsistency(taxReturn))
-        Show("IsEmpty", plugin.IsEmpty(taxReturn))
-        Show("RelatedControl", plugin.RelatedControl(taxReturn).GetType().FullName)
+        Show("Name / Version", Function() plugin.Name & " " & plugin.Version)
+        Show("Description", Function() plugin.Description)
+        Show("ReturnGroup / ReturnType", Function() plugin.ReturnGroup & " / " & plugin.ReturnType.ToString())
+        Show("ActivationCode", Function() plugin.ActivationCode)
+        Show("CreateStructure", Function() plugin.CreateStructure(taxReturn))
+        Show("FileConsistency", Function() plugin.FileConsistency(taxReturn))
+        Show("IsEmpty", Function() plugin.IsEmpty(taxReturn))
+        Show("RelatedControl", Function() plugin.RelatedControl(taxReturn).GetType().FullName)
         plugin.Dispose()
-        taxReturn.CloseConnection()
     End Sub
 
 End Module
