@@ -1,23 +1,31 @@
 Imports System.IO
+Imports System.Reflection
 Imports GarmeVel
 Imports Xunit
 
-''' <summary>A plugin's lifecycle under the annual host's contract (AnnualReturn), on a data file the example host creates.</summary>
+''' <summary>Each plugin's lifecycle under the annual host's contract (AnnualReturn), on a data file the example host creates.</summary>
 Public Class AnnualHostTests
 
-    <Fact>
-    Public Sub CreateStructureMakesThePluginsTablesAndIsEmptyReadsThem()
+    <Theory>
+    <InlineData("GarmeVel.W2", "tblF499R2W2")>
+    <InlineData("GarmeVel.W2c", "tblF499R2cW2c")>
+    <InlineData("GarmeVel.F499R3", "tblF499R3")>
+    <InlineData("GarmeVel.F4806X", "tblF4806X")>
+    <InlineData("GarmeVel.F4806B1", "tblF4806B1")>
+    <InlineData("GarmeVel.F48030", "tblF48030")>
+    <InlineData("GarmeVel.F4807C", "tblF4807C")>
+    Public Sub CreateStructureMakesThePluginsTablesAndIsEmptyReadsThem(ByVal assemblyName As String, ByVal table As String)
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Try
-            Dim plugin As AnnualReturn = New GarmeVel.PluginInterface2.Plugin
+            Dim plugin As AnnualReturn = Activator.CreateInstance(Assembly.Load(assemblyName).GetType("GarmeVel.PluginInterface2.Plugin", True))
             plugin.Host = New Global.HostExample.AnnualHost(folder)
             plugin.Initialize(True)
             Dim taxReturn As AnnualTaxReturn = Global.HostExample.HostExample.OpenBlank(New AnnualTaxReturn(Path.Combine(folder, "annual.dat")))
 
             Assert.True(plugin.CreateStructure(taxReturn))
             Assert.True(plugin.IsEmpty(taxReturn))
-            Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (EntityID) VALUES (1)"))
+            Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO " & table & " (EntityID) VALUES (1)"))
             Assert.False(plugin.IsEmpty(taxReturn))
             taxReturn.CloseConnection()
         Finally
