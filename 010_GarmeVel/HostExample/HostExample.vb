@@ -40,10 +40,10 @@ Public Module HostExample
     Public ReadOnly HostTables() As String = {"tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail"}
 
     ''' <summary>
-    ''' The withholding host's own payees and its saved queries by form line, from the schema scripts; its
+    ''' The withholding host's own company information, payees and saved queries by form line, from the schema scripts; its
     ''' payments ledger, which they and the 480.6X saved queries read, is WithholdingHost.sql next to this program.
     ''' </summary>
-    Public ReadOnly WithholdingTables() As String = {"tblPayees", "tblPayeesAccts", "qryF4806B_Detail_Part1", "qryF4806B_Detail_Part2", "qryF4806C_Detail_Part1", "qryF4806C_Detail_Part2"}
+    Public ReadOnly WithholdingTables() As String = {"tblBasicInfo", "tblPayees", "tblPayeesAccts", "qryF4806B_Detail_Part1", "qryF4806B_Detail_Part2", "qryF4806C_Detail_Part1", "qryF4806C_Detail_Part2"}
 
     ''' <summary>
     ''' Creates a data file for the return (replacing one left from an earlier run) holding only the host's

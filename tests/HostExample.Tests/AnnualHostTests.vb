@@ -7,14 +7,14 @@ Imports Xunit
 Public Class AnnualHostTests
 
     <Theory>
-    <InlineData("GarmeVel.W2", "tblF499R2W2")>
-    <InlineData("GarmeVel.W2c", "tblF499R2cW2c")>
-    <InlineData("GarmeVel.F499R3", "tblF499R3")>
-    <InlineData("GarmeVel.F4806X", "tblF4806X")>
-    <InlineData("GarmeVel.F4806B1", "tblF4806B1")>
-    <InlineData("GarmeVel.F48030", "tblF48030")>
-    <InlineData("GarmeVel.F4807C", "tblF4807C")>
-    Public Sub CreateStructureMakesThePluginsTablesAndIsEmptyReadsThem(ByVal assemblyName As String, ByVal table As String)
+    <InlineData("GarmeVel.W2", "tblF499R2W2", Nothing)>
+    <InlineData("GarmeVel.W2c", "tblF499R2cW2c", Nothing)>
+    <InlineData("GarmeVel.F499R3", "tblF499R3", Nothing)>
+    <InlineData("GarmeVel.F4806X", "tblF4806X", "tblF4806CCaption")>
+    <InlineData("GarmeVel.F4806B1", "tblF4806B1", Nothing)>
+    <InlineData("GarmeVel.F48030", "tblF48030", Nothing)>
+    <InlineData("GarmeVel.F4807C", "tblF4807C", Nothing)>
+    Public Sub CreateStructureMakesThePluginsTablesAndIsEmptyReadsThem(ByVal assemblyName As String, ByVal table As String, ByVal seeded As String)
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Try
@@ -25,6 +25,8 @@ Public Class AnnualHostTests
 
             Assert.True(plugin.CreateStructure(taxReturn))
             Assert.True(plugin.IsEmpty(taxReturn))
+            ' 480.6X seeds its form lines' captions (480.6C has 11), which its saved queries join on.
+            If seeded IsNot Nothing Then Assert.Equal(11, taxReturn.GetData.RecordCount("CaptionNumber", seeded))
             Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO " & table & " (EntityID) VALUES (1)"))
             Assert.False(plugin.IsEmpty(taxReturn))
             taxReturn.CloseConnection()
