@@ -8,6 +8,7 @@ CREATE TABLE tblTransactions (
     ProviderID INTEGER,
     ControlNumberID INTEGER,
     TypeOfTransID INTEGER DEFAULT 1,
+    TransGroupID INTEGER,
     CheckNumber TEXT,
     TransDate DATETIME,
     TransDescription TEXT,
@@ -20,6 +21,11 @@ CREATE TABLE tblTransactions (
     Include BIT NOT NULL DEFAULT -1,
     TransVoid BIT NOT NULL DEFAULT 0,
     TransVoidCredit BIT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE tblTransGroups (
+    TransGroupID INTEGER PRIMARY KEY AUTOINCREMENT,
+    TransGroupName TEXT
 );
 
 CREATE TABLE tblTransDetail (

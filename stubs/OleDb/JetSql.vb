@@ -174,6 +174,7 @@ Namespace System.Data.OleDb
                     t.RemoveRange(start, t.FindIndex(pk, Function(x) x.Is(")")) - start + 1)
                 End If
             End If
+            InlineAliases(t)
             ' Words, functions and operators.
             Dim k As Integer = 0
             While k < t.Count
@@ -208,6 +209,44 @@ Namespace System.Data.OleDb
             Next
             Return sb.ToString()
         End Function
+
+        ''' <summary>
+        ''' Jet lets a select item name an alias given by an earlier item of the same list; SQLite doesn't, so the alias
+        ''' is replaced by its expression. A bare "tbl.col" item gets its name "AS col", as Jet names it.
+        ''' </summary>
+        Private Shared Sub InlineAliases(t As List(Of Tok))
+            For s As Integer = t.Count - 1 To 0 Step -1
+                If Not t(s).Is("SELECT") Then Continue For
+                Dim aliases As New Dictionary(Of String, List(Of Tok))(StringComparer.OrdinalIgnoreCase)
+                Dim depth As Integer = 0, itemStart As Integer = s + 1, j As Integer = s + 1
+                While itemStart < t.Count AndAlso t(itemStart).Is("DISTINCT", "DISTINCTROW", "ALL", "TOP")
+                    itemStart += If(t(itemStart).Is("TOP"), 2, 1)
+                End While
+                While j < t.Count
+                    Dim x = t(j)
+                    If x.Is("(") Then depth += 1
+                    If x.Is(")") Then depth -= 1
+                    If depth < 0 OrElse (depth = 0 AndAlso (x.Is(",") OrElse x.Is("FROM"))) Then
+                        If j - itemStart > 2 AndAlso t(j - 2).Is("AS") Then aliases(t(j - 1).T.Trim("["c, "]"c)) = t.GetRange(itemStart, j - 2 - itemStart)
+                        ' Jet names "tbl.col" col; SQLite may name it col:1 when tbl sits in a nested join.
+                        If j - itemStart = 3 AndAlso t(itemStart + 1).Is(".") AndAlso t(itemStart + 2).K <> Kind.Symbol Then
+                            t.InsertRange(j, {New Tok(Kind.Word, "AS"), t(itemStart + 2)})
+                            j += 2
+                        End If
+                        If Not x.Is(",") Then Exit While
+                        itemStart = j + 1
+                    ElseIf (x.K = Kind.Word OrElse x.K = Kind.Bracket) AndAlso aliases.ContainsKey(x.T.Trim("["c, "]"c)) AndAlso Not t(j - 1).Is(".", "AS") AndAlso Not (j + 1 < t.Count AndAlso t(j + 1).Is(".", "(")) Then
+                        Dim expr = aliases(x.T.Trim("["c, "]"c))
+                        t.RemoveAt(j)
+                        t.Insert(j, New Tok(Kind.Symbol, ")"))
+                        t.InsertRange(j, expr)
+                        t.Insert(j, New Tok(Kind.Symbol, "("))
+                        j += expr.Count + 1
+                    End If
+                    j += 1
+                End While
+            Next
+        End Sub
 
         ''' <summary>
         ''' Jet's string operators: "a &amp; b" joins with Null taken as empty; "+" joins two strings with Null
