@@ -83,6 +83,7 @@ Module modFileStructure
         theRow.PostalState = theRow.CompanyPostalState
         theRow.PostalZipCode = theRow.CompanyPostalZip
         theRow.TaxYear = PayYear
+        theRow.CompanyTaxYear = PayYear
         theRow.CreatedDateTime = Now
         Dim daBasicInfo As New dsEntityInfoTableAdapters.tblBasicInfoTableAdapter
         daBasicInfo.Connection = Conn

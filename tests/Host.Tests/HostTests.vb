@@ -48,6 +48,8 @@ Public Class HostTests
         ' The postal address is taken from the confirmed company address.
         Assert.Equal("SAN JUAN", stored(0).PostalCity)
         Assert.Equal("00901", stored(0).PostalZipCode)
+        ' The tax year the 480 summary records carry.
+        Assert.Equal("2011", stored(0).CompanyTaxYear)
         ' A second company file under the same EIN is refused (its message box is answered).
         CloseMessageBoxes()
         Assert.False(modFileStructure.CreateNewCompany("660000001", "1"))
