@@ -41,8 +41,8 @@ Public Class frmSelect480EF
 
     ''' <summary>
     ''' Writes the text of the checked forms into strPath (empty: the folder dialog was cancelled).
-    ''' Returns False when nothing is checked, on a cancel, a No at the overwrite prompt or a plugin's
-    ''' False; files of a plugin that already answered stay written.
+    ''' Returns False when nothing is checked, on a cancel, without control numbers, a No at the overwrite
+    ''' prompt or a plugin's False; files of a plugin that already answered stay written.
     ''' </summary>
     Friend Function CreateFiles(ByVal strPath As String) As Boolean
         Dim F4806A As Boolean = chk4806A.Checked, F4806B As Boolean = chk4806B.Checked
@@ -55,6 +55,8 @@ Public Class frmSelect480EF
             Return False
         End If
         If strPath.Length = 0 Then Return False
+        ' As before the W-2 filings: a file with no 480 control numbers yet gets them from the service.
+        If Not modRemoteData.ValidateControlNumbers Then Return False
 
         For i As Integer = 0 To strNames.Length - 1
             strNames(i) = IO.Path.Combine(strPath, strNames(i) & strYear & ".txt")

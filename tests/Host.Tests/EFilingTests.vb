@@ -122,6 +122,16 @@ Public Class EFilingTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub The480FilesGetControlNumbersFirst()
+        Sql("UPDATE tblBasicInfo SET FormType=2") : modUtilities.AppInfo.FormType = 2
+        Using screen As New frmSelect480EF
+            screen.chk4807D.Checked = True
+            screen.CreateFiles(Folder)
+        End Using
+        Assert.True(6L = CLng(Scalar("SELECT COUNT(*) FROM tblControlNumbers WHERE ControlForm LIKE '480.%'")), String.Join("|", Seen))
+    End Sub
+
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf f Is VALRENO.Utilities.ReportPreview Then
