@@ -53,15 +53,15 @@ Public Class RemoteDataTests
 
     <Fact>
     Public Sub ControlNumberRangesAreHandedOutOnce()
-        Assert.False(modRemoteData.CheckFormsCreated("660000002", "aB3c9", 3))
-        Dim given() As modUtilities.UserControlNumbers = modRemoteData.MarkFilesCreated("660000002", "aB3c9", 3, "JUAN DEL PUEBLO", "7875550000")
-        Assert.True(modRemoteData.CheckFormsCreated("660000002", "aB3c9", 3))
+        Assert.False(modRemoteData.CheckFormsCreated("660000002", "AB3C9", 3))
+        Dim given() As modUtilities.UserControlNumbers = modRemoteData.MarkFilesCreated("660000002", "AB3C9", 3, "JUAN DEL PUEBLO", "7875550000")
+        Assert.True(modRemoteData.CheckFormsCreated("660000002", "AB3C9", 3))
 
         Assert.Equal({"tblF499R2W2", "tblF499R2cW2c", "480.6A", "480.6B", "480.6C", "480.6D", "480.7C", "480.7D"}, given.Select(Function(c) c.ControlForm))
         Assert.Equal(given(0).ControlFrom, given(1).ControlFrom)
         Assert.NotEqual(given(0).ControlFrom, given(2).ControlFrom)
         ' A repair asks again and gets the same ranges; another employer gets a range of its own.
-        Assert.Equal(given, modRemoteData.GetControlNumbers("660000002", "aB3c9", 3))
+        Assert.Equal(given, modRemoteData.GetControlNumbers("660000002", "AB3C9", 3))
         Assert.NotEqual(given(0).ControlFrom, modRemoteData.GetControlNumbers("660000001", "12345", 1)(0).ControlFrom)
     End Sub
 
