@@ -3515,11 +3515,11 @@ Partial Public Class dsClientData
         End Sub
         Public Property AmendedDate() As String
             Get
-                Try
+                If Me.IsAmendedDateNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblRptF4806B1.AmendedDateColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmendedDate' in table 'tblRptF4806B1' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set(ByVal value As String)
                 Me(Me.tabletblRptF4806B1.AmendedDateColumn) = value

@@ -116,12 +116,12 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>The host's e-file text: one 2500-character record per 480.6B.1; validation passes first.</summary>
+    ''' <summary>The host's e-file text: one 2500-character record per 480.6B.1 (no amended date under IEL); validation passes first.</summary>
     <Fact>
     Public Sub ValidatesAndWritesTheElectronicFileRecord()
         Using f As New F4806B1File
             f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, F4806B1_C2_L01, TaxPaid01, TaxPaidTotal, TaxWith01, TaxWithTotal, ChangeOfAddress) VALUES (1, 1234.5, 10, 1234.5, 1234.5, 10, 10, 1);" &
-                  "UPDATE tblF4806B1 SET F4806B1Title = 'PRES', F4806B1Date = '01/31/2012', F4806B1TypeOfIndustry = 'SERVICES', AmendedDate = '';" &
+                  "UPDATE tblF4806B1 SET F4806B1Title = 'PRES', F4806B1Date = '01/31/2012', F4806B1TypeOfIndustry = 'SERVICES';" &
                   "UPDATE tblBasicInfo SET CompanyPhone = '7875551234', ContactPerson = 'JUAN', ContactPhone = '7875551234', CompanyPhysicalAddress2 = '', CompanyPIN = '1234', CompanyBankAcct = '', CreatedBy = 1, CreatedDateTime = '2012-01-01 00:00:00';")
             Assert.True(New ElectronicFiling(f.TaxReturn).ValidF4806B1())
             Dim text = f.Plugin.GetElectronicFileData(f.TaxReturn)
