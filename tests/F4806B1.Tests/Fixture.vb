@@ -6,7 +6,8 @@ Imports GarmeVel.PluginInterface3
 
 ''' <summary>
 ''' A company file made from the schema scripts, opened the way the host opens it, with the plugin
-''' loaded under the IEL host. Message boxes are answered Yes/OK by a timer and their texts kept.
+''' loaded under the IEL host. Message boxes are answered Yes/OK by a timer and their texts kept;
+''' a report preview is closed and its data kept.
 ''' The 480.6 tables and saved query of plugin 005 are made in their shape here only when its
 ''' script has not made them (test data only).
 ''' </summary>
@@ -20,6 +21,7 @@ Public Class F4806B1File
     Public ReadOnly Container As New Panel With {.Dock = DockStyle.Fill}
     Public ReadOnly Window As New Form With {.Width = 900, .Height = 700}
     Public ReadOnly Messages As New List(Of String)
+    Public Report As DataTable
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
     Private Const Paid As String = "F4806Paid01 CURRENCY, F4806Paid02 CURRENCY, F4806Paid03 CURRENCY, F4806Paid04 CURRENCY, F4806Paid05 CURRENCY, F4806Paid06 CURRENCY, F4806Paid07 CURRENCY, F4806Paid08 CURRENCY, F4806Paid09 CURRENCY, F4806Paid10 CURRENCY, F4806Paid11 CURRENCY, " &
@@ -130,6 +132,9 @@ Public Class F4806B1File
     ''' <summary>Answers the open message box (Yes where offered, else OK).</summary>
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf f Is VALRENO.Utilities.ReportPreview Then
+                Report = CType(f, VALRENO.Utilities.ReportPreview).Report.DataSource.Tables(0) : f.Close() : Continue For
+            End If
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))

@@ -133,6 +133,16 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>E-file validation fails on a form whose part totals disagree and lists it, flagged, in the error report.</summary>
+    <Fact>
+    Public Sub ValidationForEFileReportsTheFormsInError()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, TaxPaid01, TaxPaidTotal, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 500, 400, 400, 1, 'SERVICES');")
+            Assert.False(New ElectronicFiling(f.TaxReturn).ValidF4806B1())
+            Assert.True(CBool(Assert.Single(f.Report.Rows.Cast(Of DataRow))("TaxPaidTotalFlag")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrintsTheFormFromItsTemplate()
         Using f As New F4806B1File
