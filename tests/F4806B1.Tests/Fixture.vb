@@ -7,7 +7,7 @@ Imports GarmeVel.PluginInterface3
 ''' <summary>
 ''' A company file made from the schema scripts, opened the way the host opens it, with the plugin
 ''' loaded under the IEL host. Message boxes are answered Yes/OK by a timer and their texts kept;
-''' a report preview is closed and its data kept.
+''' a report preview is closed and its data kept; a folder dialog chooses the file's folder.
 ''' The 480.6 tables and saved query of plugin 005 are made in their shape here only when its
 ''' script has not made them (test data only).
 ''' </summary>
@@ -134,6 +134,10 @@ Public Class F4806B1File
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf f Is VALRENO.Utilities.ReportPreview Then
                 Report = CType(f, VALRENO.Utilities.ReportPreview).Report.DataSource.Tables(0) : f.Close() : Continue For
+            End If
+            If f.Text = "Browse For Folder" Then
+                CType(f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FolderBrowserDialog).SelectedPath = IO.Path.GetDirectoryName(Path)
+                AllControls(f).OfType(Of Button)().First(Function(x) x.Text = "OK").PerformClick() : Continue For
             End If
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)

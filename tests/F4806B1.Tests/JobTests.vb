@@ -133,6 +133,20 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>E-file to disk: F4806B1Y11.txt in the folder chosen, one 2500-character record; the form is then marked filed.</summary>
+    <Fact>
+    Public Sub WritesTheElectronicFileToDisk()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, TaxPaid01, TaxPaidTotal, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 500, 500, 500, 1, 'SERVICES');")
+            Dim file = IO.Path.Combine(IO.Path.GetDirectoryName(f.Path), "F4806B1Y11.txt")
+            IO.File.Delete(file)
+            Assert.True(New ElectronicFiling(f.TaxReturn).CreateDisk())
+            Assert.Equal(2500, IO.File.ReadAllLines(file).Single().Length)
+            Assert.True(CBool(f.Scalar("SELECT EFiled FROM tblF4806B1")))
+            IO.File.Delete(file)
+        End Using
+    End Sub
+
     ''' <summary>E-file validation fails on a form whose part totals disagree and lists it, flagged, in the error report.</summary>
     <Fact>
     Public Sub ValidationForEFileReportsTheFormsInError()
