@@ -245,13 +245,16 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>A correction opened from the list: edited, saved (amended today under IEL), printed, deleted.</summary>
+    ''' <summary>A correction opened from the list by its own ID (not its original's): edited, saved
+    ''' (amended today under IEL), printed from the editor and from the list, deleted.</summary>
     <Fact>
-    Public Sub CorrectionEditsSavesPrintsAndDeletes()
+    Public Sub CorrectionEditSavesPrintsAndDeletes()
         Using f As New F4807DFile(IELTaxReturn.SelectedFormTypeEnum.F4807DC)
-            Dim id = f.AddForm("584123456", "JUAN DEL PUEBLO", 100D, 5D, True)
-            f.Sql("INSERT INTO tblF4807Dc (F4807DID, EntityID, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, CustomerNo, Line01Tot) " &
-                  "SELECT F4807DID, 1, PayeeID, 'JUAN DEL PUEBLO', '584123456', 'CALLE 1', 'PONCE', 'PR', '00731', 'C-100', 100 FROM tblF4807D;")
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 100D, 5D, True)
+            f.Sql("INSERT INTO tblF4807Dc (F4807DIDC, F4807DID, EntityID, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, CustomerNo, Line01Tot) " &
+                  "SELECT 7, F4807DID, 1, PayeeID, 'JUAN DEL PUEBLO', '584123456', 'CALLE 1', 'PONCE', 'PR', '00731', 'C-100', 100 FROM tblF4807D;")
+            Dim nav = f.Nav()
+            Dim id = Grid(nav).Single(Function(r) r.OrigAmend = 2).F4807DID
             Dim frm As New frmF4807Dc(f.TaxReturn, id)
             f.Container.Controls.Add(frm)
             Application.DoEvents()
@@ -260,7 +263,10 @@ Public Class JobTests
             Assert.Equal("150|" & Date.Now.ToShortDateString, CStr(f.Scalar("SELECT ifnull(Line01Tot, 'n') || '|' || ifnull(AmendedDate, 'n') FROM tblF4807Dc")))
             CType(F4807DFile.Field(frm, "btnPrint"), Button).PerformClick()
             F4807DFile.WaitFor(Function() f.Previews.Count > 0)
-            Assert.Equal({"F480.7D"}, f.Previews.ToArray())
+            CType(F4807DFile.Field(nav, "btnSelectAll"), Button).PerformClick()
+            CType(F4807DFile.Field(nav, "btnPrint"), Button).PerformClick()
+            F4807DFile.WaitFor(Function() f.Previews.Count > 1)
+            Assert.Equal({"F480.7D", "F480.7D"}, f.Previews.ToArray())
             CType(F4807DFile.Field(frm, "btnDelete"), Button).PerformClick()
             Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807Dc")))
         End Using

@@ -140,20 +140,20 @@ Namespace dsClientDataTableAdapters
         End Function
     End Class
 
-    '''<summary>tblF4807Dc: the corrections, one per original (by F4807DID).</summary>
+    '''<summary>tblF4807Dc: the corrections of filed originals (F4807DID), each read and deleted by its own F4807DIDC as the report's FillByIDCorr reads it.</summary>
     Public Class tblF4807DcTableAdapter
         Inherits QueryTableAdapter
 
-        Public Overloads Function Fill(ByVal dataTable As dsClientData.tblF4807DcDataTable, ByVal F4807DID As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT * FROM tblF4807Dc WHERE (F4807DID = ?)", F4807DID)
+        Public Overloads Function Fill(ByVal dataTable As dsClientData.tblF4807DcDataTable, ByVal F4807DIDC As Integer) As Integer
+            Return Me.FillBy(dataTable, "SELECT * FROM tblF4807Dc WHERE (F4807DIDC = ?)", F4807DIDC)
         End Function
 
         Public Overloads Function Update(ByVal dataTable As dsClientData.tblF4807DcDataTable) As Integer
             Return Me.UpdateTable(dataTable, "tblF4807Dc", "F4807DIDC")
         End Function
 
-        Public Overloads Function Delete(ByVal F4807DID As Integer) As Integer
-            Return Me.Execute("DELETE FROM tblF4807Dc WHERE (F4807DID = ?)", F4807DID)
+        Public Overloads Function Delete(ByVal F4807DIDC As Integer) As Integer
+            Return Me.Execute("DELETE FROM tblF4807Dc WHERE (F4807DIDC = ?)", F4807DIDC)
         End Function
 
         Public Overloads Function Insert(ByVal F4807DID As Integer, ByVal EntityID As Integer, ByVal Name As String, ByVal SocialSecurityNo As String, ByVal PayeeCode As String, ByVal PayeeAddress1 As String, ByVal PayeeAddress2 As String, ByVal PayeeCity As String, ByVal PayeeState As String, ByVal PayeeZip As String, ByVal TypeOfBusiness As Integer, ByVal PayeeID As Integer, ByVal CustomerNo As String, ByVal Line01Acc As String, ByVal Line01Tot As Decimal, ByVal Line01Int As Decimal, ByVal Line02Acc As String, ByVal Line02Tot As Decimal, ByVal Line02Int As Decimal, ByVal Line03Acc As String, ByVal Line03Tot As Decimal, ByVal Line03Int As Decimal, ByVal Line04Acc As String, ByVal Line04Tot As Decimal, ByVal Line04Int As Decimal, ByVal Line05Acc As String, ByVal Line05Tot As Decimal, ByVal Line05Int As Decimal, ByVal Line06Acc As String, ByVal Line06Tot As Decimal, ByVal Line06Int As Decimal, ByVal Line07Acc As String, ByVal Line07Tot As Decimal, ByVal Line07Int As Decimal, ByVal Line08Acc As String, ByVal Line08Tot As Decimal, ByVal Line08Int As Decimal, ByVal Line09Acc As String, ByVal Line09Tot As Decimal, ByVal Line09Int As Decimal, ByVal Line10Acc As String, ByVal Line10Tot As Decimal, ByVal Line10Int As Decimal, ByVal ControlNo As String, ByVal EFiled As Boolean, ByVal AmendedDate As String) As Integer
@@ -203,7 +203,7 @@ Namespace dsClientDataTableAdapters
         End Function
 
         Public Function FillCorr(ByVal dataTable As dsClientData.tblF4807DGridViewDataTable, ByVal EntityID As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT Name, SocialSecurityNo, PayeeCode, ControlNo, 2 AS OrigAmend, F4807DID FROM tblF4807Dc WHERE (EntityID = ?) ORDER BY Name", EntityID)
+            Return Me.FillBy(dataTable, "SELECT Name, SocialSecurityNo, PayeeCode, ControlNo, 2 AS OrigAmend, F4807DIDC AS F4807DID FROM tblF4807Dc WHERE (EntityID = ?) ORDER BY Name", EntityID)
         End Function
     End Class
 
