@@ -271,4 +271,19 @@ Public Class JobTests
             Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807Dc")))
         End Using
     End Sub
+
+    ''' <summary>The employer's copy and Hacienda's copy of the ticked forms.</summary>
+    <Fact>
+    Public Sub PrintsEmployerAndHaciendaCopies()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1200.5D, 30.25D)
+            Dim nav = f.Nav()
+            CType(F4807DFile.Field(nav, "btnSelectAll"), Button).PerformClick()
+            For Each item In {"PrintEmployersCopyToolStripMenuItem", "HaciendasCopyToolStripMenuItem"}
+                CType(F4807DFile.Field(nav, item), ToolStripMenuItem).PerformClick()
+            Next
+            F4807DFile.WaitFor(Function() f.Previews.Count > 1)
+            Assert.Equal({"F480.7D", "F480.7D"}, f.Previews.ToArray())
+        End Using
+    End Sub
 End Class
