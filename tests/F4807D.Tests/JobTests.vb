@@ -286,4 +286,19 @@ Public Class JobTests
             Assert.Equal({"F480.7D", "F480.7D"}, f.Previews.ToArray())
         End Using
     End Sub
+
+    ''' <summary>Under IEL a new original is refused once 249 are on file.</summary>
+    <Fact>
+    Public Sub NewFormRefusedAtIELCap()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1D, 0D)
+            f.Sql("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 248) INSERT INTO tblF4807D (EntityID, PayeeID) SELECT 1, 1 FROM n;")
+            Dim nav = f.Nav()
+            f.Container.Controls.Clear()
+            F4807DFile.Run(nav, "AddButton_ButtonClick", nav, EventArgs.Empty)
+            F4807DFile.WaitFor(Function() f.Messages.Count > 0)
+            Assert.Contains("249", f.Messages.Single())
+            Assert.Empty(f.Container.Controls)
+        End Using
+    End Sub
 End Class
