@@ -156,6 +156,9 @@ Partial Public Class NavigationControl
 
             NavigateBarCaption1.Visible = False
             HaciendasCopyToolStripMenuItem.Visible = False
+            ' Mono leaves an item that moves out of the overflow at its overflow place (Print then
+            ' lay over Add and could not be clicked), so the strip is laid out again.
+            FormToolStrip.PerformLayout()
         End If
     End Sub
 

@@ -301,4 +301,16 @@ Public Class JobTests
             Assert.Empty(f.Container.Controls)
         End Using
     End Sub
+
+    ''' <summary>After the list reloads under IEL (Tools hidden) the Print menu lies clear of Add.</summary>
+    <Fact>
+    Public Sub PrintMenuClearOfAddAfterReload()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1D, 0D)
+            Dim nav = f.Nav()
+            F4807DFile.Run(nav, "LoadData")
+            Dim add = CType(F4807DFile.Field(nav, "AddButton"), ToolStripItem).Bounds
+            Assert.False(CType(F4807DFile.Field(nav, "ToolStripButton1"), ToolStripItem).Bounds.IntersectsWith(add))
+        End Using
+    End Sub
 End Class
