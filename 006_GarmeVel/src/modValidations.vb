@@ -1,5 +1,5 @@
 ''' <summary>
-''' Checks of the 480.7C fields; each Valid* returns True when the value is acceptable, each
+''' Checks of the 480.7C fields (007 links this file for its payee checks); each Valid* returns True when the value is acceptable, each
 ''' Withheld_* returns True when the withholding must be flagged.
 ''' </summary>
 Module modValidations
