@@ -326,6 +326,11 @@ Public Class frmF4807C
         End If
     End Sub
 
+    Private Sub frmF4807C_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Placed on its panel, the combo's list is bound anew and shows its first account: the row's comes back.
+        Me.AcctNumberComboBox.DataBindings("SelectedValue").ReadValue()
+    End Sub
+
     Public Sub ReloadData(ByVal F4807CID As Integer)
         Me.theF4807CID = F4807CID
         LoadData()
@@ -351,6 +356,8 @@ Public Class frmF4807C
             Dim thisform As dsClientData.tblF4807CRow = CType(CType(TblF4807CBindingSource.Current, DataRowView).Row, dsClientData.tblF4807CRow)
             Me.TblPayeesTableAdapter.FillBy(Me.DsClientData.tblPayees, thisform.PayeeID)
             Me.TblPayeesAcctsTableAdapter.Fill(Me.DsClientData.tblPayeesAccts, thisform.PayeeID)
+            ' The account list came after the form row: the combo takes the row's AccountID again.
+            Me.AcctNumberComboBox.DataBindings("SelectedValue").ReadValue()
 
             Dim myRow As dsClientData.tblF4807CRow = CType(CType(TblF4807CBindingSource.Current, DataRowView).Row, dsClientData.tblF4807CRow)
             Me.thePayeeID = myRow.PayeeID

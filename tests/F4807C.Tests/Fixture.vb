@@ -3,6 +3,9 @@ Imports System.IO
 Imports GarmeVel
 Imports GarmeVel.PluginInterface3
 
+' Test classes run one at a time: Mono's libgdiplus crashes (SIGSEGV in GdipMeasureString) when two threads make forms at once.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' A company file made from the schema scripts, opened the way the host opens it, with the plugin
 ''' loaded under the IEL host. Message boxes are answered Yes/OK by a timer and report previews

@@ -78,8 +78,8 @@ Public Class JobTests
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid15E FROM tblF4807C")))
             Assert.Equal("A", f.Scalar("SELECT DistributionCode FROM tblF4807C"))
-            ' Reopen with the bank account the payee got, edit and save again.
-            f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '12345'); UPDATE tblF4807C SET AccountID = last_insert_rowid();")
+            ' Reopen with the payee's second bank account (the combo shows it, not the first), edit and save again.
+            f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '999'), (1, '12345'); UPDATE tblF4807C SET AccountID = last_insert_rowid();")
             Dim again As New frmF4807C(f.TaxReturn, id)
             f.Container.Controls.Add(again)
             Assert.Equal("JUAN DEL PUEBLO", again.NameTextBox.Text)
@@ -88,6 +88,7 @@ Public Class JobTests
             Leave(again)
             Click(again, "btnSave_Click")
             Assert.Equal(2000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807C WHERE F4807CID = " & id)))
+            Assert.Equal("12345", f.Scalar("SELECT AcctNumber FROM tblF4807C INNER JOIN tblPayeesAccts ON AccountID = AcctID"))
         End Using
     End Sub
 
