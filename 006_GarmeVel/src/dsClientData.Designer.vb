@@ -7245,6 +7245,7 @@ Partial Public Class dsClientData
 
         Public Property optFormDist() As Integer
             Get
+                If Me.IsNull(Me.tabletblElectronicFiling.optFormDistColumn) Then Return 0 'read as 0, so validation flags it
                 Try 
                     Return CType(Me(Me.tabletblElectronicFiling.optFormDistColumn),Integer)
                 Catch e As Global.System.InvalidCastException
@@ -7258,6 +7259,7 @@ Partial Public Class dsClientData
 
         Public Property optPlan() As Integer
             Get
+                If Me.IsNull(Me.tabletblElectronicFiling.optPlanColumn) Then Return 0 'read as 0, so validation flags it
                 Try 
                     Return CType(Me(Me.tabletblElectronicFiling.optPlanColumn),Integer)
                 Catch e As Global.System.InvalidCastException

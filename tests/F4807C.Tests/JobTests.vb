@@ -210,6 +210,11 @@ Public Class ListJobTests
             f.Sql("UPDATE tblPayees SET PayeeZip = '9';")
             Click(nav, "Validate4807CToolStripMenuItem_Click")
             Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+            ' A form with no plan is reported too, not a stop on the record's typed value.
+            f.Sql("UPDATE tblPayees SET PayeeZip = '00901'; UPDATE tblF4807C SET optPlan = NULL;")
+            f.Messages.Clear()
+            Click(nav, "Validate4807CToolStripMenuItem_Click")
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
         End Using
     End Sub
 End Class
