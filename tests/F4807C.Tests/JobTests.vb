@@ -155,6 +155,11 @@ Public Class ListJobTests
             Click(pick, "btnAdd_Click")
             Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807Cc")))
             Assert.Equal(1000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807Cc")))
+            ' Printed from its editor (the report reads tblF4807Cc.AccountID).
+            Dim corr As New frmF4807Cc(f.TaxReturn, CInt(f.Scalar("SELECT F4807CcID FROM tblF4807Cc")))
+            f.Container.Controls.Add(corr)
+            Click(corr, "btnPrint_Click")
+            Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) x.Text = "F480.7C")
             ' The corrections choice opens the list on the corrections, whose Add is the picker's.
             Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
             f.Container.Controls.Add(nav)

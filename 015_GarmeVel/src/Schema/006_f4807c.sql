@@ -80,6 +80,7 @@ CREATE TABLE tblF4807Cc (
     PayeeZip TEXT,
     TypeOfBusiness INTEGER DEFAULT 0,
     BankAcctNumber TEXT,
+    AccountID INTEGER DEFAULT 0,
     optFormDist INTEGER DEFAULT 0,
     optPlan INTEGER DEFAULT 0,
     DistributionCode TEXT,
