@@ -119,6 +119,16 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ExportToExcel_WritesTheFormsOnTheLayout()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim xls = IO.Path.Combine(f.DataPath, "export.xls")
+            Assert.True(CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl).ExportToExcel(xls))
+            Assert.Contains("581234567", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(xls)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GetElectronicFileData4806X_GivesTheRecordsAndMarksFiled()
         Using f As New F4807CFile
             f.AddForm("581234567")
