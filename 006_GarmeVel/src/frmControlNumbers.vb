@@ -64,6 +64,8 @@ Public Class frmControlNumbers
         ' A second copy of the stored ranges, left unedited, so Save can compare each edited row
         ' against what is in the file.
         Me.TblControlNumbersTableAdapter.Fill(Me.dsOriginal.tblControlNumbers, Me.theFormName, Me.EntityID)
+        ' Mono's grid opens its new row as a pending AddNew; dropped here so ComputeTotal does not commit a blank range.
+        Me.TblControlNumbersBindingSource.CancelEdit()
         ComputeTotal()
     End Sub
 

@@ -205,6 +205,11 @@ Public Class ListJobTests
             f.AddForm("581234567", "ANA")
             f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '100', '199', '100', 1);" &
                   "INSERT INTO tblSortSettings (TableName, FieldName, SortOrder) VALUES ('480.7C', 'Name', 1);")
+            ' The ranges screen opens on the stored range only (no blank row from the grid).
+            Dim ranges As New frmControlNumbers(f.TaxReturn, "480.7C")
+            ranges.Show()
+            Assert.Equal(1, ranges.DsClientData.tblControlNumbers.Count)
+            ranges.Close()
             Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
             Click(nav, "AssignControlNumbersToolStripMenuItem_Click")
             Assert.Equal("000000100", f.Scalar("SELECT ControlNo FROM tblF4807C INNER JOIN tblPayees ON tblF4807C.PayeeID = tblPayees.PayeeID WHERE Name = 'ANA'"))
