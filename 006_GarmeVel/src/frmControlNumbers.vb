@@ -64,9 +64,10 @@ Public Class frmControlNumbers
         ' A second copy of the stored ranges, left unedited, so Save can compare each edited row
         ' against what is in the file.
         Me.TblControlNumbersTableAdapter.Fill(Me.dsOriginal.tblControlNumbers, Me.theFormName, Me.EntityID)
-        ' Mono's grid opens its new row as a pending AddNew; dropped here so ComputeTotal does not commit a blank range.
+        ' Mono's grid opens its new row as a pending AddNew: dropped so ComputeTotal commits no blank range, the grid bound anew.
         Me.TblControlNumbersBindingSource.CancelEdit()
         ComputeTotal()
+        Me.TblControlNumbersDataGridView.DataSource = Nothing : Me.TblControlNumbersDataGridView.DataSource = Me.TblControlNumbersBindingSource
     End Sub
 
     Private Sub TblControlNumbersDataGridView_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TblControlNumbersDataGridView.CellEndEdit

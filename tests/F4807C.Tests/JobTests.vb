@@ -209,6 +209,7 @@ Public Class ListJobTests
             Dim ranges As New frmControlNumbers(f.TaxReturn, "480.7C")
             ranges.Show()
             Assert.Equal(1, ranges.DsClientData.tblControlNumbers.Count)
+            Assert.Equal(2, ranges.TblControlNumbersDataGridView.RowCount)
             ranges.Close()
             Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
             Click(nav, "AssignControlNumbersToolStripMenuItem_Click")
