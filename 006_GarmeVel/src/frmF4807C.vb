@@ -474,6 +474,9 @@ Public Class frmF4807C
             Dim thePayee As dsClientData.tblF4807CRow = CType(CType(Me.TblF4807CBindingSource.Current, DataRowView).Row, dsClientData.tblF4807CRow)
             thePayee.PayeeID = thePayeeID
 
+            ' Mono's EndEdit takes no value from the controls: the option groups, which a click can set
+            ' with no validation after it, write theirs (a plan left so was saved as null).
+            For Each g As VALRENO.Forms.GroupBoxExt In New VALRENO.Forms.GroupBoxExt() {optFormDistGroupBoxExt, optPlanGroupBoxExt, GroupBoxDistribCode} : g.DataBindings("SelectedValue").WriteValue() : Next
             Me.TblF4807CBindingSource.EndEdit()
 
             Try

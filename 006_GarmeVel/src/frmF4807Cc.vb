@@ -269,6 +269,8 @@ Public Class frmF4807Cc
 
             ' Pending edits in the controls are only in the row after EndEdit, so it must come
             ' before Update. An exception from Update is not caught here.
+            ' Mono's EndEdit takes no value from the controls: the option groups write theirs.
+            For Each g As VALRENO.Forms.GroupBoxExt In New VALRENO.Forms.GroupBoxExt() {optFormDistGroupBoxExt, optPlanGroupBoxExt, GroupBoxDistribCode} : g.DataBindings("SelectedValue").WriteValue() : Next
             TblF4807CcBindingSource.EndEdit()
             TblF4807CcTableAdapter.Update(DsClientData.tblF4807Cc)
             Return True

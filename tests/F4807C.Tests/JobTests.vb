@@ -71,8 +71,10 @@ Public Class JobTests
             Dim frm As New frmF4807C(f.TaxReturn)
             f.Container.Controls.Add(frm)
             Fill(frm, "581234567")
+            frm.rblGovernment.Checked = True ' the plan changed last, with no validation after it
             Click(frm, "btnSave_Click")
             Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")))
+            Assert.Equal(1L, CLng(f.Scalar("SELECT optPlan FROM tblF4807C")))
             Dim id = CInt(f.Scalar("SELECT F4807CID FROM tblF4807C"))
             ' Line 12 and 15E are the sum of 15A-15D.
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
