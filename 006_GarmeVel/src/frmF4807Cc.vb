@@ -266,10 +266,11 @@ Public Class frmF4807Cc
             ' The date goes into the bound box before EndEdit so that it lands in the row that
             ' Update writes.
             AmendedDateTextBox.Text = Today.ToShortDateString
+            AmendedDateTextBox.DataBindings("Text").WriteValue()
 
             ' Pending edits in the controls are only in the row after EndEdit, so it must come
             ' before Update. An exception from Update is not caught here.
-            ' Mono's EndEdit takes no value from the controls: the option groups write theirs.
+            ' Mono's EndEdit takes no value from the controls: the date above and the option groups write theirs.
             For Each g As VALRENO.Forms.GroupBoxExt In New VALRENO.Forms.GroupBoxExt() {optFormDistGroupBoxExt, optPlanGroupBoxExt, GroupBoxDistribCode} : g.DataBindings("SelectedValue").WriteValue() : Next
             TblF4807CcBindingSource.EndEdit()
             TblF4807CcTableAdapter.Update(DsClientData.tblF4807Cc)

@@ -172,6 +172,7 @@ Public Class ListJobTests
             f.Container.Controls.Add(corr)
             Click(corr, "btnPrint_Click")
             Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) x.Text = "F480.7C")
+            Assert.Equal(Today.ToShortDateString, f.Scalar("SELECT AmendedDate FROM tblF4807Cc")) ' saved with the print
             ' The corrections choice opens the list on the corrections, whose Add is the picker's.
             Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
             f.Container.Controls.Add(nav)
