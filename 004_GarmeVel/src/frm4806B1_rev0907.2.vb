@@ -194,13 +194,14 @@ Partial Public Class frm4806B1_rev0907
 
     ''' <summary>
     ''' The same dialog is opened by double-clicking the code box. The code changes only on OK, and
-    ''' OK with no selection blanks it.
+    ''' OK with no selection blanks it. Set from code, the box never validates, so its value is written to the row here.
     ''' </summary>
     Private Sub lblIndustrialCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblIndustrialCode.Click
         Dim indForm As New frmIndustrialCodes
 
         If indForm.ShowDialog() = DialogResult.OK Then
             CompanyIndustrialCodeTextBox.Text = indForm.GetIndustrialCode
+            CompanyIndustrialCodeTextBox.DataBindings("Text").WriteValue()
         End If
     End Sub
 
@@ -209,6 +210,7 @@ Partial Public Class frm4806B1_rev0907
 
         If indForm.ShowDialog() = DialogResult.OK Then
             CompanyIndustrialCodeTextBox.Text = indForm.GetIndustrialCode
+            CompanyIndustrialCodeTextBox.DataBindings("Text").WriteValue()
         End If
     End Sub
 End Class

@@ -65,7 +65,6 @@ Partial Class frmIndustrialCodes
         '
         Me.ParentBindingSource.DataMember = "tblIndustrialCodesParent_ENG"
         Me.ParentBindingSource.DataSource = Me.DsIndustrialCodes1
-        Me.ParentBindingSource.Sort = "ParentDesc"
         '
         'DsIndustrialCodes1
         '
@@ -88,7 +87,6 @@ Partial Class frmIndustrialCodes
         '
         Me.ChildBindingSource.DataMember = "tblIndustrialCodesChild_ENG"
         Me.ChildBindingSource.DataSource = Me.DsIndustrialCodes1
-        Me.ChildBindingSource.Sort = "IndDesc"
         '
         'Label1
         '
@@ -115,6 +113,8 @@ Partial Class frmIndustrialCodes
         CType(Me.ParentBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsIndustrialCodes1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ChildBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ParentBindingSource.Sort = "ParentDesc"
+        Me.ChildBindingSource.Sort = "IndDesc"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -50,6 +50,9 @@ Public Class frmIndustrialCodes
         If ENGLanguage = False Then
             Me.ParentBindingSource.DataMember = "tblIndustrialCodesParent_SPA"
             Me.ChildBindingSource.DataMember = "tblIndustrialCodesChild_SPA"
+            ' Mono drops the sort when the list is changed, so it is set again.
+            Me.ParentBindingSource.Sort = "ParentDesc"
+            Me.ChildBindingSource.Sort = "IndDesc"
         End If
 
     End Sub

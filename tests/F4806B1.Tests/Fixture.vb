@@ -139,6 +139,9 @@ Public Class F4806B1File
                 CType(f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FolderBrowserDialog).SelectedPath = IO.Path.GetDirectoryName(Path)
                 AllControls(f).OfType(Of Button)().First(Function(x) x.Text = "OK").PerformClick() : Continue For
             End If
+            If TypeOf f Is frmIndustrialCodes Then
+                CType(Field(f, "cmbParent"), ComboBox).SelectedIndex = 0 : CType(Field(f, "cmd"), Button).PerformClick() : Continue For
+            End If
             If Not f.GetType().FullName.Contains("MessageBox") Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))

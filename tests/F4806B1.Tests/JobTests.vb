@@ -59,6 +59,19 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The industrial-code picker opens sorted and its code reaches the company row.</summary>
+    <Fact>
+    Public Sub PicksTheIndustrialCode()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID) VALUES (1);")
+            Dim frm = NewForm(f)
+            F4806B1File.Run(frm, "lblIndustrialCode_Click", frm, EventArgs.Empty)
+            Dim code = CType(F4806B1File.Field(frm, "CompanyIndustrialCodeTextBox"), Control).Text
+            Assert.NotEqual("", code)
+            Assert.Equal(code, CType(CType(F4806B1File.Field(frm, "TblBasicInfoBindingSource"), BindingSource).Current, DataRowView)("CompanyIndustrialCode"))
+        End Using
+    End Sub
+
     ''' <summary>Under IEL the edit is saved when the host closes the window (Validating; ComputeForm has ended the row's edit).</summary>
     <Fact>
     Public Sub KeepsAnEditWhenTheHostClosesTheForm()
