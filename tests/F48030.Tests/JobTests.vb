@@ -168,9 +168,13 @@ Public Class JobTests
             f.Sql("INSERT INTO tblF48030 (EntityID) VALUES (1);")
             Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
             f.Container.Controls.Add(frm)
+            ' The IEL host hides the amended date; the other hosts show (and bind) it.
+            Box(frm, "AmendedDateTextBox").Visible = True
+            Dim first As String = Nothing
             f.Dialog = Sub(d)
                            If TypeOf d Is frmIndustrialCodes Then
                                CType(F48030File.Field(d, "cmbParent"), ComboBox).SelectedValue = 54
+                               first = CType(F48030File.Field(d, "cmbParent"), ComboBox).GetItemText(CType(F48030File.Field(d, "cmbParent"), ComboBox).Items(0))
                                CType(F48030File.Field(d, "cmd"), Button).PerformClick()
                            Else
                                d.Controls.OfType(Of MonthCalendar)().Single().SetDate(New Date(2012, 3, 15))
@@ -179,10 +183,13 @@ Public Class JobTests
                        End Sub
             F48030File.Run(frm, "lblIndustrialCode_Click", frm, EventArgs.Empty)
             Assert.Equal("5400", Box(frm, "CompanyIndustrialCodeTextBox").Text)
+            Assert.Equal("Administración pública", first)
+            Assert.Equal("5400", Row(frm, "TblBasicInfo")("CompanyIndustrialCode"))
             Assert.False(Box(frm, "btnAmendedDate").Visible)
             CType(Box(frm, "AmendedCheckBox"), CheckBox).Checked = True
             F48030File.Run(frm, "btnAmendedDate_Click", frm, EventArgs.Empty)
             Assert.Equal("03/15/2012", Box(frm, "AmendedDateTextBox").Text)
+            Assert.Equal("03/15/2012", Row(frm, "tblF48030PartI")("AmendedDate").ToString())
         End Using
     End Sub
 
@@ -231,6 +238,28 @@ Public Class JobTests
             If before IsNot Nothing Then IO.File.WriteAllBytes(setFile, before) Else If setFile IsNot Nothing Then IO.File.Delete(setFile)
             IO.Directory.Delete(dir, True)
         End Try
+    End Sub
+
+    ''' <summary>An edit still in its box when the host closes the window asks to be saved and is saved.</summary>
+    <Fact>
+    Public Sub SavesAnEditWhenTheHostCloses()
+        Using f As New F48030File
+            f.Sql("UPDATE tblBasicInfo SET CompanyPhysicalAddress1 = 'CALLE 1', CompanyMuninID = 65, CompanyIndustrialCode = '5400' WHERE EntityID = 1;" &
+                  "INSERT INTO tblF48030 (EntityID, F48030TypeOfIndustry, ChangeOfAddress, F48030_C1_L01, F48030_C1_Total, TaxPaid01, TaxPaidTotal) VALUES (1, 'CONSULTING', 2, 100, 100, 100, 100);")
+            Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(frm)
+            ' Validated while its window opens, before it has focus, the panel asks nothing.
+            Row(frm, "tblF48030PartI")("F48030_C3_L02") = 1D
+            Assert.True(CBool(F48030File.Run(frm, "CloseForm")))
+            Assert.Empty(f.Messages)
+            Dim tb = Box(frm, "F48030_C3_L01NumericTextBox")
+            f.Window.Activate()
+            For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
+            tb.Focus() : tb.Text = "7"
+            f.Window.Close()
+            Assert.Contains("Do you wish to save changes made?", f.Messages)
+            Assert.Equal(7D, CDec(f.Scalar("SELECT F48030_C3_L01 FROM tblF48030")))
+        End Using
     End Sub
 
 End Class

@@ -59,6 +59,34 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The industrial-code picker opens sorted and its code reaches the company row.</summary>
+    <Fact>
+    Public Sub PicksTheIndustrialCode()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID) VALUES (1);")
+            Dim frm = NewForm(f)
+            F4806B1File.Run(frm, "lblIndustrialCode_Click", frm, EventArgs.Empty)
+            Dim code = CType(F4806B1File.Field(frm, "CompanyIndustrialCodeTextBox"), Control).Text
+            Assert.NotEqual("", code)
+            Assert.Equal(code, CType(CType(F4806B1File.Field(frm, "TblBasicInfoBindingSource"), BindingSource).Current, DataRowView)("CompanyIndustrialCode"))
+        End Using
+    End Sub
+
+    ''' <summary>Under IEL the edit is saved when the host closes the window (Validating; ComputeForm has ended the row's edit).</summary>
+    <Fact>
+    Public Sub KeepsAnEditWhenTheHostClosesTheForm()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, F4806B1_C2_L01, F4806B1_C5_L01, TaxPaid01, TaxWith01, TaxDep01, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 5000, 1000, 1000, 5000, 1000, 1000, 2, 'SERVICES');")
+            Dim frm = NewForm(f)
+            Dim c3 = CType(F4806B1File.Field(frm, "F4806B1_C3_L01NumericTextBox"), Control)
+            Application.DoEvents()
+            c3.Focus() : c3.Text = "10" : Application.DoEvents()
+            CType(F4806B1File.Field(frm, "F4806B1_C5_L01NumericTextBox"), Control).Focus() : Application.DoEvents()
+            f.Window.Close() : Application.DoEvents()
+            Assert.Equal("10|990|10", CStr(f.Scalar("SELECT CAST(F4806B1_C3_L01 AS INTEGER) || '|' || CAST(F4806B1_C4_L01 AS INTEGER) || '|' || CAST(F4806B1_C6_L01 AS INTEGER) FROM tblF4806B1")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ValidationNamesEachMissingField()
         Using f As New F4806B1File
@@ -83,9 +111,9 @@ Public Class JobTests
             f.Add4806("3", 10D, 1D)
             f.Add4806("3", 5D, 2D)
             f.Add4806("2", 100D, 100D)
-            f.Nav()
-            Assert.IsType(Of frm4806B1_rev0907)(f.Container.Controls(0))
-            Assert.Equal("15|3|15|3|0", CStr(f.Scalar("SELECT F4806B1_C1_L01 || '|' || F4806B1_C2_L01 || '|' || F4806B1_C1_L10 || '|' || F4806B1_C2_L10 || '|' || F4806B1_C5_L01 FROM tblF4806B1")))
+            f.Nav() : f.Nav() ' the host reads RelatedControl twice
+            Assert.IsType(Of frm4806B1_rev0907)(Assert.Single(f.Container.Controls.Cast(Of Control)))
+            Assert.Equal("15|3|15|3|0|3", CStr(f.Scalar("SELECT F4806B1_C1_L01 || '|' || F4806B1_C2_L01 || '|' || F4806B1_C1_L10 || '|' || F4806B1_C2_L10 || '|' || F4806B1_C5_L01 || '|' || F4806B1_C7_L01 FROM tblF4806B1")))
         End Using
     End Sub
 
@@ -101,12 +129,12 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>The host's e-file text: one 2500-character record per 480.6B.1; validation passes first.</summary>
+    ''' <summary>The host's e-file text: one 2500-character record per 480.6B.1 (no amended date under IEL); validation passes first.</summary>
     <Fact>
     Public Sub ValidatesAndWritesTheElectronicFileRecord()
         Using f As New F4806B1File
             f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, F4806B1_C2_L01, TaxPaid01, TaxPaidTotal, TaxWith01, TaxWithTotal, ChangeOfAddress) VALUES (1, 1234.5, 10, 1234.5, 1234.5, 10, 10, 1);" &
-                  "UPDATE tblF4806B1 SET F4806B1Title = 'PRES', F4806B1Date = '01/31/2012', F4806B1TypeOfIndustry = 'SERVICES', AmendedDate = '';" &
+                  "UPDATE tblF4806B1 SET F4806B1Title = 'PRES', F4806B1Date = '01/31/2012', F4806B1TypeOfIndustry = 'SERVICES';" &
                   "UPDATE tblBasicInfo SET CompanyPhone = '7875551234', ContactPerson = 'JUAN', ContactPhone = '7875551234', CompanyPhysicalAddress2 = '', CompanyPIN = '1234', CompanyBankAcct = '', CreatedBy = 1, CreatedDateTime = '2012-01-01 00:00:00';")
             Assert.True(New ElectronicFiling(f.TaxReturn).ValidF4806B1())
             Dim text = f.Plugin.GetElectronicFileData(f.TaxReturn)
@@ -115,6 +143,30 @@ Public Class JobTests
             Assert.Equal(2500, records(0).Length)
             Assert.Contains("660123456", records(0))
             Assert.Contains("000000123450", records(0))
+        End Using
+    End Sub
+
+    ''' <summary>E-file to disk: F4806B1Y11.txt in the folder chosen, one 2500-character record; the form is then marked filed.</summary>
+    <Fact>
+    Public Sub WritesTheElectronicFileToDisk()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, TaxPaid01, TaxPaidTotal, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 500, 500, 500, 1, 'SERVICES');")
+            Dim file = IO.Path.Combine(IO.Path.GetDirectoryName(f.Path), "F4806B1Y11.txt")
+            IO.File.Delete(file)
+            Assert.True(New ElectronicFiling(f.TaxReturn).CreateDisk())
+            Assert.Equal(2500, IO.File.ReadAllLines(file).Single().Length)
+            Assert.True(CBool(f.Scalar("SELECT EFiled FROM tblF4806B1")))
+            IO.File.Delete(file)
+        End Using
+    End Sub
+
+    ''' <summary>E-file validation fails on a form whose part totals disagree and lists it, flagged, in the error report.</summary>
+    <Fact>
+    Public Sub ValidationForEFileReportsTheFormsInError()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L01, TaxPaid01, TaxPaidTotal, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 500, 400, 400, 1, 'SERVICES');")
+            Assert.False(New ElectronicFiling(f.TaxReturn).ValidF4806B1())
+            Assert.True(CBool(Assert.Single(f.Report.Rows.Cast(Of DataRow))("TaxPaidTotalFlag")))
         End Using
     End Sub
 

@@ -71,15 +71,17 @@ Public Class JobTests
             Dim frm As New frmF4807C(f.TaxReturn)
             f.Container.Controls.Add(frm)
             Fill(frm, "581234567")
+            frm.rblGovernment.Checked = True ' the plan changed last, with no validation after it
             Click(frm, "btnSave_Click")
             Assert.Equal(1L, CLng(f.Scalar("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = '581234567'")))
+            Assert.Equal(1L, CLng(f.Scalar("SELECT optPlan FROM tblF4807C")))
             Dim id = CInt(f.Scalar("SELECT F4807CID FROM tblF4807C"))
             ' Line 12 and 15E are the sum of 15A-15D.
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid12 FROM tblF4807C")))
             Assert.Equal(15D, CDec(f.Scalar("SELECT Paid15E FROM tblF4807C")))
             Assert.Equal("A", f.Scalar("SELECT DistributionCode FROM tblF4807C"))
-            ' Reopen with the bank account the payee got, edit and save again.
-            f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '12345'); UPDATE tblF4807C SET AccountID = last_insert_rowid();")
+            ' Reopen with the payee's second bank account (the combo shows it, not the first), edit and save again.
+            f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '999'), (1, '12345'); UPDATE tblF4807C SET AccountID = last_insert_rowid();")
             Dim again As New frmF4807C(f.TaxReturn, id)
             f.Container.Controls.Add(again)
             Assert.Equal("JUAN DEL PUEBLO", again.NameTextBox.Text)
@@ -88,6 +90,7 @@ Public Class JobTests
             Leave(again)
             Click(again, "btnSave_Click")
             Assert.Equal(2000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807C WHERE F4807CID = " & id)))
+            Assert.Equal("12345", f.Scalar("SELECT AcctNumber FROM tblF4807C INNER JOIN tblPayeesAccts ON AccountID = AcctID"))
         End Using
     End Sub
 
@@ -114,6 +117,16 @@ Public Class JobTests
                 Click(frm, "btnDelete_Click")
             Next
             Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807C")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExportToExcel_WritesTheFormsOnTheLayout()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim xls = IO.Path.Combine(f.DataPath, "export.xls")
+            Assert.True(CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl).ExportToExcel(xls))
+            Assert.Contains("581234567", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(xls)))
         End Using
     End Sub
 
@@ -154,6 +167,12 @@ Public Class ListJobTests
             Click(pick, "btnAdd_Click")
             Assert.Equal(CLng(filed), CLng(f.Scalar("SELECT F4807CID FROM tblF4807Cc")))
             Assert.Equal(1000D, CDec(f.Scalar("SELECT Paid13 FROM tblF4807Cc")))
+            ' Printed from its editor (the report reads tblF4807Cc.AccountID).
+            Dim corr As New frmF4807Cc(f.TaxReturn, CInt(f.Scalar("SELECT F4807CcID FROM tblF4807Cc")))
+            f.Container.Controls.Add(corr)
+            Click(corr, "btnPrint_Click")
+            Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) x.Text = "F480.7C")
+            Assert.Equal(Today.ToShortDateString, f.Scalar("SELECT AmendedDate FROM tblF4807Cc")) ' saved with the print
             ' The corrections choice opens the list on the corrections, whose Add is the picker's.
             Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
             f.Container.Controls.Add(nav)
@@ -189,6 +208,12 @@ Public Class ListJobTests
             f.AddForm("581234567", "ANA")
             f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '100', '199', '100', 1);" &
                   "INSERT INTO tblSortSettings (TableName, FieldName, SortOrder) VALUES ('480.7C', 'Name', 1);")
+            ' The ranges screen opens on the stored range only (no blank row from the grid).
+            Dim ranges As New frmControlNumbers(f.TaxReturn, "480.7C")
+            ranges.Show()
+            Assert.Equal(1, ranges.DsClientData.tblControlNumbers.Count)
+            Assert.Equal(2, ranges.TblControlNumbersDataGridView.RowCount)
+            ranges.Close()
             Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
             Click(nav, "AssignControlNumbersToolStripMenuItem_Click")
             Assert.Equal("000000100", f.Scalar("SELECT ControlNo FROM tblF4807C INNER JOIN tblPayees ON tblF4807C.PayeeID = tblPayees.PayeeID WHERE Name = 'ANA'"))
@@ -207,6 +232,11 @@ Public Class ListJobTests
             Click(nav, "Validate4807CToolStripMenuItem_Click")
             Assert.Contains(f.Messages, Function(m) m.Contains("successfully validated"))
             f.Sql("UPDATE tblPayees SET PayeeZip = '9';")
+            Click(nav, "Validate4807CToolStripMenuItem_Click")
+            Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
+            ' A form with no plan is reported too, not a stop on the record's typed value.
+            f.Sql("UPDATE tblPayees SET PayeeZip = '00901'; UPDATE tblF4807C SET optPlan = NULL;")
+            f.Messages.Clear()
             Click(nav, "Validate4807CToolStripMenuItem_Click")
             Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
         End Using
