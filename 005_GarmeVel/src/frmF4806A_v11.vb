@@ -815,6 +815,7 @@ Public Class frmF4806A_v11
         End If
         ' Removes this control from the return's container by its Name, only after CloseForm
         ' allows it.
+        CausesValidation = False
         TaxReturnContainer(TaxReturn).Controls.Item(Me.Name).Dispose()
 
     End Sub

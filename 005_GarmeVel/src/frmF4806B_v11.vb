@@ -866,6 +866,8 @@ Public Class frmF4806B_v11
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         If CloseForm() Then
+            ' Already asked: leaving the disposed editor must not ask again.
+            CausesValidation = False
             TaxReturnContainer(TaxReturn).Controls(Name).Dispose()
         End If
     End Sub

@@ -534,6 +534,7 @@ Public Class frmF4806Bc_v11
         Else
             ' The control is found in the container by Me.Name, so it must keep the name set in
             ' the designer.
+            CausesValidation = False
             TaxReturnContainer(TaxReturn).Controls.Item(Me.Name).Dispose()
         End If
     End Sub

@@ -805,6 +805,7 @@ Public Class frmF4806C_v11
         If Not CloseForm() Then Exit Sub
         ' Once CloseForm allows it, disposes the control with this one's name in the return's
         ' container.
+        CausesValidation = False
         TaxReturnContainer(TaxReturn).Controls(Me.Name).Dispose()
     End Sub
 

@@ -463,6 +463,7 @@ Partial Public Class frmF4806Cc_v11
             ReturnContainer = TaxReturnContainer(TaxReturn)
             ' Disposing the control found under this panel's name removes it from the return
             ' container.
+            CausesValidation = False
             ReturnContainer.Controls(Me.Name).Dispose()
         End If
     End Sub

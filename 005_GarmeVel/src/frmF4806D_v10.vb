@@ -850,6 +850,7 @@ Public Class frmF4806D_v10
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         If CloseForm() = True Then
             ' The control is found in the return's container by its own Name and disposed there.
+            CausesValidation = False
             TaxReturnContainer(TaxReturn).Controls.Item(Me.Name).Dispose()
         End If
     End Sub

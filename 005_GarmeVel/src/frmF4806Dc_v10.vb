@@ -419,6 +419,7 @@ Public Class frmF4806Dc_v10
         ' Finds this control in the host container by Name and disposes it.
         If CloseForm() Then
             'At this point I can close the form or do something else
+            CausesValidation = False
             TaxReturnContainer(TaxReturn).Controls(Me.Name).Dispose()
         End If
     End Sub

@@ -19,6 +19,8 @@ Public Class F4806XFile
     Public ReadOnly Window As New Form With {.Width = 900, .Height = 700}
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Reports As New List(Of DataSet)
+    ''' <summary>The button the answerer presses where offered (Yes unless a test says otherwise).</summary>
+    Public Answer As String = "Yes"
     Private ReadOnly Seen As New HashSet(Of Form)
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
@@ -103,7 +105,7 @@ Public Class F4806XFile
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
             Dim buttons = AllControls(f).OfType(Of Button)().ToList()
-            Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.Text.Replace("&", "") = "Yes"), buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text = "OK"))
+            Dim b = If(buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = Answer), buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text = "OK"))
             If b IsNot Nothing Then b.PerformClick() Else f.Close()
         Next
     End Sub

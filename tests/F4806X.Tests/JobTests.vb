@@ -70,6 +70,27 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Leaving an edited 480.6B without saving asks once; No drops the edit.</summary>
+    <Fact>
+    Public Sub AsksOnceWhenLeavingWithoutSaving()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806B)
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = CType(f.Container.Controls(0), Control)
+            Dim c = CType(F4806XFile.Field(frm, "NameTextBox"), Control)
+            c.Focus()
+            c.Text = "ANA RIOS"
+            c.DataBindings(0).WriteValue()
+            f.Answer = "No"
+            F4806XFile.Run(frm, "btnCancel_Click", frm, EventArgs.Empty)
+            For i = 1 To 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            Assert.Single(f.Messages, Function(m) m.Contains("guardar los cambios") OrElse m.Contains("save changes"))
+            Assert.Empty(f.Container.Controls)
+        End Using
+    End Sub
+
     ''' <summary>The host's e-filing call: control numbers assigned from the range, a 2500-character 480.6A record and the 480.5 summary.</summary>
     <Fact>
     Public Sub GivesTheElectronicFileTextsOfTheReturns()
