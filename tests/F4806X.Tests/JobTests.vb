@@ -20,6 +20,9 @@ Public Class JobTests
             Assert.Equal(2, grid.Count)
             Assert.Equal("JUAN DEL PUEBLO", CType(grid(0), DataRowView)("Name"))
             Assert.Equal(4, CType(F4806XFile.Field(nav, "DsClientData"), dsClientData).tblF4806XGridView.Count)
+            ' The search box shows whole in the search strip this host shortens.
+            Dim search = CType(F4806XFile.Field(nav, "EmployeeSearchTextBox"), Control)
+            Assert.True(search.Bottom <= search.Parent.Height AndAlso search.Right <= nav.Width, search.Bounds.ToString() & " in " & search.Parent.Size.ToString())
             Assert.Empty(f.Messages)
         End Using
     End Sub
