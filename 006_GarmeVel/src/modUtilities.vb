@@ -111,16 +111,18 @@ Module modUtilities
     End Property
 
     ''' <summary>
-    ''' Creates tblF4807C from the typed dataset's schema.
+    ''' Creates tblF4807C and its corrections table tblF4807Cc from the typed dataset's schema.
     ''' </summary>
     Public Function MyCreateStructure(ByVal Connection As OleDbConnection) As Boolean
         Dim COAFunc As New VALRENO.Utilities.Functions
         Dim DBFunc As New VALRENO.Utilities.OledbDatabases(Connection)
         Dim dstable As New dsClientData
-        If DBFunc.ExecuteSQLStatement(COAFunc.GenerateTableScript(dstable.tblF4807C)) = False Then
-            MyErrorHandler(DBFunc.returnedException)
-            Return False
-        End If
+        For Each table As DataTable In {dstable.tblF4807C, dstable.tblF4807Cc}
+            If DBFunc.ExecuteSQLStatement(COAFunc.GenerateTableScript(table)) = False Then
+                MyErrorHandler(DBFunc.returnedException)
+                Return False
+            End If
+        Next
         Return True
     End Function
 
