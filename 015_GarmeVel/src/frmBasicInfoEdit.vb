@@ -52,6 +52,8 @@ Public Class frmBasicInfoEdit
         theRow.PostalCity = theRow.CompanyPostalCity
         theRow.PostalState = theRow.CompanyPostalState
         theRow.PostalZipCode = theRow.CompanyPostalZip
+        ' The form's phone box is bound to PhoneNumber; the returns read CompanyPhone.
+        If theRow.IsPhoneNumberNull = False Then theRow.CompanyPhone = theRow.PhoneNumber
 
         TblBasicInfoTableAdapter.Update(DsEntityInfo.tblBasicInfo)
     End Sub

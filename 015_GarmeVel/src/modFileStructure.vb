@@ -82,6 +82,8 @@ Module modFileStructure
         theRow.PostalCity = theRow.CompanyPostalCity
         theRow.PostalState = theRow.CompanyPostalState
         theRow.PostalZipCode = theRow.CompanyPostalZip
+        ' The form's phone box is bound to PhoneNumber; the returns read CompanyPhone.
+        If theRow.IsPhoneNumberNull = False Then theRow.CompanyPhone = theRow.PhoneNumber
         theRow.TaxYear = PayYear
         theRow.CompanyTaxYear = PayYear
         theRow.CreatedDateTime = Now

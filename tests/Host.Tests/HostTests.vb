@@ -25,6 +25,7 @@ Public Class HostTests
         row.CompanyPostalCity = "SAN JUAN"
         row.CompanyPostalState = "PR"
         row.CompanyPostalZip = "00901"
+        row.PhoneNumber = "7875551234"
         row.FormType = 1
         info.Rows.Add(row)
         Assert.True(modFileStructure.SaveNewCompany(info))
@@ -50,6 +51,8 @@ Public Class HostTests
         Assert.Equal("00901", stored(0).PostalZipCode)
         ' The tax year the 480 summary records carry.
         Assert.Equal("2011", stored(0).CompanyTaxYear)
+        ' The phone the returns' e-file records read.
+        Assert.Equal("7875551234", stored(0).CompanyPhone)
         ' A second company file under the same EIN is refused (its message box is answered).
         CloseMessageBoxes()
         Assert.False(modFileStructure.CreateNewCompany("660000001", "1"))
