@@ -435,6 +435,19 @@ Partial Public Class frm48030_rev0907
         Dim drv1 As DataRowView = Me.tblF48030PartIBindingSource.Current
         Dim drv2 As DataRowView = Me.tblF48030PartIIBindingSource.Current
 
+        ' Mono validates this panel before the box being edited (the host closing it): that box's
+        ' edit is written to its row and computed first, as its own Validated would have done.
+        ' .NET keeps the bound rows in edit; Mono writes to them outside an edit, so once the user
+        ' has worked in the panel they are put in edit for the check below. (Mono also validates
+        ' the panel while its window opens, before anything in it has focus: that asks nothing.)
+        If Me.ActiveControl IsNot Nothing Then
+            If Me.ActiveControl.DataBindings.Count > 0 Then
+                Me.ActiveControl.DataBindings(0).WriteValue()
+                ComputeForm()
+            End If
+            drv1.BeginEdit() : drv2.BeginEdit()
+        End If
+
         If (Utilities.DataRowChanged(drv1.Row)) Then
             If drv1.IsNew Or drv1.IsEdit Or drv2.IsNew Or drv2.IsEdit Then
 

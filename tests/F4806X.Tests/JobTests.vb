@@ -20,6 +20,9 @@ Public Class JobTests
             Assert.Equal(2, grid.Count)
             Assert.Equal("JUAN DEL PUEBLO", CType(grid(0), DataRowView)("Name"))
             Assert.Equal(4, CType(F4806XFile.Field(nav, "DsClientData"), dsClientData).tblF4806XGridView.Count)
+            ' The search box shows whole in the search strip this host shortens.
+            Dim search = CType(F4806XFile.Field(nav, "EmployeeSearchTextBox"), Control)
+            Assert.True(search.Bottom <= search.Parent.Height AndAlso search.Right <= nav.Width, search.Bounds.ToString() & " in " & search.Parent.Size.ToString())
             Assert.Empty(f.Messages)
         End Using
     End Sub
@@ -43,11 +46,51 @@ Public Class JobTests
                 c.DataBindings(0).WriteValue()
             Next
             Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            ' Once saved, leaving the editor asks nothing.
+            Assert.True(CBool(F4806XFile.Run(frm, "CloseForm")))
+            Assert.DoesNotContain(f.Messages, Function(m) m.Contains("save changes") OrElse m.Contains("guardar los cambios"))
             Dim id = CInt(f.Scalar("SELECT F4806XID FROM tblF4806X"))
             Assert.Equal(type & "|1500.5|MARIA LOPEZ", f.Scalar("SELECT x.F4806XType || '|' || x.F4806Paid01 || '|' || p.Name FROM tblPayees p INNER JOIN tblF4806X x ON x.PayeeID = p.PayeeID"))
             Dim again = CType(Activator.CreateInstance(frm.GetType(), f.TaxReturn, id), Control)
             f.Container.Controls.Add(again)
             Assert.Equal("MARIA LOPEZ", CType(F4806XFile.Field(again, "NameTextBox"), Control).Text)
+        End Using
+    End Sub
+
+    ''' <summary>In the 480.6B, C and D editors the social security box stands right of its label and the zip box inside the payee table.</summary>
+    <Theory>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B)>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806C)>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806D)>
+    Public Sub PayeeBoxesShowWhole(ByVal form As IELTaxReturn.SelectedFormTypeEnum)
+        Using f As New F4806XFile(form)
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = f.Container.Controls(0)
+            Dim ssn = CType(F4806XFile.Field(frm, "SocialSecurityNoTextBox"), Control)
+            Dim zip = CType(F4806XFile.Field(frm, "PayeeZipTextBox"), Control)
+            Assert.True(ssn.Left >= CType(F4806XFile.Field(frm, "Label9"), Control).Right AndAlso ssn.Top > 0, ssn.Bounds.ToString())
+            Assert.True(zip.Right <= zip.Parent.Width, zip.Bounds.ToString() & " in " & zip.Parent.Width)
+        End Using
+    End Sub
+
+    ''' <summary>Leaving an edited 480.6B without saving asks once; No drops the edit.</summary>
+    <Fact>
+    Public Sub AsksOnceWhenLeavingWithoutSaving()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806B)
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = CType(f.Container.Controls(0), Control)
+            Dim c = CType(F4806XFile.Field(frm, "NameTextBox"), Control)
+            c.Focus()
+            c.Text = "ANA RIOS"
+            c.DataBindings(0).WriteValue()
+            f.Answer = "No"
+            F4806XFile.Run(frm, "btnCancel_Click", frm, EventArgs.Empty)
+            For i = 1 To 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            Assert.Single(f.Messages, Function(m) m.Contains("guardar los cambios") OrElse m.Contains("save changes"))
+            Assert.Empty(f.Container.Controls)
         End Using
     End Sub
 
@@ -153,6 +196,27 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A correction of a filed 480.6C is edited in its editor and saved.</summary>
+    <Fact>
+    Public Sub SavesAnEditedCorrectionOfA480_6C()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806Cc)
+            f.Add4806("5", 0, 0, "000000500")
+            f.Sql("UPDATE tblF4806X SET EFiled = -1;")
+            Dim sel As New frmPayeeSelectCorr(f.TaxReturn, "5")
+            CType(F4806XFile.Field(sel, "DsClientData"), dsClientData).tblF4806X_NoCorr(0).Selected = True
+            F4806XFile.Run(sel, "btnAdd_Click", sel, EventArgs.Empty)
+            Dim ed As New frmF4806Cc_v11(f.TaxReturn, CInt(f.Scalar("SELECT F4806XID FROM tblF4806XC")))
+            f.Container.Controls.Add(ed)
+            For Each pair In {"F4806Paid01=1200", "F4806With01=240"}
+                Dim c = CType(F4806XFile.Field(ed, pair.Split("="c)(0) & "NumericTextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Assert.True(CBool(F4806XFile.Run(ed, "SaveData")), String.Join("|", f.Messages))
+            Assert.Equal(1200D, CDec(f.Scalar("SELECT F4806Paid01 FROM tblF4806XC")))
+        End Using
+    End Sub
+
     ''' <summary>Import: a good 480.6A line becomes a payee, an account and a return of the batch; a line with a short social security number, an amount that is no number and no type of business goes to the error report.</summary>
     <Fact>
     Public Sub ImportsGoodLinesAndReportsBadOnes()
@@ -220,9 +284,12 @@ Public Class JobTests
     Public Sub KeepsBankAccountsAndImportBatches()
         Using f As New F4806XFile
             Dim ba As New frmBankAccounts(f.TaxReturn, 1)
-            Dim accts = CType(F4806XFile.Field(ba, "DsClientData"), dsClientData).tblPayeesAccts
-            accts.AddtblPayeesAcctsRow(accts.NewtblPayeesAcctsRow())
-            accts(1).AcctNumber = "999"
+            ba.Show()
+            ' Typed into the grid's new row, still being edited when Save is pressed.
+            Dim g = CType(F4806XFile.Field(ba, "TblPayeesAcctsDataGridView"), DataGridView)
+            g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+            g.BeginEdit(False)
+            g.EditingControl.Text = "999"
             F4806XFile.Run(ba, "btnSave_Click", ba, EventArgs.Empty)
             Assert.Equal(1L, CLng(f.Scalar("SELECT PayeeID FROM tblPayeesAccts WHERE AcctNumber = '999'")))
             f.Sql("INSERT INTO tblImportLog (ImportID, ImportType, ImportCount) VALUES (7, '480.6A', 1);")
@@ -233,6 +300,20 @@ Public Class JobTests
             CType(F4806XFile.Field(batches, "TblImportLogDataGridView"), DataGridView).Rows(0).Selected = True
             F4806XFile.Run(batches, "btnDelete_Click", batches, EventArgs.Empty)
             Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4806X")) + CLng(f.Scalar("SELECT COUNT(*) FROM tblImportLog")))
+        End Using
+    End Sub
+
+    ''' <summary>Export to Excel under this host: the 480.6A return lands on the F4806A sheet of a copy of the template.</summary>
+    <Fact>
+    Public Sub ExportsTheReturnsToAWorkbook()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+            Assert.True(CBool(F4806XFile.Run(New frmExport(f.TaxReturn), "ExportToExcel", file)), String.Join("|", f.Messages))
+            Dim excel As New VALRENO.Utilities.ImportFromExcel(Nothing, VALRENO.Utilities.HDR.Yes)
+            excel.ImportData(file)
+            Assert.Equal("581234567", excel.theData.Rows(0)("SocialSecurityNo"))
+            IO.File.Delete(file)
         End Using
     End Sub
 

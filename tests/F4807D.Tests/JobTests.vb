@@ -245,13 +245,16 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>A correction opened from the list: edited, saved (amended today under IEL), printed, deleted.</summary>
+    ''' <summary>A correction opened from the list by its own ID (not its original's): edited, saved
+    ''' (amended today under IEL), printed from the editor and from the list, deleted.</summary>
     <Fact>
-    Public Sub CorrectionEditsSavesPrintsAndDeletes()
+    Public Sub CorrectionEditSavesPrintsAndDeletes()
         Using f As New F4807DFile(IELTaxReturn.SelectedFormTypeEnum.F4807DC)
-            Dim id = f.AddForm("584123456", "JUAN DEL PUEBLO", 100D, 5D, True)
-            f.Sql("INSERT INTO tblF4807Dc (F4807DID, EntityID, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, CustomerNo, Line01Tot) " &
-                  "SELECT F4807DID, 1, PayeeID, 'JUAN DEL PUEBLO', '584123456', 'CALLE 1', 'PONCE', 'PR', '00731', 'C-100', 100 FROM tblF4807D;")
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 100D, 5D, True)
+            f.Sql("INSERT INTO tblF4807Dc (F4807DIDC, F4807DID, EntityID, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, CustomerNo, Line01Tot) " &
+                  "SELECT 7, F4807DID, 1, PayeeID, 'JUAN DEL PUEBLO', '584123456', 'CALLE 1', 'PONCE', 'PR', '00731', 'C-100', 100 FROM tblF4807D;")
+            Dim nav = f.Nav()
+            Dim id = Grid(nav).Single(Function(r) r.OrigAmend = 2).F4807DID
             Dim frm As New frmF4807Dc(f.TaxReturn, id)
             f.Container.Controls.Add(frm)
             Application.DoEvents()
@@ -260,9 +263,54 @@ Public Class JobTests
             Assert.Equal("150|" & Date.Now.ToShortDateString, CStr(f.Scalar("SELECT ifnull(Line01Tot, 'n') || '|' || ifnull(AmendedDate, 'n') FROM tblF4807Dc")))
             CType(F4807DFile.Field(frm, "btnPrint"), Button).PerformClick()
             F4807DFile.WaitFor(Function() f.Previews.Count > 0)
-            Assert.Equal({"F480.7D"}, f.Previews.ToArray())
+            CType(F4807DFile.Field(nav, "btnSelectAll"), Button).PerformClick()
+            CType(F4807DFile.Field(nav, "btnPrint"), Button).PerformClick()
+            F4807DFile.WaitFor(Function() f.Previews.Count > 1)
+            Assert.Equal({"F480.7D", "F480.7D"}, f.Previews.ToArray())
             CType(F4807DFile.Field(frm, "btnDelete"), Button).PerformClick()
             Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807Dc")))
+        End Using
+    End Sub
+
+    ''' <summary>The employer's copy and Hacienda's copy of the ticked forms.</summary>
+    <Fact>
+    Public Sub PrintsEmployerAndHaciendaCopies()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1200.5D, 30.25D)
+            Dim nav = f.Nav()
+            CType(F4807DFile.Field(nav, "btnSelectAll"), Button).PerformClick()
+            For Each item In {"PrintEmployersCopyToolStripMenuItem", "HaciendasCopyToolStripMenuItem"}
+                CType(F4807DFile.Field(nav, item), ToolStripMenuItem).PerformClick()
+            Next
+            F4807DFile.WaitFor(Function() f.Previews.Count > 1)
+            Assert.Equal({"F480.7D", "F480.7D"}, f.Previews.ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>Under IEL a new original is refused once 249 are on file.</summary>
+    <Fact>
+    Public Sub NewFormRefusedAtIELCap()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1D, 0D)
+            f.Sql("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 248) INSERT INTO tblF4807D (EntityID, PayeeID) SELECT 1, 1 FROM n;")
+            Dim nav = f.Nav()
+            f.Container.Controls.Clear()
+            F4807DFile.Run(nav, "AddButton_ButtonClick", nav, EventArgs.Empty)
+            F4807DFile.WaitFor(Function() f.Messages.Count > 0)
+            Assert.Contains("249", f.Messages.Single())
+            Assert.Empty(f.Container.Controls)
+        End Using
+    End Sub
+
+    ''' <summary>After the list reloads under IEL (Tools hidden) the Print menu lies clear of Add.</summary>
+    <Fact>
+    Public Sub PrintMenuClearOfAddAfterReload()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1D, 0D)
+            Dim nav = f.Nav()
+            F4807DFile.Run(nav, "LoadData")
+            Dim add = CType(F4807DFile.Field(nav, "AddButton"), ToolStripItem).Bounds
+            Assert.False(CType(F4807DFile.Field(nav, "ToolStripButton1"), ToolStripItem).Bounds.IntersectsWith(add))
         End Using
     End Sub
 End Class
