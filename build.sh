@@ -4,7 +4,9 @@ set -euo pipefail
 shopt -s nullglob
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-dotnet build GarmeVel.slnx -nologo -v:q -clp:ErrorsOnly
+# The projects share one output folder; on a clean checkout two of them may copy the same library into it at
+# once and a third miss it (MSB3030). A failed build is therefore run once more; a real error fails again.
+dotnet build GarmeVel.slnx -nologo -v:q -clp:ErrorsOnly || dotnet build GarmeVel.slnx -nologo -v:q -clp:ErrorsOnly
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 mkdir -p tests/results
 # Forms under test need a display: each test assembly gets a private X server (xvfb-run) unless one is set.
