@@ -493,7 +493,8 @@ Partial Public Class NavigationControl
                 Dim row As dsClientData.tblF4807CRow
 
                 Try
-                    ' The progress maximum is two setup steps plus one per row held in tblF4807C.
+                    Me.TblF4807CTableAdapter.FillBlanks(Me.DsClientData.tblF4807C, Me.EntityID)
+                    ' The progress maximum is two setup steps plus one per blank form.
                     pb.progressMax = 2 + Me.DsClientData.tblF4807C.Rows.Count
                     pb.Show()
                     pb.IncreaseProgress()

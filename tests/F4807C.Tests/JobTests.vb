@@ -202,6 +202,35 @@ Public Class ListJobTests
     End Sub
 
     <Fact>
+    Public Sub ImportDuplicate_ReplaceKeepsTheLine15Totals()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim data As New dsImport.F4807CImportLayoutDataTable
+            Dim r = data.NewF4807CImportLayoutRow()
+            For Each c As DataColumn In data.Columns : r(c) = "0" : Next
+            r.SocialSecurityNo = "581234567" : r.Name = "JUAN DEL PUEBLO" : r.BankAccountNumber = "" : r.TypeOfFormDist = "L" : r.TypeOfPlan = "P" : r.DistributionCode = "A" : r.Paid15A = "10" : r.Paid15B = "5"
+            data.AddF4807CImportLayoutRow(r)
+            Dim frm As New frmImportMatchEmployees(f.TaxReturn, 1, data)
+            frm.Show()
+            Click(frm, "btnContinue_Click")
+            Assert.Equal("15|15", f.Scalar("SELECT Paid12 || '|' || Paid15E FROM tblF4807C"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteBlanks_RemovesOnlyUnfiledZeroForms()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim blank = f.AddForm("581234568", "ANA LOPEZ")
+            Dim filedBlank = f.AddForm("581234569", "BETO", filed:=-1)
+            f.Sql("UPDATE tblF4807C SET Paid1 = 0, Paid4 = 0, Paid13 = 0 WHERE F4807CID >= " & blank & ";")
+            Click(f.Plugin.RelatedControl(f.TaxReturn), "DeleteBlankToolStripMenuItem_Click")
+            Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C WHERE F4807CID = " & blank)))
+            Assert.Equal(2L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ControlNumbers_AreAssignedInSortOrderAndReset()
         Using f As New F4807CFile
             f.AddForm("581234568", "BETO")

@@ -256,6 +256,17 @@ Namespace dsClientDataTableAdapters
             Return returnValue
         End Function
 
+        '''<summary>The entity's unfiled forms whose amounts are all zero (as 480.7D's FillBlanks).</summary>
+        Public Overloads Overridable Function FillBlanks(ByVal dataTable As dsClientData.tblF4807CDataTable, ByVal EntityID As Integer) As Integer
+            Dim amounts As String = String.Join(" + ", "1 2 3 4 5 6 7 8 9 10 11 12 13 14 15A 15B 15C 15D 15E 16".Split(" "c).Select(Function(n) "ABS(IFNULL(Paid" & n & ", 0))"))
+            Me.Adapter.SelectCommand = New Global.System.Data.OleDb.OleDbCommand(Me.CommandCollection(0).CommandText.Replace("(F4807CID = ?)", "(EntityID = ?) AND (EFiled = 0) AND (" & amounts & " = 0)"), Me.Connection)
+            Me.Adapter.SelectCommand.Parameters.AddWithValue("EntityID", EntityID)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+
         Public Overloads Overridable Function DeleteForm(ByVal F4807CID As Integer) As Integer
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(1)
             command.Parameters(0).Value = CType(F4807CID,Integer)
