@@ -90,6 +90,10 @@ Public Class frmControlNumbers
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ComputeTotal()
+        ' Rows left with no From (the grid's empty new rows) are dropped, not saved.
+        For Each blank As dsClientData.tblControlNumbersRow In Me.DsClientData.tblControlNumbers.Select()
+            If blank.ControlFrom.Trim = "" Then blank.Delete()
+        Next
         Dim ForceReassignment As Boolean = True
         Dim theForm As ControlNumbers
         Dim writeRecord As Boolean = True
@@ -173,7 +177,7 @@ Public Class frmControlNumbers
 
     ''' <summary>
     ''' Pads From and To of every live row to nine digits, so 42 becomes 000000042, and stamps the
-    ''' form name. Non-numeric text makes CLng throw.
+    ''' form name. A row still missing From or To (one cell typed so far) is left as it is.
     ''' </summary>
     Private Sub ComputeTotal()
         Dim theFunctions As New VALRENO.Utilities.Functions
@@ -181,7 +185,7 @@ Public Class frmControlNumbers
         Me.TblControlNumbersBindingSource.EndEdit()
         Dim TotalNumbers As Integer = 0
         For Each rowNumbers As dsClientData.tblControlNumbersRow In Me.DsClientData.tblControlNumbers.Rows
-            If rowNumbers.RowState <> DataRowState.Deleted Then
+            If rowNumbers.RowState <> DataRowState.Deleted AndAlso IsNumeric(rowNumbers.ControlFrom) AndAlso IsNumeric(rowNumbers.ControlTo) Then
                 Dim ControlFrom As Long = CLng(rowNumbers.ControlFrom)
                 Dim ControlTo As Long = CLng(rowNumbers.ControlTo)
                 rowNumbers.ControlForm = Me.theFormName

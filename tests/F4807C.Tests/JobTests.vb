@@ -231,6 +231,21 @@ Public Class ListJobTests
     End Sub
 
     <Fact>
+    Public Sub ControlNumberRanges_AreTypedCellByCell()
+        Using f As New F4807CFile
+            Dim ranges As New frmControlNumbers(f.TaxReturn, "480.7C")
+            ranges.Show()
+            Dim t = ranges.DsClientData.tblControlNumbers
+            Dim r = t.NewtblControlNumbersRow() : r.ControlFrom = "100" : t.AddtblControlNumbersRow(r)
+            ' Leaving the From cell before To is typed.
+            ranges.GetType().GetMethod("TblControlNumbersDataGridView_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ranges, {Nothing, Nothing})
+            r.ControlTo = "199"
+            Click(ranges, "btnSave_Click")
+            Assert.Equal("000000100|000000199|000000100", f.Scalar("SELECT GROUP_CONCAT(ControlFrom || '|' || ControlTo || '|' || ControlMax) FROM tblControlNumbers"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ControlNumbers_AreAssignedInSortOrderAndReset()
         Using f As New F4807CFile
             f.AddForm("581234568", "BETO")
