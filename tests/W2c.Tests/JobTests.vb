@@ -71,6 +71,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub EditorDifferenceColumnFitsItsPanel()
+        Using w As New W2cFile
+            Dim frm As New frmF499R2C_rev0911(w.TaxReturn, w.AddW2c("581234567", "TORRES", 1000, 1000))
+            w.Container.Controls.Add(frm)
+            frm.Show()
+            frm.TableLayoutPanel2.PerformLayout()
+            Assert.True(frm.Label8.Right <= frm.TableLayoutPanel2.Width, frm.Label8.Right & ">" & frm.TableLayoutPanel2.Width)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeletesTheTickedRows()
         Using w As New W2cFile
             w.AddW2c("581234567", "TORRES", 1000, 1200)
