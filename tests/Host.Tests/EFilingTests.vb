@@ -21,6 +21,7 @@ Public Class EFilingTests
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
+        modUtilities.DefaultDataPath = Folder
         modUtilities.AppInfo.DataPath = Folder
         modUtilities.AppInfo.Language = modUtilities.SpaLang
         modUtilities.MyErrorHandler = New VALRENO.Utilities.ErrorHandler
