@@ -3,15 +3,21 @@
 ' (PluginInterface2: AnnualReturn). It creates one blank data file per host, then for each entry class
 ' of the plugins given hands the plugin a host and the return, and calls its lifecycle members. The
 ' plugins share their host's data file, as in those hosts, so a plugin's transfer reads what an earlier
-' plugin on the command line created (480.30's reads 480.6X's returns).
-'   mono HostExample.exe <plugin .dll> [<plugin .dll> ...] [folder for the data files]
+' plugin on the command line created (480.30's reads 480.6X's returns). With --show, the panel of the
+' entry class named (PluginInterface.Plugin or PluginInterface2.Plugin) is shown in a window, where its
+' menus' jobs are run, until the window is closed.
+'   mono HostExample.exe [--show <entry class>] <plugin .dll> [<plugin .dll> ...] [folder for the data files]
 Public Module HostExample
 
     Public Const TaxYear As String = "2011"
 
     Private ReadOnly Opened As New Dictionary(Of String, PayrollTaxReturn)
 
+    ''' <summary>The entry class whose panel is shown (--show), or Nothing.</summary>
+    Private ShowEntry As String
+
     Sub Main(ByVal args() As String)
+        If args.Length > 1 AndAlso args(0) = "--show" Then ShowEntry = args(1)
         Dim folder As String = If(Directory.Exists(args.Last()), args.Last(), Path.GetTempPath())
         For Each plugin As String In args.Where(Function(a) a.EndsWith(".dll", StringComparison.OrdinalIgnoreCase))
             Dim found As Boolean = False
@@ -37,38 +43,41 @@ Public Module HostExample
     ''' The payroll and annual hosts' own tables (employees and payrolls), which the plugins' transfers
     ''' read. Their shapes are those of the program's schema scripts (Schema\*.sql next to this program).
     ''' </summary>
-    Public ReadOnly HostTables() As String = {"tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail"}
+    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog"}
 
     ''' <summary>
-    ''' The withholding host's own company information, payees and saved queries by form line, from the schema scripts; its
-    ''' payments ledger, which they and the 480.6X saved queries read, is WithholdingHost.sql next to this program.
+    ''' The withholding host's own company information, payees, import log and saved queries by form line, from the schema
+    ''' scripts; its company row and payments ledger, which they and the 480.6X saved queries read, are WithholdingHost.sql
+    ''' next to this program.
     ''' </summary>
-    Public ReadOnly WithholdingTables() As String = {"tblBasicInfo", "tblPayees", "tblPayeesAccts", "qryF4806B_Detail_Part1", "qryF4806B_Detail_Part2", "qryF4806C_Detail_Part1", "qryF4806C_Detail_Part2"}
+    Public ReadOnly WithholdingTables() As String = {"tblBasicInfo", "tblPayees", "tblPayeesAccts", "tblImportLog", "qryF4806B_Detail_Part1", "qryF4806B_Detail_Part2", "qryF4806C_Detail_Part1", "qryF4806C_Detail_Part2"}
 
     ''' <summary>
     ''' Creates a data file for the return (replacing one left from an earlier run) holding only the host's
-    ''' own tables and saved queries (the scripts are SQLite SQL, run on the file as such), and opens it.
+    ''' own tables and saved queries with the schema scripts' rows for them, then the host's own script (the
+    ''' scripts are SQLite SQL, run on the file as such), and opens it.
     ''' </summary>
     Public Function OpenBlank(Of T As PayrollTaxReturn)(ByVal taxReturn As T, Optional ByVal objects() As String = Nothing, Optional ByVal ownScript As String = Nothing) As T
         If File.Exists(taxReturn.FilePath) Then File.Delete(taxReturn.FilePath)
         Dim manager As New VALRENO.Utilities.MdbManagement
         If Not manager.CreateMDBFile(taxReturn.ConnectionString) Then Throw New IOException("Cannot create " & taxReturn.FilePath)
         Dim wanted As New List(Of String)(If(objects, HostTables))
+        Dim created As New List(Of String)
         Dim own As String = If(ownScript Is Nothing, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ownScript))
-        Dim scripts As New List(Of String)
+        Dim scripts As New List(Of String)(Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema"), "*.sql").OrderBy(Function(f) f, StringComparer.Ordinal))
         If own IsNot Nothing Then scripts.Add(own)
-        scripts.AddRange(Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema"), "*.sql").OrderBy(Function(f) f, StringComparer.Ordinal))
         Dim sqlite As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & taxReturn.FilePath)
         sqlite.Open()
         For Each script As String In scripts
             Dim text As String = String.Join(vbLf, File.ReadAllLines(script).Where(Function(l) Not l.TrimStart().StartsWith("--")))
             For Each statement As String In text.Split(";"c)
-                Dim table As Match = Regex.Match(statement, "^\s*CREATE\s+(TABLE|VIEW)\s+(IF\s+NOT\s+EXISTS\s+)?(\w+)", RegexOptions.IgnoreCase)
-                If table.Success AndAlso (script = own OrElse wanted.Contains(table.Groups(3).Value)) Then
+                Dim table As Match = Regex.Match(statement, "^\s*(CREATE\s+(TABLE|VIEW)\s+(IF\s+NOT\s+EXISTS\s+)?|INSERT\s+INTO\s+)(\w+)", RegexOptions.IgnoreCase)
+                Dim name As String = table.Groups(4).Value
+                If table.Success AndAlso (script = own OrElse If(table.Groups(2).Success, wanted, created).Contains(name)) Then
                     Using command As New Mono.Data.Sqlite.SqliteCommand(statement, sqlite)
                         command.ExecuteNonQuery()
                     End Using
-                    wanted.Remove(table.Groups(3).Value)
+                    If wanted.Remove(name) Then created.Add(name)
                 End If
             Next
         Next
@@ -95,6 +104,26 @@ Public Module HostExample
         Console.WriteLine("  {0,-28} {1}", member, result)
     End Sub
 
+    ''' <summary>
+    ''' For the entry class asked for with --show: a window holding the plugin's panel and, beside it, the
+    ''' host's return container, where the plugin places its editors (as the program's return container
+    ''' does), run until the user closes it. Gives the panel's type.
+    ''' </summary>
+    Private Function ShowPanel(ByVal entry As Object, ByVal related As Control, ByVal container As Panel) As String
+        If ShowEntry IsNot Nothing AndAlso entry.GetType().FullName.EndsWith(ShowEntry) Then
+            Dim split As New SplitContainer With {.Dock = DockStyle.Fill, .FixedPanel = FixedPanel.Panel1}
+            related.Dock = DockStyle.Fill
+            container.Dock = DockStyle.Fill
+            split.Panel1.Controls.Add(related)
+            split.Panel2.Controls.Add(container)
+            Dim window As New Form With {.Text = entry.Name & " - " & entry.Description, .Size = New Size(1240, 900), .StartPosition = FormStartPosition.Manual}
+            window.Controls.Add(split)
+            split.SplitterDistance = 300
+            Application.Run(window)
+        End If
+        Return related.GetType().FullName
+    End Function
+
     Public Sub RunWithholding(ByVal plugin As WithholdingReturn, ByVal folder As String)
         Dim taxReturn As InformativeTaxReturn = DataFile(folder, "Withholding", Function(f) New InformativeTaxReturn(f), WithholdingTables, "WithholdingHost.sql")
         plugin.Host = New WithholdingHost(folder)
@@ -111,12 +140,12 @@ Public Module HostExample
         Show("IsEmpty", Function() plugin.IsEmpty(taxReturn))
         Show("TransferFromReturn", Function() plugin.TransferFromReturn)
         Show("TransferInformationToReturn", Function() plugin.TransferInformationToReturn(taxReturn, "01/01/" & TaxYear, "12/31/" & TaxYear))
-        Show("RelatedControl", Function() plugin.RelatedControl(taxReturn).GetType().FullName)
+        Show("RelatedControl", Function() ShowPanel(plugin, plugin.RelatedControl(taxReturn), plugin.Host.TaxReturnContainer(taxReturn)))
         plugin.Dispose()
     End Sub
 
     Public Sub RunInformative(ByVal plugin As InformativeReturn, ByVal folder As String)
-        Dim taxReturn As PayrollTaxReturn = DataFile(folder, "Payroll", Function(f) New PayrollTaxReturn(f))
+        Dim taxReturn As PayrollTaxReturn = DataFile(folder, "Payroll", Function(f) New PayrollTaxReturn(f), ownScript:="PayrollHost.sql")
         plugin.Host = New WithholdingHost(folder)
         plugin.Initialize()
         Console.WriteLine("{0} through InformativeReturn, data file {1}", plugin.GetType().FullName, taxReturn.FilePath)
@@ -133,12 +162,12 @@ Public Module HostExample
         Show("ConvertFromPreviousYear", Function() plugin.ConvertFromPreviousYear(taxReturn, previous.FileConnection, New VALRENO.Utilities.ProgressBar("Converting", 0, 100, 1)))
         Show("TransferFromReturn", Function() plugin.TransferFromReturn)
         Show("TransferInformationToReturn", Function() plugin.TransferInformationToReturn(taxReturn, "01/01/" & TaxYear, "12/31/" & TaxYear))
-        Show("RelatedControl", Function() plugin.RelatedControl(taxReturn).GetType().FullName)
+        Show("RelatedControl", Function() ShowPanel(plugin, plugin.RelatedControl(taxReturn), plugin.Host.TaxReturnContainer(taxReturn)))
         plugin.Dispose()
     End Sub
 
     Public Sub RunAnnual(ByVal plugin As AnnualReturn, ByVal folder As String)
-        Dim taxReturn As AnnualTaxReturn = DataFile(folder, "Annual", Function(f) New AnnualTaxReturn(f))
+        Dim taxReturn As AnnualTaxReturn = DataFile(folder, "Annual", Function(f) New AnnualTaxReturn(f), ownScript:="PayrollHost.sql")
         plugin.Host = New AnnualHost(folder)
         plugin.Initialize(True)
         Console.WriteLine("{0} through AnnualReturn, data file {1}", plugin.GetType().FullName, taxReturn.FilePath)
@@ -149,7 +178,7 @@ Public Module HostExample
         Show("CreateStructure", Function() plugin.CreateStructure(taxReturn))
         Show("FileConsistency", Function() plugin.FileConsistency(taxReturn))
         Show("IsEmpty", Function() plugin.IsEmpty(taxReturn))
-        Show("RelatedControl", Function() plugin.RelatedControl(taxReturn).GetType().FullName)
+        Show("RelatedControl", Function() ShowPanel(plugin, plugin.RelatedControl(taxReturn), plugin.Host.TaxReturnContainer(taxReturn)))
         plugin.Dispose()
     End Sub
 

@@ -1,6 +1,7 @@
 -- The withholding host's payments ledger, as far as the plugins read it (the 480.6X saved queries, the
 -- 480.6B.1 and 480.30 transfers): payments to payees, their lines by type of payment, the form line
--- each type of payment goes to per type of business, and the host's saved query of active payees.
+-- each type of payment goes to per type of business, and the host's saved query of active payees; last, its company
+-- row (entity 1), which the plugins' imports, checks and e-files read.
 CREATE TABLE tblTransactions (
     TransID INTEGER PRIMARY KEY AUTOINCREMENT,
     EntityID INTEGER,
@@ -48,3 +49,9 @@ CREATE TABLE tblTypeOfPmtInfo (
 );
 
 CREATE VIEW qryProviders AS SELECT * FROM tblPayees WHERE PayeeActive <> 0;
+
+INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode,
+    PhysicalAddress1, PhysicalCity, PhysicalState, PhysicalZipCode, PhoneNumber, TypeofBusiness, ContactPerson, ContactPhone,
+    ContactEmail, TaxYear, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTaxYear)
+VALUES (1, 'SERVICIOS EJEMPLO INC', '660000003', 'PO BOX 3', 'PONCE', 'PR', '00731', 'CALLE TRES 3', 'PONCE', 'PR', '00731',
+    '7875553333', 3, 'LUIS SOTO', '7875550003', 'LUIS@EJEMPLO.PR', '2011', 'PO BOX 3', 'PONCE', 'PR', '00731', '7875553333', '2011');
