@@ -143,6 +143,9 @@ Partial Public Class NavigationControl
                 Me.cmbFormType.Visible = False
                 Me.PictureBox2.Visible = False
                 Me.PrintHaciendasCopyToolStripMenuItem.Visible = False
+                ' Mono leaves an item that moves out of the overflow at its overflow place (Print then
+                ' lay over Add and could not be clicked), so the strip is laid out again.
+                Me.FormToolStrip.PerformLayout()
             End If
 
         Else

@@ -146,6 +146,20 @@ Public Class JobTests
             Assert.True(CBool(f.Scalar("SELECT EFiled FROM tblF4807C")))
         End Using
     End Sub
+
+    ''' <summary>After the list reloads under IEL (its menu items hidden) the Print menu lies clear of Add.</summary>
+    <Fact>
+    Public Sub PrintMenuClearOfAddAfterReload()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            nav.Dock = DockStyle.Left
+            nav.Width = 300 ' as wide as the host shows it
+            f.Container.Controls.Add(nav)
+            nav.GetType().GetMethod("LoadData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(nav, Nothing)
+            Assert.False(nav.PrintStripButton1.Bounds.IntersectsWith(nav.AddButton.Bounds))
+        End Using
+    End Sub
 End Class
 
 ''' <summary>The list's other jobs: corrections, import, control numbers.</summary>
