@@ -4,6 +4,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# The program's folder on PATH: there Shell finds calc.exe (stubs/Calc), as Windows looks in the program's folder.
+export PATH="$PWD/out:$PATH"
 if [ -f out/WSIELStandIn.exe ]; then
   mono out/WSIELStandIn.exe >/tmp/wsiel-standin.log 2>&1 & ws=$!
   trap 'kill $ws 2>/dev/null || true' EXIT

@@ -194,6 +194,10 @@ Public Class frmCopyRight
             If AppInfo.Language = EngLang Then filePath = GetApplicationPath() & "\Manuals\Manual_ENG.pdf" Else filePath = GetApplicationPath() & "\Manuals\Manual_ESP.pdf"
 
             userManual.StartInfo.FileName = filePath
+            ' Mono's shell start of a file that is no program stops at "Access denied" and never asks the
+            ' desktop's opener: on Unix the file is handed to xdg-open, which opens it in the PDF viewer
+            ' (without xdg-open the call throws as below).
+            If Environment.OSVersion.Platform = PlatformID.Unix Then userManual.StartInfo = New ProcessStartInfo("xdg-open", """" & filePath.Replace("\", "/") & """")
             ' Starting a PDF by file name depends on the shell having a program for the file type.
             ' If none is found, the call throws and the message below is shown.
             userManual.Start()

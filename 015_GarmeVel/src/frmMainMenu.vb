@@ -111,6 +111,8 @@ Public Class frmMainMenu
             ' Opens PDF in default PDF viewer
 
             processStart.StartInfo.FileName = strFilename
+            ' As on the start screen: under Mono the manual is handed to the desktop's opener (xdg-open).
+            If Environment.OSVersion.Platform = PlatformID.Unix Then processStart.StartInfo = New ProcessStartInfo("xdg-open", """" & strFilename.Replace("\", "/") & """")
             processStart.Start()
 
             ' Displays an error message in case of an unhandled exception.

@@ -83,6 +83,37 @@ Public Class HostTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ManualOfTheLanguageIsHandedToTheDesktopsOpener()
+        ' An opener on PATH in place of the desktop's (xdg-open) notes the file it is given.
+        Directory.CreateDirectory(Folder)
+        Dim opener As String = Path.Combine(Folder, "xdg-open"), opened As String = Path.Combine(Folder, "opened.txt")
+        File.WriteAllText(opener, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > '" & opened & "'" & vbLf)
+        Process.Start("chmod", "+x """ & opener & """").WaitForExit()
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Folder & Path.PathSeparator & oldPath)
+        modUtilities.AppInfo.Language = modUtilities.SpaLang
+        Try
+            Using start As New frmCopyRight
+                start.Show()
+                CloseMessageBoxes()
+                start.btnUserManual.PerformClick()
+                Dim waited As New Stopwatch
+                waited.Start()
+                While Not File.Exists(opened) AndAlso waited.ElapsedMilliseconds < 5000
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+        Assert.True(File.Exists(opened), "the manual was not handed on")
+        Assert.Equal(Path.Combine(Application.StartupPath, "Manuals", "Manual_ESP.pdf"), File.ReadAllText(opened))
+        ' The build ships the manual there.
+        Assert.True(File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "Manuals", "Manual_ESP.pdf")))
+    End Sub
+
     Private Function TryOpen(ByVal ein As String, ByVal pin As String) As DialogResult
         Using login As New frmLogin_Open
             login.Show()
