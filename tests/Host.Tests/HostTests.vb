@@ -84,6 +84,23 @@ Public Class HostTests
     End Sub
 
     <Fact>
+    Public Sub MainMenuOpensInTheSamePlaceEachRound()
+        CreateCompany("660000004", "12345")
+        Using parent As New Form With {.IsMdiContainer = True, .ClientSize = New Size(1000, 720)}
+            parent.Show()
+            ' Each round as Main.OpenMain and the menu's Close leave it: a new menu in the same window.
+            Dim places As New List(Of Point)
+            For round As Integer = 1 To 5
+                Dim menu As New frmMainMenu With {.MdiParent = parent}
+                menu.Show()
+                places.Add(menu.Location)
+                menu.Close()
+            Next
+            Assert.All(places, Sub(p) Assert.Equal(places(0), p))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ManualOfTheLanguageIsHandedToTheDesktopsOpener()
         ' An opener on PATH in place of the desktop's (xdg-open) notes the file it is given.
         Directory.CreateDirectory(Folder)
