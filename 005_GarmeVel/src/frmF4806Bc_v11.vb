@@ -132,6 +132,7 @@ Public Class frmF4806Bc_v11
                 Me.SocialSecurityNoTextBox.Mask = "00-0000000"
             End If
             SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
+            SocialSecurityNoTextBox.DataBindings("Text").ReadValue() ' and clears the text: the number is read again from the row
 
         Catch ex As Exception
             ErrorHandler(ex)
@@ -606,6 +607,7 @@ Public Class frmF4806Bc_v11
             Me.SocialSecurityNoTextBox.Mask = "00-0000000"
         End If
         SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
+        SocialSecurityNoTextBox.DataBindings("Text").ReadValue() ' and clears the text: the number is read again from the row
     End Sub
 
     Private Sub btnAmendedDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmendedDate.Click

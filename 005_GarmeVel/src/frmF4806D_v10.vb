@@ -327,6 +327,7 @@ Public Class frmF4806D_v10
                 SocialSecurityNoTextBox.Mask = "00-0000000"
             End If
             SocialSecurityNoTextBox.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals ' a new mask resets it under Mono
+            SocialSecurityNoTextBox.DataBindings("Text").ReadValue() ' and clears the text: the number is read again from the row
         Catch ex As Exception
             ErrorHandler(ex)
         End Try

@@ -209,6 +209,8 @@ Namespace System.Data.OleDb
                     Case TypeCode.Boolean : CType(parameter, OleDbParameter).OleDbType = OleDbType.Boolean
                     Case TypeCode.DateTime : CType(parameter, OleDbParameter).OleDbType = OleDbType.Date
                     Case TypeCode.Decimal : CType(parameter, OleDbParameter).OleDbType = OleDbType.Currency
+                    ' The builder reuses its parameters for each row's changed columns: one typed for another column gets the default back.
+                    Case Else : CType(parameter, OleDbParameter).OleDbType = OleDbType.VarWChar
                 End Select
             End If
         End Sub

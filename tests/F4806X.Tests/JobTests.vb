@@ -57,6 +57,54 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A new 480.6A, C or D given a known payee's number offers that payee; Yes brings in the name and the form saves on the same payee.</summary>
+    <Theory>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806A)>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806C)>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806D)>
+    Public Sub NewFormTakesAKnownPayee(ByVal form As IELTaxReturn.SelectedFormTypeEnum)
+        Using f As New F4806XFile(form)
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = f.Container.Controls(0)
+            Dim ssn = CType(F4806XFile.Field(frm, "SocialSecurityNoTextBox"), Control)
+            ssn.Text = "581234567"
+            F4806XFile.Run(frm, "SocialSecurityNoTextBox_Validating", ssn, New System.ComponentModel.CancelEventArgs)
+            Assert.Equal("JUAN DEL PUEBLO", CType(F4806XFile.Field(frm, "NameTextBox"), Control).Text)
+            ' 480.6C withholds 20% of a payment.
+            For Each pair In {"F4806Paid01=100"}.Concat(If(form = IELTaxReturn.SelectedFormTypeEnum.F4806C, {"F4806With01=20"}, {}))
+                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0) & "NumericTextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            Assert.Equal("1|1", f.Scalar("SELECT (SELECT COUNT(*) FROM tblPayees) || '|' || PayeeID FROM tblF4806X"))
+        End Using
+    End Sub
+
+    ''' <summary>A saved form reopens with its social security number shown and saves a changed amount without it being typed again.</summary>
+    <Theory>
+    <InlineData(GetType(frmF4806A_v11), "2", "tblF4806X")>
+    <InlineData(GetType(frmF4806B_v11), "3", "tblF4806X")>
+    <InlineData(GetType(frmF4806D_v10), "X", "tblF4806X")>
+    <InlineData(GetType(frmF4806Bc_v11), "3", "tblF4806XC")>
+    <InlineData(GetType(frmF4806Dc_v10), "X", "tblF4806XC")>
+    Public Sub ReopenedFormKeepsItsNumber(ByVal editor As Type, ByVal type As String, ByVal table As String)
+        Using f As New F4806XFile
+            f.Add4806(type, 0, 0)
+            f.Sql("UPDATE tblF4806X SET BanckAccountID = 0; INSERT INTO tblF4806XC (F4806XID, F4806XType, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, TypeOfBusiness) VALUES (1, '" & type & "', 1, 'JUAN DEL PUEBLO', '581234567', 'CALLE 1', 'PONCE', 'PR', '00716', 1);")
+            Dim frm = CType(Activator.CreateInstance(editor, f.TaxReturn, 1), Control)
+            f.Container.Controls.Add(frm)
+            ' As the list does when the form is picked with its editor open.
+            F4806XFile.Run(frm, "ReloadData", 1)
+            Assert.Equal("581234567", CType(F4806XFile.Field(frm, "SocialSecurityNoTextBox"), MaskedTextBox).Text)
+            Dim paid = CType(F4806XFile.Field(frm, "F4806Paid01NumericTextBox"), Control)
+            paid.Text = "250"
+            paid.DataBindings(0).WriteValue()
+            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            Assert.Equal(250D, CDec(f.Scalar("SELECT F4806Paid01 FROM " & table)))
+        End Using
+    End Sub
+
     ''' <summary>In the 480.6B, C and D editors the social security box stands right of its label and the zip box inside the payee table.</summary>
     <Theory>
     <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B)>

@@ -792,11 +792,12 @@ Namespace dsClientDataTableAdapters
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
             Me._commandCollection(3) = New Global.System.Data.OleDb.OleDbCommand("SELECT Engaged FROM tblPayees WHERE PayeeID = ?", Me.Connection)
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand("SELECT PayeeID FROM tblPayees WHERE SocialSecurityNo = ? AND PayeeID <> ? AND EntityID = ?", Me.Connection)
+            ' The two SSN checks count the other payees with the number, grouped so that none gives no row: the callers read Nothing as no duplicate.
+            Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand("SELECT COUNT(*) FROM tblPayees WHERE SocialSecurityNo = ? AND PayeeID <> ? AND EntityID = ? GROUP BY SocialSecurityNo", Me.Connection)
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
-            Me._commandCollection(5) = New Global.System.Data.OleDb.OleDbCommand("SELECT tblPayees.PayeeID FROM tblPayees INNER JOIN tblF4806X ON tblPayees.PayeeID = tblF4806X.PayeeID WHERE tblPayees.SocialSecurityNo = ? AND tblPayees.PayeeID <> ? AND tblPayees.EntityID = ? AND tblF4806X.F4806XID <> ?", Me.Connection)
+            Me._commandCollection(5) = New Global.System.Data.OleDb.OleDbCommand("SELECT COUNT(*) FROM tblPayees INNER JOIN tblF4806X ON tblPayees.PayeeID = tblF4806X.PayeeID WHERE tblPayees.SocialSecurityNo = ? AND tblPayees.PayeeID <> ? AND tblPayees.EntityID = ? AND tblF4806X.F4806XID <> ? GROUP BY tblPayees.SocialSecurityNo", Me.Connection)
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SocialSecurityNo", Global.System.Data.OleDb.OleDbType.VarWChar))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PayeeID", Global.System.Data.OleDb.OleDbType.[Integer]))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
@@ -884,7 +885,7 @@ Namespace dsClientDataTableAdapters
             End Try
         End Function
 
-        Public Overloads Overridable Function CheckIfSSNExists(ByVal SocialSecurityNo As String, ByVal PayeeID As Integer, ByVal EntityID As Integer) As Object
+        Public Overloads Overridable Function CheckIfSSNExists(ByVal SocialSecurityNo As String, ByVal PayeeID As Integer, ByVal EntityID As Integer) As Global.System.Nullable(Of Integer)
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
             command.Parameters(0).Value = Me.ParamValue(SocialSecurityNo)
             command.Parameters(1).Value = Me.ParamValue(PayeeID)
@@ -896,9 +897,9 @@ Namespace dsClientDataTableAdapters
             Try
                 Dim returnValue As Object = command.ExecuteScalar
                 If ((returnValue Is Nothing) OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
-                    Return Nothing
+                    Return New Global.System.Nullable(Of Integer)()
                 End If
-                Return returnValue
+                Return New Global.System.Nullable(Of Integer)(CType(returnValue, Integer))
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     command.Connection.Close
@@ -906,7 +907,7 @@ Namespace dsClientDataTableAdapters
             End Try
         End Function
 
-        Public Overloads Overridable Function CheckIfSSNExistsExcludeID(ByVal SocialSecurityNo As String, ByVal PayeeID As Integer, ByVal EntityID As Integer, ByVal F4806XID As Integer) As Object
+        Public Overloads Overridable Function CheckIfSSNExistsExcludeID(ByVal SocialSecurityNo As String, ByVal PayeeID As Integer, ByVal EntityID As Integer, ByVal F4806XID As Integer) As Global.System.Nullable(Of Integer)
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(5)
             command.Parameters(0).Value = Me.ParamValue(SocialSecurityNo)
             command.Parameters(1).Value = Me.ParamValue(PayeeID)
@@ -919,9 +920,9 @@ Namespace dsClientDataTableAdapters
             Try
                 Dim returnValue As Object = command.ExecuteScalar
                 If ((returnValue Is Nothing) OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
-                    Return Nothing
+                    Return New Global.System.Nullable(Of Integer)()
                 End If
-                Return returnValue
+                Return New Global.System.Nullable(Of Integer)(CType(returnValue, Integer))
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     command.Connection.Close
