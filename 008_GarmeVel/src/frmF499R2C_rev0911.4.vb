@@ -206,73 +206,92 @@ Partial Public Class frmF499R2C_rev0911
     ''' </summary>
     Private Sub CostPensionAnnuityFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CostPensionAnnuityFlagCheckBox.CheckedChanged
         CostPensionAnnuityCorrNumericTextBox.ReadOnly = Not CostPensionAnnuityFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
     End Sub
     ''' <summary>
     ''' Each amount flag unlocks its corrected box only while checked, then recalculates so totals
-    ''' reflect the newly included or excluded line.
+    ''' reflect the newly included or excluded line. Each flag (here and in the four boxes that do
+    ''' not recalculate) pushes itself to the row first: Mono writes a check box's binding only when
+    ''' the box is validated, never when the "All" box sets it, and ComputeForm reads the row back.
     ''' </summary>
     Private Sub WagesFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WagesFlagCheckBox.CheckedChanged
         WagesCorrNumericTextBox.ReadOnly = Not WagesFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub CommissionsFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommissionsFlagCheckBox.CheckedChanged
         CommissionsCorrNumericTextBox.ReadOnly = Not CommissionsFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub AllowancesFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllowancesFlagCheckBox.CheckedChanged
         AllowancesCorrNumericTextBox.ReadOnly = Not AllowancesFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub TipsFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TipsFlagCheckBox.CheckedChanged
         TipsCorrNumericTextBox.ReadOnly = Not TipsFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub ReimbursedExpensesFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReimbursedExpensesFlagCheckBox.CheckedChanged
         ReimbursedExpensesCorrNumericTextBox.ReadOnly = Not ReimbursedExpensesFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub TaxWithheldFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxWithheldFlagCheckBox.CheckedChanged
         TaxWithheldCorrNumericTextBox.ReadOnly = Not TaxWithheldFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub RetirementFundFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetirementFundFlagCheckBox.CheckedChanged
         RetirementFundCorrNumericTextBox.ReadOnly = Not RetirementFundFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub ContCODAPlansFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContCODAPlansFlagCheckBox.CheckedChanged
         ContCODAPlansCorrNumericTextBox.ReadOnly = Not ContCODAPlansFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub SalActNo324FlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalActNo324FlagCheckBox.CheckedChanged
         SalActNo324CorrNumericTextBox.ReadOnly = Not SalActNo324FlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub SocSecWagesFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocSecWagesFlagCheckBox.CheckedChanged
         SocSecWagesCorrNumericTextBox.ReadOnly = Not SocSecWagesFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub SocSecTaxWithheldFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocSecTaxWithheldFlagCheckBox.CheckedChanged
         SocSecTaxWithheldCorrNumericTextBox.ReadOnly = Not SocSecTaxWithheldFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub MedWagesTipsFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedWagesTipsFlagCheckBox.CheckedChanged
         MedWagesTipsCorrNumericTextBox.ReadOnly = Not MedWagesTipsFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub MedTaxWithheldFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedTaxWithheldFlagCheckBox.CheckedChanged
         MedTaxWithheldCorrNumericTextBox.ReadOnly = Not MedTaxWithheldFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub SocSecTipsFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocSecTipsFlagCheckBox.CheckedChanged
         SocSecTipsCorrNumericTextBox.ReadOnly = Not SocSecTipsFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub UncSocSecTaxTipsFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UncSocSecTaxTipsFlagCheckBox.CheckedChanged
         UncSocSecTaxTipsCorrNumericTextBox.ReadOnly = Not UncSocSecTaxTipsFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     Private Sub UncMedTaxTipsFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UncMedTaxTipsFlagCheckBox.CheckedChanged
         UncMedTaxTipsCorrNumericTextBox.ReadOnly = Not UncMedTaxTipsFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
         ComputeForm()
     End Sub
     ''' <summary>
@@ -365,6 +384,7 @@ Partial Public Class frmF499R2C_rev0911
     ''' </summary>
     Private Sub F499R2W2HealthFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F499R2W2HealthFlagCheckBox.CheckedChanged
         F499R2W2HealthCorrNumericTextBox.ReadOnly = Not F499R2W2HealthFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
     End Sub
     ''' <summary>
     ''' Like the cost pension flag, this handler only locks or unlocks the box and does not
@@ -372,6 +392,7 @@ Partial Public Class frmF499R2C_rev0911
     ''' </summary>
     Private Sub F499R2W2CharitableFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F499R2W2CharitableFlagCheckBox.CheckedChanged
         F499R2W2CharitableCorrNumericTextBox.ReadOnly = Not F499R2W2CharitableFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
     End Sub
     ''' <summary>
     ''' Like the cost pension flag, this handler only locks or unlocks the box and does not
@@ -379,6 +400,7 @@ Partial Public Class frmF499R2C_rev0911
     ''' </summary>
     Private Sub F499R2W2SavingsFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F499R2W2SavingsFlagCheckBox.CheckedChanged
         F499R2W2SavingsCorrNumericTextBox.ReadOnly = Not F499R2W2SavingsFlagCheckBox.Checked
+        CType(sender, Control).DataBindings("Checked").WriteValue()
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim rptPrintpdf As New Printpdf

@@ -71,6 +71,22 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub TickingAFlagKeepsItTickedAndTakesTheCorrectedAmount()
+        Using w As New W2cFile
+            Dim id = w.AddW2c("581234567", "TORRES", 1000, 1000)
+            w.Sql("UPDATE tblF499R2cW2c SET WagesFlag = 0;")
+            Dim frm As New frmF499R2C_rev0911(w.TaxReturn, id)
+            w.Container.Controls.Add(frm)
+            frm.WagesFlagCheckBox.Checked = True
+            Assert.True(frm.WagesFlagCheckBox.Checked AndAlso Not frm.WagesCorrNumericTextBox.ReadOnly)
+            frm.WagesCorrNumericTextBox.Text = "1,250.00"
+            W2cFile.Run(frm, "NumericTextBox_Validating", frm.WagesCorrNumericTextBox, New System.ComponentModel.CancelEventArgs)
+            W2cFile.Run(frm, "btnSave_Click", Nothing, EventArgs.Empty)
+            Assert.True("250|1250" = CStr(w.Scalar("SELECT WagesDiff || '|' || TotalWagesCorr FROM tblF499R2cW2c")), String.Join("|", w.Messages))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditorDifferenceColumnFitsItsPanel()
         Using w As New W2cFile
             Dim frm As New frmF499R2C_rev0911(w.TaxReturn, w.AddW2c("581234567", "TORRES", 1000, 1000))
