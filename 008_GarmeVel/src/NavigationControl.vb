@@ -224,11 +224,10 @@ Public Class NavigationControl
     End Sub
 
     ''' <summary>
-    ''' Prints the checked rows in the saved sort order, followed by Print. Also wired to the
-    ''' toolbar's HaciendasCopyToolStripMenuItem1. The other three print handlers repeat these steps
-    ''' and differ only in the final Print call, so keep changes in step.
+    ''' Prints the checked rows in the saved sort order, followed by Print. The other three print
+    ''' handlers repeat these steps and differ only in the final Print call, so keep changes in step.
     ''' </summary>
-    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, HaciendasCopyToolStripMenuItem1.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' Commits a checkbox still being edited so it is seen as selected.
         FormsDataGridView.EndEdit()
         Dim pb As New VALRENO.Utilities.ProgressBar(GetTextLanguage("Preparing for Print", "Preparando para impresión"), 0, 100, 1)
@@ -307,10 +306,10 @@ Public Class NavigationControl
     End Sub
 
     ''' <summary>
-    ''' Hacienda's copy from the settings menu. Same steps as btnPrint_Click, ending in
-    ''' PrintHaciendaCopy.
+    ''' Hacienda's copy from the settings menu and the toolbar's Print menu. Same steps as
+    ''' btnPrint_Click, ending in PrintHaciendaCopy.
     ''' </summary>
-    Private Sub HaciendasCopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HaciendasCopyToolStripMenuItem.Click
+    Private Sub HaciendasCopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HaciendasCopyToolStripMenuItem.Click, HaciendasCopyToolStripMenuItem1.Click
         FormsDataGridView.EndEdit()
         Dim pb As New VALRENO.Utilities.ProgressBar(GetTextLanguage("Preparing for Print", "Preparando para impresión"), 0, 100, 1)
         pb.progressMax = 5 + FormsDataGridView.Rows.Count

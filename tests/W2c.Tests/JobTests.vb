@@ -138,7 +138,7 @@ Public Class JobTests
             w.AddW2c("582345678", "ORTIZ", 2000, 2500)
             Dim n = Nav(w)
             n.FormsDataGridView.Rows(1).Cells(n.optSelected.Index).Value = True
-            W2cFile.Run(n, "HaciendasCopyToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            n.HaciendasCopyToolStripMenuItem1.PerformClick()
             Application.DoEvents() : Threading.Thread.Sleep(200) : Application.DoEvents()
             Dim rpt = Assert.IsType(Of rpt499R_2cW2cCopyA)(W2cFile.Field(w.Previews.Single(), "_report"))
             Dim rows = rpt.DataSource.Tables("tblF499R2cW2c_rpt").Rows
