@@ -74,7 +74,7 @@ Partial Public Class dsClientData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnMunID = New Global.System.Data.DataColumn("MunID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMunID = New Global.System.Data.DataColumn("MunID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMunID)
             Me.columnMunCode = New Global.System.Data.DataColumn("MunCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMunCode)

@@ -264,7 +264,6 @@ Partial Class frm4806B1_rev0907
         'CustomPanel3
         '
         Me.CustomPanel3.Controls.Add(Me.HeaderTextLabel)
-        Me.CustomPanel3.Controls.Add(Me.Panel2)
         Me.CustomPanel3.Dock = System.Windows.Forms.DockStyle.Top
         Me.CustomPanel3.Name = "CustomPanel3"
         Me.CustomPanel3.Size = New System.Drawing.Size(900, 40)
@@ -283,9 +282,9 @@ Partial Class frm4806B1_rev0907
         Me.Panel2.Controls.Add(Me.btnSave)
         Me.Panel2.Controls.Add(Me.btnPrint)
         Me.Panel2.Controls.Add(Me.btnCancel)
-        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(260, 40)
+        Me.Panel2.Size = New System.Drawing.Size(900, 40)
         '
         'btnSave
         '
@@ -3058,6 +3057,7 @@ Partial Class frm4806B1_rev0907
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.CustomPanel3)
         Me.Name = "frm4806B1_rev0907"
         Me.Size = New System.Drawing.Size(920, 700)

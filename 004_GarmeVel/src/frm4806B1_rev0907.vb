@@ -110,6 +110,8 @@ Partial Public Class frm4806B1_rev0907
         ComputeForm()
     End Sub
     Private Sub frm4806B1_rev0907_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The municipal list is bound by now: show the company's municipality in it.
+        Me.TblBasicInfoBindingSource.ResetCurrentItem()
         ComputeForm()
     End Sub
     'Added 10/02/08
@@ -227,7 +229,7 @@ Partial Public Class frm4806B1_rev0907
         CEGerror.SetError(Me.CompanyIndustrialCodeTextBox, ErrorDescription)
         '--Municipal Code
         ErrorDescription = ""
-        If CompanyMuninIDComboBox.SelectedValue = "" Then
+        If CStr(CompanyMuninIDComboBox.SelectedValue) = "" Then
             countErrors += 1
             ErrorDescription = GetTextLanguage("Please include the municipal code.", "Favor de incluir el código municipal.")
         End If

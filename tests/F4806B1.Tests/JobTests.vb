@@ -183,4 +183,25 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>As the IEL host shows it (header hidden), the form keeps Save, Print and Cancel; it shows the company's municipality; Print saves and fills the form from the 480.6B stored.</summary>
+    <Fact>
+    Public Sub ShowsItsButtonsUnderIELAndPrints()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806X (EntityID, PayeeID, F4806XType, F4806Paid01, F4806With01) VALUES (1, 1, '3', 10000, 700), (1, 1, '3', 5000, 350);" &
+                  "INSERT INTO tblF4806B1 (EntityID, F4806B1_C5_L01, TaxPaid01, TaxWith01, TaxDep01, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 1050, 15000, 1050, 1050, 2, 'SERVICES');")
+            f.Template("F4806B1_rev2311.pdf", "F4806B1_C1_L01", "F4806B1_C2_L01", "MunicipalCode")
+            f.Nav()
+            Dim frm = CType(f.Container.Controls(0), frm4806B1_rev0907)
+            Application.DoEvents()
+            Assert.Equal("San Juan", CType(F4806B1File.Field(frm, "CompanyMuninIDComboBox"), ComboBox).Text)
+            Assert.All({"btnSave", "btnPrint", "btnCancel"}, Sub(n) Assert.True(CType(F4806B1File.Field(frm, n), Button).Visible, n))
+            CType(F4806B1File.Field(frm, "btnPrint"), Button).PerformClick()
+            Assert.Empty(f.Messages)
+            Dim text = F4806B1File.LastPdfText()
+            Assert.Contains("15000", text.Replace(",", ""))
+            Assert.Contains("1050", text.Replace(",", ""))
+            Assert.Contains("65", text)
+        End Using
+    End Sub
+
 End Class
