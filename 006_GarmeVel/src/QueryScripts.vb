@@ -16,8 +16,8 @@ Public Class QueryScripts
                "tblF4807C.optFormDist, tblF4807C.optPlan, tblF4807C.Paid1, tblF4807C.Paid2, " & _
                "tblF4807C.Paid3, tblF4807C.Paid4, tblF4807C.Paid5, tblF4807C.Paid6, tblF4807C.Paid7, " & _
                "tblF4807C.Paid8, tblF4807C.Paid9, tblF4807C.Paid10, tblF4807C.Paid11, tblF4807C.Paid12, " & _
-               "tblF4807C.Paid13, tblF4807C.Paid14A, tblF4807C.Paid14B, tblF4807C.Paid14C, " & _
-               "tblF4807C.Paid14D, tblF4807C.Paid14E, tblF4807C.DistributionCode, tblF4807C.ControlNo, " & _
+               "tblF4807C.Paid13, tblF4807C.Paid14, tblF4807C.Paid15A, tblF4807C.Paid15B, tblF4807C.Paid15C, " & _
+               "tblF4807C.Paid15D, tblF4807C.Paid15E, tblF4807C.DistributionCode, tblF4807C.ControlNo, " & _
                "False AS F4807CAmended, tblF4807C.AmendedDate, '' AS TC_107 " & _
                "FROM ((tblF4807C LEFT JOIN tblF4807Cc ON tblF4807C.F4807CID = tblF4807Cc.F4807CID) " & _
                "INNER JOIN tblPayees ON tblF4807C.PayeeID = tblPayees.PayeeID) " & _
@@ -35,8 +35,8 @@ Public Class QueryScripts
                "tblF4807Cc.TypeOfBusiness, tblF4807Cc.BankAcctNumber, tblF4807Cc.optFormDist, " & _
                "tblF4807Cc.optPlan, tblF4807Cc.Paid1, tblF4807Cc.Paid2, tblF4807Cc.Paid3, tblF4807Cc.Paid4, " & _
                "tblF4807Cc.Paid5, tblF4807Cc.Paid6, tblF4807Cc.Paid7, tblF4807Cc.Paid8, tblF4807Cc.Paid9, " & _
-               "tblF4807Cc.Paid10, tblF4807Cc.Paid11, tblF4807Cc.Paid12, tblF4807Cc.Paid13, tblF4807Cc.Paid14A, " & _
-               "tblF4807Cc.Paid14B, tblF4807Cc.Paid14C, tblF4807Cc.Paid14D, tblF4807Cc.Paid14E, " & _
+               "tblF4807Cc.Paid10, tblF4807Cc.Paid11, tblF4807Cc.Paid12, tblF4807Cc.Paid13, tblF4807Cc.Paid14, " & _
+               "tblF4807Cc.Paid15A, tblF4807Cc.Paid15B, tblF4807Cc.Paid15C, tblF4807Cc.Paid15D, tblF4807Cc.Paid15E, " & _
                "tblF4807Cc.DistributionCode, tblF4807Cc.ControlNumber, True AS F4807CAmended, " & _
                "tblF4807Cc.AmendedDate, '' AS TC_107 " & _
                "FROM tblF4807C INNER JOIN tblF4807Cc ON tblF4807C.F4807CID = tblF4807Cc.F4807CID;"

@@ -111,14 +111,16 @@ Module modUtilities
     End Property
 
     ''' <summary>
-    ''' Creates tblF4807C and its corrections table tblF4807Cc from the typed dataset's schema.
+    ''' Creates tblF4807C and its corrections table tblF4807Cc from the typed dataset's schema, then
+    ''' the saved queries of QueryScripts that the e-file, export and reports read.
     ''' </summary>
     Public Function MyCreateStructure(ByVal Connection As OleDbConnection) As Boolean
         Dim COAFunc As New VALRENO.Utilities.Functions
         Dim DBFunc As New VALRENO.Utilities.OledbDatabases(Connection)
         Dim dstable As New dsClientData
-        For Each table As DataTable In {dstable.tblF4807C, dstable.tblF4807Cc}
-            If DBFunc.ExecuteSQLStatement(COAFunc.GenerateTableScript(table)) = False Then
+        Dim Query As New QueryScripts
+        For Each statement As String In {COAFunc.GenerateTableScript(dstable.tblF4807C), COAFunc.GenerateTableScript(dstable.tblF4807Cc), Query.qryF4807C_NoCorr, Query.qryF4807C_Corr, Query.qryF4807C_ElectronicFiling}
+            If DBFunc.ExecuteSQLStatement(statement) = False Then
                 MyErrorHandler(DBFunc.returnedException)
                 Return False
             End If
