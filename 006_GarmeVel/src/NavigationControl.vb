@@ -26,7 +26,7 @@ Partial Public Class NavigationControl
     Public Sub New(ByVal theTaxReturn As Object)
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
-        ' The print split button starts hidden and is shown only in the IEL branch.
+        ' The print split button starts hidden and is shown in the IEL and withholding branches.
         PrintStripButton1.Visible = False
 
         ' Add any initialization after the InitializeComponent() call.
@@ -46,6 +46,7 @@ Partial Public Class NavigationControl
             Me.EntityID = aTaxReturn.EntityID
             AddHandler MyHost2.OnEntitySelectedChanged, AddressOf LoadData
             Me.FromExistingPayeeToolStripMenuItem.Visible = True
+            PrintStripButton1.Visible = True
         Else
             Dim aTaxReturn As IELTaxReturn = DirectCast(theTaxReturn, IELTaxReturn)
             Me.Connection = aTaxReturn.FileConnection

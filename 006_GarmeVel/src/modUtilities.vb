@@ -112,7 +112,8 @@ Module modUtilities
 
     ''' <summary>
     ''' Creates tblF4807C and its corrections table tblF4807Cc from the typed dataset's schema, then
-    ''' the saved queries of QueryScripts that the e-file, export and reports read.
+    ''' the saved queries of QueryScripts that the e-file, export and reports read; under the
+    ''' withholding host also the sort settings and control numbers tables when the file lacks them.
     ''' </summary>
     Public Function MyCreateStructure(ByVal Connection As OleDbConnection) As Boolean
         Dim COAFunc As New VALRENO.Utilities.Functions
@@ -125,6 +126,14 @@ Module modUtilities
                 Return False
             End If
         Next
+        If MyHostType = ReturnType.PARENT Then
+            For Each table As DataTable In {dstable.tblSortSettings, dstable.tblControlNumbers}
+                If Not DBFunc.TableExists(table.TableName) AndAlso Not DBFunc.ExecuteSQLStatement(COAFunc.GenerateTableScript(table)) Then
+                    MyErrorHandler(DBFunc.returnedException)
+                    Return False
+                End If
+            Next
+        End If
         Return True
     End Function
 
