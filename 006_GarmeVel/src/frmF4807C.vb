@@ -301,6 +301,8 @@ Public Class frmF4807C
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' The container is cleared only if unsaved changes were saved or discarded.
         If CloseForm() = False Then Exit Sub '--> Check if the form is ok to close
+        ' Already asked: leaving the cleared editor must not ask again.
+        CausesValidation = False
         MyTaxReturnContainer(TaxReturn).Controls.Clear()
     End Sub
 

@@ -22,6 +22,8 @@ Public Class F4807CFile
     Public ReadOnly Container As New Panel With {.Dock = DockStyle.Fill}
     Public ReadOnly Window As New Form With {.Width = 1000, .Height = 800}
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The answer where Yes/No is offered (Yes unless a test says otherwise).</summary>
+    Public Answer As DialogResult = DialogResult.Yes
     Private ReadOnly Handler As New VALRENO.Utilities.ErrorHandler With {.Title = "F4807C test error"}
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
@@ -80,7 +82,7 @@ Public Class F4807CFile
             Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
             Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", flags)?.GetValue(f)))
             Dim buttons = CType(If(f.GetType().GetField("msgbox_buttons", flags)?.GetValue(f), MessageBoxButtons.OK), MessageBoxButtons)
-            f.DialogResult = If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK)
+            f.DialogResult = If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, Answer, DialogResult.OK)
         Next
     End Sub
 

@@ -94,6 +94,27 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Cancel on a new form asks once whether to save; No closes the editor.</summary>
+    <Fact>
+    Public Sub Cancel_AsksOnce()
+        Using f As New F4807CFile
+            f.Answer = DialogResult.No
+            f.Window.Controls.Add(New TextBox) ' where the focus goes once the editor is closed
+            Dim frm As New frmF4807C(f.TaxReturn)
+            OpenaForm(f.TaxReturn, frm)
+            Application.DoEvents()
+            frm.Controls.Find("NameTextBox", True).Single().Focus()
+            Assert.True(frm.ContainsFocus)
+            Click(frm, "btnCancel_Click")
+            For i = 1 To 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            Assert.Single(f.Messages, Function(m) m.Contains("guardar los cambios"))
+            Assert.Empty(f.Container.Controls)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub NewForm_WithholdingBelowRate_IsNotSaved()
         Using f As New F4807CFile
