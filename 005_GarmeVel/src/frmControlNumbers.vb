@@ -47,6 +47,12 @@ Public Class frmControlNumbers
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
         TblControlNumbersDataGridView.EndEdit()
+        ' The grid's new row holding the typed range is added to the table (as the bank accounts screen does).
+        BindingContext(DsClientData.tblControlNumbers).EndCurrentEdit()
+        ' Rows with neither From nor To (the empty new row Mono's grid commits) are dropped, not saved.
+        For Each blank As DataRow In DsClientData.tblControlNumbers.Select("ISNULL(ControlFrom, '') = '' AND ISNULL(ControlTo, '') = ''")
+            blank.Delete()
+        Next
         For Each row As dsClientData.tblControlNumbersRow In DsClientData.tblControlNumbers.Rows
             If row.RowState = DataRowState.Deleted Then Continue For
             If row.IsControlFromNull OrElse row.IsControlToNull OrElse Not IsNumeric(row.ControlFrom) OrElse Not IsNumeric(row.ControlTo) OrElse CLng(row.ControlFrom) > CLng(row.ControlTo) Then

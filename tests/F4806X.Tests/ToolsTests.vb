@@ -1,0 +1,29 @@
+Imports GarmeVel
+Imports Xunit
+
+''' <summary>The panel's tools menu and import jobs, which the withholding host offers (hidden under IEL).</summary>
+Public Class ToolsTests
+
+    ''' <summary>The range typed in the control-number screen's grid is saved (not its new row, nor the empty row Mono's grid commits).</summary>
+    <Fact>
+    Public Sub ControlNumbersScreenSavesTheRangeTypedInItsGrid()
+        Using f As New F4806XFile
+            Dim frm As New frmControlNumbers(f.TaxReturn, "2")
+            Dim cn = CType(F4806XFile.Field(frm, "DsClientData"), dsClientData).tblControlNumbers
+            frm.Show()
+            ' Typed into the grid's new row as the user types it: a cell, Tab, the next cell.
+            Dim grid = frm.TblControlNumbersDataGridView
+            For Each cell In {"ControlFrom=1000001", "ControlTo=1000010"}
+                grid.CurrentCell = grid.Rows(If(grid.CurrentRow Is Nothing, grid.NewRowIndex, grid.CurrentRow.Index)).Cells(cell.Split("="c)(0))
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = cell.Split("="c)(1)
+                grid.NotifyCurrentCellDirty(True)
+            Next
+            F4806XFile.Run(frm, "btnSave_Click", frm, EventArgs.Empty)
+            Assert.Empty(f.Messages)
+            Assert.Equal("1000001|1000010|1000001", f.Scalar("SELECT group_concat(ControlFrom || '|' || ControlTo || '|' || ControlMax, ';') FROM tblControlNumbers"))
+            frm.Close()
+        End Using
+    End Sub
+
+End Class
