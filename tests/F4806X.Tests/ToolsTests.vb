@@ -26,4 +26,19 @@ Public Class ToolsTests
         End Using
     End Sub
 
+    ''' <summary>Hacienda's copy of a ticked correction (the corrections' tools menu) prints the correction's payee.</summary>
+    <Fact>
+    Public Sub HaciendasCopyOfACorrectionPrintsItsPayee()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806Ac)
+            f.Add4806("2", 100, 0, "000000500")
+            f.Sql("UPDATE tblF4806X SET EFiled = -1; INSERT INTO tblF4806XC (F4806XID, F4806XType, PayeeID, Name, SocialSecurityNo, F4806Paid01, AmendedDate) VALUES (1, '2', 1, 'JUAN DEL PUEBLO', '581234567', 150, '12/15/2011');")
+            Dim nav = f.Nav()
+            Dim grid = CType(F4806XFile.Field(nav, "FormsDataGridView"), DataGridView)
+            grid.Rows(0).Cells("optSelected").Value = True
+            F4806XFile.Run(nav, "PrintHaciendasCopyToolStripMenuItem1_Click", nav, EventArgs.Empty)
+            Dim row As DataRow = f.WaitReport().Tables("tblF4806X_rpt").Rows(0)
+            Assert.Equal("JUAN DEL PUEBLO|581234567|150", row("Name") & "|" & row("SocialSecurityNo") & "|" & CInt(row("F4806Paid01")))
+        End Using
+    End Sub
+
 End Class
