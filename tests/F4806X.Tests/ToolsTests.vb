@@ -41,4 +41,23 @@ Public Class ToolsTests
         End Using
     End Sub
 
+    ''' <summary>The list paints the corrections yellow as amended, not the originals.</summary>
+    <Fact>
+    Public Sub ListPaintsOnlyCorrectionsAsAmended()
+        Using f As New F4806XFile
+            f.Add4806("2", 100, 0)
+            f.Sql("INSERT INTO tblF4806XC (F4806XID, F4806XType, PayeeID, Name, SocialSecurityNo, AmendedDate) VALUES (1, '2', 1, 'JUAN DEL PUEBLO', '581234567', '12/15/2011');")
+            Dim nav = f.Nav()
+            Dim grid = CType(F4806XFile.Field(nav, "FormsDataGridView"), DataGridView)
+            Dim colors As New List(Of Color)
+            For Each shown In {"OrigAmend = 1", "OrigAmend = 2"}
+                CType(F4806XFile.Field(nav, "TblF4806XGridViewBindingSource"), BindingSource).Filter = shown
+                Dim e As New DataGridViewCellFormattingEventArgs(2, 0, "", GetType(String), New DataGridViewCellStyle)
+                F4806XFile.Run(nav, "FormsDataGridView_CellFormatting", grid, e)
+                colors.Add(e.CellStyle.BackColor)
+            Next
+            Assert.Equal({Color.Empty, Color.Yellow}, colors)
+        End Using
+    End Sub
+
 End Class

@@ -1388,7 +1388,7 @@ Namespace dsClientDataTableAdapters
 
         Private Sub InitCommandCollection()
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
-            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand("SELECT x.F4806XID, p.Name, p.SocialSecurityNo, p.PayeeCode, x.F4806XType, x.ControlNumber, a.AcctNumber, a.AcctDesc, x.EFiled, 1 AS OrigAmend, '' AS Amended FROM (tblF4806X x INNER JOIN tblPayees p ON x.PayeeID = p.PayeeID) LEFT JOIN tblPayeesAccts a ON x.BanckAccountID = a.AcctID WHERE x.EntityID = ?", Me.Connection)
+            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand("SELECT x.F4806XID, p.Name, p.SocialSecurityNo, p.PayeeCode, x.F4806XType, x.ControlNumber, a.AcctNumber, a.AcctDesc, x.EFiled, 1 AS OrigAmend, NULL AS Amended FROM (tblF4806X x INNER JOIN tblPayees p ON x.PayeeID = p.PayeeID) LEFT JOIN tblPayeesAccts a ON x.BanckAccountID = a.AcctID WHERE x.EntityID = ?", Me.Connection)
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand("SELECT c.F4806XcID AS F4806XID, c.Name, c.SocialSecurityNo, c.PayeeCode, c.F4806XType, c.ControlNumber, c.BankAcctNumber AS AcctNumber, '' AS AcctDesc, c.EFiled, 2 AS OrigAmend, c.AmendedDate AS Amended FROM tblF4806XC c INNER JOIN tblF4806X x ON c.F4806XID = x.F4806XID WHERE x.EntityID = ?", Me.Connection)
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EntityID", Global.System.Data.OleDb.OleDbType.[Integer]))
