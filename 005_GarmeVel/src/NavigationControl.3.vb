@@ -392,7 +392,8 @@ Partial Public Class NavigationControl
             ' OLE DB binds "?" parameters by position, not by name, so the one added below must
             ' stay the only parameter.
             Dim Adp As New OleDbDataAdapter("SELECT * FROM tblSortSettings WHERE TableName=? ORDER BY SortOrder", Connection)
-            Adp.SelectCommand.Parameters.AddWithValue("TableName", DsClientData.tblF4806X.TableName)
+            ' The form's name ("480.6A" for 480.6A and its corrections), under which the settings save the sort and the payee's copy reads it.
+            Adp.SelectCommand.Parameters.AddWithValue("TableName", Strings.Left(cmbFormType.Text, 6))
 
             Dim SortText As String = ""
             DsClientData.tblSortSettings.Clear()

@@ -68,7 +68,8 @@ Partial Public Class NavigationControl
             Dim dvwTemp = New DataView(dsTemp.Tables("tblF4806X_rpt"))
 
             Dim daSortSettings As New OleDbDataAdapter("SELECT * FROM tblSortSettings WHERE TableName=? ORDER BY SortOrder", Connection)
-            daSortSettings.SelectCommand.Parameters.AddWithValue("@TableName", DsClientData.tblF4806X.TableName)
+            ' The form's name ("480.6A" for 480.6A and its corrections), under which the settings save the sort and the payee's copy reads it.
+            daSortSettings.SelectCommand.Parameters.AddWithValue("@TableName", Strings.Left(cmbFormType.Text, 6))
             Dim strSortExpression As String = ""
             DsClientData.tblSortSettings.Clear()
             daSortSettings.Fill(DsClientData.tblSortSettings)
@@ -161,7 +162,7 @@ Partial Public Class NavigationControl
             Dim dvwTemp = New DataView(dsTemp.Tables("tblF4806X_rpt"))
 
             Dim daSortSettings As New OleDbDataAdapter("SELECT * FROM tblSortSettings WHERE TableName=? ORDER BY SortOrder", Connection)
-            daSortSettings.SelectCommand.Parameters.AddWithValue("@TableName", DsClientData.tblF4806X.TableName)
+            daSortSettings.SelectCommand.Parameters.AddWithValue("@TableName", Strings.Left(cmbFormType.Text, 6))
             Dim strSortExpression As String = ""
             DsClientData.tblSortSettings.Clear()
             daSortSettings.Fill(DsClientData.tblSortSettings)

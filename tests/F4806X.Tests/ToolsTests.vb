@@ -60,4 +60,23 @@ Public Class ToolsTests
         End Using
     End Sub
 
+    ''' <summary>Hacienda's copy prints in the order saved in the settings' sort for the form (as the payee's copy does).</summary>
+    <Fact>
+    Public Sub HaciendasCopyFollowsTheFormsSortSettings()
+        Using f As New F4806XFile
+            f.Sql("INSERT INTO tblPayees (PayeeID, EntityID, Name, SocialSecurityNo, TypeOfBusiness) VALUES (2, 1, 'ANA ARROYO', '589876543', 1);" &
+                  "INSERT INTO tblSortSettings (TableName, FieldName, SortOrder) VALUES ('480.6A', 'Name', 1);")
+            f.Add4806("2", 100, 0)
+            f.Add4806("2", 200, 0)
+            f.Sql("UPDATE tblF4806X SET PayeeID = 2 WHERE F4806XID = 2;")
+            Dim nav = f.Nav()
+            For Each row As DataGridViewRow In CType(F4806XFile.Field(nav, "FormsDataGridView"), DataGridView).Rows
+                row.Cells("optSelected").Value = True
+            Next
+            F4806XFile.Run(nav, "PrintHaciendasCopyToolStripMenuItem_Click", nav, EventArgs.Empty)
+            Dim rows = f.WaitReport().Tables("tblF4806X_rpt").Rows
+            Assert.Equal("ANA ARROYO|JUAN DEL PUEBLO", rows(0)("Name") & "|" & rows(1)("Name"))
+        End Using
+    End Sub
+
 End Class
