@@ -1,7 +1,7 @@
 Imports GarmeVel
 Imports Xunit
 
-''' <summary>The panel's tools menu and import jobs, which the withholding host offers (hidden under IEL).</summary>
+''' <summary>The panel's tools, list and print jobs the withholding host offers (its tools menus are hidden under IEL).</summary>
 Public Class ToolsTests
 
     ''' <summary>The range typed in the control-number screen's grid is saved (not its new row, nor the empty row Mono's grid commits).</summary>
