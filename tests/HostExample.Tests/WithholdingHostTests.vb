@@ -4,7 +4,7 @@ Imports GarmeVel
 Imports GarmeVel.PluginInterface
 Imports Xunit
 
-''' <summary>480.7C under the withholding host's contract (WithholdingReturn), on the data file the example host creates.</summary>
+''' <summary>480.7C and 480.6A-D under the withholding host's contract (WithholdingReturn), on the data file the example host creates.</summary>
 Public Class WithholdingHostTests
 
     Private Shared ReadOnly F4807C As Assembly = Assembly.Load("GarmeVel.F4807C")
@@ -43,6 +43,26 @@ Public Class WithholdingHostTests
         Assert.True(print.Available AndAlso print.DropDownItems("PrintHaciendasCopyToolStripMenuItem").Available)
         taxReturn.CloseConnection()
         Directory.Delete(folder, True)
+    End Sub
+
+    ''' <summary>The tools' validation reads the host's company row whole (its physical address, industrial code and type of business).</summary>
+    <Fact>
+    Public Sub ValidationPassesTheHostsCompanyRow()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Try
+            Dim f4806x As Assembly = Assembly.Load("GarmeVel.F4806X")
+            Dim plugin As PluginInterface.WithholdingReturn = Activator.CreateInstance(f4806x.GetType("GarmeVel.PluginInterface.Plugin", True))
+            plugin.Host = New Global.HostExample.WithholdingHost(folder)
+            plugin.Initialize()
+            Dim taxReturn = Global.HostExample.HostExample.OpenBlank(New InformativeTaxReturn(Path.Combine(folder, "Withholding.dat")), Global.HostExample.HostExample.WithholdingTables, "WithholdingHost.sql")
+            Assert.True(plugin.CreateStructure(taxReturn))
+            Dim filing As Object = Activator.CreateInstance(f4806x.GetType("GarmeVel.ElectronicFiling", True), taxReturn)
+            Assert.True(CBool(filing.GetType().GetMethod("ValidBasicInformation").Invoke(filing, Nothing)))
+            taxReturn.CloseConnection()
+        Finally
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 
 End Class
