@@ -3460,6 +3460,9 @@ Partial Public Class dsClientData
     Partial Public Class tblRptF499R2W2DataTable
         Inherits Global.System.Data.TypedTableBase(Of tblRptF499R2W2Row)
 
+        ''' <summary>The seven columns of tblF499R2W2 the report adapter selects under the names the code hides.</summary>
+        Friend Shared ReadOnly HiddenColumns() As String = {"F483U5I4CktDdrOlbma", "F410W0R6ZmbKpnUnyAqhgptuz", "F480X4N4XszGqoIexf", "F458F4L0AgbNqkNaqHxgTzpt", "F402J6M5OhlGujZpsTmdw", "F489A8K3VwvDzeQU241", "F414T4P7KzwPqlZxdjmkyj"}
+
         Private columnF499R2W2ID As Global.System.Data.DataColumn
         Private columnEntityID As Global.System.Data.DataColumn
         Private columnF499R2W2ControlNumber As Global.System.Data.DataColumn
@@ -4091,7 +4094,7 @@ Partial Public Class dsClientData
             MyBase.Columns.Add(Me.columnPhoneNumber)
             ' The report adapter's selects name seven columns the code hides; they are held under
             ' those names as written. Amounts a select leaves out read 0.
-            For Each hidden As String In {"F483U5I4CktDdrOlbma", "F410W0R6ZmbKpnUnyAqhgptuz", "F480X4N4XszGqoIexf", "F458F4L0AgbNqkNaqHxgTzpt", "F402J6M5OhlGujZpsTmdw", "F489A8K3VwvDzeQU241", "F414T4P7KzwPqlZxdjmkyj"}
+            For Each hidden As String In HiddenColumns
                 MyBase.Columns.Add(hidden, GetType(Decimal))
             Next
             For Each column As Global.System.Data.DataColumn In MyBase.Columns

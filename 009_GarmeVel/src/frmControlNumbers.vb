@@ -81,7 +81,8 @@ Public Class frmControlNumbers
         Me.TblControlNumbersBindingSource.EndEdit()
 
         For Each objRow In Me.DsClientData.tblControlNumbers.Rows
-            If objRow.RowState <> DataRowState.Unchanged Then
+            ' A row still missing From or To (one cell typed so far) is left as it is.
+            If objRow.RowState <> DataRowState.Unchanged AndAlso Not objRow.IsNull("ControlFrom") AndAlso Not objRow.IsNull("ControlTo") Then
                 ControlFrom = CInt(objRow.ControlFrom)
                 ControlTo = CInt(objRow.ControlTo)
                 objRow.ControlForm = Me.DsClientData.tblF499R2W2.TableName
@@ -96,6 +97,10 @@ Public Class frmControlNumbers
         Me.TblControlNumbersDataGridView.Refresh()
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        ' Rows left with no From (the grid's empty new rows) are dropped, not saved.
+        For Each blank As dsClientData.tblControlNumbersRow In Me.DsClientData.tblControlNumbers.Select()
+            If blank.IsNull("ControlFrom") Then blank.Delete()
+        Next
         Dim blnDoUpdate As Boolean = True
         Dim NewControlNumber As Boolean = False
         Dim blnDoReAssign As Boolean = False

@@ -99,12 +99,16 @@ Module modUtilities
     End Property
 
     ''' <summary>
-    ''' Creates tblF499R2W2 from the typed dataset's schema.
+    ''' Creates tblF499R2W2 from the typed dataset's schema, with the report's hidden-name columns.
     ''' </summary>
     Public Function MyCreateStructure(ByVal Connection As OleDbConnection) As Boolean
         Dim COAFunc As New VALRENO.Utilities.Functions
         Dim DBFunc As New VALRENO.Utilities.OledbDatabases(Connection)
         Dim dstable As New dsClientData
+        ' The table also holds the columns the report adapter selects under the names the code hides.
+        For Each hidden As String In dsClientData.tblRptF499R2W2DataTable.HiddenColumns
+            dstable.tblF499R2W2.Columns.Add(hidden, GetType(Decimal))
+        Next
         If DBFunc.ExecuteSQLStatement(COAFunc.GenerateTableScript(dstable.tblF499R2W2)) = False Then
             MyErrorHandler(DBFunc.returnedException)
             Return False

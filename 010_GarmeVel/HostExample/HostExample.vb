@@ -40,10 +40,10 @@ Public Module HostExample
     End Sub
 
     ''' <summary>
-    ''' The payroll and annual hosts' own tables (employees and payrolls), which the plugins' transfers
+    ''' The payroll and annual hosts' own tables (employees, payrolls, control number ranges, sort settings), which the plugins' transfers
     ''' read. Their shapes are those of the program's schema scripts (Schema\*.sql next to this program).
     ''' </summary>
-    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog"}
+    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog", "tblControlNumbers", "tblSortSettings"}
 
     ''' <summary>
     ''' The withholding host's own company information, payees, import log and saved queries by form line, from the schema
