@@ -7450,6 +7450,7 @@ Partial Public Class dsClientData
 
                 Public Property DatePenStart() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.DatePenStartColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.DatePenStartColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7684,6 +7685,7 @@ Partial Public Class dsClientData
 
                 Public Property SocialSecurityNo() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.SocialSecurityNoColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.SocialSecurityNoColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7697,6 +7699,7 @@ Partial Public Class dsClientData
 
                 Public Property FirstName() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.FirstNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.FirstNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7710,6 +7713,7 @@ Partial Public Class dsClientData
 
                 Public Property MiddleName() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.MiddleNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.MiddleNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7723,6 +7727,7 @@ Partial Public Class dsClientData
 
                 Public Property LastFather() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.LastFatherColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.LastFatherColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7736,6 +7741,7 @@ Partial Public Class dsClientData
 
                 Public Property LastMother() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.LastMotherColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.LastMotherColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7749,6 +7755,7 @@ Partial Public Class dsClientData
 
                 Public Property Address1() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.Address1Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.Address1Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -7762,6 +7769,7 @@ Partial Public Class dsClientData
 
                 Public Property Address2() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.Address2Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.Address2Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -7775,6 +7783,7 @@ Partial Public Class dsClientData
 
                 Public Property City() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.CityColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.CityColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7788,6 +7797,7 @@ Partial Public Class dsClientData
 
                 Public Property State() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.StateColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.StateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7801,6 +7811,7 @@ Partial Public Class dsClientData
 
                 Public Property ZipCode() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.ZipCodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.ZipCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7827,6 +7838,7 @@ Partial Public Class dsClientData
 
                 Public Property F499R2W2ControlNumber() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.F499R2W2ControlNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.F499R2W2ControlNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7840,6 +7852,7 @@ Partial Public Class dsClientData
 
                 Public Property GroupCode() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.GroupCodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.GroupCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7892,6 +7905,7 @@ Partial Public Class dsClientData
 
                 Public Property Sex() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.SexColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.SexColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7905,6 +7919,7 @@ Partial Public Class dsClientData
 
                 Public Property LicenseNumber() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.LicenseNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.LicenseNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7931,6 +7946,7 @@ Partial Public Class dsClientData
 
                 Public Property CFSECode() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.CFSECodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.CFSECodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -8126,6 +8142,7 @@ Partial Public Class dsClientData
 
                 Public Property EmployeeNumber() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.EmployeeNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.EmployeeNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
