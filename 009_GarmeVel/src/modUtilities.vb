@@ -107,7 +107,7 @@ Module modUtilities
         Dim dstable As New dsClientData
         ' The table also holds the columns the report adapter selects under the names the code hides.
         For Each hidden As String In dsClientData.tblRptF499R2W2DataTable.HiddenColumns
-            dstable.tblF499R2W2.Columns.Add(hidden, GetType(Decimal))
+            dstable.tblF499R2W2.Columns.Add(hidden, GetType(Decimal)).DefaultValue = 0D
         Next
         If DBFunc.ExecuteSQLStatement(COAFunc.GenerateTableScript(dstable.tblF499R2W2)) = False Then
             MyErrorHandler(DBFunc.returnedException)

@@ -149,12 +149,15 @@ Public Class Functions
 
     ''' <summary>
     ''' The CREATE TABLE statement (Access SQL) for a typed table: its columns with their types
-    ''' and text sizes, and its primary key.
+    ''' and text sizes, the typed table's number and Yes/No defaults, and its primary key.
     ''' </summary>
     Public Function GenerateTableScript(ByVal Table As DataTable) As String
         Dim cols As New List(Of String)
         For Each col As DataColumn In Table.Columns
-            If col.Expression = "" Then cols.Add("[" & col.ColumnName & "] " & JetType(col))
+            Dim def As String = ""
+            If TypeOf col.DefaultValue Is Boolean Then def = If(CBool(col.DefaultValue), " DEFAULT -1", " DEFAULT 0")
+            If TypeOf col.DefaultValue Is Decimal OrElse TypeOf col.DefaultValue Is Integer OrElse TypeOf col.DefaultValue Is Double Then def = " DEFAULT " & Convert.ToString(col.DefaultValue, CultureInfo.InvariantCulture)
+            If col.Expression = "" Then cols.Add("[" & col.ColumnName & "] " & JetType(col) & If(Table.PrimaryKey.Contains(col), "", def))
         Next
         If Table.PrimaryKey.Length > 0 Then
             cols.Add("CONSTRAINT [PK_" & Table.TableName & "] PRIMARY KEY (" & String.Join(", ", Table.PrimaryKey.Select(Function(c) "[" & c.ColumnName & "]")) & ")")

@@ -46,10 +46,13 @@ Namespace System.Data.OleDb
             {"IsNull", "JetIsNull"}, {"CDate", "JetCDate"}, {"Date", "JetDate"}, {"Time", "JetTime"}, {"Now", "JetNow"},
             {"Mid", "substr"}, {"Len", "length"}, {"UCase", "upper"}, {"LCase", "lower"}}
 
+        ' A Jet Yes/No column never holds Null: left out of an insert, or set to Null, it holds No.
+        Private Const YesNo As String = "BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0"
+
         Private Shared ReadOnly DdlTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
             {"TEXT", "TEXT COLLATE NOCASE"}, {"VARCHAR", "TEXT COLLATE NOCASE"}, {"CHAR", "TEXT COLLATE NOCASE"}, {"MEMO", "TEXT COLLATE NOCASE"},
             {"LONGTEXT", "TEXT COLLATE NOCASE"},
-            {"CURRENCY", "CURRENCY"}, {"MONEY", "CURRENCY"}, {"YESNO", "BIT"}, {"BIT", "BIT"}, {"LOGICAL", "BIT"},
+            {"CURRENCY", "CURRENCY"}, {"MONEY", "CURRENCY"}, {"YESNO", YesNo}, {"BIT", YesNo}, {"LOGICAL", YesNo},
             {"LONG", "INTEGER"}, {"INTEGER", "INTEGER"}, {"INT", "INTEGER"}, {"SHORT", "SMALLINT"}, {"SMALLINT", "SMALLINT"},
             {"BYTE", "TINYINT"}, {"DOUBLE", "DOUBLE"}, {"FLOAT", "DOUBLE"}, {"SINGLE", "REAL"}, {"REAL", "REAL"},
             {"DATETIME", "DATETIME"}, {"DATE", "DATETIME"}, {"COUNTER", "INTEGER PRIMARY KEY AUTOINCREMENT"},
