@@ -47,9 +47,13 @@ Public Class frmControlNumbers
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         grdRanges.EndEdit()
+        ' The row being typed is added to the table only when its edit is ended.
+        BindingContext(grdRanges.DataSource).EndCurrentEdit()
         Try
-            For Each r As dsClientData.tblControlNumbersRow In DsClientData.tblControlNumbers.Rows
-                If r.RowState <> DataRowState.Deleted AndAlso r.IsControlMaxNull Then r.ControlMax = r.ControlFrom
+            For Each r As dsClientData.tblControlNumbersRow In DsClientData.tblControlNumbers.Select()
+                ' A row left with no From (the grid's empty new row under Mono) is dropped, not saved.
+                If r.IsNull("ControlFrom") Then r.Delete() : Continue For
+                If r.IsControlMaxNull Then r.ControlMax = r.ControlFrom
             Next
             da.Update(DsClientData.tblControlNumbers)
             Me.DialogResult = Windows.Forms.DialogResult.OK
