@@ -340,6 +340,16 @@ Partial Public Class dsClientData
             Me.columnPayYearCorr.MaxLength = 4
             Me.columnOperationCloseDateCorr.MaxLength = 255
             Me.columnEFiled.DefaultValue = CType(false,Boolean)
+            ' The three boxes of 2011 default to 0 as every other amount does.
+            Me.columnHealthCoverage.DefaultValue = CType(0,Decimal)
+            Me.columnHealthCoverageCorr.DefaultValue = CType(0,Decimal)
+            Me.columnHealthCoverageDiff.DefaultValue = CType(0,Decimal)
+            Me.columnContributions.DefaultValue = CType(0,Decimal)
+            Me.columnContributionsCorr.DefaultValue = CType(0,Decimal)
+            Me.columnContributionsDiff.DefaultValue = CType(0,Decimal)
+            Me.columnSaveDuplicate.DefaultValue = CType(0,Decimal)
+            Me.columnSaveDuplicateCorr.DefaultValue = CType(0,Decimal)
+            Me.columnSaveDuplicateDiff.DefaultValue = CType(0,Decimal)
             Me.columnFirstName.MaxLength = 30
             Me.columnMiddleName.MaxLength = 1
             Me.columnLastFather.MaxLength = 50

@@ -41,9 +41,9 @@ Public Module HostExample
 
     ''' <summary>
     ''' The payroll and annual hosts' own tables (employees, payrolls, control number ranges, sort settings), which the plugins' transfers
-    ''' read, and the W-2c e-file's saved query. Their shapes are those of the program's schema scripts (Schema\*.sql next to this program).
+    ''' read, and the saved queries the W-2c e-file reads. Their shapes are those of the program's schema scripts (Schema\*.sql next to this program).
     ''' </summary>
-    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog", "tblControlNumbers", "tblSortSettings", "qryElectronicFiling_W2c"}
+    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog", "tblControlNumbers", "tblSortSettings", "qryElectronicFiling_W2c", "qrySummary_F499R3"}
 
     ''' <summary>
     ''' The withholding host's own company information, payees, import log and saved queries by form line, from the schema
