@@ -3460,6 +3460,9 @@ Partial Public Class dsClientData
     Partial Public Class tblRptF499R2W2DataTable
         Inherits Global.System.Data.TypedTableBase(Of tblRptF499R2W2Row)
 
+        ''' <summary>The seven columns of tblF499R2W2 the report adapter selects under the names the code hides.</summary>
+        Friend Shared ReadOnly HiddenColumns() As String = {"F483U5I4CktDdrOlbma", "F410W0R6ZmbKpnUnyAqhgptuz", "F480X4N4XszGqoIexf", "F458F4L0AgbNqkNaqHxgTzpt", "F402J6M5OhlGujZpsTmdw", "F489A8K3VwvDzeQU241", "F414T4P7KzwPqlZxdjmkyj"}
+
         Private columnF499R2W2ID As Global.System.Data.DataColumn
         Private columnEntityID As Global.System.Data.DataColumn
         Private columnF499R2W2ControlNumber As Global.System.Data.DataColumn
@@ -4091,7 +4094,7 @@ Partial Public Class dsClientData
             MyBase.Columns.Add(Me.columnPhoneNumber)
             ' The report adapter's selects name seven columns the code hides; they are held under
             ' those names as written. Amounts a select leaves out read 0.
-            For Each hidden As String In {"F483U5I4CktDdrOlbma", "F410W0R6ZmbKpnUnyAqhgptuz", "F480X4N4XszGqoIexf", "F458F4L0AgbNqkNaqHxgTzpt", "F402J6M5OhlGujZpsTmdw", "F489A8K3VwvDzeQU241", "F414T4P7KzwPqlZxdjmkyj"}
+            For Each hidden As String In HiddenColumns
                 MyBase.Columns.Add(hidden, GetType(Decimal))
             Next
             For Each column As Global.System.Data.DataColumn In MyBase.Columns
@@ -7447,6 +7450,7 @@ Partial Public Class dsClientData
 
                 Public Property DatePenStart() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.DatePenStartColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.DatePenStartColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7681,6 +7685,7 @@ Partial Public Class dsClientData
 
                 Public Property SocialSecurityNo() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.SocialSecurityNoColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.SocialSecurityNoColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7694,6 +7699,7 @@ Partial Public Class dsClientData
 
                 Public Property FirstName() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.FirstNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.FirstNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7707,6 +7713,7 @@ Partial Public Class dsClientData
 
                 Public Property MiddleName() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.MiddleNameColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.MiddleNameColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7720,6 +7727,7 @@ Partial Public Class dsClientData
 
                 Public Property LastFather() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.LastFatherColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.LastFatherColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7733,6 +7741,7 @@ Partial Public Class dsClientData
 
                 Public Property LastMother() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.LastMotherColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.LastMotherColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7746,6 +7755,7 @@ Partial Public Class dsClientData
 
                 Public Property Address1() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.Address1Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.Address1Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -7759,6 +7769,7 @@ Partial Public Class dsClientData
 
                 Public Property Address2() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.Address2Column) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.Address2Column),String)
                 Catch e As Global.System.InvalidCastException
@@ -7772,6 +7783,7 @@ Partial Public Class dsClientData
 
                 Public Property City() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.CityColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.CityColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7785,6 +7797,7 @@ Partial Public Class dsClientData
 
                 Public Property State() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.StateColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.StateColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7798,6 +7811,7 @@ Partial Public Class dsClientData
 
                 Public Property ZipCode() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.ZipCodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.ZipCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7824,6 +7838,7 @@ Partial Public Class dsClientData
 
                 Public Property F499R2W2ControlNumber() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.F499R2W2ControlNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.F499R2W2ControlNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7837,6 +7852,7 @@ Partial Public Class dsClientData
 
                 Public Property GroupCode() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.GroupCodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.GroupCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7889,6 +7905,7 @@ Partial Public Class dsClientData
 
                 Public Property Sex() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.SexColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.SexColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7902,6 +7919,7 @@ Partial Public Class dsClientData
 
                 Public Property LicenseNumber() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.LicenseNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.LicenseNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -7928,6 +7946,7 @@ Partial Public Class dsClientData
 
                 Public Property CFSECode() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.CFSECodeColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.CFSECodeColumn),String)
                 Catch e As Global.System.InvalidCastException
@@ -8123,6 +8142,7 @@ Partial Public Class dsClientData
 
                 Public Property EmployeeNumber() As String
             Get
+                If Me.IsNull(Me.tabletblExportF499R2W2.EmployeeNumberColumn) Then Return Nothing
                 Try 
                     Return CType(Me(Me.tabletblExportF499R2W2.EmployeeNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
