@@ -52,6 +52,8 @@ CREATE VIEW qryProviders AS SELECT * FROM tblPayees WHERE PayeeActive <> 0;
 
 INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode,
     PhysicalAddress1, PhysicalCity, PhysicalState, PhysicalZipCode, PhoneNumber, TypeofBusiness, ContactPerson, ContactPhone,
-    ContactEmail, TaxYear, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTaxYear)
+    ContactEmail, TaxYear, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTaxYear,
+    CompanyPhysicalAddress1, CompanyPhysicalCity, CompanyPhysicalState, CompanyPhysicalZip, CompanyTypeofBusiness)
 VALUES (1, 'SERVICIOS EJEMPLO INC', '660000003', 'PO BOX 3', 'PONCE', 'PR', '00731', 'CALLE TRES 3', 'PONCE', 'PR', '00731',
-    '7875553333', 3, 'LUIS SOTO', '7875550003', 'LUIS@EJEMPLO.PR', '2011', 'PO BOX 3', 'PONCE', 'PR', '00731', '7875553333', '2011');
+    '7875553333', 3, 'LUIS SOTO', '7875550003', 'LUIS@EJEMPLO.PR', '2011', 'PO BOX 3', 'PONCE', 'PR', '00731', '7875553333', '2011',
+    'CALLE TRES 3', 'PONCE', 'PR', '00731', 3);

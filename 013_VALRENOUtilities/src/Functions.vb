@@ -149,17 +149,26 @@ Public Class Functions
 
     ''' <summary>
     ''' The CREATE TABLE statement (Access SQL) for a typed table: its columns with their types
-    ''' and text sizes, and its primary key.
+    ''' and text sizes, the default values the typed table gives them, and its primary key.
     ''' </summary>
     Public Function GenerateTableScript(ByVal Table As DataTable) As String
         Dim cols As New List(Of String)
         For Each col As DataColumn In Table.Columns
-            If col.Expression = "" Then cols.Add("[" & col.ColumnName & "] " & JetType(col))
+            If col.Expression = "" Then cols.Add("[" & col.ColumnName & "] " & JetType(col) & JetDefault(col))
         Next
         If Table.PrimaryKey.Length > 0 Then
             cols.Add("CONSTRAINT [PK_" & Table.TableName & "] PRIMARY KEY (" & String.Join(", ", Table.PrimaryKey.Select(Function(c) "[" & c.ColumnName & "]")) & ")")
         End If
         Return "CREATE TABLE [" & Table.TableName & "] (" & String.Join(", ", cols) & ")"
+    End Function
+
+    ''' <summary>The column's DEFAULT clause: a number, a yes/no (-1/0) or a text; none when it has no default.</summary>
+    Private Shared Function JetDefault(ByVal col As DataColumn) As String
+        If IsNull(col.DefaultValue) OrElse col.AutoIncrement Then Return ""
+        If TypeOf col.DefaultValue Is String Then Return " DEFAULT '" & CStr(col.DefaultValue).Replace("'", "''") & "'"
+        If TypeOf col.DefaultValue Is Boolean Then Return If(CBool(col.DefaultValue), " DEFAULT -1", " DEFAULT 0")
+        If IsNumeric(col.DefaultValue) Then Return " DEFAULT " & Convert.ToString(col.DefaultValue, CultureInfo.InvariantCulture)
+        Return ""
     End Function
 
     Private Shared Function JetType(ByVal col As DataColumn) As String
