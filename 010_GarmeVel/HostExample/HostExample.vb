@@ -46,11 +46,11 @@ Public Module HostExample
     Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog"}
 
     ''' <summary>
-    ''' The withholding host's own company information, payees, import log and saved queries by form line, from the schema
-    ''' scripts; its company row and payments ledger, which they and the 480.6X saved queries read, are WithholdingHost.sql
-    ''' next to this program.
+    ''' The withholding host's own company information, payees, import log, specialist chosen for printed returns and saved
+    ''' queries by form line, from the schema scripts; its company row and payments ledger, which they and the 480.6X saved
+    ''' queries read, are WithholdingHost.sql next to this program.
     ''' </summary>
-    Public ReadOnly WithholdingTables() As String = {"tblBasicInfo", "tblPayees", "tblPayeesAccts", "tblImportLog", "qryF4806B_Detail_Part1", "qryF4806B_Detail_Part2", "qryF4806C_Detail_Part1", "qryF4806C_Detail_Part2"}
+    Public ReadOnly WithholdingTables() As String = {"tblBasicInfo", "tblPayees", "tblPayeesAccts", "tblImportLog", "tblSelectedSpecialist", "qryF4806B_Detail_Part1", "qryF4806B_Detail_Part2", "qryF4806C_Detail_Part1", "qryF4806C_Detail_Part2"}
 
     ''' <summary>
     ''' Creates a data file for the return (replacing one left from an earlier run) holding only the host's

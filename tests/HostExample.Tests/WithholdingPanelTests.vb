@@ -51,4 +51,67 @@ Public Class WithholdingPanelTests
         Directory.Delete(folder, True)
     End Sub
 
+    ''' <summary>
+    ''' 480.30 transferred from a stored 480.6C opens in its editor, prints, gives its page reports and is filed
+    ''' electronically (the folder dialog answered with the test's folder).
+    ''' </summary>
+    <Fact>
+    Public Sub F48030TransferOpenPrintAndEfile()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim shown As New List(Of String)
+        Dim answerer As New Timer With {.Interval = 100}
+        AddHandler answerer.Tick, Sub()
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                          If owner IsNot Nothing AndAlso TypeOf owner.GetValue(f) Is FolderBrowserDialog Then
+                                              CType(owner.GetValue(f), FolderBrowserDialog).SelectedPath = folder
+                                              f.DialogResult = DialogResult.OK
+                                          ElseIf f.GetType().Name = "ReportPreview" Then
+                                              shown.Add(f.Text) : f.Close()
+                                          ElseIf f.GetType().FullName.Contains("MessageBox") Then
+                                              Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.DialogResult = DialogResult.OK)
+                                              If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
+                                          End If
+                                      Next
+                                  End Sub
+        answerer.Start()
+        Dim taxReturn = Global.HostExample.HostExample.OpenBlank(New InformativeTaxReturn(Path.Combine(folder, "Withholding.dat")), Global.HostExample.HostExample.WithholdingTables, "WithholdingHost.sql")
+        Dim plugin As GarmeVel.PluginInterface.WithholdingReturn = Nothing
+        For Each name In {"GarmeVel.F4806X", "GarmeVel.F48030"}
+            plugin = Activator.CreateInstance(Assembly.Load(name).GetType("GarmeVel.PluginInterface.Plugin", True))
+            plugin.Host = New Global.HostExample.WithholdingHost(folder)
+            plugin.Initialize()
+            Assert.True(plugin.CreateStructure(taxReturn))
+        Next
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblPayees (PayeeID, EntityID, Name) VALUES (1, 1, 'MARIA LOPEZ')"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyMuninID = 65"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF4806X (EntityID, F4806XType, PayeeID, F4806Paid01, F4806With01) VALUES (1, '5', 1, 2000, 200)"))
+        Assert.True(plugin.TransferInformationToReturn(taxReturn, "01/01/2011", "12/31/2011"))
+        ' What the user enters in the editor: the industrial code and part 2 agreeing with part 1.
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyIndustrialCode = '5400'"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblF48030 SET F48030_C1_Total = 2000, F48030_C2_Total = 200, TaxPaidTotal = 2000, TaxWithTotal = 200"))
+        Dim nav As Control = plugin.RelatedControl(taxReturn)
+        Dim window As New Form
+        window.Controls.Add(plugin.Host.TaxReturnContainer(taxReturn))
+        window.Controls.Add(nav)
+        window.Show()
+        plugin.Host.TaxReturnContainer(taxReturn).Controls.Add(New frm48030_rev0907(taxReturn, 1))
+        Dim print As Object = Activator.CreateInstance(Assembly.Load("GarmeVel.F48030").GetType("GarmeVel.Printpdf"), taxReturn)
+        Dim doc = CType(print.GetType().GetMethod("PrintDocument", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(print, {1}), VALRENO.Utilities.PDFClass.PrintDocumentInfo)
+        Assert.EndsWith("F48030_rev2311.pdf", doc.template)
+        nav.GetType().GetMethod("PrintReport").Invoke(nav, {1})
+        nav.GetType().GetMethod("PrintReport").Invoke(nav, {2})
+        Run(nav, "EFileToolStripMenuItem_Click", nav, EventArgs.Empty)
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
+
+        Assert.Equal({"F480.30", "F480.30"}, shown)
+        Assert.True(File.Exists(Path.Combine(folder, "F48030Y11.txt")))
+        Assert.NotEqual(0L, Convert.ToInt64(taxReturn.GetData.LookUpValue("EFiled", "tblF48030")))
+        answerer.Stop()
+        window.Dispose()
+        taxReturn.CloseConnection()
+        Directory.Delete(folder, True)
+    End Sub
+
 End Class
