@@ -40,10 +40,11 @@ Public Module HostExample
     End Sub
 
     ''' <summary>
-    ''' The payroll and annual hosts' own tables (employees and payrolls), which the plugins' transfers
-    ''' read. Their shapes are those of the program's schema scripts (Schema\*.sql next to this program).
+    ''' The payroll and annual hosts' own tables (employees and payrolls, the specialist chosen for printed returns),
+    ''' which the plugins' transfers and prints read. Their shapes are those of the program's schema scripts (Schema\*.sql
+    ''' next to this program).
     ''' </summary>
-    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog"}
+    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog", "tblSelectedSpecialist"}
 
     ''' <summary>
     ''' The withholding host's own company information, payees, import log, specialist chosen for printed returns and saved

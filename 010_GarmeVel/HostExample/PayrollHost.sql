@@ -2,6 +2,8 @@
 -- e-files read; the schema scripts' rows (the payroll settings' Social Security limits) come with their tables.
 INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode,
     PhysicalAddress1, PhysicalCity, PhysicalState, PhysicalZipCode, PhoneNumber, TypeofBusiness, ContactPerson, ContactPhone,
-    ContactEmail, TaxYear, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTaxYear)
+    ContactEmail, TaxYear, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTaxYear,
+    CompanyPhysicalAddress1, CompanyPhysicalCity, CompanyPhysicalState, CompanyPhysicalZip, CompanyTypeofBusiness)
 VALUES (1, 'EMPRESAS EJEMPLO INC', '660000001', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', 'CALLE UNO 123', 'SAN JUAN', 'PR', '00901',
-    '7875551234', 3, 'ANA RIVERA', '7875550000', 'ANA@EJEMPLO.PR', '2011', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011');
+    '7875551234', 3, 'ANA RIVERA', '7875550000', 'ANA@EJEMPLO.PR', '2011', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011',
+    'CALLE UNO 123', 'SAN JUAN', 'PR', '00901', 3);

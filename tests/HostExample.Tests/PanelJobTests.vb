@@ -3,16 +3,41 @@ Imports System.Reflection
 Imports GarmeVel
 Imports Xunit
 
-''' <summary>The 480.6B.1 panel under the withholding host, on the data file the example host creates.</summary>
-Public Class WithholdingPanelTests
+''' <summary>
+''' The 480.6B.1 and 480.30 panels under the withholding host (PluginInterface.Plugin) and the annual host
+''' (PluginInterface2.Plugin), on the data file the example host creates.
+''' </summary>
+Public Class PanelJobTests
 
     Private Shared Function Run(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Function
 
+    ''' <summary>The host's blank data file for the entry class: the withholding host's, or the annual host's.</summary>
+    Private Shared Function HostFile(ByVal entry As String, ByVal folder As String) As PayrollTaxReturn
+        If entry = "PluginInterface2.Plugin" Then Return Global.HostExample.HostExample.OpenBlank(New AnnualTaxReturn(Path.Combine(folder, "Annual.dat")), ownScript:="PayrollHost.sql")
+        Return Global.HostExample.HostExample.OpenBlank(New InformativeTaxReturn(Path.Combine(folder, "Withholding.dat")), Global.HostExample.HostExample.WithholdingTables, "WithholdingHost.sql")
+    End Function
+
+    ''' <summary>The plugin's entry class given its host, initialized, with its tables made in the host's file.</summary>
+    Private Shared Function Load(ByVal assemblyName As String, ByVal entry As String, ByVal folder As String, ByVal taxReturn As PayrollTaxReturn) As Object
+        Dim plugin As Object = Activator.CreateInstance(Assembly.Load(assemblyName).GetType("GarmeVel." & entry, True))
+        If entry = "PluginInterface2.Plugin" Then
+            plugin.Host = New Global.HostExample.AnnualHost(folder)
+            plugin.Initialize(True)
+        Else
+            plugin.Host = New Global.HostExample.WithholdingHost(folder)
+            plugin.Initialize()
+        End If
+        Assert.True(plugin.CreateStructure(taxReturn))
+        Return plugin
+    End Function
+
     ''' <summary>Add opens a zeroed form; saved with the municipality it shows, it validates with no errors.</summary>
-    <Fact>
-    Public Sub F4806B1AddSaveAndValidate()
+    <Theory>
+    <InlineData("PluginInterface.Plugin")>
+    <InlineData("PluginInterface2.Plugin")>
+    Public Sub F4806B1AddSaveAndValidate(ByVal entry As String)
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim messages As New List(Of String)
@@ -24,11 +49,8 @@ Public Class WithholdingPanelTests
                                       Next
                                   End Sub
         answerer.Start()
-        Dim plugin As GarmeVel.PluginInterface.WithholdingReturn = Activator.CreateInstance(Assembly.Load("GarmeVel.F4806B1").GetType("GarmeVel.PluginInterface.Plugin", True))
-        Dim taxReturn = Global.HostExample.HostExample.OpenBlank(New InformativeTaxReturn(Path.Combine(folder, "Withholding.dat")), Global.HostExample.HostExample.WithholdingTables, "WithholdingHost.sql")
-        plugin.Host = New Global.HostExample.WithholdingHost(folder)
-        plugin.Initialize()
-        Assert.True(plugin.CreateStructure(taxReturn))
+        Dim taxReturn As PayrollTaxReturn = HostFile(entry, folder)
+        Dim plugin As Object = Load("GarmeVel.F4806B1", entry, folder, taxReturn)
         Dim nav As Control = plugin.RelatedControl(taxReturn)
         Dim window As New Form
         window.Controls.Add(plugin.Host.TaxReturnContainer(taxReturn))
@@ -55,8 +77,10 @@ Public Class WithholdingPanelTests
     ''' 480.30 transferred from a stored 480.6C opens in its editor, prints, gives its page reports and is filed
     ''' electronically (the folder dialog answered with the test's folder).
     ''' </summary>
-    <Fact>
-    Public Sub F48030TransferOpenPrintAndEfile()
+    <Theory>
+    <InlineData("PluginInterface.Plugin")>
+    <InlineData("PluginInterface2.Plugin")>
+    Public Sub F48030TransferOpenPrintAndEfile(ByVal entry As String)
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim shown As New List(Of String)
@@ -70,33 +94,28 @@ Public Class WithholdingPanelTests
                                           ElseIf f.GetType().Name = "ReportPreview" Then
                                               shown.Add(f.Text) : f.Close()
                                           ElseIf f.GetType().FullName.Contains("MessageBox") Then
-                                              Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.DialogResult = DialogResult.OK)
+                                              Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes" OrElse b.Text = "OK")
                                               If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
                                           End If
                                       Next
                                   End Sub
         answerer.Start()
-        Dim taxReturn = Global.HostExample.HostExample.OpenBlank(New InformativeTaxReturn(Path.Combine(folder, "Withholding.dat")), Global.HostExample.HostExample.WithholdingTables, "WithholdingHost.sql")
-        Dim plugin As GarmeVel.PluginInterface.WithholdingReturn = Nothing
-        For Each name In {"GarmeVel.F4806X", "GarmeVel.F48030"}
-            plugin = Activator.CreateInstance(Assembly.Load(name).GetType("GarmeVel.PluginInterface.Plugin", True))
-            plugin.Host = New Global.HostExample.WithholdingHost(folder)
-            plugin.Initialize()
-            Assert.True(plugin.CreateStructure(taxReturn))
-        Next
-        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblPayees (PayeeID, EntityID, Name) VALUES (1, 1, 'MARIA LOPEZ')"))
+        Dim taxReturn As PayrollTaxReturn = HostFile(entry, folder)
+        Load("GarmeVel.F4806X", entry, folder, taxReturn)
+        Dim plugin As Object = Load("GarmeVel.F48030", entry, folder, taxReturn)
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblPayees (EntityID, Name) VALUES (1, 'MARIA LOPEZ')"))
         Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyMuninID = 65"))
-        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF4806X (EntityID, F4806XType, PayeeID, F4806Paid01, F4806With01) VALUES (1, '5', 1, 2000, 200)"))
-        Assert.True(plugin.TransferInformationToReturn(taxReturn, "01/01/2011", "12/31/2011"))
-        ' What the user enters in the editor: the industrial code and part 2 agreeing with part 1.
-        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyIndustrialCode = '5400'"))
-        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblF48030 SET F48030_C1_Total = 2000, F48030_C2_Total = 200, TaxPaidTotal = 2000, TaxWithTotal = 200"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF4806X (EntityID, F4806XType, PayeeID, F4806Paid01, F4806With01) SELECT 1, '5', MAX(PayeeID), 2000, 200 FROM tblPayees"))
         Dim nav As Control = plugin.RelatedControl(taxReturn)
         Dim window As New Form
         window.Controls.Add(plugin.Host.TaxReturnContainer(taxReturn))
         window.Controls.Add(nav)
         window.Show()
-        plugin.Host.TaxReturnContainer(taxReturn).Controls.Add(New frm48030_rev0907(taxReturn, 1))
+        Run(nav, "From4806CToolStripMenuItem_Click", nav, EventArgs.Empty)
+        Assert.IsType(Of frm48030_rev0907)(plugin.Host.TaxReturnContainer(taxReturn).Controls(0))
+        ' What the user enters in the editor: the industrial code and part 2 agreeing with part 1.
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyIndustrialCode = '5400'"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblF48030 SET F48030_C1_Total = 2000, F48030_C2_Total = 200, TaxPaidTotal = 2000, TaxWithTotal = 200"))
         Dim print As Object = Activator.CreateInstance(Assembly.Load("GarmeVel.F48030").GetType("GarmeVel.Printpdf"), taxReturn)
         Dim doc = CType(print.GetType().GetMethod("PrintDocument", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(print, {1}), VALRENO.Utilities.PDFClass.PrintDocumentInfo)
         Assert.EndsWith("F48030_rev2311.pdf", doc.template)
