@@ -4,7 +4,8 @@
 INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode,
     PhysicalAddress1, PhysicalCity, PhysicalState, PhysicalZipCode, PhoneNumber, TypeofBusiness, ContactPerson, ContactPhone,
     ContactEmail, TaxYear, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTaxYear,
-    PostalAddress2, MethodOfNotification, PINSocSec, EmployerCode, PreparerCode, ResubIndicatorCorr, ResubWFIDCorr)
+    PostalAddress2, MethodOfNotification, PINSocSec, EmployerCode, PreparerCode, ResubIndicatorCorr, ResubWFIDCorr,
+    CompanyPhysicalAddress1, CompanyPhysicalCity, CompanyPhysicalState, CompanyPhysicalZip, CompanyTypeofBusiness)
 VALUES (1, 'EMPRESAS EJEMPLO INC', '660000001', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', 'CALLE UNO 123', 'SAN JUAN', 'PR', '00901',
     '7875551234', 3, 'ANA RIVERA', '7875550000', 'ANA@EJEMPLO.PR', '2011', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011',
-    '', 1, 'AB12CD34', 'R', 'L', 0, '');
+    '', 1, 'AB12CD34', 'R', 'L', 0, '', 'CALLE UNO 123', 'SAN JUAN', 'PR', '00901', 3);
