@@ -139,8 +139,7 @@ Partial Public Class frm4806B1_rev0907
                 ' and the method returns False.
                 Dim rowF4806B1 As DsClientData.tblF4806B1Row = CType(DsClientData.tblF4806B1.Rows(0), DsClientData.tblF4806B1Row)
                 Me.TblF4806B1TableAdapter.Update2(Me.F4806B1_C1_L10NumericTextBox.Value, Me.F4806B1_C2_L10NumericTextBox.Value, Me.F4806B1_C3_L10NumericTextBox.Value, Me.F4806B1_C4_L10NumericTextBox.Value, Me.F4806B1_C5_L10NumericTextBox.Value, Me.F4806B1_C6_L10NumericTextBox.Value, Me.F4806B1_C7_L10NumericTextBox.Value, rowF4806B1.F4806B1ID)
-                ' The municipality shown is written to the row first: under Mono a company row with none shows the list's
-                ' first one, and EndEdit takes nothing from a box the user did not change.
+                ' The municipality shown is written to the row first: under Mono EndEdit takes nothing from the list.
                 Me.CompanyMuninIDComboBox.DataBindings("SelectedValue").WriteValue()
                 Me.TblBasicInfoBindingSource.EndEdit()
                 Me.TblBasicInfoTableAdapter.Update(DsClientData.tblBasicInfo)

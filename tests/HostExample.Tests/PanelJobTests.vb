@@ -33,7 +33,7 @@ Public Class PanelJobTests
         Return plugin
     End Function
 
-    ''' <summary>Add opens a zeroed form; saved with the municipality it shows, it validates with no errors.</summary>
+    ''' <summary>Add opens a zeroed form; saved with the company's municipality, it validates with no errors.</summary>
     <Theory>
     <InlineData("PluginInterface.Plugin")>
     <InlineData("PluginInterface2.Plugin")>
@@ -60,7 +60,8 @@ Public Class PanelJobTests
         Run(nav, "AddQuarterButton_Click", nav, EventArgs.Empty)
         Assert.Equal(0D, CDec(taxReturn.GetData.LookUpValue("F4806B1_C2_L01", "tblF4806B1")))
         Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblF4806B1 SET ChangeOfAddress = 2, F4806B1TypeOfIndustry = 'SERVICES'"))
-        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyIndustrialCode = '5400'"))
+        ' What the user enters in the editor: the industrial code and the municipality.
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyIndustrialCode = '5400', CompanyMuninID = 65"))
         Dim form As New frm4806B1_rev0907(taxReturn, 1)
         plugin.Host.TaxReturnContainer(taxReturn).Controls.Add(form)
         Assert.True(CBool(Run(form, "SaveData")))
