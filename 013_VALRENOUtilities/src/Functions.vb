@@ -163,11 +163,10 @@ Public Class Functions
     End Function
 
     ''' <summary>
-    ''' The column's DEFAULT clause: a number, a yes/no (-1/0) or a text; none when it has no default, but a yes/no
-    ''' column with none holds No (0), as Jet's Yes/No fields are never Null.
+    ''' The column's DEFAULT clause: a number, a yes/no (-1/0) or a text; none when it has no default (a Yes/No
+    ''' column with none still holds No, as Jet's Yes/No fields are never Null).
     ''' </summary>
     Private Shared Function JetDefault(ByVal col As DataColumn) As String
-        If col.DataType Is GetType(Boolean) AndAlso IsNull(col.DefaultValue) Then Return " DEFAULT 0"
         If IsNull(col.DefaultValue) OrElse col.AutoIncrement Then Return ""
         If TypeOf col.DefaultValue Is String Then Return " DEFAULT '" & CStr(col.DefaultValue).Replace("'", "''") & "'"
         If TypeOf col.DefaultValue Is Boolean Then Return If(CBool(col.DefaultValue), " DEFAULT -1", " DEFAULT 0")

@@ -78,7 +78,7 @@ Public Class FunctionsTests
         t.Columns.Add("Done", GetType(Boolean))
         t.PrimaryKey = {id}
         Dim sql = New Functions().GenerateTableScript(t)
-        Assert.Equal("CREATE TABLE [tblX] ([ID] COUNTER, [Name] TEXT(40), [Amount] CURRENCY, [Done] BIT DEFAULT 0, CONSTRAINT [PK_tblX] PRIMARY KEY ([ID]))", sql)
+        Assert.Equal("CREATE TABLE [tblX] ([ID] COUNTER, [Name] TEXT(40), [Amount] CURRENCY, [Done] BIT, CONSTRAINT [PK_tblX] PRIMARY KEY ([ID]))", sql)
 
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".I11")
         Dim mdb As New MdbManagement
