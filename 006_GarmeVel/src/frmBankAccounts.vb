@@ -10,10 +10,11 @@ Public Class frmBankAccounts
         ' miss it.
         Me.TblPayeesAcctsBindingSource.EndEdit()
 
-        For Each nRow As dsClientData.tblPayeesAcctsRow In DsClientData.tblPayeesAccts.Rows
-            ' The grid shows no PayeeID column, so rows added there get it only here.
+        For Each nRow As dsClientData.tblPayeesAcctsRow In DsClientData.tblPayeesAccts.Select("", "", DataViewRowState.CurrentRows)
+            ' The grid shows no PayeeID column, so rows added there get it only here. Mono's grid also
+            ' commits its empty new row: an added row with no number is no account and is dropped.
             nRow.PayeeID = thePayeeID
-
+            If nRow.RowState = DataRowState.Added AndAlso nRow("AcctNumber").ToString() = "" Then nRow.Delete()
         Next
         Me.TblPayeesAcctsTableAdapter.Update(DsClientData.tblPayeesAccts)
         Me.DialogResult = Windows.Forms.DialogResult.OK

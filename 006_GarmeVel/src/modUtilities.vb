@@ -120,6 +120,7 @@ Module modUtilities
         Dim DBFunc As New VALRENO.Utilities.OledbDatabases(Connection)
         Dim dstable As New dsClientData
         Dim Query As New QueryScripts
+        dstable.tblF4807Cc.Columns.Add("AccountID", GetType(Integer)).DefaultValue = 0 ' the correction print reads it; the typed table lacks it
         For Each statement As String In {COAFunc.GenerateTableScript(dstable.tblF4807C), COAFunc.GenerateTableScript(dstable.tblF4807Cc), Query.qryF4807C_NoCorr, Query.qryF4807C_Corr, Query.qryF4807C_ElectronicFiling}
             If DBFunc.ExecuteSQLStatement(statement) = False Then
                 MyErrorHandler(DBFunc.returnedException)

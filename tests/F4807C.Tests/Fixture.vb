@@ -19,6 +19,7 @@ Public Class F4807CFile
     Public ReadOnly Connection As OleDbConnection
     Public ReadOnly TaxReturn As IELTaxReturn
     Public ReadOnly Plugin As New GarmeVel.PluginInterface3.Plugin
+    Public ReadOnly Withholder As New GarmeVel.PluginInterface.Plugin
     Public ReadOnly Container As New Panel With {.Dock = DockStyle.Fill}
     Public ReadOnly Window As New Form With {.Width = 1000, .Height = 800}
     Public ReadOnly Messages As New List(Of String)
@@ -69,6 +70,16 @@ Public Class F4807CFile
         Sql(String.Format("INSERT INTO tblPayees (EntityID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip) VALUES (1, '{1}', '{0}', 'CALLE LUNA 1', 'SAN JUAN', 'PR', '00901');" &
             "INSERT INTO tblF4807C (EntityID, PayeeID, optFormDist, optPlan, Paid1, Paid4, Paid13, DistributionCode, EFiled) VALUES (1, last_insert_rowid(), 1, 2, 1000, 200, 1000, 'A', {2});", ssn, name, filed))
         Return CInt(Scalar("SELECT MAX(F4807CID) FROM tblF4807C"))
+    End Function
+
+    ''' <summary>The withholding host's data file (HostExample's) with the plugin loaded under that host; its errors fail the test too.</summary>
+    Public Function Withholding() As InformativeTaxReturn
+        Dim host As New HostExample.WithholdingHost(DataPath)
+        host.ErrorHandler.Title = Handler.Title
+        Withholder.Host = host
+        Withholder.Initialize()
+        Withholding = HostExample.HostExample.OpenBlank(New InformativeTaxReturn(IO.Path.Combine(DataPath, "Withholding.dat")), HostExample.HostExample.WithholdingTables, "WithholdingHost.sql")
+        Xunit.Assert.True(Withholder.CreateStructure(Withholding))
     End Function
 
     ''' <summary>Answers the open message box (Yes where offered, else OK) and closes report previews.</summary>

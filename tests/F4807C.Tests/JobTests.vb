@@ -217,6 +217,66 @@ Public Class ListJobTests
         End Using
     End Sub
 
+    ''' <summary>Under the withholding host a correction prints its three copies (the print reads tblF4807Cc.AccountID).</summary>
+    <Fact>
+    Public Sub WithholdingHost_PrintsTheCorrectionsCopies()
+        Using f As New F4807CFile
+            Dim tr = f.Withholding()
+            Assert.True(tr.GetData.ExecuteSQLStatement("INSERT INTO tblPayees (EntityID, Name, SocialSecurityNo) VALUES (1, 'ANA LOPEZ', '581234567')"))
+            Assert.True(tr.GetData.ExecuteSQLStatement("INSERT INTO tblF4807C (EntityID, PayeeID, EFiled) VALUES (1, 1, -1)"))
+            Assert.True(tr.GetData.ExecuteSQLStatement("INSERT INTO tblF4807Cc (F4807CID, PayeeID, Name, SocialSecurityNo, TypeOfBusiness) VALUES (1, 1, 'ANA LOPEZ', '581234567', 0)"))
+            Dim nav = CType(f.Withholder.RelatedControl(tr), NavigationControl)
+            f.Container.Controls.Add(nav)
+            nav.cmbFormType.SelectedValue = "Yc"
+            nav.FormsDataGridView(nav.optSelected.Index, 0).Value = True
+            For Each copy In {"PrintHaciendasCopyToolStripMenuItem_Click", "PrintEmployersCopyToolStripMenuItem_Click", "btnPrint_Click"}
+                Dim before = f.Messages.Count
+                Click(nav, copy)
+                For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next ' its preview is shown and closed
+                Assert.Contains("Report: F480.7C", f.Messages.Skip(before))
+            Next
+            tr.CloseConnection()
+        End Using
+    End Sub
+
+    ''' <summary>Under the withholding host (its Duplicate and Amended rows shown) both editors show every payee box whole.</summary>
+    <Fact>
+    Public Sub WithholdingHost_EditorsShowEveryPayeeBox()
+        Using f As New F4807CFile
+            Dim tr = f.Withholding()
+            Assert.True(tr.GetData.ExecuteSQLStatement("INSERT INTO tblF4807Cc (F4807CID, PayeeID, TypeOfBusiness) VALUES (1, 1, 0)"))
+            For Each frm As Control In {New frmF4807C(tr), New frmF4807Cc(tr, 1)}
+                f.Container.Controls.Add(frm)
+                Dim panel = frm.Controls.Find("CollapsablePanel_PayeeInfo", True).Single()
+                Dim shown = Rectangle.Intersect(panel.RectangleToScreen(panel.DisplayRectangle), panel.RectangleToScreen(panel.Controls(0).Bounds))
+                Dim boxes = panel.Controls(0).Controls.Cast(Of Control)
+                For Each box In boxes.Concat(boxes.OfType(Of TableLayoutPanel).SelectMany(Function(c) c.Controls.Cast(Of Control))).Where(Function(c) c.Visible)
+                    Assert.True(shown.Contains(box.Parent.RectangleToScreen(box.Bounds)), frm.Name & "." & box.Name)
+                Next
+                f.Container.Controls.Remove(frm)
+            Next
+            tr.CloseConnection()
+        End Using
+    End Sub
+
+    ''' <summary>Of two accounts, one deleted in Bank Accounts, the Save keeps the other only (not the grid's empty new row).</summary>
+    <Fact>
+    Public Sub BankAccounts_SaveKeepsWhatTheUserKept()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '111'), (1, '222');")
+            Dim frm As New frmBankAccounts(f.TaxReturn, 1)
+            frm.Show()
+            Dim grid = frm.TblPayeesAcctsDataGridView
+            grid.CurrentCell = grid(0, 2) ' on the new row, where Mono's grid adds an empty account
+            grid.ClearSelection()
+            grid.Rows(0).Selected = True
+            GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
+            Click(frm, "btnSave_Click")
+            Assert.Equal("222", f.Scalar("SELECT GROUP_CONCAT(COALESCE(AcctNumber, 'none')) FROM tblPayeesAccts"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Import_AddsValidRowsAndReportsTheOthers()
         Using f As New F4807CFile
