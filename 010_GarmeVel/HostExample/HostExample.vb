@@ -42,9 +42,10 @@ Public Module HostExample
     ''' <summary>
     ''' The payroll and annual hosts' own tables (employees, payrolls, control number ranges, sort settings, the specialist
     ''' chosen for printed returns), which the plugins' transfers and prints read, and the saved queries the W-2c e-file
-    ''' reads. Their shapes are those of the program's schema scripts (Schema\*.sql next to this program).
+    ''' and the 499R-3's transfer from W-2 read. Their shapes are those of the program's schema scripts (Schema\*.sql next
+    ''' to this program).
     ''' </summary>
-    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog", "tblControlNumbers", "tblSortSettings", "tblSelectedSpecialist", "qryElectronicFiling_W2c", "qrySummary_F499R3"}
+    Public ReadOnly HostTables() As String = {"tblBasicInfo", "tblEmployees", "tblPayrollGroups", "tblPayrollSettings", "tblPayroll", "tblPayrollDetail", "tblImportLog", "tblControlNumbers", "tblSortSettings", "tblSelectedSpecialist", "qryElectronicFiling_W2c", "qrySummary_F499R3", "tblSum499W2"}
 
     ''' <summary>
     ''' The withholding host's own company information, payees, import log, specialist chosen for printed returns and saved
@@ -71,8 +72,8 @@ Public Module HostExample
         sqlite.Open()
         For Each script As String In scripts
             Dim text As String = String.Join(vbLf, File.ReadAllLines(script).Where(Function(l) Not l.TrimStart().StartsWith("--")))
-            For Each statement As String In text.Split(";"c)
-                Dim table As Match = Regex.Match(statement, "^\s*(CREATE\s+(TABLE|VIEW)\s+(IF\s+NOT\s+EXISTS\s+)?|INSERT\s+INTO\s+)(\w+)", RegexOptions.IgnoreCase)
+            For Each statement As String In Regex.Split(text, ";(?!\s*END\b)")
+                Dim table As Match = Regex.Match(statement, "^\s*(CREATE\s+(TABLE|VIEW|TRIGGER)\s+(IF\s+NOT\s+EXISTS\s+)?|INSERT\s+INTO\s+)(\w+)", RegexOptions.IgnoreCase)
                 Dim name As String = table.Groups(4).Value
                 If table.Success AndAlso (script = own OrElse If(table.Groups(2).Success, wanted, created).Contains(name)) Then
                     Using command As New Mono.Data.Sqlite.SqliteCommand(statement, sqlite)

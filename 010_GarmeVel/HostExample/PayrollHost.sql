@@ -9,3 +9,7 @@ INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1
 VALUES (1, 'EMPRESAS EJEMPLO INC', '660000001', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', 'CALLE UNO 123', 'SAN JUAN', 'PR', '00901',
     '7875551234', 3, 'ANA RIVERA', '7875550000', 'ANA@EJEMPLO.PR', '2011', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011',
     '', 1, 'AB12CD34', 'R', 'L', 0, '', 'CALLE UNO 123', 'SAN JUAN', 'PR', '00901', 3);
+
+-- An employee's W-2s go with him, as the hosts' relationship with cascading deletes does (the W-2's delete under the
+-- annual host deletes only the employee).
+CREATE TRIGGER trgEmployeeW2s AFTER DELETE ON tblEmployees BEGIN DELETE FROM tblF499R2W2 WHERE F499R2W2EmployeeID = OLD.EmployeeID; END;

@@ -13,9 +13,10 @@ Public Class PanelJobTests
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Function
 
-    ''' <summary>The host's blank data file for the entry class: the withholding host's, or the annual host's.</summary>
-    Private Shared Function HostFile(ByVal entry As String, ByVal folder As String) As PayrollTaxReturn
+    ''' <summary>The host's blank data file for the entry class: the withholding (or payroll) host's, or the annual host's.</summary>
+    Private Shared Function HostFile(ByVal entry As String, ByVal folder As String, Optional ByVal payroll As Boolean = False) As PayrollTaxReturn
         If entry = "PluginInterface2.Plugin" Then Return Global.HostExample.HostExample.OpenBlank(New AnnualTaxReturn(Path.Combine(folder, "Annual.dat")), ownScript:="PayrollHost.sql")
+        If payroll Then Return Global.HostExample.HostExample.OpenBlank(New PayrollTaxReturn(Path.Combine(folder, "Payroll.dat")), ownScript:="PayrollHost.sql")
         Return Global.HostExample.HostExample.OpenBlank(New InformativeTaxReturn(Path.Combine(folder, "Withholding.dat")), Global.HostExample.HostExample.WithholdingTables, "WithholdingHost.sql")
     End Function
 
@@ -32,6 +33,101 @@ Public Class PanelJobTests
         Assert.True(plugin.CreateStructure(taxReturn))
         Return plugin
     End Function
+
+    ''' <summary>Answers message boxes Yes or OK and closes report previews, keeping their texts and the previews' tables.</summary>
+    Private Shared Function Answer(ByVal messages As List(Of String), Optional ByVal reports As List(Of DataTable) = Nothing) As Timer
+        Dim answerer As New Timer With {.Interval = 100}
+        AddHandler answerer.Tick, Sub()
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If TypeOf f Is VALRENO.Utilities.ReportPreview Then
+                                              reports.Add(CType(f, VALRENO.Utilities.ReportPreview).Report.DataSource.Tables(0)) : f.Close()
+                                          ElseIf f.GetType().Name = "MessageBoxForm" Then
+                                              messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                              f.DialogResult = If(CType(f.GetType().GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MessageBoxButtons) = MessageBoxButtons.YesNo, DialogResult.Yes, DialogResult.OK)
+                                          End If
+                                      Next
+                                  End Sub
+        answerer.Start()
+        Return answerer
+    End Function
+
+    ''' <summary>499R-3's Transfer from W-2 fills its lines from two W-2s, through the host's file's saved query of their sums.</summary>
+    <Theory>
+    <InlineData("PluginInterface.Plugin")>
+    <InlineData("PluginInterface2.Plugin")>
+    Public Sub F499R3TransferFromW2(ByVal entry As String)
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim messages As New List(Of String)
+        Dim answerer As Timer = Answer(messages)
+        Dim taxReturn As PayrollTaxReturn = HostFile(entry, folder, payroll:=True)
+        Load("GarmeVel.W2", entry, folder, taxReturn)
+        Dim plugin As Object = Load("GarmeVel.F499R3", entry, folder, taxReturn)
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (EntityID, F499R2W2EmployeeID, F499R2W2Wages, F499R2W2Commissions, F499R2W2TaxWithheld) VALUES (1, 1, 30000, 1000, 2500), (1, 2, 20000, 500, 1500)"))
+        Run(plugin.get_RelatedControl(taxReturn), "TransferData")
+
+        Assert.Empty(messages)
+        Assert.Equal("2|50000|1500|51500|4000", CStr(New OleDb.OleDbCommand("SELECT F499R3NumberStatements || '|' || F499R301 || '|' || F499R302 || '|' || F499R305 || '|' || F499R307 FROM tblF499R3", taxReturn.FileConnection).ExecuteScalar()))
+        answerer.Stop()
+        taxReturn.CloseConnection()
+        Directory.Delete(folder, True)
+    End Sub
+
+    ''' <summary>
+    ''' W-2 Delete Selected under the annual host deletes the employee and, by the host's file's rule, his W-2 with him:
+    ''' one W-2 and one employee are left, and the Treasury's e-file counts one.
+    ''' </summary>
+    <Fact>
+    Public Sub W2DeleteSelectedUnderTheAnnualHost()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim messages As New List(Of String)
+        Dim answerer As Timer = Answer(messages)
+        Dim taxReturn As PayrollTaxReturn = HostFile("PluginInterface2.Plugin", folder)
+        Dim plugin As Object = Load("GarmeVel.W2", "PluginInterface2.Plugin", folder, taxReturn)
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblEmployees (EmployeeID, EntityID, SocialSecurityNo, FirstName, LastFather, Address1, City, State, ZipCode) VALUES (1, 1, '581001234', 'JUAN', 'RIVERA', 'CALLE 1', 'SAN JUAN', 'PR', '00901'), (2, 1, '582005678', 'MARIA', 'LOPEZ', 'CALLE 2', 'SAN JUAN', 'PR', '00901')"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (EntityID, F499R2W2EmployeeID, F499R2W2Wages) VALUES (1, 1, 30000), (1, 2, 20000)"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('tblF499R2W2', '000000100', '000000199', '000000100', 1)"))
+        Dim nav As Control = plugin.RelatedControl(taxReturn)
+        Dim rows As DataTable = CType(nav.GetType().GetProperty("DsClientData", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(nav), DataSet).Tables("tblF499R2W2GridView")
+        rows.Select("F499R2W2EmployeeID = 2").Single()("IsSelected") = True
+        Run(nav, "DeleteSelectedFormsToolStripMenuItem_Click", nav, EventArgs.Empty)
+
+        Assert.Equal(1, taxReturn.GetData.RecordCount("F499R2W2ID", "tblF499R2W2"))
+        Assert.Equal(1, taxReturn.GetData.RecordCount("EmployeeID", "tblEmployees"))
+        Dim efile As Object = Activator.CreateInstance(Assembly.Load("GarmeVel.W2").GetType("GarmeVel.ElectronicFiling", True), taxReturn)
+        Dim treasury = [Enum].Parse(Assembly.Load("GarmeVel.W2").GetType("GarmeVel.ElectronicFiling+W2EFileDestination", True), "DeptOfTheTreasury")
+        Assert.Contains(vbLf & "RT0000001", CStr(efile.GetDiskString(treasury)))
+        answerer.Stop()
+        taxReturn.CloseConnection()
+        Directory.Delete(folder, True)
+    End Sub
+
+    ''' <summary>480.6B.1 Validate with no municipality chosen lists the municipal code as the only error; with one chosen it validates.</summary>
+    <Theory>
+    <InlineData("PluginInterface.Plugin")>
+    <InlineData("PluginInterface2.Plugin")>
+    Public Sub F4806B1ValidateWithoutMunicipality(ByVal entry As String)
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim messages As New List(Of String)
+        Dim reports As New List(Of DataTable)
+        Dim answerer As Timer = Answer(messages, reports)
+        Dim taxReturn As PayrollTaxReturn = HostFile(entry, folder)
+        Dim nav As Control = Load("GarmeVel.F4806B1", entry, folder, taxReturn).RelatedControl(taxReturn)
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF4806B1 (EntityID, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 2, 'SERVICES')"))
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyIndustrialCode = '5400'"))
+        Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
+        Dim errors As DataRow = reports.Single().Rows(0)
+        Assert.Equal({"CompanyMuninIDFlag"}, errors.Table.Columns.Cast(Of DataColumn).Where(Function(c) Equals(errors(c), True)).Select(Function(c) c.ColumnName))
+
+        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyMuninID = 65"))
+        Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
+        Assert.Equal("There were no error founds on your 480.6B.1", messages.Last())
+        answerer.Stop()
+        taxReturn.CloseConnection()
+        Directory.Delete(folder, True)
+    End Sub
 
     ''' <summary>Add opens a zeroed form; saved with the company's municipality, it validates with no errors.</summary>
     <Theory>

@@ -56,7 +56,7 @@ CREATE TABLE tblBasicInfo (
     CreatedBy INTEGER,
     CreatedDateTime DATETIME,
     CompanyPIN TEXT,
-    CompanyMuninID INTEGER,
+    CompanyMuninID INTEGER DEFAULT 0,
     CompanyBankAcct TEXT,
     FormType SMALLINT,
     EFInternetOnly BIT NOT NULL DEFAULT 0,
