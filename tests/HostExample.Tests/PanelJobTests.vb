@@ -8,6 +8,14 @@ Imports Xunit
 ''' (PluginInterface2.Plugin), on the data file the example host creates.
 ''' </summary>
 Public Class PanelJobTests
+    Implements IDisposable
+
+    ''' <summary>A test's own answerer, stopped after the test whether it passed or not (xunit disposes the class after each test).</summary>
+    Private answerer As Timer
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If answerer IsNot Nothing Then answerer.Dispose()
+    End Sub
 
     Private Shared Function Run(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
@@ -181,7 +189,8 @@ Public Class PanelJobTests
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim shown As New List(Of String)
-        Dim answerer As New Timer With {.Interval = 100}
+        Dim handled As New HashSet(Of Form)
+        answerer = New Timer With {.Interval = 100}
         AddHandler answerer.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                           Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -189,7 +198,9 @@ Public Class PanelJobTests
                                               CType(owner.GetValue(f), FolderBrowserDialog).SelectedPath = folder
                                               f.DialogResult = DialogResult.OK
                                           ElseIf f.GetType().Name = "ReportPreview" Then
-                                              shown.Add(f.Text) : f.Close()
+                                              ' Mono ignores Close while the e-file's message box or folder dialog is up: counted once, closed on a later tick.
+                                              If handled.Add(f) Then shown.Add(f.Text)
+                                              f.Close()
                                           ElseIf f.GetType().FullName.Contains("MessageBox") Then
                                               Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes" OrElse b.Text = "OK")
                                               If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
@@ -224,7 +235,6 @@ Public Class PanelJobTests
         Assert.Equal({"F480.30", "F480.30"}, shown)
         Assert.True(File.Exists(Path.Combine(folder, "F48030Y11.txt")))
         Assert.NotEqual(0L, Convert.ToInt64(taxReturn.GetData.LookUpValue("EFiled", "tblF48030")))
-        answerer.Stop()
         window.Dispose()
         taxReturn.CloseConnection()
         Directory.Delete(folder, True)
