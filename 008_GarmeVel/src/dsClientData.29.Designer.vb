@@ -4546,11 +4546,11 @@ Partial Public Class dsClientData
 
         Public Property F499R3OperStartingDate() As String
             Get
-                Try
+                If Me.IsF499R3OperStartingDateNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletblF499R3.F499R3OperStartingDateColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F499R3OperStartingDate' in table 'tblF499R3' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletblF499R3.F499R3OperStartingDateColumn) = value

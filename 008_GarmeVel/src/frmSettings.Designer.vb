@@ -66,7 +66,7 @@ Partial Class frmSettings
         Me.cmdSelect.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdSelect.Location = New System.Drawing.Point(150, 59)
         Me.cmdSelect.Name = "cmdSelect"
-        Me.cmdSelect.Size = New System.Drawing.Size(51, 23)
+        Me.cmdSelect.Size = New System.Drawing.Size(51, 30)
         Me.cmdSelect.TabIndex = 3
         Me.cmdSelect.Text = ">"
         Me.cmdSelect.UseVisualStyleBackColor = True
@@ -76,7 +76,7 @@ Partial Class frmSettings
         Me.cmdDeselect.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdDeselect.Location = New System.Drawing.Point(150, 110)
         Me.cmdDeselect.Name = "cmdDeselect"
-        Me.cmdDeselect.Size = New System.Drawing.Size(51, 25)
+        Me.cmdDeselect.Size = New System.Drawing.Size(51, 30)
         Me.cmdDeselect.TabIndex = 4
         Me.cmdDeselect.Text = "<"
         Me.cmdDeselect.UseVisualStyleBackColor = True

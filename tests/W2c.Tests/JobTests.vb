@@ -196,4 +196,19 @@ Public Class JobTests
             IO.File.Delete(file)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ElectronicFileToDiskForTheTreasuryWritesZerosForAnEmptyStartingDate()
+        Using w As New W2cFile
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            w.AddR3AndRange()
+            w.Sql("UPDATE tblF499R3 SET F499R3OperStartingDate = NULL;")
+            Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "W2cReport.txt")
+            IO.File.Delete(file)
+            W2cFile.Run(New frmElectronicFiling(w.TaxReturn), "btnHacienda_Click", Nothing, EventArgs.Empty)
+            Assert.True(IO.File.Exists(file), String.Join("|", w.Messages))
+            Assert.Equal("00000000", IO.File.ReadAllLines(file)(1).Substring(189, 8))
+            IO.File.Delete(file)
+        End Using
+    End Sub
 End Class
