@@ -6,9 +6,9 @@ Public Class frmBankAccounts
     Dim thePayeeID As Integer
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' Commit the row being edited into the table first, or the loop and Update below would
-        ' miss it.
-        Me.TblPayeesAcctsBindingSource.EndEdit()
+        ' Commit every row still being edited or added into the table first, or the loop and Update
+        ' below would miss it (Mono's grid can leave the row it added pending while another is current).
+        For Each v As DataRowView In Me.TblPayeesAcctsBindingSource.List : v.EndEdit() : Next
 
         For Each nRow As dsClientData.tblPayeesAcctsRow In DsClientData.tblPayeesAccts.Select("", "", DataViewRowState.CurrentRows)
             ' The grid shows no PayeeID column, so rows added there get it only here. Mono's grid also

@@ -269,11 +269,12 @@ Public Class ListJobTests
             frm.Show()
             Dim grid = frm.TblPayeesAcctsDataGridView
             grid.CurrentCell = grid(0, 2) ' on the new row, where Mono's grid adds an empty account
+            CType(frm.TblPayeesAcctsBindingSource.AddNew(), DataRowView)("AcctNumber") = "333" ' typed, still pending when the delete moves off it
             grid.ClearSelection()
             grid.Rows(0).Selected = True
             GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
             Click(frm, "btnSave_Click")
-            Assert.Equal("222", f.Scalar("SELECT GROUP_CONCAT(COALESCE(AcctNumber, 'none')) FROM tblPayeesAccts"))
+            Assert.Equal("222,333", f.Scalar("SELECT GROUP_CONCAT(COALESCE(AcctNumber, 'none')) FROM tblPayeesAccts"))
         End Using
     End Sub
 
