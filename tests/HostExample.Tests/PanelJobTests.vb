@@ -111,7 +111,7 @@ Public Class PanelJobTests
         Directory.Delete(folder, True)
     End Sub
 
-    ''' <summary>480.6B.1 Validate with no municipality chosen lists the municipal code as the only error; with one chosen it validates.</summary>
+    ''' <summary>480.6B.1 Validate with no municipality chosen lists the municipal code as the only error (F4806B1AddSaveAndValidate validates with one chosen).</summary>
     <Theory>
     <InlineData("PluginInterface.Plugin")>
     <InlineData("PluginInterface2.Plugin")>
@@ -128,10 +128,6 @@ Public Class PanelJobTests
         Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
         Dim errors As DataRow = reports.Single().Rows(0)
         Assert.Equal({"CompanyMuninIDFlag"}, errors.Table.Columns.Cast(Of DataColumn).Where(Function(c) Equals(errors(c), True)).Select(Function(c) c.ColumnName))
-
-        Assert.True(taxReturn.GetData.ExecuteSQLStatement("UPDATE tblBasicInfo SET CompanyMuninID = 65"))
-        Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
-        Assert.Equal("There were no error founds on your 480.6B.1", messages.Last())
         answerer.Stop()
         taxReturn.CloseConnection()
         Directory.Delete(folder, True)
