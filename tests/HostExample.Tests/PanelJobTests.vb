@@ -10,7 +10,7 @@ Imports Xunit
 Public Class PanelJobTests
     Implements IDisposable
 
-    ''' <summary>A test's own answerer, stopped after the test whether it passed or not (xunit disposes the class after each test).</summary>
+    ''' <summary>Each test's answerer, stopped after the test whether it passed or not (xunit disposes the class after each test).</summary>
     Private answerer As Timer
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -67,7 +67,7 @@ Public Class PanelJobTests
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim messages As New List(Of String)
-        Dim answerer As Timer = Answer(messages)
+        answerer = Answer(messages)
         Dim taxReturn As PayrollTaxReturn = HostFile(entry, folder, payroll:=True)
         Load("GarmeVel.W2", entry, folder, taxReturn)
         Dim plugin As Object = Load("GarmeVel.F499R3", entry, folder, taxReturn)
@@ -76,7 +76,6 @@ Public Class PanelJobTests
 
         Assert.Empty(messages)
         Assert.Equal("2|50000|1500|51500|4000", CStr(New OleDb.OleDbCommand("SELECT F499R3NumberStatements || '|' || F499R301 || '|' || F499R302 || '|' || F499R305 || '|' || F499R307 FROM tblF499R3", taxReturn.FileConnection).ExecuteScalar()))
-        answerer.Stop()
         taxReturn.CloseConnection()
         Directory.Delete(folder, True)
     End Sub
@@ -90,7 +89,7 @@ Public Class PanelJobTests
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim messages As New List(Of String)
-        Dim answerer As Timer = Answer(messages)
+        answerer = Answer(messages)
         Dim taxReturn As PayrollTaxReturn = HostFile("PluginInterface2.Plugin", folder)
         Dim plugin As Object = Load("GarmeVel.W2", "PluginInterface2.Plugin", folder, taxReturn)
         Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblEmployees (EmployeeID, EntityID, SocialSecurityNo, FirstName, LastFather, Address1, City, State, ZipCode) VALUES (1, 1, '581001234', 'JUAN', 'RIVERA', 'CALLE 1', 'SAN JUAN', 'PR', '00901'), (2, 1, '582005678', 'MARIA', 'LOPEZ', 'CALLE 2', 'SAN JUAN', 'PR', '00901')"))
@@ -106,7 +105,6 @@ Public Class PanelJobTests
         Dim efile As Object = Activator.CreateInstance(Assembly.Load("GarmeVel.W2").GetType("GarmeVel.ElectronicFiling", True), taxReturn)
         Dim treasury = [Enum].Parse(Assembly.Load("GarmeVel.W2").GetType("GarmeVel.ElectronicFiling+W2EFileDestination", True), "DeptOfTheTreasury")
         Assert.Contains(vbLf & "RT0000001", CStr(efile.GetDiskString(treasury)))
-        answerer.Stop()
         taxReturn.CloseConnection()
         Directory.Delete(folder, True)
     End Sub
@@ -120,7 +118,7 @@ Public Class PanelJobTests
         Directory.CreateDirectory(folder)
         Dim messages As New List(Of String)
         Dim reports As New List(Of DataTable)
-        Dim answerer As Timer = Answer(messages, reports)
+        answerer = Answer(messages, reports)
         Dim taxReturn As PayrollTaxReturn = HostFile(entry, folder)
         Dim nav As Control = Load("GarmeVel.F4806B1", entry, folder, taxReturn).RelatedControl(taxReturn)
         Assert.True(taxReturn.GetData.ExecuteSQLStatement("INSERT INTO tblF4806B1 (EntityID, ChangeOfAddress, F4806B1TypeOfIndustry) VALUES (1, 2, 'SERVICES')"))
@@ -128,7 +126,6 @@ Public Class PanelJobTests
         Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
         Dim errors As DataRow = reports.Single().Rows(0)
         Assert.Equal({"CompanyMuninIDFlag"}, errors.Table.Columns.Cast(Of DataColumn).Where(Function(c) Equals(errors(c), True)).Select(Function(c) c.ColumnName))
-        answerer.Stop()
         taxReturn.CloseConnection()
         Directory.Delete(folder, True)
     End Sub
@@ -141,7 +138,7 @@ Public Class PanelJobTests
         Dim folder As String = Path.Combine(Path.GetTempPath(), "HostExample.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim messages As New List(Of String)
-        Dim answerer As New Timer With {.Interval = 100}
+        answerer = New Timer With {.Interval = 100}
         AddHandler answerer.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
                                           messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
@@ -168,7 +165,6 @@ Public Class PanelJobTests
         Run(nav, "ValidateToolStripMenuItem_Click", nav, EventArgs.Empty)
 
         Assert.Equal("There were no error founds on your 480.6B.1", messages.Last())
-        answerer.Stop()
         window.Dispose()
         taxReturn.CloseConnection()
         Directory.Delete(folder, True)
