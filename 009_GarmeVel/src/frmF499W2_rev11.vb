@@ -707,11 +707,16 @@ Public Class frmF499W2_rev11
             MsgBox(GetTextLanguage("If you include an amount on Cont CODA Plans you can NOT have Retirement Fund.", "Si usted entró cantidad en Aportaciones a Planes Cualific. NO puede incluir Fondo de Retiro."), MsgBoxStyle.Exclamation, GetTextLanguage("Warning", "Aviso al Usuario"))
             Me.F499R2W2RetirementFundNumericTextBox.Text = 0
             Me.F499R2W2ContCODAPlansNumericTextBox.Text = 0
+            ' The zeros are written to the row: under Mono EndEdit takes nothing set in code.
+            Me.F499R2W2RetirementFundNumericTextBox.DataBindings("Text").WriteValue()
+            Me.F499R2W2ContCODAPlansNumericTextBox.DataBindings("Text").WriteValue()
             Return False
         ElseIf Me.F499R2W2RetirementFundNumericTextBox.Value > Me.TotalWages.Value Then
             MsgBox(GetTextLanguage("Your Retirement Fund can not be greater or equal than Total Wages, Commissions, Allowances and Tips!", "El Fondo de Retiro no puede ser mayor o igual que el Total de Sueldos, Comisiones, Concesiones y Propinas!"), MsgBoxStyle.Exclamation, GetTextLanguage("Warning", "Aviso al Usuario"))
             Me.F499R2W2RetirementFundNumericTextBox.Text = 0
             Me.F499R2W2ContCODAPlansNumericTextBox.Text = 0
+            Me.F499R2W2RetirementFundNumericTextBox.DataBindings("Text").WriteValue()
+            Me.F499R2W2ContCODAPlansNumericTextBox.DataBindings("Text").WriteValue()
             Return False
 
         End If

@@ -61,6 +61,25 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Retirement with CODA is refused and both boxes zeroed; CODA typed again is saved with retirement 0.</summary>
+    <Fact>
+    Public Sub CodaWithRetirementZeroesBothAndSavesTheZero()
+        Using w As New W2File
+            Dim id = w.AddW2("581234567", "TORRES", 1000)
+            Dim f As New frmF499W2_rev11(w.TaxReturn, id)
+            w.Container.Controls.Add(f)
+            f.F499R2W2RetirementFundNumericTextBox.Text = "400" : f.F499R2W2ContCODAPlansNumericTextBox.Text = "600"
+            f.ValidateChildren()
+            f.btnSave.PerformClick()
+            Assert.Contains(w.Messages, Function(m) m.Contains("NO puede incluir Fondo de Retiro") OrElse m.Contains("can NOT have Retirement Fund"))
+            f.F499R2W2ContCODAPlansNumericTextBox.Text = "600"
+            f.F499R2W2ContCODAPlansNumericTextBox.DataBindings("Text").WriteValue()
+            f.btnSave.PerformClick()
+            Assert.Equal(0D, CDec(w.Scalar("SELECT F499R2W2RetirementFund FROM tblF499R2W2")))
+            Assert.Equal(600D, CDec(w.Scalar("SELECT F499R2W2ContCODAPlans FROM tblF499R2W2")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub DeletesBlankThenSelectedW2s()
         Using w As New W2File
