@@ -547,7 +547,7 @@ Partial Class frmF4806D_v10
         Me.TableLayoutPanel1.Controls.Add(Me.Label10, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.NameTextBox, 1, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.Label9, 0, 1)
-        Me.TableLayoutPanel1.Controls.Add(Me.ControlNumberTextBox, 6, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.ControlNumberTextBox, 7, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.Label6, 7, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.PayeeStateTextBox, 6, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.Label7, 5, 5)
@@ -656,7 +656,7 @@ Partial Class frmF4806D_v10
         'ControlNumberTextBox
         '
         resources.ApplyResources(Me.ControlNumberTextBox, "ControlNumberTextBox")
-        Me.TableLayoutPanel1.SetColumnSpan(Me.ControlNumberTextBox, 4)
+        Me.TableLayoutPanel1.SetColumnSpan(Me.ControlNumberTextBox, 3)
         Me.ControlNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblF4806XBindingSource, "ControlNumber", True))
         Me.ControlNumberTextBox.Name = "ControlNumberTextBox"
         Me.ControlNumberTextBox.ReadOnly = True
@@ -681,6 +681,7 @@ Partial Class frmF4806D_v10
         'Label31
         '
         resources.ApplyResources(Me.Label31, "Label31")
+        Me.TableLayoutPanel1.SetColumnSpan(Me.Label31, 2)
         Me.Label31.Name = "Label31"
         '
         'F4806XAmendedCheckBox

@@ -121,6 +121,39 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>In the 480.6D editor the line 9C box and the line 10 amount are within reach; ticked and typed, they are saved and come back when the form is reopened.</summary>
+    <Fact>
+    Public Sub F4806DKeepsLine9CAndLine10()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806D)
+            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = f.Container.Controls(0)
+            For Each pair In {"SocialSecurityNo=581234567", "Name=MARIA LOPEZ", "PayeeAddress1=CALLE 2", "PayeeCity=CAGUAS", "PayeeState=PR", "PayeeZip=00725", "F4806Paid09Numeric=500", "F4806Paid10Numeric=1250"}
+                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0) & "TextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Dim line9C = CType(F4806XFile.Field(frm, "F4806DLine9CCheckBox"), CheckBox)
+            For Each c In {line9C, CType(F4806XFile.Field(frm, "F4806Paid10NumericTextBox"), Control)}
+                ' Shown whole in every panel up to the one that scrolls.
+                Dim r = c.Bounds, p = c.Parent
+                Do Until TypeOf p Is ScrollableControl AndAlso CType(p, ScrollableControl).AutoScroll
+                    Assert.True(p.DisplayRectangle.Contains(r), c.Name & " " & r.ToString() & " outside " & p.Name & " " & p.DisplayRectangle.ToString())
+                    r.Offset(p.Location)
+                    p = p.Parent
+                Loop
+            Next
+            line9C.Checked = True
+            line9C.DataBindings(0).WriteValue()
+            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            Assert.Equal(1250D, CDec(f.Scalar("SELECT F4806Paid10 FROM tblF4806X WHERE F4806DLine9C <> 0")))
+            Dim again = CType(Activator.CreateInstance(frm.GetType(), f.TaxReturn, CInt(f.Scalar("SELECT F4806XID FROM tblF4806X"))), Control)
+            f.Container.Controls.Add(again)
+            Assert.True(CType(F4806XFile.Field(again, "F4806DLine9CCheckBox"), CheckBox).Checked)
+            Assert.Equal(1250D, CDec(CType(F4806XFile.Field(again, "F4806Paid10NumericTextBox"), Control).Text))
+        End Using
+    End Sub
+
     ''' <summary>Leaving an edited 480.6B without saving asks once; No drops the edit.</summary>
     <Fact>
     Public Sub AsksOnceWhenLeavingWithoutSaving()
