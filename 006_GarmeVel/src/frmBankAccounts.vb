@@ -6,8 +6,13 @@ Public Class frmBankAccounts
     Dim thePayeeID As Integer
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' Commit every row still being edited or added into the table first, or the loop and Update
-        ' below would miss it (Mono's grid can leave the row it added pending while another is current).
+        ' Commit the account still typed in the grid's cell (Save clicked without Enter). Mono's grid adds
+        ' an unbound row after each account it commits, where the next one is typed: that row gets its item
+        ' in the binding source first, or the commit fails and the account is lost. Then commit every row
+        ' still being edited or added into the table, or the loop and Update below would miss it (Mono's
+        ' grid can leave the row it added pending while another is current).
+        If Me.TblPayeesAcctsDataGridView.IsCurrentCellInEditMode AndAlso Me.TblPayeesAcctsDataGridView.CurrentRow.DataBoundItem Is Nothing Then Me.TblPayeesAcctsBindingSource.AddNew()
+        Me.TblPayeesAcctsDataGridView.EndEdit()
         For Each v As DataRowView In Me.TblPayeesAcctsBindingSource.List : v.EndEdit() : Next
 
         For Each nRow As dsClientData.tblPayeesAcctsRow In DsClientData.tblPayeesAccts.Select("", "", DataViewRowState.CurrentRows)

@@ -278,6 +278,25 @@ Public Class ListJobTests
         End Using
     End Sub
 
+    ''' <summary>Two accounts typed in the grid, the second still in the cell editor when Save is clicked (no Enter): both are stored.</summary>
+    <Fact>
+    Public Sub BankAccounts_SaveTakesTheAccountBeingTyped()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim frm As New frmBankAccounts(f.TaxReturn, 1)
+            frm.Show()
+            Dim grid = frm.TblPayeesAcctsDataGridView
+            grid.CurrentCell = grid(0, grid.RowCount - 1)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "ACC-1"
+            GetType(DataGridView).GetMethod("ProcessEnterKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Enter})
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "ACC-2"
+            Click(frm, "btnSave_Click")
+            Assert.Equal("ACC-1,ACC-2", f.Scalar("SELECT COALESCE(GROUP_CONCAT(AcctNumber), 'none') FROM tblPayeesAccts"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Import_AddsValidRowsAndReportsTheOthers()
         Using f As New F4807CFile
