@@ -477,8 +477,10 @@ Public Class frmF4807C
             thePayee.PayeeID = thePayeeID
 
             ' Mono's EndEdit takes no value from the controls: the option groups, which a click can set
-            ' with no validation after it, write theirs (a plan left so was saved as null).
+            ' with no validation after it, write theirs (a plan left so was saved as null); so does line 3,
+            ' which Total or Partial set to 0 in code (a line 3 typed before was saved instead).
             For Each g As VALRENO.Forms.GroupBoxExt In New VALRENO.Forms.GroupBoxExt() {optFormDistGroupBoxExt, optPlanGroupBoxExt, GroupBoxDistribCode} : g.DataBindings("SelectedValue").WriteValue() : Next
+            Paid3NumericTextBox.DataBindings("Text").WriteValue()
             Me.TblF4807CBindingSource.EndEdit()
 
             Try

@@ -94,6 +94,22 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Line 3 typed under Annuity, then Total chosen: the 0 the form puts on line 3 is what is saved.</summary>
+    <Fact>
+    Public Sub TotalDistribution_SavesLine3AsZero()
+        Using f As New F4807CFile
+            Dim frm As New frmF4807C(f.TaxReturn)
+            f.Container.Controls.Add(frm)
+            Fill(frm, "581234567")
+            frm.rblAnnuity.Checked = True
+            frm.Paid3NumericTextBox.Value = 500D
+            Leave(frm)
+            frm.rblTotal.Checked = True
+            Click(frm, "btnSave_Click")
+            Assert.Equal(0D, CDec(f.Scalar("SELECT Paid3 FROM tblF4807C")))
+        End Using
+    End Sub
+
     ''' <summary>Cancel on a new form asks once whether to save; No closes the editor.</summary>
     <Fact>
     Public Sub Cancel_AsksOnce()
