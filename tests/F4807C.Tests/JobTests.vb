@@ -94,6 +94,22 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Line 3 typed under Annuity, then Total chosen: the 0 the form puts on line 3 is what is saved.</summary>
+    <Fact>
+    Public Sub TotalDistribution_SavesLine3AsZero()
+        Using f As New F4807CFile
+            Dim frm As New frmF4807C(f.TaxReturn)
+            f.Container.Controls.Add(frm)
+            Fill(frm, "581234567")
+            frm.rblAnnuity.Checked = True
+            frm.Paid3NumericTextBox.Value = 500D
+            Leave(frm)
+            frm.rblTotal.Checked = True
+            Click(frm, "btnSave_Click")
+            Assert.Equal(0D, CDec(f.Scalar("SELECT Paid3 FROM tblF4807C")))
+        End Using
+    End Sub
+
     ''' <summary>Cancel on a new form asks once whether to save; No closes the editor.</summary>
     <Fact>
     Public Sub Cancel_AsksOnce()
@@ -275,6 +291,25 @@ Public Class ListJobTests
             GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
             Click(frm, "btnSave_Click")
             Assert.Equal("222,333", f.Scalar("SELECT GROUP_CONCAT(COALESCE(AcctNumber, 'none')) FROM tblPayeesAccts"))
+        End Using
+    End Sub
+
+    ''' <summary>Two accounts typed in the grid, the second still in the cell editor when Save is clicked (no Enter): both are stored.</summary>
+    <Fact>
+    Public Sub BankAccounts_SaveTakesTheAccountBeingTyped()
+        Using f As New F4807CFile
+            f.AddForm("581234567")
+            Dim frm As New frmBankAccounts(f.TaxReturn, 1)
+            frm.Show()
+            Dim grid = frm.TblPayeesAcctsDataGridView
+            grid.CurrentCell = grid(0, grid.RowCount - 1)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "ACC-1"
+            GetType(DataGridView).GetMethod("ProcessEnterKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Enter})
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "ACC-2"
+            Click(frm, "btnSave_Click")
+            Assert.Equal("ACC-1,ACC-2", f.Scalar("SELECT COALESCE(GROUP_CONCAT(AcctNumber), 'none') FROM tblPayeesAccts"))
         End Using
     End Sub
 
