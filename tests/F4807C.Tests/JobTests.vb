@@ -281,16 +281,17 @@ Public Class ListJobTests
         Using f As New F4807CFile
             f.AddForm("581234567")
             f.Sql("INSERT INTO tblPayeesAccts (PayeeID, AcctNumber) VALUES (1, '111'), (1, '222');")
-            Dim frm As New frmBankAccounts(f.TaxReturn, 1)
-            frm.Show()
-            Dim grid = frm.TblPayeesAcctsDataGridView
-            grid.CurrentCell = grid(0, 2) ' on the new row, where Mono's grid adds an empty account
-            CType(frm.TblPayeesAcctsBindingSource.AddNew(), DataRowView)("AcctNumber") = "333" ' typed, still pending when the delete moves off it
-            grid.ClearSelection()
-            grid.Rows(0).Selected = True
-            GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
-            Click(frm, "btnSave_Click")
-            Assert.Equal("222,333", f.Scalar("SELECT GROUP_CONCAT(COALESCE(AcctNumber, 'none')) FROM tblPayeesAccts"))
+            Using frm As New frmBankAccounts(f.TaxReturn, 1)
+                frm.Show()
+                Dim grid = frm.TblPayeesAcctsDataGridView
+                grid.CurrentCell = grid(0, 2) ' on the new row, where Mono's grid adds an empty account
+                CType(frm.TblPayeesAcctsBindingSource.AddNew(), DataRowView)("AcctNumber") = "333" ' typed, still pending when the delete moves off it
+                grid.ClearSelection()
+                grid.Rows(0).Selected = True
+                GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
+                Click(frm, "btnSave_Click")
+                Assert.Equal("222,333", f.Scalar("SELECT GROUP_CONCAT(COALESCE(AcctNumber, 'none')) FROM tblPayeesAccts"))
+            End Using
         End Using
     End Sub
 
@@ -299,17 +300,18 @@ Public Class ListJobTests
     Public Sub BankAccounts_SaveTakesTheAccountBeingTyped()
         Using f As New F4807CFile
             f.AddForm("581234567")
-            Dim frm As New frmBankAccounts(f.TaxReturn, 1)
-            frm.Show()
-            Dim grid = frm.TblPayeesAcctsDataGridView
-            grid.CurrentCell = grid(0, grid.RowCount - 1)
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = "ACC-1"
-            GetType(DataGridView).GetMethod("ProcessEnterKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Enter})
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = "ACC-2"
-            Click(frm, "btnSave_Click")
-            Assert.Equal("ACC-1,ACC-2", f.Scalar("SELECT COALESCE(GROUP_CONCAT(AcctNumber), 'none') FROM tblPayeesAccts"))
+            Using frm As New frmBankAccounts(f.TaxReturn, 1)
+                frm.Show()
+                Dim grid = frm.TblPayeesAcctsDataGridView
+                grid.CurrentCell = grid(0, grid.RowCount - 1)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "ACC-1"
+                GetType(DataGridView).GetMethod("ProcessEnterKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Enter})
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "ACC-2"
+                Click(frm, "btnSave_Click")
+                Assert.Equal("ACC-1,ACC-2", f.Scalar("SELECT COALESCE(GROUP_CONCAT(AcctNumber), 'none') FROM tblPayeesAccts"))
+            End Using
         End Using
     End Sub
 
