@@ -210,7 +210,7 @@ Partial Class frmF499W2_rev11
         Me.TableLayoutPanel1.Controls.Add(Me.MiddleNameTextBox, 5, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.F499R2W2DatePenStart, 9, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.F499R2W2DatePenStartMaskedTextBox, 8, 5)
-        Me.TableLayoutPanel1.Controls.Add(Me.lblLine5, 3, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.lblLine5, 7, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.ZipCodeMaskedTextBox, 8, 4)
         Me.TableLayoutPanel1.Controls.Add(Me.lblLine1Zip, 7, 4)
         Me.TableLayoutPanel1.Controls.Add(Me.lblLine1State, 4, 4)
@@ -365,7 +365,6 @@ Partial Class frmF499W2_rev11
         'lblLine5
         '
         resources.ApplyResources(Me.lblLine5, "lblLine5")
-        Me.TableLayoutPanel1.SetColumnSpan(Me.lblLine5, 4)
         Me.lblLine5.Name = "lblLine5"
         '
         'ZipCodeMaskedTextBox
