@@ -146,6 +146,7 @@ Partial Class frmF4806A_v11
         Me.CollapsablePanel1.AnimationRate = 20
         Me.CollapsablePanel1.BackColor = System.Drawing.Color.Transparent
         Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.CollapsablePanel1.Controls.Add(Me.BankAnswerCheckBox)
         resources.ApplyResources(Me.CollapsablePanel1, "CollapsablePanel1")
         Me.CollapsablePanel1.HeaderIndent = 0
         Me.CollapsablePanel1.HeaderText = "PAYEE'S INFORMATION"
@@ -164,7 +165,6 @@ Partial Class frmF4806A_v11
         '
         resources.ApplyResources(Me.TableLayoutPanel1, "TableLayoutPanel1")
         Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel3, 0, 6)
-        Me.TableLayoutPanel1.Controls.Add(Me.BankAnswerCheckBox, 10, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.PayeeZipTextBox, 8, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.LCITY, 0, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.PayeeCityTextBox, 1, 5)

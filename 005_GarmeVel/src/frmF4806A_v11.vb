@@ -564,6 +564,7 @@ Public Class frmF4806A_v11
                 If (AcctNumberComboBox.SelectedValue = 0 And InterestPaid_1 > 0) Or (AcctNumberComboBox.SelectedValue = 0 And DividendsPaid > 0) Then
                     If MsgBox(GetTextLanguage("Are you sure you DON'T want to include the Bank Account number for Interest or Dividends?", "Esta seguro que NO desea añadir el Numero de Cuenta Bancaria para Intereses o Dividendos?"), MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, GetTextLanguage("Warning", "Aviso al Usuario")) = MsgBoxResult.Yes Then
                         BankAnswerCheckBox.Checked = True
+                        BankAnswerCheckBox.DataBindings("Checked").WriteValue()
                     Else
                         BankAccountPending = True
                     End If

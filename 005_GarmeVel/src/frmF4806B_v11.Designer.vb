@@ -607,6 +607,7 @@ Partial Class frmF4806B_v11
         Me.CollapsablePanel1.AnimationRate = 20
         Me.CollapsablePanel1.BackColor = System.Drawing.Color.Transparent
         Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.CollapsablePanel1.Controls.Add(Me.BankAnswerCheckBox)
         resources.ApplyResources(Me.CollapsablePanel1, "CollapsablePanel1")
         Me.CollapsablePanel1.HeaderIndent = 0
         Me.CollapsablePanel1.HeaderText = "Payee's Information"
@@ -625,7 +626,6 @@ Partial Class frmF4806B_v11
         '
         resources.ApplyResources(Me.TableLayoutPanel1, "TableLayoutPanel1")
         Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel3, 0, 6)
-        Me.TableLayoutPanel1.Controls.Add(Me.BankAnswerCheckBox, 10, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.Label8, 0, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.PayeeCityTextBox, 1, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.PayeeAddress2TextBox, 1, 4)

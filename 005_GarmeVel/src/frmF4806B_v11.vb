@@ -551,6 +551,7 @@ Public Class frmF4806B_v11
                                                   MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, _
                                                   GetTextLanguage("Warning", "Aviso al Usuario")) = vbYes Then
                     Me.BankAnswerCheckBox.Checked = True
+                    Me.BankAnswerCheckBox.DataBindings("Checked").WriteValue()
 
                 Else
                     BankAccountPending = True

@@ -586,6 +586,7 @@ Partial Class frmF4806Bc_v11
         resources.ApplyResources(Me.CollapsablePanel1, "CollapsablePanel1")
         Me.CollapsablePanel1.BackColor = System.Drawing.Color.Transparent
         Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.CollapsablePanel1.Controls.Add(Me.BankAnswerCheckBox)
         Me.CollapsablePanel1.HeaderIndent = 0
         Me.CollapsablePanel1.HeaderText = "Payee's Information"
         Me.CollapsablePanel1.HeadingBackColor = System.Drawing.SystemColors.Control
@@ -626,7 +627,6 @@ Partial Class frmF4806Bc_v11
         Me.TableLayoutPanel1.Controls.Add(Me.Label21, 5, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.F4806XAmendedCheckBox, 6, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.btnAmendedDate, 10, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.BankAnswerCheckBox, 10, 6)
         Me.TableLayoutPanel1.MaximumSize = New System.Drawing.Size(650, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         '

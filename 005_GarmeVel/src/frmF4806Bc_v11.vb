@@ -242,6 +242,7 @@ Public Class frmF4806Bc_v11
             If (BankAcctNumberTextBox.Text.Trim.Length = 0 And MoneyPaid05 > 0) Or (BankAcctNumberTextBox.Text.Trim.Length = 0 And MoneyPaid06 > 0) Then
                 If MsgBox(GetTextLanguage("Are you sure you DON'T want to include the Bank Account number for Interest or Dividends?", "Esta seguro que NO desea añadir el Numero de Cuenta Bancaria para Intereses o Dividendos?"), MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, GetTextLanguage("Warning", "Aviso al Usuario")) = MsgBoxResult.Yes Then
                     BankAnswerCheckBox.Checked = True
+                    BankAnswerCheckBox.DataBindings("Checked").WriteValue()
                 End If
             End If
         End If

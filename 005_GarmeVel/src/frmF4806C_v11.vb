@@ -545,9 +545,10 @@ Public Class frmF4806C_v11
                     myYesNOVariable = MsgBox((GetTextLanguage("Are you sure you DON'T want to include the Bank Account number for Interest or Dividends?", "Esta seguro que NO desea añadir el Numero de Cuenta Bancaria para Intereses o Dividendos?")), MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, GetTextLanguage("Warning", "Aviso al Usuario"))
                     Select Case myYesNOVariable
                         Case MsgBoxResult.Yes
-                            ' BankAnswer is bound to the form row, so a Yes is saved with the form
-                            ' and the question isn't asked again.
+                            ' BankAnswer is bound to the form row; writing its binding saves a Yes
+                            ' with the form, and the question isn't asked again.
                             BankAnswerCheckBox.Checked = True
+                            BankAnswerCheckBox.DataBindings("Checked").WriteValue()
                         Case Else
                             BankAccountPending = True
                     End Select

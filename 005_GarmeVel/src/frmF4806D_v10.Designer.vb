@@ -521,6 +521,7 @@ Partial Class frmF4806D_v10
         resources.ApplyResources(Me.CollapsablePanel1, "CollapsablePanel1")
         Me.CollapsablePanel1.BackColor = System.Drawing.Color.Transparent
         Me.CollapsablePanel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.CollapsablePanel1.Controls.Add(Me.BankAnswerCheckBox)
         Me.CollapsablePanel1.HeaderIndent = 0
         Me.CollapsablePanel1.HeaderText = "Payee's Information"
         Me.CollapsablePanel1.HeadingBackColor = System.Drawing.SystemColors.Control
@@ -537,7 +538,6 @@ Partial Class frmF4806D_v10
         'TableLayoutPanel1
         '
         resources.ApplyResources(Me.TableLayoutPanel1, "TableLayoutPanel1")
-        Me.TableLayoutPanel1.Controls.Add(Me.BankAnswerCheckBox, 10, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.Label8, 0, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.PayeeCityTextBox, 1, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel3, 0, 6)

@@ -494,10 +494,11 @@ Public Class frmF4806D_v10
         If Not BankAnswerCheckBox.Checked Then
             If (AcctNumberComboBox.SelectedValue = 0 AndAlso Line8Amount > 0) Or (AcctNumberComboBox.SelectedValue = 0 AndAlso Line9Amount > 0) Then
                 If MsgBox(GetTextLanguage("Are you sure you DON'T want to include the Bank Account number for Interest or Dividends?", "Esta seguro que NO desea añadir el Numero de Cuenta Bancaria para Intereses o Dividendos?"), MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, GetTextLanguage("Warning", "Aviso al Usuario")) = MsgBoxResult.Yes Then
-                    ' BankAnswer is bound to the form row. Confirming here stores the choice, so
-                    ' neither this prompt nor the account-length check below runs again for this
-                    ' form.
+                    ' BankAnswer is bound to the form row. Confirming here stores the choice (the
+                    ' binding is written, as EndEdit doesn't take a value set in code), so neither
+                    ' this prompt nor the account-length check below runs again for this form.
                     BankAnswerCheckBox.Checked = True
+                    BankAnswerCheckBox.DataBindings("Checked").WriteValue()
                 End If
             End If
         End If

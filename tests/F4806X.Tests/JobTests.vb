@@ -57,6 +57,25 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A 480.6D with line 9 and no bank account: the Yes to the account question is saved with the form, so a second save asks nothing.</summary>
+    <Fact>
+    Public Sub SavesTheBankAnswerOfA480_6D()
+        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806D)
+            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = f.Container.Controls(0)
+            For Each pair In {"SocialSecurityNoTextBox=581234567", "NameTextBox=MARIA LOPEZ", "PayeeAddress1TextBox=CALLE 2", "PayeeCityTextBox=CAGUAS", "PayeeStateTextBox=PR", "PayeeZipTextBox=00725", "F4806Paid09NumericTextBox=500", "F4806DLine9ACheckBox=True"}
+                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0)), Control)
+                If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = True Else c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            Assert.Equal(-1L, CLng(f.Scalar("SELECT CAST(BankAnswer AS INTEGER) FROM tblF4806X")))
+            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            Assert.Single(f.Messages, Function(m) m.Contains("Bank Account number for Interest") OrElse m.Contains("Cuenta Bancaria para Intereses"))
+        End Using
+    End Sub
+
     ''' <summary>A new 480.6A, C or D given a known payee's number offers that payee; Yes brings in the name and the form saves on the same payee.</summary>
     <Theory>
     <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806A)>
