@@ -57,25 +57,6 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>A 480.6D with line 9 and no bank account: the Yes to the account question is saved with the form, so a second save asks nothing.</summary>
-    <Fact>
-    Public Sub SavesTheBankAnswerOfA480_6D()
-        Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806D)
-            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
-            F4806XFile.Run(f.Nav(), "AddBlankPayee")
-            Dim frm = f.Container.Controls(0)
-            For Each pair In {"SocialSecurityNoTextBox=581234567", "NameTextBox=MARIA LOPEZ", "PayeeAddress1TextBox=CALLE 2", "PayeeCityTextBox=CAGUAS", "PayeeStateTextBox=PR", "PayeeZipTextBox=00725", "F4806Paid09NumericTextBox=500", "F4806DLine9ACheckBox=True"}
-                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0)), Control)
-                If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = True Else c.Text = pair.Split("="c)(1)
-                c.DataBindings(0).WriteValue()
-            Next
-            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
-            Assert.Equal(-1L, CLng(f.Scalar("SELECT CAST(BankAnswer AS INTEGER) FROM tblF4806X")))
-            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
-            Assert.Single(f.Messages, Function(m) m.Contains("Bank Account number for Interest") OrElse m.Contains("Cuenta Bancaria para Intereses"))
-        End Using
-    End Sub
-
     ''' <summary>A new 480.6A, C or D given a known payee's number offers that payee; Yes brings in the name and the form saves on the same payee.</summary>
     <Theory>
     <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806A)>
@@ -140,9 +121,9 @@ Public Class JobTests
         End Using
     End Sub
 
-    ''' <summary>In the 480.6D editor the line 9C box and the line 10 amount are within reach; ticked and typed, they are saved and come back when the form is reopened.</summary>
+    ''' <summary>In the 480.6D editor the line 9C box and the line 10 amount are within reach; ticked and typed, they are saved and come back when the form is reopened. Line 9 with no bank account asks once: the Yes is saved with the form, so the reopened form saves without asking.</summary>
     <Fact>
-    Public Sub F4806DKeepsLine9CAndLine10()
+    Public Sub F4806DKeepsLine9CLine10AndTheBankAnswer()
         Using f As New F4806XFile(IELTaxReturn.SelectedFormTypeEnum.F4806D)
             f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
             F4806XFile.Run(f.Nav(), "AddBlankPayee")
@@ -165,11 +146,13 @@ Public Class JobTests
             line9C.Checked = True
             line9C.DataBindings(0).WriteValue()
             Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
-            Assert.Equal(1250D, CDec(f.Scalar("SELECT F4806Paid10 FROM tblF4806X WHERE F4806DLine9C <> 0")))
+            Assert.Equal(1250D, CDec(f.Scalar("SELECT F4806Paid10 FROM tblF4806X WHERE F4806DLine9C <> 0 AND BankAnswer <> 0")))
             Dim again = CType(Activator.CreateInstance(frm.GetType(), f.TaxReturn, CInt(f.Scalar("SELECT F4806XID FROM tblF4806X"))), Control)
             f.Container.Controls.Add(again)
             Assert.True(CType(F4806XFile.Field(again, "F4806DLine9CCheckBox"), CheckBox).Checked)
             Assert.Equal(1250D, CDec(CType(F4806XFile.Field(again, "F4806Paid10NumericTextBox"), Control).Text))
+            Assert.True(CBool(F4806XFile.Run(again, "SaveData")), String.Join("|", f.Messages))
+            Assert.Single(f.Messages, Function(m) m.Contains("Bank Account number for Interest") OrElse m.Contains("Cuenta Bancaria para Intereses"))
         End Using
     End Sub
 
