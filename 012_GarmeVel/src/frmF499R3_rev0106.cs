@@ -42,9 +42,9 @@ namespace GarmeVel
                 var TaxReturnData = (IELTaxReturn)TaxReturn;
                 Connection = TaxReturnData.FileConnection;
                 EntityID = TaxReturnData.EntityID;
-                // Only the IEL host switches language. The comparison is exact, so a culture such
-                // as "en-US" turns English off; the annual and parent hosts keep English.
-                ENGLanguage = Conversions.ToBoolean(Interaction.IIf(Operators.CompareString(System.Globalization.CultureInfo.CurrentUICulture.ToString(), "en", false) == 0, true, false));
+                // Only the IEL host switches language. The language part of the culture is compared,
+                // so a culture such as "en-US" keeps English; the annual and parent hosts keep English.
+                ENGLanguage = Conversions.ToBoolean(Interaction.IIf(Operators.CompareString(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName, "en", false) == 0, true, false));
             }
 
             // The constructor parameter overwrites the entity ID read from the tax return, so the
@@ -320,9 +320,11 @@ namespace GarmeVel
 
         public bool CloseForm()
         {
-            // Assumes the binding source has a current row; with no F499R3 row loaded for this
-            // entity, Current is null and the cast or the Row access throws.
+            // With no F499R3 row loaded for this entity, Current is null and there is nothing to
+            // save, so the control may close.
             var drv = (DataRowView)TblF499R3BindingSource.Current;
+            if (drv == null)
+                return true;
             DataRow dr = drv.Row;
 
             // Both sides are always evaluated because & does not short-circuit. The prompt appears
