@@ -159,8 +159,11 @@ Public Class R3Tests
 
     <Fact>
     Public Sub Edit_CloseWithTheSavePrompt_ThenSave()
+        ' A regional English culture, the usual setting, keeps English headings and messages.
+        Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("en-US")
         OpenFromMenu()
         Dim frm = Editor()
+        Assert.Equal("Basic Information", frm.CollapsablePanel1.HeaderText)
         frm.F499R3OperStartingDateTextBox.Text = "03/15/2005"
         frm.F499R3OperStartingDateTextBox.DataBindings(0).WriteValue()
         frm.PhysicalCityTextBox.Text = "PONCE"
@@ -180,6 +183,14 @@ Public Class R3Tests
         frm.btnSave.PerformClick()
         Assert.Equal("Changes saved succesfully!", Messages.Last())
         Assert.Equal("04/01/2005", R3().Single()("F499R3OperStartingDate"))
+    End Sub
+
+    <Fact>
+    Public Sub Editor_ForAnEntityWithNoForm_ClosesWithoutAsking()
+        Using frm As New frmF499R3_rev0106(TR, 2)
+            Assert.True(frm.CloseForm())
+        End Using
+        Assert.Empty(Messages)
     End Sub
 
     <Theory>
