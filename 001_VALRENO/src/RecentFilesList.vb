@@ -105,7 +105,7 @@ End Class
 
 Public Class RecentFileItem
 
-    Public Property ModuleType() As SettingsFileMethods.BraroRix
+    Public Property ModuleType() As SettingsFileMethods.ProductType
     Public Property FilePath() As String
 
     ''' <summary>

@@ -8,7 +8,7 @@ Imports System.Xml.Serialization
 Imports Microsoft.VisualBasic
 
 Public Class SettingsFileMethods
-    Enum BraroRix
+    Enum ProductType
         Annual = 100
         Corporate = 200
         Individual = 300
