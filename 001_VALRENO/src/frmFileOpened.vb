@@ -4,22 +4,22 @@
 ''' </summary>
 Public Class frmFileOpened
 
-    Private WithEvents theMainControls As ctrlFileOpened
+    Private WithEvents theMainControl As ctrlFileOpened
     Private theFilePath As String
     Public ReadOnly Property FilePath() As String
         Get
-            Return theMainControls.FilePath
+            Return theMainControl.FilePath
         End Get
     End Property
     Public Property MainControl() As ctrlFileOpened
         Get
-            Return theMainControls
+            Return theMainControl
         End Get
         Set(ByVal value As ctrlFileOpened)
             ' The control stays hidden under suspended layout until it is docked, so it appears
             ' once at its final size. Clear drops any control hosted before.
             Me.SuspendLayout()
-            theMainControls = value
+            theMainControl = value
             value.Visible = False
             value.Margin = New Padding(0)
             value.Size = Me.Size
@@ -32,20 +32,20 @@ Public Class frmFileOpened
     End Property
 
     ''' <summary>
-    ''' Because theMainControls is WithEvents, assigning a new MainControl moves this handler to the
+    ''' Because theMainControl is WithEvents, assigning a new MainControl moves this handler to the
     ''' new control.
     ''' </summary>
-    Private Sub theMainControls_OnCloseButtonClicked() Handles theMainControls.OnCloseButtonClicked
+    Private Sub theMainControl_OnCloseButtonClicked() Handles theMainControl.OnCloseButtonClicked
         Me.Close()
     End Sub
 
     Public Event OnWindowMove As OnWindowMoveHandler
 
-    Private Sub frmRecordDocuments_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmFileOpened_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The same button now raises the event that sends the viewer back. For "docs\report.pdf"
         ' the title is "report.pdf".
-        theMainControls.OpenInNewWinButton.Text = "Return Window"
-        Me.Text = System.IO.Path.GetFileName(theMainControls.FilePath)
+        theMainControl.OpenInNewWinButton.Text = "Return Window"
+        Me.Text = System.IO.Path.GetFileName(theMainControl.FilePath)
     End Sub
     Private Sub MaximizePictureBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaximizePictureBox.Click
         ' A minimized window is left as it is.
@@ -56,7 +56,7 @@ Public Class frmFileOpened
         End If
     End Sub
 
-    Private Sub frmRecordDocuments_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
+    Private Sub frmFileOpened_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
         ' Move fires repeatedly while the window is dragged, so handlers should stay cheap.
         RaiseEvent OnWindowMove()
     End Sub
@@ -85,8 +85,8 @@ Public Class frmFileOpened
 
     End Sub
 
-    Private startHeight As Integer = Me.Width
-    Private startWidth As Integer = Me.Height
+    Private startHeight As Integer = Me.Height
+    Private startWidth As Integer = Me.Width
     Private Dragging As Boolean
     Private mousex, mousey As Integer
 
