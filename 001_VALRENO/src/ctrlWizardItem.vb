@@ -112,7 +112,7 @@ Public Class ctrlWizardItem
     ''' Only records the height while expanded, so the collapsed height never replaces the height
     ''' restored on expand.
     ''' </summary>
-    Private Sub ctrlHomeRecordScroller_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub ctrlWizardItem_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         If theShowDetails Then
             theCurrentHeight = Me.Height
         End If
