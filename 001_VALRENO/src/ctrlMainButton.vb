@@ -111,7 +111,7 @@ Public Class ctrlMainButton
     ''' DescriptionLabel_Paint, so it can be trimmed with an ellipsis.
     ''' </summary>
     Private Sub SetText()
-        If theAutoExpandName Then
+        If theAutoExpandDescription Then
             DescriptionLabel.Text = theDescription
         Else
             DescriptionLabel.Text = ""
@@ -191,7 +191,7 @@ Public Class ctrlMainButton
     ''' <summary>
     ''' Defaults to True, so a description set in the constructor goes straight into the label text.
     ''' </summary>
-    Private theAutoExpandName As Boolean = True
+    Private theAutoExpandDescription As Boolean = True
     ''' <summary>
     ''' Determine if the description line needs to automatically expand when text is longer that the display 
     ''' line. (default as True). If value is set to False a thruncating method a applied.
@@ -201,11 +201,11 @@ Public Class ctrlMainButton
     ''' <remarks></remarks>
     Public Property AutoExpandDescription() As Boolean
         Get
-            Return theAutoExpandName
+            Return theAutoExpandDescription
         End Get
         Set(ByVal value As Boolean)
-            theAutoExpandName = value
-            If theAutoExpandName Then
+            theAutoExpandDescription = value
+            If theAutoExpandDescription Then
                 ' Row 1 of the layout holds the description label. Auto-size lets the row grow to
                 ' fit the full text.
                 TableLayoutPanel1.RowStyles.Item(1).SizeType = SizeType.AutoSize
@@ -443,7 +443,7 @@ Public Class ctrlMainButton
     Private Sub DescriptionLabel_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles DescriptionLabel.Paint
         ' Only draws while auto-expand is off. In that mode the label text is empty, so this is
         ' the only text shown.
-        If Not theAutoExpandName Then
+        If Not theAutoExpandDescription Then
 
             Dim gDraw As Graphics = e.Graphics
 
