@@ -67,10 +67,8 @@ Public Class ctrlWizardHeader
     End Sub
 
     Private Function FormatText(ByVal Text As String) As String
-        Dim str As String = Text
         ' Each "<n>" marker becomes a line break, so "Step one<n>Step two" shows on two lines.
-        str = str.Replace("<n>", vbNewLine)
-        Return str
+        Return Text.Replace("<n>", vbNewLine)
     End Function
 
 #End Region 'Private Routines
