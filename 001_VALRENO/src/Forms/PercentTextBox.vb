@@ -223,7 +223,7 @@ Public Class PercentTextBox
 
             ' Position of the point in the text before this key, or -1 if there is none. All caret
             ' arithmetic below uses this old layout.
-            Dim NewScale As Integer = Me.Text.IndexOf(".")
+            Dim PointIndex As Integer = Me.Text.IndexOf(".")
 
 
             ' Only if digit
@@ -262,7 +262,7 @@ Public Class PercentTextBox
                         ' Example: "1.23" with 2 places and the caret at 2, just after the point.
                         ' 2 - (2 - 1) = 1, giving "1." & x & "23" = "1.x23", which SetDecimalPart
                         ' cuts to "x2".
-                        newCursorPlacement = Me.nDecimalPlaces - (Me.SelectionStart - NewScale) + IIf(nIsNegative, 1, 0)
+                        newCursorPlacement = Me.nDecimalPlaces - (Me.SelectionStart - PointIndex) + IIf(nIsNegative, 1, 0)
                         If Me.SelectionLength > 0 Then
                             strNewText = Me.Text.Substring(0, Me.SelectionStart) & pressedChar & Me.Text.Substring(Me.SelectionLength + Me.SelectionStart)
                         Else
@@ -298,10 +298,10 @@ Public Class PercentTextBox
                     ' Select All and then Press A number
                     newCursor = 1
                 ElseIf Me.nDisplayAllDecimals = True Then
-                    If selectLen = nDecimalPlaces And selStrt > NewScale Then
+                    If selectLen = nDecimalPlaces And selStrt > PointIndex Then
                         newCursor = selStrt + 1
                     Else
-                        newCursor = selStrt + selectLen + (Me.TextLength - txtLn) + IIf(selStrt > NewScale, 1, 0)
+                        newCursor = selStrt + selectLen + (Me.TextLength - txtLn) + IIf(selStrt > PointIndex, 1, 0)
                     End If
                 Else
                     ' Example: 2 places, "12" with the caret at 2, typing "3": 2 + 0 + (3 - 2) + 0
@@ -324,11 +324,11 @@ Public Class PercentTextBox
             End If
 
             If Me.nDecimalPlaces > 0 And pressedChar = "." Then
-                If NewScale <> -1 Then
+                If PointIndex <> -1 Then
                     ' A second point moves the caret past the existing one and selects the
                     ' fraction, so new digits overwrite it. Example: "12.34" gives caret 3 and
                     ' selection length 2.
-                    newCursor = NewScale + 1
+                    newCursor = PointIndex + 1
                     selLen = Me.nParDec.Length
                     e.Handled = True
                 Else
@@ -642,7 +642,7 @@ Public Class PercentTextBox
         If Not Me.nDisplayAllDecimals And lDecimalPlaces > 0 And removeZeroes Then
             Dim intTrailingZeros As Integer = 0
             For i As Integer = nParDec.Length - 1 To 0 Step -1
-                If nParDec.Substring(i, 1).ToString <> "0" Then
+                If nParDec.Substring(i, 1) <> "0" Then
                     Exit For
                 End If
                 intTrailingZeros = intTrailingZeros + 1
@@ -657,7 +657,7 @@ Public Class PercentTextBox
         sReturnValue = stSign & nParInt & IIf(lDecimalPlaces = 0, "", "." & nParDec)
         Dim number As Decimal
         Decimal.TryParse(sReturnValue, NumberStyles.AllowLeadingSign Or NumberStyles.AllowParentheses Or NumberStyles.AllowDecimalPoint Or NumberStyles.AllowThousands, Nothing, number)
-        Return FormatNumber(number, lDecimalPlaces, TriState.UseDefault, boolUseParenthesis, TriState.UseDefault).ToString
+        Return FormatNumber(number, lDecimalPlaces, TriState.UseDefault, boolUseParenthesis, TriState.UseDefault)
 
 
     End Function
