@@ -83,7 +83,7 @@ Public Class ElectronicFiling
 
         ' This setting is kept in the instance, so it also drives GetTextLanguage for later
         ' calls on this object.
-        ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+        ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         ' The file names use characters 3 and 4 of CurrentTaxYear, so a four-digit year ending
         ' in 19 gives F4806AY19.txt. CurrentTaxYear must be at least four characters long, or

@@ -50,9 +50,9 @@ Partial Public Class NavigationControl
             SetControlNumbersToolStripMenuItem.Enabled = True
         End If
 
-        ' This is true only when the UI culture name is exactly "en". A regional name such as
-        ' "en-US" gives False and Spanish labels.
-        Me.ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+        ' This is true when the UI culture's language is English, so a regional name such as
+        ' "en-US" gives True as "en" does; other languages give Spanish labels.
+        Me.ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         Dock = DockStyle.Fill
 
 

@@ -69,9 +69,9 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim language As String = "ENG"
                 rptFile.SetParameterValue("IEL", True)
-                ' Only the exact culture name "en" gives ENG. Names such as "en-US", and all
-                ' other cultures, give SPA.
-                language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                ' An English UI culture, "en" or a regional one such as "en-US", gives ENG; all
+                ' other cultures give SPA.
+                language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rptFile.SetParameterValue("Language", language)
             Else
                 ' Outside IEL, only the Single layout receives IEL=False and Language=ENG. The
@@ -134,7 +134,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim language As String = "ENG"
                 rptFile.SetParameterValue("IEL", True)
-                language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rptFile.SetParameterValue("Language", language)
             Else
                 rptFile.SetParameterValue("IEL", False)
@@ -185,7 +185,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim language As String = "ENG"
                 rptFile.SetParameterValue("IEL", True)
-                language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rptFile.SetParameterValue("Language", language)
             Else
                 rptFile.SetParameterValue("IEL", False)

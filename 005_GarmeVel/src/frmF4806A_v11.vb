@@ -60,9 +60,9 @@ Public Class frmF4806A_v11
             TR = theTaxReturn
             Connection = TR.FileConnection
             EntityID = TR.EntityID
-            ' Only the exact neutral culture name "en" selects English. For example, "en-US" turns
+            ' An English UI culture, "en" or a regional one such as "en-US", selects English; others turn
             ' on Spanish. The other hosts always keep English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
             Label20.Visible = False
             F4806XDuplicateCheckBox.Visible = False
         End If
@@ -130,7 +130,7 @@ Public Class frmF4806A_v11
             TR = theTaxReturn
             Connection = TR.FileConnection
             EntityID = TR.EntityID
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
             Label20.Visible = False
             F4806XDuplicateCheckBox.Visible = False
         End If

@@ -47,9 +47,9 @@ Public Class frmF4806B_v11
                 Connection = .FileConnection
                 EntityID = .EntityID
             End With
-            ' CultureInfo.ToString gives the culture name, so only exactly "en" selects English.
-            ' "en-US" gives the Spanish texts.
-            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' TwoLetterISOLanguageName gives the culture's language, so "en" and "en-US" select
+            ' English; other languages give the Spanish texts.
+            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         End If
         LoadData()
@@ -106,7 +106,7 @@ Public Class frmF4806B_v11
                 Connection = .FileConnection
                 EntityID = .EntityID
             End With
-            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         If MyHostType <> ReturnType.IEL Then

@@ -48,9 +48,9 @@ Public Class frmF4806Bc_v11
             Dim aTaxReturn As IELTaxReturn = theTaxReturn
             Me.Connection = aTaxReturn.FileConnection
             Me.EntityID = aTaxReturn.EntityID
-            ' Only a UI culture named exactly "en" keeps English; any other name, regional ones
-            ' included, switches every message to Spanish. The other hosts always keep English.
-            Me.ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' An English UI culture, "en" or a regional one such as "en-US", keeps English; any
+            ' other language switches every message to Spanish. The other hosts always keep English.
+            Me.ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         ' The record is loaded before the styling below, and the styling does not touch bound

@@ -69,9 +69,9 @@ Public Class frmF4806C_v11
             Dim MyTaxReturn As IELTaxReturn = theTaxReturn
             Connection = MyTaxReturn.FileConnection
             EntityID = MyTaxReturn.EntityID
-            ' This is an exact match on the culture name. "en" gives English, while "en-US" or
+            ' This compares the culture's language. "en" or "en-US" gives English, while
             ' "es-PR" gives Spanish.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         LoadData()
@@ -133,7 +133,7 @@ Public Class frmF4806C_v11
             Dim MyTaxReturn As IELTaxReturn = theTaxReturn
             Connection = MyTaxReturn.FileConnection
             EntityID = MyTaxReturn.EntityID
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
         If MyHostType <> ReturnType.IEL Then
             Me.Font = My.Settings.DefaultFont

@@ -55,10 +55,10 @@ Partial Public Class frmF4806Cc_v11
             TmpTaxReturn = CType(theTaxReturn, IELTaxReturn)
             Connection = TmpTaxReturn.FileConnection
             EntityID = TmpTaxReturn.EntityID
-            ' Only a UI culture named exactly "en" selects English, so "en-US" compares unequal
+            ' The UI culture's language is compared, so "en-US" selects English too; "es-PR" compares unequal
             ' and gets the Spanish text. ANNUAL and PARENT hosts never reach this line, so they
             ' keep the English default.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         ' theF4806XID and Connection must be set before this call, because Fill uses both.

@@ -52,9 +52,9 @@ Public Class frmF4806D_v10
             Dim IELReturn As IELTaxReturn = theTaxReturn
             Connection = IELReturn.FileConnection
             EntityID = IELReturn.EntityID
-            ' The culture name must equal "en" exactly. A UI culture of "en-US" gives "en-US", so
-            ' the screen would switch to Spanish.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language must be "en". A UI culture of "en-US" gives "en", so
+            ' the screen keeps English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         LoadData()
@@ -114,7 +114,7 @@ Public Class frmF4806D_v10
             Dim IELReturn As IELTaxReturn = theTaxReturn
             Connection = IELReturn.FileConnection
             EntityID = IELReturn.EntityID
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         If MyHostType <> ReturnType.IEL Then

@@ -49,8 +49,8 @@ Public Class frmF4806Dc_v10
             Dim TempTaxReturn As IELTaxReturn = theTaxReturn
             Connection = TempTaxReturn.FileConnection
             EntityID = TempTaxReturn.EntityID
-            ' Only the exact culture name "en" counts as English. "en-US" gives Spanish text.
-            ENGLanguage = IIf(CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' Any culture of the English language counts as English, "en-US" included.
+            ENGLanguage = IIf(CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         End If
 

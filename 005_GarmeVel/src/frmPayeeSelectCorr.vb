@@ -36,10 +36,10 @@ Public Class frmPayeeSelectCorr
             Dim IELTaxReturn As IELTaxReturn = theTaxReturn
             Connection = IELTaxReturn.FileConnection
             EntityID = IELTaxReturn.EntityID
-            ' Only a UI culture named exactly "en" counts as English, so a specific culture such
-            ' as "en-US" selects Spanish. Other host types never reach this line and always stay
+            ' A UI culture of the English language counts as English, so a specific culture such
+            ' as "en-US" selects English too. Other host types never reach this line and always stay
             ' English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         End If
 
