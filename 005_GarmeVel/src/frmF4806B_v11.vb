@@ -451,7 +451,7 @@ Public Class frmF4806B_v11
             Dim theCount As Integer?
             Try
                 ' The exclude variant keeps an existing statement from matching its own payee.
-                theCount = CType(TblPayeesTableAdapter.CheckIfSSNExistsExcludeID(SocialSecurityNoTextBox.Text, thePayeeID, EntityID, theF4806XID), Integer?)
+                theCount = TblPayeesTableAdapter.CheckIfSSNExistsExcludeID(SocialSecurityNoTextBox.Text, thePayeeID, EntityID, theF4806XID)
             Catch
             End Try
             If theCount.HasValue Then

@@ -571,7 +571,7 @@ Public Class frmF4806C_v11
                 End If
                 ' The reverse rule: choosing an account while both amounts are zero is also an
                 ' error.
-                If (AcctNumberComboBox.SelectedValue <> 0) And ((CDec(Total18 + Paid04)) = 0) Then
+                If (AcctNumberComboBox.SelectedValue <> 0) And ((Total18 + Paid04) = 0) Then
                     ThisMessage = GetTextLanguage("If you don't have amounts in Interest or Dividends you can't include the Bank Account Number.", "Si no tiene cantidad pagada en Intereses o Dividendos, no puede incluir Numero de Cuenta Bancaria.")
                     ErrorCount = ErrorCount + 1
                 End If
@@ -695,7 +695,7 @@ Public Class frmF4806C_v11
 
         ' Sums the text of all eleven paid boxes. A negative last line can offset the others:
         ' 100.00 paid plus -100.00 sums to 0 and is rejected.
-        If (CDec(CDec(F4806Paid01NumericTextBox.Text) + CDec(F4806Paid02NumericTextBox.Text) + CDec(F4806Paid03NumericTextBox.Text) + CDec(F4806Paid04NumericTextBox.Text) + CDec(F4806Paid05NumericTextBox.Text) + CDec(F4806Paid06NumericTextBox.Text) + CDec(F4806Paid07NumericTextBox.Text) + CDec(F4806Paid08NumericTextBox.Text) + CDec(F4806Paid09NumericTextBox.Text) + CDec(F4806Paid10NumericTextBox.Text) + CDec(F4806Paid11NumericTextBox.Text))) = 0 Then
+        If (CDec(F4806Paid01NumericTextBox.Text) + CDec(F4806Paid02NumericTextBox.Text) + CDec(F4806Paid03NumericTextBox.Text) + CDec(F4806Paid04NumericTextBox.Text) + CDec(F4806Paid05NumericTextBox.Text) + CDec(F4806Paid06NumericTextBox.Text) + CDec(F4806Paid07NumericTextBox.Text) + CDec(F4806Paid08NumericTextBox.Text) + CDec(F4806Paid09NumericTextBox.Text) + CDec(F4806Paid10NumericTextBox.Text) + CDec(F4806Paid11NumericTextBox.Text)) = 0 Then
             MsgBox(GetTextLanguage("Total amounts paid can't be zero.", "La suma de cantidades pagadas no puede ser cero."), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, GetTextLanguage("Warning", "Aviso al Usuario"))
             ErrorCount = ErrorCount + 1
             ThisMessage = GetTextLanguage("Total amounts paid can't be zero.", "La suma de cantidades pagadas no puede ser cero.")

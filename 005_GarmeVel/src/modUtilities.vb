@@ -30,11 +30,11 @@ Module modUtilities
     Public ReadOnly Property TaxReturnContainer(ByVal TaxReturn As Object) As System.Windows.Forms.Panel
         Get
             If MyHostType = ReturnType.ANNUAL Then
-                Return CType(MyHost1.TaxReturnContainer(CType(TaxReturn, AnnualTaxReturn)), System.Windows.Forms.Panel)
+                Return MyHost1.TaxReturnContainer(CType(TaxReturn, AnnualTaxReturn))
             ElseIf MyHostType = ReturnType.PARENT Then
-                Return CType(MyHost2.TaxReturnContainer(CType(TaxReturn, InformativeTaxReturn)), System.Windows.Forms.Panel)
+                Return MyHost2.TaxReturnContainer(CType(TaxReturn, InformativeTaxReturn))
             Else
-                Return CType(MyHost3.TaxReturnContainer(CType(TaxReturn, IELTaxReturn)), System.Windows.Forms.Panel)
+                Return MyHost3.TaxReturnContainer(CType(TaxReturn, IELTaxReturn))
             End If
         End Get
     End Property
@@ -103,11 +103,11 @@ Module modUtilities
     ''' </summary>
     Public Sub CloseAllOpenedForms(ByVal TaxReturn As Object)
         If MyHostType = ReturnType.ANNUAL Then
-            CType(MyHost1.TaxReturnContainer(CType(TaxReturn, AnnualTaxReturn)), System.Windows.Forms.Panel).Controls.Clear()
+            MyHost1.TaxReturnContainer(CType(TaxReturn, AnnualTaxReturn)).Controls.Clear()
         ElseIf MyHostType = ReturnType.PARENT Then
-            CType(MyHost2.TaxReturnContainer(CType(TaxReturn, InformativeTaxReturn)), System.Windows.Forms.Panel).Controls.Clear()
+            MyHost2.TaxReturnContainer(CType(TaxReturn, InformativeTaxReturn)).Controls.Clear()
         Else
-            CType(MyHost3.TaxReturnContainer(CType(TaxReturn, IELTaxReturn)), System.Windows.Forms.Panel).Controls.Clear()
+            MyHost3.TaxReturnContainer(CType(TaxReturn, IELTaxReturn)).Controls.Clear()
         End If
     End Sub
 
@@ -120,11 +120,11 @@ Module modUtilities
         frm.Dock = Windows.Forms.DockStyle.Fill
         frm.BringToFront()
         If MyHostType = ReturnType.ANNUAL Then
-            CType(MyHost1.TaxReturnContainer(CType(TaxReturn, AnnualTaxReturn)), System.Windows.Forms.Panel).Controls.Add(frm)
+            MyHost1.TaxReturnContainer(CType(TaxReturn, AnnualTaxReturn)).Controls.Add(frm)
         ElseIf MyHostType = ReturnType.PARENT Then
-            CType(MyHost2.TaxReturnContainer(CType(TaxReturn, InformativeTaxReturn)), System.Windows.Forms.Panel).Controls.Add(frm)
+            MyHost2.TaxReturnContainer(CType(TaxReturn, InformativeTaxReturn)).Controls.Add(frm)
         Else
-            CType(MyHost3.TaxReturnContainer(CType(TaxReturn, IELTaxReturn)), System.Windows.Forms.Panel).Controls.Add(frm)
+            MyHost3.TaxReturnContainer(CType(TaxReturn, IELTaxReturn)).Controls.Add(frm)
         End If
     End Sub
 
