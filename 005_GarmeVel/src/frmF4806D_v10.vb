@@ -42,12 +42,12 @@ Public Class frmF4806D_v10
             Dim AnnualReturn As AnnualTaxReturn = theTaxReturn
             Connection = AnnualReturn.FileConnection
             EntityID = AnnualReturn.EntityID
-            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal a0 As AnnualTaxReturn) LoadData()
+            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal selectedReturn As AnnualTaxReturn) LoadData()
         ElseIf MyHostType = ReturnType.PARENT Then
             Dim InfoReturn As InformativeTaxReturn = theTaxReturn
             Connection = InfoReturn.FileConnection
             EntityID = InfoReturn.EntityID
-            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal a0 As InformativeTaxReturn) LoadData()
+            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal selectedReturn As InformativeTaxReturn) LoadData()
         Else
             Dim IELReturn As IELTaxReturn = theTaxReturn
             Connection = IELReturn.FileConnection
@@ -104,12 +104,12 @@ Public Class frmF4806D_v10
             Dim AnnualReturn As AnnualTaxReturn = theTaxReturn
             Connection = AnnualReturn.FileConnection
             EntityID = AnnualReturn.EntityID
-            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal a0 As AnnualTaxReturn) LoadData()
+            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal selectedReturn As AnnualTaxReturn) LoadData()
         ElseIf MyHostType = ReturnType.PARENT Then
             Dim InfoReturn As InformativeTaxReturn = theTaxReturn
             Connection = InfoReturn.FileConnection
             EntityID = InfoReturn.EntityID
-            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal a0 As InformativeTaxReturn) LoadData()
+            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal selectedReturn As InformativeTaxReturn) LoadData()
         Else
             Dim IELReturn As IELTaxReturn = theTaxReturn
             Connection = IELReturn.FileConnection
