@@ -42,19 +42,19 @@ Public Class frmF4806D_v10
             Dim AnnualReturn As AnnualTaxReturn = theTaxReturn
             Connection = AnnualReturn.FileConnection
             EntityID = AnnualReturn.EntityID
-            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal a0 As AnnualTaxReturn) LoadData()
+            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal selectedReturn As AnnualTaxReturn) LoadData()
         ElseIf MyHostType = ReturnType.PARENT Then
             Dim InfoReturn As InformativeTaxReturn = theTaxReturn
             Connection = InfoReturn.FileConnection
             EntityID = InfoReturn.EntityID
-            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal a0 As InformativeTaxReturn) LoadData()
+            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal selectedReturn As InformativeTaxReturn) LoadData()
         Else
             Dim IELReturn As IELTaxReturn = theTaxReturn
             Connection = IELReturn.FileConnection
             EntityID = IELReturn.EntityID
-            ' The culture name must equal "en" exactly. A UI culture of "en-US" gives "en-US", so
-            ' the screen would switch to Spanish.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language must be "en". A UI culture of "en-US" gives "en", so
+            ' the screen keeps English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         LoadData()
@@ -104,17 +104,17 @@ Public Class frmF4806D_v10
             Dim AnnualReturn As AnnualTaxReturn = theTaxReturn
             Connection = AnnualReturn.FileConnection
             EntityID = AnnualReturn.EntityID
-            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal a0 As AnnualTaxReturn) LoadData()
+            AddHandler MyHost1.OnEntitySelectedChanged, Sub(ByVal selectedReturn As AnnualTaxReturn) LoadData()
         ElseIf MyHostType = ReturnType.PARENT Then
             Dim InfoReturn As InformativeTaxReturn = theTaxReturn
             Connection = InfoReturn.FileConnection
             EntityID = InfoReturn.EntityID
-            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal a0 As InformativeTaxReturn) LoadData()
+            AddHandler MyHost2.OnEntitySelectedChanged, Sub(ByVal selectedReturn As InformativeTaxReturn) LoadData()
         Else
             Dim IELReturn As IELTaxReturn = theTaxReturn
             Connection = IELReturn.FileConnection
             EntityID = IELReturn.EntityID
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         If MyHostType <> ReturnType.IEL Then
