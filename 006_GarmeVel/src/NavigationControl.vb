@@ -54,9 +54,9 @@ Partial Public Class NavigationControl
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
             Me.FromExistingPayeeToolStripMenuItem.Visible = True
             PrintStripButton1.Visible = True
-            ' This is True only when the UI culture name is exactly "en". "en-US" gives False, so
+            ' This is True when the UI culture's language is "en" ("en-US" too); otherwise
             ' Spanish text is used. Outside IEL the flag stays False.
-            ENGLanguage = IIf(CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         Me.Dock = DockStyle.Fill

@@ -53,9 +53,9 @@ Public Class frmF4807C
             Connection = objTaxReturn.FileConnection
             EntityID = objTaxReturn.EntityID
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ' Only the IEL host reads the UI culture. English is used only when the culture name
-            ' is exactly "en"; the other hosts always use English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ' Only the IEL host reads the UI culture. English is used when the culture's language
+            ' is "en" ("en-US" too); the other hosts always use English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
         ' The IEL host hides the print button, the header panel and the duplicate checkbox, and
         ' uses the localized captions below.
@@ -178,7 +178,7 @@ Public Class frmF4807C
             Me.Connection = objTaxReturn.FileConnection
             EntityID = objTaxReturn.EntityID
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
         ' The existing form is loaded before the styling below so that LoadData's read-only and
         ' visibility settings are in place first.

@@ -46,9 +46,9 @@ Public Class frmF4807Cc
             'Need to track Change in Entity
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
 
-            ' The culture string must equal "en" exactly, or the screen uses Spanish. ANNUAL and
-            ' PARENT hosts never reach this line and stay in English.
-            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language must be "en" (so "en-US" keeps English), or the screen uses
+            ' Spanish. ANNUAL and PARENT hosts never reach this line and stay in English.
+            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         End If
 

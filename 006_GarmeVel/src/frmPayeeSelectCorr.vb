@@ -43,9 +43,9 @@ Public Class frmPayeeSelectCorr
             With CType(TaxReturn, IELTaxReturn)
                 Connection = .FileConnection
                 EntityID = .EntityID
-                ' Only the neutral culture name "en" counts as English; a name such as "en-US"
-                ' selects Spanish.
-                ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+                ' The culture's language is compared, so a name such as "en-US" counts as English
+                ' too.
+                ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
                 BasicSearchPanel.BackColor = Color.White
                 BasicSearchPanel.BackColor2 = Color.White
             End With  'CType(TaxReturn, IELTaxReturn)
