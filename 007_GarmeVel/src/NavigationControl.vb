@@ -59,9 +59,9 @@ Partial Public Class NavigationControl
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
             FromExistingPayeeToolStripMenuItem.Visible = True
 
-            Dim auxLanguage As String = CultureInfo.CurrentUICulture.ToString
-            ' The language test compares the whole culture name with "en", so only the neutral
-            ' English culture selects English; "en-US" selects Spanish. Annual and parent hosts
+            Dim auxLanguage As String = CultureInfo.CurrentUICulture.TwoLetterISOLanguageName
+            ' The language test compares the culture's language with "en", so "en-US" selects
+            ' English as the neutral English culture does. Annual and parent hosts
             ' never set this flag, so GetTextLanguage returns Spanish for them.
             ENGLanguage = IIf(auxLanguage = "en", True, False)
         End If

@@ -27,9 +27,9 @@ Public Class Printpdf
             If modUtilities.MyHostType = ReturnType.IEL Then
                 Dim Language As String = "ENG"
                 objRpt.SetParameterValue("IEL", True)
-                ' Only the neutral culture name "en" yields ENG. A specific name such as "en-US"
-                ' gives SPA.
-                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                ' The culture's language is compared, so "en" and a specific name such as "en-US"
+                ' yield ENG.
+                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 objRpt.SetParameterValue("Language", Language)
             Else
                 objRpt.SetParameterValue("IEL", False)
@@ -73,7 +73,7 @@ Public Class Printpdf
             If modUtilities.MyHostType = ReturnType.IEL Then
                 Dim Language As String = "ENG"
                 objRpt.SetParameterValue("IEL", True)
-                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 objRpt.SetParameterValue("Language", Language)
             Else
                 objRpt.SetParameterValue("IEL", False)
@@ -113,7 +113,7 @@ Public Class Printpdf
             If modUtilities.MyHostType = ReturnType.IEL Then
                 Dim Language As String = "ENG"
                 objRpt.SetParameterValue("IEL", True)
-                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 objRpt.SetParameterValue("Language", Language)
             Else
                 objRpt.SetParameterValue("IEL", False)

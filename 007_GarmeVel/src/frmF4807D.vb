@@ -49,9 +49,9 @@ Public Class frmF4807D
             Connection = IELreturn.FileConnection
             EntityID = IELreturn.EntityID
             AddHandler modUtilities.MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ' This needs an exact match. A UI culture of "en-US" gives ToString "en-US", not "en",
-            ' so the Spanish texts are used. The other hosts always stay in English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ' The culture's language is compared, so a UI culture of "en-US" keeps the English
+            ' texts too. The other hosts always stay in English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         If modUtilities.MyHostType = modUtilities.ReturnType.IEL Then
@@ -128,7 +128,7 @@ Public Class frmF4807D
             Connection = IELreturn.FileConnection
             EntityID = IELreturn.EntityID
             AddHandler modUtilities.MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         ' LoadData runs before the styling below, so the read-only and Delete state comes from the

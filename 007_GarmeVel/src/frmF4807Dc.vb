@@ -48,8 +48,8 @@ Public Class frmF4807Dc
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
 
             ' Language is read only for the IEL host, and ANNUAL and PARENT hosts stay English.
-            ' The culture name must equal "en" exactly, so "en-US" selects Spanish.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language is compared, so "en-US" selects English too.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         ' Data is loaded before the styling below. The handlers added above reload the same

@@ -39,9 +39,9 @@ Public Class frmPayeeSelectCorr
             Dim ATR = CType(TaxReturn, IELTaxReturn)
             Connection = ATR.FileConnection
             EntityID = ATR.EntityID
-            ' CultureInfo.ToString gives the full name, so "en-US" counts as Spanish; only a
-            ' neutral "en" culture selects English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language is compared, so "en-US" counts as English as a neutral
+            ' "en" culture does.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
             Me.BasicSearchPanel.BackColor = System.Drawing.Color.White
             Me.BasicSearchPanel.BackColor2 = System.Drawing.Color.White
         End If
