@@ -382,8 +382,8 @@ Partial Public Class NavigationControl
 
     Private Sub EFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EFileToolStripMenuItem.Click
         Dim eFile As New ElectronicFiling(Me.TaxReturn)
-        Dim resutl As Boolean = eFile.CreateDisk()
-        If Not resutl Then
+        Dim result As Boolean = eFile.CreateDisk()
+        If Not result Then
             MsgBox("Error creating Electronic Filing", MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
         End If
     End Sub
@@ -680,9 +680,9 @@ Partial Public Class NavigationControl
             End Try
 
             ' Payer details for the entity are added next to the form rows for printing.
-            Dim partnershipAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
-            partnershipAdapter.Connection = Me.Connection
-            partnershipAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
+            Dim basicInfoAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
+            basicInfoAdapter.Connection = Me.Connection
+            basicInfoAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
             'Send to Print
 
             PrintDoc.PrintDup(dsPrint, bCorrections)
@@ -1021,9 +1021,9 @@ Partial Public Class NavigationControl
 
             End Try
 
-            Dim partnershipAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
-            partnershipAdapter.Connection = Me.Connection
-            partnershipAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
+            Dim basicInfoAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
+            basicInfoAdapter.Connection = Me.Connection
+            basicInfoAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
             'Send to Print
 
             PrintDoc.Print(dsPrint, bCorrections)
@@ -1210,12 +1210,12 @@ Partial Public Class NavigationControl
     ''' This returns "" when the dialog is cancelled. The function has no declared return type, so
     ''' it returns Object.
     ''' </summary>
-    Function SaveDialogFile(ByVal TitleBaras As String, ByVal FileExt As String, ByVal OptionalFilters As String)
+    Function SaveDialogFile(ByVal TitleBar As String, ByVal FileExt As String, ByVal OptionalFilters As String)
         Dim saveDialog As New SaveFileDialog
         saveDialog.DefaultExt = FileExt
         saveDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         saveDialog.Filter = OptionalFilters
-        saveDialog.Title = TitleBaras
+        saveDialog.Title = TitleBar
         If saveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Return saveDialog.FileName
         End If
@@ -1375,9 +1375,9 @@ Partial Public Class NavigationControl
                 ' Ignore errors
             End Try
 
-            Dim partnershipAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
-            partnershipAdapter.Connection = Me.Connection
-            partnershipAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
+            Dim basicInfoAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
+            basicInfoAdapter.Connection = Me.Connection
+            basicInfoAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
             'Send to Print
 
             PrintDoc.PrintOrig(dsPrint, bCorrections)

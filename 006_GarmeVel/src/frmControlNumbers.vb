@@ -6,7 +6,7 @@ Public Class frmControlNumbers
     Private theFormName As String
     Private dsOriginal As New dsClientData
 
-    Public Sub New(ByVal theTaxReturn As Object, ByVal FormTypesss As String)
+    Public Sub New(ByVal theTaxReturn As Object, ByVal FormName As String)
         InitializeComponent()
         Me.TaxReturn = theTaxReturn
         If modUtilities.MyHostType = modUtilities.ReturnType.ANNUAL Then

@@ -136,12 +136,12 @@ Public Class frmF4807C
 
         Me.DsClientData.tblPayees.AddtblPayeesRow(NewPayeesRow)
 
-        Dim myNewCurbsidefee As dsClientData.tblF4807CRow = Me.DsClientData.tblF4807C.NewtblF4807CRow
-        myNewCurbsidefee.EntityID = Me.EntityID
+        Dim newF4807CRow As dsClientData.tblF4807CRow = Me.DsClientData.tblF4807C.NewtblF4807CRow
+        newF4807CRow.EntityID = Me.EntityID
         ' F4807CID 0 marks the row as not yet inserted, so tblF4807CRowChange replaces it with the
         ' database key.
-        myNewCurbsidefee.F4807CID = 0
-        Me.DsClientData.tblF4807C.AddtblF4807CRow(myNewCurbsidefee)
+        newF4807CRow.F4807CID = 0
+        Me.DsClientData.tblF4807C.AddtblF4807CRow(newF4807CRow)
 
         ' No payee exists yet, so accounts are loaded for payee ID 0.
         Me.TblPayeesAcctsTableAdapter.Fill(Me.DsClientData.tblPayeesAccts, 0)
@@ -473,8 +473,8 @@ Public Class frmF4807C
 
             ' The payee is saved first so that thePayeeID already holds the new payee's key when
             ' it is written into the form row.
-            Dim thePayee As dsClientData.tblF4807CRow = CType(CType(Me.TblF4807CBindingSource.Current, DataRowView).Row, dsClientData.tblF4807CRow)
-            thePayee.PayeeID = thePayeeID
+            Dim formRow As dsClientData.tblF4807CRow = CType(CType(Me.TblF4807CBindingSource.Current, DataRowView).Row, dsClientData.tblF4807CRow)
+            formRow.PayeeID = thePayeeID
 
             ' Mono's EndEdit takes no value from the controls: the option groups, which a click can set
             ' with no validation after it, write theirs (a plan left so was saved as null); so does line 3,
@@ -812,15 +812,15 @@ Public Class frmF4807C
     Public Function CloseForm() As Boolean
         ' This assumes the dataset holds at least one form row. Rows(0) is the row both
         ' constructors create or load.
-        Dim mytest As DataRowView = CType(Me.TblF4807CBindingSource.Current, DataRowView)
+        Dim currView As DataRowView = CType(Me.TblF4807CBindingSource.Current, DataRowView)
         Dim myRow As dsClientData.tblF4807CRow
-        Dim FirtsF4807CSaved As Boolean = False
+        Dim formRowChanged As Boolean = False
         myRow = CType(Me.DsClientData.tblF4807C.Rows(0), dsClientData.tblF4807CRow)
-        If myRow.RowState <> DataRowState.Unchanged Then FirtsF4807CSaved = True
-        If Utilities.DataRowChanged(mytest.Row) = True Or FirtsF4807CSaved = True Then
+        If myRow.RowState <> DataRowState.Unchanged Then formRowChanged = True
+        If Utilities.DataRowChanged(currView.Row) = True Or formRowChanged = True Then
             ' Yes saves and notifies the host. No drops only the pending edit on the form binding;
             ' payee edits remain in the dataset. Cancel keeps the screen open.
-            If mytest.IsNew = True Or mytest.IsEdit = True Or FirtsF4807CSaved = True Then
+            If currView.IsNew = True Or currView.IsEdit = True Or formRowChanged = True Then
                 Select Case MsgBox(GetTextLanguage("Do you wish to save changes made?", "Desea guardar los cambios?"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, My.Settings.MsgBoxTitle)
                     Case MsgBoxResult.Cancel
                         Return False

@@ -66,12 +66,12 @@ Public Class frmImportMatchEmployees
 
     Private Sub btnContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContinue.Click
         Dim EmpDA As New dsClientDataTableAdapters.tblPayeesTableAdapter
-        Dim EmpDa7A As New dsClientDataTableAdapters.tblF4807CTableAdapter
+        Dim FormDA As New dsClientDataTableAdapters.tblF4807CTableAdapter
         Dim DaAccts As New dsClientDataTableAdapters.tblPayeesAcctsTableAdapter
 
 
         EmpDA.Connection = Connection
-        EmpDa7A.Connection = Connection
+        FormDA.Connection = Connection
         DaAccts.Connection = Connection
         'validate that each row is either replace or ignore
         For Each theRow As DataGridViewRow In PayeeInformationLayoutDataGridView.Rows
@@ -106,9 +106,9 @@ Public Class frmImportMatchEmployees
                     EmpDA.Update(EntityID, theImportRow.Name, theImportRow.SocialSecurityNo, theImportRow.PayeeCode, theImportRow.PayeeAddress1, theImportRow.PayeeAddress2, theImportRow.PayeeCity, theImportRow.PayeeState, theImportRow.PayeeZipCode, "", CInt(theImportRow.TypeOfBusiness), 0, 0, SSNNumberCode, 0, 0, True, 0, Date.Now, EmpID)
                     ' The form record is keyed by payee and account, so each of a payee's accounts
                     ' has its own amounts.
-                    Dim EmpDa7ID As Integer = EmpDa7A.GetF4807CID(EmpID, AcctID)
+                    Dim F4807CID As Integer = FormDA.GetF4807CID(EmpID, AcctID)
                     Dim Paid15 As Decimal = CDec(theImportRow.Paid15A) + CDec(theImportRow.Paid15B) + CDec(theImportRow.Paid15C) + CDec(theImportRow.Paid15D)
-                    EmpDa7A.Update(EntityID, EmpID, False, False, modValidations.GetoptFormDist(theImportRow.TypeOfFormDist), modValidations.GetoptPlan(theImportRow.TypeOfPlan), CDec(theImportRow.Paid1), CDec(theImportRow.Paid2), CDec(theImportRow.Paid3), CDec(theImportRow.Paid4), CDec(theImportRow.Paid5), CDec(theImportRow.Paid6), CDec(theImportRow.Paid7), CDec(theImportRow.Paid8), CDec(theImportRow.Paid9), CDec(theImportRow.Paid10), CDec(theImportRow.Paid11), Paid15, CDec(theImportRow.Paid13), CDec(theImportRow.Paid14), CDec(theImportRow.Paid15A), CDec(theImportRow.Paid15B), CDec(theImportRow.Paid15C), CDec(theImportRow.Paid15D), Paid15, theImportRow.DistributionCode, AcctID, "", False, Nothing, "", EmpDa7ID)
+                    FormDA.Update(EntityID, EmpID, False, False, modValidations.GetoptFormDist(theImportRow.TypeOfFormDist), modValidations.GetoptPlan(theImportRow.TypeOfPlan), CDec(theImportRow.Paid1), CDec(theImportRow.Paid2), CDec(theImportRow.Paid3), CDec(theImportRow.Paid4), CDec(theImportRow.Paid5), CDec(theImportRow.Paid6), CDec(theImportRow.Paid7), CDec(theImportRow.Paid8), CDec(theImportRow.Paid9), CDec(theImportRow.Paid10), CDec(theImportRow.Paid11), Paid15, CDec(theImportRow.Paid13), CDec(theImportRow.Paid14), CDec(theImportRow.Paid15A), CDec(theImportRow.Paid15B), CDec(theImportRow.Paid15C), CDec(theImportRow.Paid15D), Paid15, theImportRow.DistributionCode, AcctID, "", False, Nothing, "", F4807CID)
 
 
                 Catch ex As Exception

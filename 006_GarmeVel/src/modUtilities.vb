@@ -116,12 +116,12 @@ Module modUtilities
     ''' withholding host also the sort settings and control numbers tables when the file lacks them.
     ''' </summary>
     Public Function MyCreateStructure(ByVal Connection As OleDbConnection) As Boolean
-        Dim COAFunc As New VALRENO.Utilities.Functions
+        Dim util As New VALRENO.Utilities.Functions
         Dim DBFunc As New VALRENO.Utilities.OledbDatabases(Connection)
         Dim dstable As New dsClientData
         Dim Query As New QueryScripts
         dstable.tblF4807Cc.Columns.Add("AccountID", GetType(Integer)).DefaultValue = 0 ' the correction print reads it; the typed table lacks it
-        For Each statement As String In {COAFunc.GenerateTableScript(dstable.tblF4807C), COAFunc.GenerateTableScript(dstable.tblF4807Cc), Query.qryF4807C_NoCorr, Query.qryF4807C_Corr, Query.qryF4807C_ElectronicFiling}
+        For Each statement As String In {util.GenerateTableScript(dstable.tblF4807C), util.GenerateTableScript(dstable.tblF4807Cc), Query.qryF4807C_NoCorr, Query.qryF4807C_Corr, Query.qryF4807C_ElectronicFiling}
             If DBFunc.ExecuteSQLStatement(statement) = False Then
                 MyErrorHandler(DBFunc.returnedException)
                 Return False
@@ -129,7 +129,7 @@ Module modUtilities
         Next
         If MyHostType = ReturnType.PARENT Then
             For Each table As DataTable In {dstable.tblSortSettings, dstable.tblControlNumbers}
-                If Not DBFunc.TableExists(table.TableName) AndAlso Not DBFunc.ExecuteSQLStatement(COAFunc.GenerateTableScript(table)) Then
+                If Not DBFunc.TableExists(table.TableName) AndAlso Not DBFunc.ExecuteSQLStatement(util.GenerateTableScript(table)) Then
                     MyErrorHandler(DBFunc.returnedException)
                     Return False
                 End If
