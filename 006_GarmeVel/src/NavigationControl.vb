@@ -521,7 +521,7 @@ Partial Public Class NavigationControl
     ''' <summary>
     ''' A message appears here only when validation succeeds.
     ''' </summary>
-    Private Sub Validate4807CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Validate499R2W2PRToolStripMenuItem.Click
+    Private Sub Validate4807CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Validate4807CToolStripMenuItem.Click
         Dim eFile As New ElectronicFiling(Me.TaxReturn)
 
         If eFile.ValidF4807C() Then

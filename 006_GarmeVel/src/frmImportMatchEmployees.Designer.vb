@@ -25,7 +25,7 @@ Partial Class frmImportMatchEmployees
         Me.components = New System.ComponentModel.Container()
         Me.DsImport = New GarmeVel.dsImport()
         Me.PayeeInformationLayoutDataGridView = New System.Windows.Forms.DataGridView()
-        Me.F499R2W2ImportLayoutBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.F4807CImportLayoutBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.btnReplaceAll = New System.Windows.Forms.Button()
         Me.btnIgnoreAll = New System.Windows.Forms.Button()
         Me.btnContinue = New System.Windows.Forms.Button()
@@ -57,7 +57,7 @@ Partial Class frmImportMatchEmployees
         Me.DistributionCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DsImport, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PayeeInformationLayoutDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.F499R2W2ImportLayoutBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.F4807CImportLayoutBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'DsImport
@@ -71,17 +71,17 @@ Partial Class frmImportMatchEmployees
         Me.PayeeInformationLayoutDataGridView.AllowUserToDeleteRows = False
         Me.PayeeInformationLayoutDataGridView.AutoGenerateColumns = False
         Me.PayeeInformationLayoutDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ReplaceOrIgnore, Me.SocialSecurityNoDataGridViewTextBoxColumn, Me.NameCol, Me.PayeeAddress1, Me.PayeeAddress2, Me.PayeeCity, Me.PayeeState, Me.PayeeZipCode, Me.BankAccountNumber, Me.TypeOfPlan, Me.Paid1, Me.Paid2, Me.Paid3, Me.TaxWithLump12, Me.Paid7istributionRetirement, Me.TaxWithRolloverRetirement, Me.TaxWithNonresidentDistribution, Me.Paid9ributed, Me.Paid10, Me.Paid11, Me.Paid12, Me.Paid13, Me.Paid14Aribution, Me.Paid14Bribution, Me.Paid14Cretion, Me.DistributionCode})
-        Me.PayeeInformationLayoutDataGridView.DataSource = Me.F499R2W2ImportLayoutBindingSource
+        Me.PayeeInformationLayoutDataGridView.DataSource = Me.F4807CImportLayoutBindingSource
         Me.PayeeInformationLayoutDataGridView.Location = New System.Drawing.Point(12, 12)
         Me.PayeeInformationLayoutDataGridView.Name = "PayeeInformationLayoutDataGridView"
         Me.PayeeInformationLayoutDataGridView.RowHeadersVisible = False
         Me.PayeeInformationLayoutDataGridView.Size = New System.Drawing.Size(419, 244)
         Me.PayeeInformationLayoutDataGridView.TabIndex = 1
         '
-        'F499R2W2ImportLayoutBindingSource
+        'F4807CImportLayoutBindingSource
         '
-        Me.F499R2W2ImportLayoutBindingSource.DataMember = "F4807CImportLayout"
-        Me.F499R2W2ImportLayoutBindingSource.DataSource = Me.DsImport
+        Me.F4807CImportLayoutBindingSource.DataMember = "F4807CImportLayout"
+        Me.F4807CImportLayoutBindingSource.DataSource = Me.DsImport
         '
         'btnReplaceAll
         '
@@ -285,7 +285,7 @@ Partial Class frmImportMatchEmployees
         Me.Text = "Existing Form List"
         CType(Me.DsImport, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PayeeInformationLayoutDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.F499R2W2ImportLayoutBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.F4807CImportLayoutBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -303,7 +303,7 @@ Partial Class frmImportMatchEmployees
     Friend WithEvents ProviderNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ProviderNumberDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ProviderSSNDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents F499R2W2ImportLayoutBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents F4807CImportLayoutBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents FirstNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MiddleNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents LastFatherDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

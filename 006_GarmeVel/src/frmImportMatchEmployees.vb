@@ -42,7 +42,7 @@ Public Class frmImportMatchEmployees
 
         ' This replaces the designer's data source, so the grid shows only the duplicate rows
         ' passed in.
-        F499R2W2ImportLayoutBindingSource.DataSource = importDuplicates
+        F4807CImportLayoutBindingSource.DataSource = importDuplicates
         theImportID = ImportID
     End Sub
 
