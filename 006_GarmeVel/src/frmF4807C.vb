@@ -536,7 +536,7 @@ Public Class frmF4807C
                 End If
             Else
                 ' CInt of an empty SelectedValue gives 0, the blank account row.
-                Dim ObjectID As Nullable(Of Integer) = CType(Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID), Nullable(Of Integer))
+                Dim ObjectID As Nullable(Of Integer) = Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID)
                 If ObjectID.HasValue Then
                     myError += 1
                     ErrMsg = GetTextLanguage("There is already a form with this Payee and this Account Number.", "Ya esxiste una forma con este Pagador.")
@@ -552,7 +552,7 @@ Public Class frmF4807C
                 myError += 1
                 ErrMsg = GetTextLanguage("This Payee Social Security Number Already Exist.", "Este número de seguro social ya existe.")
             Else
-                Dim ObjectID As Nullable(Of Integer) = CType(Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID), Nullable(Of Integer))
+                Dim ObjectID As Nullable(Of Integer) = Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID)
                 If ObjectID.HasValue Then
                     myError += 1
                     ErrMsg = GetTextLanguage("There is already a form with this Payee and this Account Number.", "Ya esxiste una forma con este Pagador.")
