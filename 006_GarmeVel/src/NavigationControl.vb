@@ -112,7 +112,7 @@ Partial Public Class NavigationControl
                 Me.TblF4807CGridViewTableAdapter.Fill(Me.DsClientData.tblF4807CGridView, Me.EntityID)
                 ' ClearBeforeFill is switched off so FillCorr appends the correction rows to the
                 ' originals that Fill just loaded. If it stayed True, FillCorr would wipe the
-                ' originals. It is set back to True at 907 so the next Fill clears the table; if
+                ' originals. It is set back to True right after, so the next Fill clears the table; if
                 ' it were left False, each reload would duplicate every row.
                 Me.TblF4807CGridViewTableAdapter.ClearBeforeFill = False
                 Me.TblF4807CGridViewTableAdapter.FillCorr(Me.DsClientData.tblF4807CGridView, Me.EntityID)
@@ -580,8 +580,7 @@ Partial Public Class NavigationControl
 
         Dim pb As VALRENO.Utilities.ProgressBar
         pb = New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
-        ' The progress maximum is 5 fixed steps plus one per grid row. With 3 rows it is 8. The
-        ' steps are at 1318, 1322, each row, 1338, 1358 and 1400.
+        ' The progress maximum is 5 fixed steps plus one per grid row. With 3 rows it is 8.
         pb.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         pb.Show()
 
@@ -1051,7 +1050,7 @@ Partial Public Class NavigationControl
 
             FileOpen(FileNo, Path & "\schema.ini", OpenMode.Output, OpenAccess.Write)
 
-            ' The section name must equal the file name used in the SELECT at 1097, or Jet does
+            ' The section name must equal the file name used in the import's SELECT, or Jet does
             ' not apply this layout.
             Print(FileNo, "[" & FileName & "]" & vbCrLf)
             ' The caller passes False, so this entry's ColNameHeader = False applies to the file

@@ -62,7 +62,6 @@ Public Class Plugin
         Return Nothing
     End Function
 
-    ''CRF920
     Public Function GetElectronicFileData4806X(ByVal TaxReturn As GarmeVel.IELTaxReturn, ByRef F4806A As Boolean, ByRef F4806B As Boolean, ByRef F4806C As Boolean, ByRef F4806D As Boolean, ByRef F4806Atxt As String, ByRef F4806Btxt As String, ByRef F4806Ctxt As String, ByRef F4806Dtxt As String, ByRef F4805txt As String) As Boolean Implements IIELReturn.GetElectronicFileData4806X
         Dim ElectronicF4807C As New ElectronicFiling(TaxReturn)
         ' Only F4806Dtxt and F4805txt are passed to CreateDiskIEL. The other ByRef arguments come
