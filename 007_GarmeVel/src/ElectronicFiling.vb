@@ -620,9 +620,9 @@ Public Class ElectronicFiling
     End Sub
 
     Private Sub Load4805_Specification(ByVal dr As dsClientData.tblSummaryRow)
-        Dim taSDC As New dsClientDataTableAdapters.tblF4807DcTableAdapter
+        Dim taF4807Dc As New dsClientDataTableAdapters.tblF4807DcTableAdapter
         Dim theLine01Tot As Decimal
-        taSDC.Connection = Connection
+        taF4807Dc.Connection = Connection
         ' This sums all ten Tot and ten Int fields of the summary row. For example, Line01Tot
         ' 1,000 and Line01Int 25 with the rest zero give 1,025.
         theLine01Tot = dr.Line01Tot + dr.Line02Tot + dr.Line03Tot + dr.Line04Tot + dr.Line05Tot +
@@ -630,7 +630,7 @@ Public Class ElectronicFiling
                     dr.Line02Int + dr.Line03Int + dr.Line04Int + dr.Line05Int + dr.Line06Int + dr.Line07Int +
                     dr.Line08Int + dr.Line09Int + dr.Line10Int
         Dim theBa As Decimal = 0
-        Dim theDE As Nullable(Of Integer)
+        Dim amendedCount As Nullable(Of Integer)
         With the4805String
             .Append(" ") '1 Record Sequence number-Sequential
 
@@ -648,9 +648,9 @@ Public Class ElectronicFiling
             .Append("2") '14 Media Type
             ' Any amended form makes the whole summary A. A null or zero count gives O. The
             ' summary never writes a void code.
-            theDE = taSDC.GetAmendedCount(EntityID)
-            If theDE.HasValue = True Then
-                If theDE.Value > 0 Then
+            amendedCount = taF4807Dc.GetAmendedCount(EntityID)
+            If amendedCount.HasValue = True Then
+                If amendedCount.Value > 0 Then
                     .Append("A") '15 Original/Void/Amend O, V, A
                 Else
                     .Append("O")

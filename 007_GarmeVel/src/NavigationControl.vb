@@ -239,9 +239,9 @@ Partial Public Class NavigationControl
         'Close all opened forms...
         CloseAllOpenedForms(TaxReturn)
 
-        Dim S4807D As New frmPayeeSelect(TaxReturn)
+        Dim payeeSelect As New frmPayeeSelect(TaxReturn)
         ' The grid refreshes only when a payee was chosen.
-        If S4807D.ShowDialog = DialogResult.OK Then
+        If payeeSelect.ShowDialog = DialogResult.OK Then
             LoadData()
         End If
     End Sub
@@ -347,13 +347,13 @@ Partial Public Class NavigationControl
 
     End Function
 
-    Public Function SaveDialogFile(ByVal TitleBaras As String, ByVal FileExt As String, ByVal OptionalFilters As String)
+    Public Function SaveDialogFile(ByVal TitleBar As String, ByVal FileExt As String, ByVal OptionalFilters As String)
         Dim SDF As New SaveFileDialog
 
         SDF.DefaultExt = FileExt
         SDF.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         SDF.Filter = OptionalFilters
-        SDF.Title = TitleBaras
+        SDF.Title = TitleBar
 
         ' Returns an empty string on cancel; callers test its length.
         If SDF.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -541,19 +541,19 @@ Partial Public Class NavigationControl
             Dim importLayout As dsImport = New dsImport()
             Dim cont As Integer
 
-            Dim thixConnection As OleDbConnection = New OleDbConnection()
-            thixConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
+            Dim textConnection As OleDbConnection = New OleDbConnection()
+            textConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
                   System.IO.Path.GetDirectoryName(ofd.FileName) & _
                   ";Extended Properties=""text;HDR=Yes;"";"
 
-            thixConnection.Open()
+            textConnection.Open()
 
             ' The text driver takes the fixed-width layout from schema.ini in the file's own
             ' folder, so the file must be written before the SELECT runs. Any schema.ini already
             ' in that folder is overwritten.
             CreateSchemaFile(False, System.IO.Path.GetDirectoryName(ofd.FileName), System.IO.Path.GetFileName(ofd.FileName))
 
-            Dim thiscommand As New OleDbCommand("Select * From [" & System.IO.Path.GetFileName(ofd.FileName) & "]", thixConnection)
+            Dim thiscommand As New OleDbCommand("Select * From [" & System.IO.Path.GetFileName(ofd.FileName) & "]", textConnection)
 
             Dim newDataAdapter As OleDbDataAdapter = New OleDbDataAdapter()
             newDataAdapter.SelectCommand = thiscommand
@@ -759,8 +759,8 @@ Partial Public Class NavigationControl
         ProgDialog.Show()
 
         Dim PrintDoc As New Printpdf
-        Dim CtsF4807Ds As New dsClientData
-        CtsF4807Ds.EnforceConstraints = False
+        Dim printDs As New dsClientData
+        printDs.EnforceConstraints = False
 
         Dim FormCount As Integer = 0
 
@@ -783,7 +783,7 @@ Partial Public Class NavigationControl
                 End If
                 ' Rows(0) is taken to be the row just fetched, which holds while the adapter
                 ' clears tblRptF4807D before each fill. An ID with no report row throws here.
-                CtsF4807Ds.tblRptF4807D.ImportRow(DsClientData.tblRptF4807D.Rows(0))
+                printDs.tblRptF4807D.ImportRow(DsClientData.tblRptF4807D.Rows(0))
                 FormCount = FormCount + 1
             End If
         Next
@@ -792,7 +792,7 @@ Partial Public Class NavigationControl
         If FormCount > 0 Then
 
             'SORT BY SPECIFIED SORT ORDER
-            Dim dv As DataView = New DataView(CtsF4807Ds.tblRptF4807D)
+            Dim dv As DataView = New DataView(printDs.tblRptF4807D)
             Dim oleDbadp As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM tblSortSettings WHERE TableName='" & _formType & "' ORDER BY SortOrder", Connection)
 
             Dim sorter As String = ""
@@ -827,9 +827,9 @@ Partial Public Class NavigationControl
             Catch ex As Exception
             End Try
 
-            CtsF4807Ds.tblRptF4807D.Clear()
+            printDs.tblRptF4807D.Clear()
             Try
-                CtsF4807Ds.tblRptF4807D.ReadXml(temporalFileName)
+                printDs.tblRptF4807D.ReadXml(temporalFileName)
             Catch ex As Exception
             End Try
             Try
@@ -839,8 +839,8 @@ Partial Public Class NavigationControl
 
             Dim adp2 As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
             adp2.Connection = Connection
-            adp2.Fill(CtsF4807Ds.tblBasicInfo, EntityID)
-            PrintDoc.PrintDup(CtsF4807Ds, False)
+            adp2.Fill(printDs.tblBasicInfo, EntityID)
+            PrintDoc.PrintDup(printDs, False)
             ProgDialog.IncreaseProgress()
             ProgDialog.Close()
         Else
@@ -1043,8 +1043,8 @@ Partial Public Class NavigationControl
         ProgDialog.Show()
 
         Dim PrintDoc As New Printpdf
-        Dim CtsF4807Ds As New dsClientData
-        CtsF4807Ds.EnforceConstraints = False
+        Dim printDs As New dsClientData
+        printDs.EnforceConstraints = False
 
         Dim FormCount As Integer = 0
 
@@ -1064,7 +1064,7 @@ Partial Public Class NavigationControl
                 Else
                     adp.FillByIDCorr(DsClientData.tblRptF4807D, myrow.Cells(F4807DID.Index).Value)
                 End If
-                CtsF4807Ds.tblRptF4807D.ImportRow(DsClientData.tblRptF4807D.Rows(0))
+                printDs.tblRptF4807D.ImportRow(DsClientData.tblRptF4807D.Rows(0))
                 FormCount = FormCount + 1
             End If
 
@@ -1082,7 +1082,7 @@ Partial Public Class NavigationControl
             End Select
 
             'SORT BY SPECIFIED SORT ORDER
-            Dim dv As DataView = New DataView(CtsF4807Ds.tblRptF4807D)
+            Dim dv As DataView = New DataView(printDs.tblRptF4807D)
             Dim oleDbadp As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM tblSortSettings WHERE TableName='" & SortString & "' ORDER BY SortOrder", Connection)
 
             Dim sorter As String = ""
@@ -1110,9 +1110,9 @@ Partial Public Class NavigationControl
             Catch
             End Try
 
-            CtsF4807Ds.tblRptF4807D.Clear()
+            printDs.tblRptF4807D.Clear()
             Try
-                CtsF4807Ds.tblRptF4807D.ReadXml(MyApplicationDataPath & "\tmpxml.xml")
+                printDs.tblRptF4807D.ReadXml(MyApplicationDataPath & "\tmpxml.xml")
             Catch
             End Try
             Try
@@ -1122,35 +1122,35 @@ Partial Public Class NavigationControl
 
             Dim adp2 As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
             adp2.Connection = Connection
-            adp2.Fill(CtsF4807Ds.tblBasicInfo, EntityID)
+            adp2.Fill(printDs.tblBasicInfo, EntityID)
 
             If modUtilities.MyHostType = ReturnType.IEL Then
                 ' IEL business-type codes are remapped before printing: 1→1, 2→5, 3→2, 4→4, 5→6,
                 ' 6→5. A Sociedad stored as 3 therefore prints as 2, and codes outside 1 to 6 are
                 ' left unchanged.
-                Select Case CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness
+                Select Case printDs.tblBasicInfo(0).CompanyTypeofBusiness
                     Case 1 'Corporation
-                        CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness = 1
+                        printDs.tblBasicInfo(0).CompanyTypeofBusiness = 1
                     Case 2 'Public Service Corporation
-                        CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness = 5
+                        printDs.tblBasicInfo(0).CompanyTypeofBusiness = 5
                     Case 3 'Sociedad
-                        CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness = 2
+                        printDs.tblBasicInfo(0).CompanyTypeofBusiness = 2
                     Case 4 'Single Member
-                        CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness = 4
+                        printDs.tblBasicInfo(0).CompanyTypeofBusiness = 4
                     Case 5 'Trust
-                        CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness = 6
+                        printDs.tblBasicInfo(0).CompanyTypeofBusiness = 6
                     Case 6 'Exempt Organization
-                        CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness = 5
+                        printDs.tblBasicInfo(0).CompanyTypeofBusiness = 5
                 End Select
 
                 ' The remapped value is copied onto every report row, because those rows carry
                 ' their own CompanyTypeofBusiness.
-                For Each rowa As dsClientData.tblRptF4807DRow In CtsF4807Ds.tblRptF4807D.Rows
-                    rowa.CompanyTypeofBusiness = CtsF4807Ds.tblBasicInfo(0).CompanyTypeofBusiness
+                For Each rowa As dsClientData.tblRptF4807DRow In printDs.tblRptF4807D.Rows
+                    rowa.CompanyTypeofBusiness = printDs.tblBasicInfo(0).CompanyTypeofBusiness
                 Next
 
             End If
-            PrintDoc.Print(CtsF4807Ds, False)
+            PrintDoc.Print(printDs, False)
 
             ProgDialog.IncreaseProgress()
             ProgDialog.Close()
@@ -1218,8 +1218,8 @@ Partial Public Class NavigationControl
         ProgDialog.Show()
 
         Dim PrintDoc As New Printpdf
-        Dim CtsF4807Ds As New dsClientData
-        CtsF4807Ds.EnforceConstraints = False
+        Dim printDs As New dsClientData
+        printDs.EnforceConstraints = False
 
         Dim FormCount As Integer = 0
 
@@ -1238,7 +1238,7 @@ Partial Public Class NavigationControl
                 Else
                     adp.FillByIDCorr(DsClientData.tblRptF4807D, myrow.Cells(F4807DID.Index).Value)
                 End If
-                CtsF4807Ds.tblRptF4807D.ImportRow(DsClientData.tblRptF4807D.Rows(0))
+                printDs.tblRptF4807D.ImportRow(DsClientData.tblRptF4807D.Rows(0))
                 FormCount = FormCount + 1
             End If
         Next
@@ -1247,7 +1247,7 @@ Partial Public Class NavigationControl
         If FormCount > 0 Then
 
             'SORT BY SPECIFIED SORT ORDER
-            Dim dv As DataView = New DataView(CtsF4807Ds.tblRptF4807D)
+            Dim dv As DataView = New DataView(printDs.tblRptF4807D)
             Dim oleDbadp As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM tblSortSettings WHERE TableName='" & _formType & "' ORDER BY SortOrder", Connection)
 
             Dim sorter As String = ""
@@ -1276,9 +1276,9 @@ Partial Public Class NavigationControl
             Catch ex As Exception
             End Try
 
-            CtsF4807Ds.tblRptF4807D.Clear()
+            printDs.tblRptF4807D.Clear()
             Try
-                CtsF4807Ds.tblRptF4807D.ReadXml(temporalFileName)
+                printDs.tblRptF4807D.ReadXml(temporalFileName)
             Catch ex As Exception
             End Try
             Try
@@ -1288,8 +1288,8 @@ Partial Public Class NavigationControl
 
             Dim adp2 As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
             adp2.Connection = Connection
-            adp2.Fill(CtsF4807Ds.tblBasicInfo, EntityID)
-            PrintDoc.PrintOrig(CtsF4807Ds, False)
+            adp2.Fill(printDs.tblBasicInfo, EntityID)
+            PrintDoc.PrintOrig(printDs, False)
             ProgDialog.IncreaseProgress()
             ProgDialog.Close()
         Else

@@ -278,11 +278,11 @@ Public Class frmF4807D
             TblF4807DTableAdapter.Connection = Connection
             TblF4807DTableAdapter.FillByID(DsClientData.tblF4807D, theF4807DID)
 
-            Dim currF78929 As dsClientData.tblF4807DRow
+            Dim currF4807D As dsClientData.tblF4807DRow
             ' If FillByID returns no row, Current is Nothing and the failure goes to
             ' MyErrorHandler. The form then stays empty.
-            currF78929 = DirectCast(DirectCast(TblF4807DBindingSource.Current, DataRowView).Row, dsClientData.tblF4807DRow)
-            TblPayeesTableAdapter.FillBy(DsClientData.tblPayees, currF78929.PayeeID)
+            currF4807D = DirectCast(DirectCast(TblF4807DBindingSource.Current, DataRowView).Row, dsClientData.tblF4807DRow)
+            TblPayeesTableAdapter.FillBy(DsClientData.tblPayees, currF4807D.PayeeID)
 
             Dim tblF4807D As dsClientData.tblF4807DRow
             tblF4807D = DirectCast(DirectCast(TblF4807DBindingSource.Current, DataRowView).Row, dsClientData.tblF4807DRow)
