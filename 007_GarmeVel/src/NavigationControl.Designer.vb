@@ -41,7 +41,7 @@ Partial Class NavigationControl
         Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
         Me.BatchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SettingsMenuToolStripButton = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.Validate499R2W2PRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Validate4807DToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ControlNumbersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ResetControlNumbersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
@@ -217,14 +217,14 @@ Partial Class NavigationControl
         'SettingsMenuToolStripButton
         '
         Me.SettingsMenuToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.SettingsMenuToolStripButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Validate499R2W2PRToolStripMenuItem, Me.ControlNumbersToolStripMenuItem, Me.ResetControlNumbersToolStripMenuItem, Me.ToolStripSeparator6, Me.AssignControlNumbersToolStripMenuItem, Me.EFileToolStripMenuItem, Me.ToolStripSeparator7, Me.ExportToExcelToolStripMenuItem, Me.ToolStripSeparator5, Me.PrintBlankReturnToolStripMenuItem, Me.PrintEmployersCopyToolStripMenuItem, Me.ToolStripSeparator8, Me.SettingsToolStripButton})
+        Me.SettingsMenuToolStripButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Validate4807DToolStripMenuItem, Me.ControlNumbersToolStripMenuItem, Me.ResetControlNumbersToolStripMenuItem, Me.ToolStripSeparator6, Me.AssignControlNumbersToolStripMenuItem, Me.EFileToolStripMenuItem, Me.ToolStripSeparator7, Me.ExportToExcelToolStripMenuItem, Me.ToolStripSeparator5, Me.PrintBlankReturnToolStripMenuItem, Me.PrintEmployersCopyToolStripMenuItem, Me.ToolStripSeparator8, Me.SettingsToolStripButton})
         resources.ApplyResources(Me.SettingsMenuToolStripButton, "SettingsMenuToolStripButton")
         Me.SettingsMenuToolStripButton.Name = "SettingsMenuToolStripButton"
         '
-        'Validate499R2W2PRToolStripMenuItem
+        'Validate4807DToolStripMenuItem
         '
-        Me.Validate499R2W2PRToolStripMenuItem.Name = "Validate499R2W2PRToolStripMenuItem"
-        resources.ApplyResources(Me.Validate499R2W2PRToolStripMenuItem, "Validate499R2W2PRToolStripMenuItem")
+        Me.Validate4807DToolStripMenuItem.Name = "Validate4807DToolStripMenuItem"
+        resources.ApplyResources(Me.Validate4807DToolStripMenuItem, "Validate4807DToolStripMenuItem")
         '
         'ControlNumbersToolStripMenuItem
         '
@@ -759,7 +759,7 @@ Partial Class NavigationControl
     Friend WithEvents DeleteSelectedFormsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteBlankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintEmployersCopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Validate499R2W2PRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Validate4807DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetControlNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator

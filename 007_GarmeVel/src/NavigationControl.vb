@@ -721,7 +721,7 @@ Partial Public Class NavigationControl
     End Sub
 
 #Region "Settings Button"
-    Private Sub Validate4807DToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Validate499R2W2PRToolStripMenuItem.Click
+    Private Sub Validate4807DToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Validate4807DToolStripMenuItem.Click
         'Validate all created Z forms...
         Dim filing As New ElectronicFiling(TaxReturn)
         ' A message is shown only on success.
