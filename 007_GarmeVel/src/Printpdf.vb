@@ -18,7 +18,7 @@ Public Class Printpdf
 
             ' Parameter names must match those defined in the report. An unknown name throws and
             ' lands in the Catch.
-            objRpt.SetDataSource(DirectCast(dsDatatoPrint, DataSet))
+            objRpt.SetDataSource(dsDatatoPrint)
             If Amended Then
                 objRpt.SetParameterValue("Amended", True)
             Else
@@ -39,7 +39,7 @@ Public Class Printpdf
             cProgressBar.IncreaseProgress()
 
 
-            Dim objPreview As New ReportPreview(DirectCast(objRpt, CrystalDecisions.CrystalReports.Engine.ReportDocument), "F480.7D")
+            Dim objPreview As New ReportPreview(objRpt, "F480.7D")
             ' Closed before the preview opens so the bar does not stay over it.
             cProgressBar.Close()
             objPreview.Show()
@@ -64,7 +64,7 @@ Public Class Printpdf
             cProgressBar.Show()
             cProgressBar.IncreaseProgress()
 
-            objRpt.SetDataSource(DirectCast(dsDatatoPrint, DataSet))
+            objRpt.SetDataSource(dsDatatoPrint)
             If Amended Then
                 objRpt.SetParameterValue("Amended", True)
             Else
@@ -82,7 +82,7 @@ Public Class Printpdf
             cProgressBar.IncreaseProgress()
 
 
-            Dim objPreview As New ReportPreview(DirectCast(objRpt, CrystalDecisions.CrystalReports.Engine.ReportDocument), "F480.7D")
+            Dim objPreview As New ReportPreview(objRpt, "F480.7D")
             cProgressBar.Close()
             objPreview.Show()
 
@@ -104,7 +104,7 @@ Public Class Printpdf
             cProgressBar.Show()
             cProgressBar.IncreaseProgress()
 
-            objRpt.SetDataSource(DirectCast(dsDatatoPrint, DataSet))
+            objRpt.SetDataSource(dsDatatoPrint)
             If Amended Then
                 objRpt.SetParameterValue("Amended", True)
             Else
@@ -122,7 +122,7 @@ Public Class Printpdf
             cProgressBar.IncreaseProgress()
 
 
-            Dim objPreview As New ReportPreview(DirectCast(objRpt, CrystalDecisions.CrystalReports.Engine.ReportDocument), "F480.7D")
+            Dim objPreview As New ReportPreview(objRpt, "F480.7D")
             cProgressBar.Close()
             objPreview.Show()
 
