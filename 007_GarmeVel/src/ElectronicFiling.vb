@@ -46,12 +46,12 @@ Public Class ElectronicFiling
         End If
     End Sub
     Public Function CreateDisk() As Boolean
-        Dim theTempStr As String
-        Dim The4805TempStr As String
+        Dim strF4807Dtxt As String
+        Dim strF4805txt As String
         ' The last two digits of the tax year name both files, so 2011 gives F4807DY11.txt and
         ' F4805Y11.txt. MyCurrentTaxYear needs at least four characters.
-        theTempStr = "F4807DY" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
-        The4805TempStr = "F4805Y" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
+        strF4807Dtxt = "F4807DY" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
+        strF4805txt = "F4805Y" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
         If MyIsDemo Then
             MsgBox("This feature is not available in DEMO version.", MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
             Return False
@@ -70,14 +70,14 @@ Public Class ElectronicFiling
         Dim filepath As String = FolderLocation.SelectedPath
         ' Only these two file names are removed. Delete failures are ignored because the writers
         ' below open with append set to False and replace the contents anyway.
-        If File.Exists(Path.Combine(filepath, theTempStr)) Or File.Exists(Path.Combine(filepath, The4805TempStr)) Then
+        If File.Exists(Path.Combine(filepath, strF4807Dtxt)) Or File.Exists(Path.Combine(filepath, strF4805txt)) Then
             If MsgBox(String.Format("Informatives Returns has detected files on {0}. If you proceed all files on {0} will be DELETED. Do you want to continue?", filepath), MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Settings.MsgBoxTitle) = MsgBoxResult.Yes Then
                 Try
-                    File.Delete(Path.Combine(filepath, theTempStr))
+                    File.Delete(Path.Combine(filepath, strF4807Dtxt))
                 Catch
                 End Try
                 Try
-                    File.Delete(Path.Combine(filepath, The4805TempStr))
+                    File.Delete(Path.Combine(filepath, strF4805txt))
                 Catch
                 End Try
             Else
@@ -134,10 +134,10 @@ Public Class ElectronicFiling
             MyProgress.IncreaseProgress()
             ' The summary file is written first. If the detail write then fails, the summary file
             ' stays on disk and False is returned.
-            Dim theWriter As New StreamWriter(Path.Combine(filepath, The4805TempStr), False)
+            Dim theWriter As New StreamWriter(Path.Combine(filepath, strF4805txt), False)
             theWriter.Write(the4805String.ToString())
             theWriter.Close()
-            theWriter = New StreamWriter(Path.Combine(filepath, theTempStr), False)
+            theWriter = New StreamWriter(Path.Combine(filepath, strF4807Dtxt), False)
             theWriter.Write(theFileString.ToString())
             theWriter.Close()
         Catch ex As Exception
