@@ -54,9 +54,9 @@ Partial Public Class NavigationControl
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
             Me.FromExistingPayeeToolStripMenuItem.Visible = True
             PrintStripButton1.Visible = True
-            ' This is True only when the UI culture name is exactly "en". "en-US" gives False, so
+            ' This is True when the UI culture's language is "en" ("en-US" too); otherwise
             ' Spanish text is used. Outside IEL the flag stays False.
-            ENGLanguage = IIf(CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         Me.Dock = DockStyle.Fill
@@ -112,7 +112,7 @@ Partial Public Class NavigationControl
                 Me.TblF4807CGridViewTableAdapter.Fill(Me.DsClientData.tblF4807CGridView, Me.EntityID)
                 ' ClearBeforeFill is switched off so FillCorr appends the correction rows to the
                 ' originals that Fill just loaded. If it stayed True, FillCorr would wipe the
-                ' originals. It is set back to True at 907 so the next Fill clears the table; if
+                ' originals. It is set back to True right after, so the next Fill clears the table; if
                 ' it were left False, each reload would duplicate every row.
                 Me.TblF4807CGridViewTableAdapter.ClearBeforeFill = False
                 Me.TblF4807CGridViewTableAdapter.FillCorr(Me.DsClientData.tblF4807CGridView, Me.EntityID)
@@ -382,8 +382,8 @@ Partial Public Class NavigationControl
 
     Private Sub EFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EFileToolStripMenuItem.Click
         Dim eFile As New ElectronicFiling(Me.TaxReturn)
-        Dim resutl As Boolean = eFile.CreateDisk()
-        If Not resutl Then
+        Dim result As Boolean = eFile.CreateDisk()
+        If Not result Then
             MsgBox("Error creating Electronic Filing", MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
         End If
     End Sub
@@ -521,7 +521,7 @@ Partial Public Class NavigationControl
     ''' <summary>
     ''' A message appears here only when validation succeeds.
     ''' </summary>
-    Private Sub Validate4807CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Validate499R2W2PRToolStripMenuItem.Click
+    Private Sub Validate4807CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Validate4807CToolStripMenuItem.Click
         Dim eFile As New ElectronicFiling(Me.TaxReturn)
 
         If eFile.ValidF4807C() Then
@@ -580,8 +580,7 @@ Partial Public Class NavigationControl
 
         Dim pb As VALRENO.Utilities.ProgressBar
         pb = New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
-        ' The progress maximum is 5 fixed steps plus one per grid row. With 3 rows it is 8. The
-        ' steps are at 1318, 1322, each row, 1338, 1358 and 1400.
+        ' The progress maximum is 5 fixed steps plus one per grid row. With 3 rows it is 8.
         pb.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         pb.Show()
 
@@ -680,9 +679,9 @@ Partial Public Class NavigationControl
             End Try
 
             ' Payer details for the entity are added next to the form rows for printing.
-            Dim partnershipAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
-            partnershipAdapter.Connection = Me.Connection
-            partnershipAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
+            Dim basicInfoAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
+            basicInfoAdapter.Connection = Me.Connection
+            basicInfoAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
             'Send to Print
 
             PrintDoc.PrintDup(dsPrint, bCorrections)
@@ -1021,9 +1020,9 @@ Partial Public Class NavigationControl
 
             End Try
 
-            Dim partnershipAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
-            partnershipAdapter.Connection = Me.Connection
-            partnershipAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
+            Dim basicInfoAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
+            basicInfoAdapter.Connection = Me.Connection
+            basicInfoAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
             'Send to Print
 
             PrintDoc.Print(dsPrint, bCorrections)
@@ -1051,7 +1050,7 @@ Partial Public Class NavigationControl
 
             FileOpen(FileNo, Path & "\schema.ini", OpenMode.Output, OpenAccess.Write)
 
-            ' The section name must equal the file name used in the SELECT at 1097, or Jet does
+            ' The section name must equal the file name used in the import's SELECT, or Jet does
             ' not apply this layout.
             Print(FileNo, "[" & FileName & "]" & vbCrLf)
             ' The caller passes False, so this entry's ColNameHeader = False applies to the file
@@ -1210,12 +1209,12 @@ Partial Public Class NavigationControl
     ''' This returns "" when the dialog is cancelled. The function has no declared return type, so
     ''' it returns Object.
     ''' </summary>
-    Function SaveDialogFile(ByVal TitleBaras As String, ByVal FileExt As String, ByVal OptionalFilters As String)
+    Function SaveDialogFile(ByVal TitleBar As String, ByVal FileExt As String, ByVal OptionalFilters As String)
         Dim saveDialog As New SaveFileDialog
         saveDialog.DefaultExt = FileExt
         saveDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         saveDialog.Filter = OptionalFilters
-        saveDialog.Title = TitleBaras
+        saveDialog.Title = TitleBar
         If saveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Return saveDialog.FileName
         End If
@@ -1375,9 +1374,9 @@ Partial Public Class NavigationControl
                 ' Ignore errors
             End Try
 
-            Dim partnershipAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
-            partnershipAdapter.Connection = Me.Connection
-            partnershipAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
+            Dim basicInfoAdapter As New dsClientDataTableAdapters.tblBasicInfoTableAdapter
+            basicInfoAdapter.Connection = Me.Connection
+            basicInfoAdapter.Fill(dsPrint.tblBasicInfo, Me.EntityID)
             'Send to Print
 
             PrintDoc.PrintOrig(dsPrint, bCorrections)

@@ -18,7 +18,7 @@ Public Class Printpdf
 
             ' Parameter names must match those defined in the report. An unknown name throws and
             ' lands in the Catch.
-            objRpt.SetDataSource(DirectCast(dsDatatoPrint, DataSet))
+            objRpt.SetDataSource(dsDatatoPrint)
             If Amended Then
                 objRpt.SetParameterValue("Amended", True)
             Else
@@ -27,9 +27,9 @@ Public Class Printpdf
             If modUtilities.MyHostType = ReturnType.IEL Then
                 Dim Language As String = "ENG"
                 objRpt.SetParameterValue("IEL", True)
-                ' Only the neutral culture name "en" yields ENG. A specific name such as "en-US"
-                ' gives SPA.
-                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                ' The culture's language is compared, so "en" and a specific name such as "en-US"
+                ' yield ENG.
+                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 objRpt.SetParameterValue("Language", Language)
             Else
                 objRpt.SetParameterValue("IEL", False)
@@ -39,7 +39,7 @@ Public Class Printpdf
             cProgressBar.IncreaseProgress()
 
 
-            Dim objPreview As New ReportPreview(DirectCast(objRpt, CrystalDecisions.CrystalReports.Engine.ReportDocument), "F480.7C")
+            Dim objPreview As New ReportPreview(objRpt, "F480.7C")
             ' Closed before the preview opens so the bar does not stay over it.
             cProgressBar.Close()
             objPreview.Show()
@@ -64,7 +64,7 @@ Public Class Printpdf
             cProgressBar.Show()
             cProgressBar.IncreaseProgress()
 
-            objRpt.SetDataSource(DirectCast(dsDatatoPrint, DataSet))
+            objRpt.SetDataSource(dsDatatoPrint)
             If Amended Then
                 objRpt.SetParameterValue("Amended", True)
             Else
@@ -73,7 +73,7 @@ Public Class Printpdf
             If modUtilities.MyHostType = ReturnType.IEL Then
                 Dim Language As String = "ENG"
                 objRpt.SetParameterValue("IEL", True)
-                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 objRpt.SetParameterValue("Language", Language)
             Else
                 objRpt.SetParameterValue("IEL", False)
@@ -82,7 +82,7 @@ Public Class Printpdf
             cProgressBar.IncreaseProgress()
 
 
-            Dim objPreview As New ReportPreview(DirectCast(objRpt, CrystalDecisions.CrystalReports.Engine.ReportDocument), "F480.7C")
+            Dim objPreview As New ReportPreview(objRpt, "F480.7C")
             cProgressBar.Close()
             objPreview.Show()
 
@@ -104,7 +104,7 @@ Public Class Printpdf
             cProgressBar.Show()
             cProgressBar.IncreaseProgress()
 
-            objRpt.SetDataSource(DirectCast(dsDatatoPrint, DataSet))
+            objRpt.SetDataSource(dsDatatoPrint)
             If Amended Then
                 objRpt.SetParameterValue("Amended", True)
             Else
@@ -113,7 +113,7 @@ Public Class Printpdf
             If modUtilities.MyHostType = ReturnType.IEL Then
                 Dim Language As String = "ENG"
                 objRpt.SetParameterValue("IEL", True)
-                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                Language = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 objRpt.SetParameterValue("Language", Language)
             Else
                 objRpt.SetParameterValue("IEL", False)
@@ -122,7 +122,7 @@ Public Class Printpdf
             cProgressBar.IncreaseProgress()
 
 
-            Dim objPreview As New ReportPreview(DirectCast(objRpt, CrystalDecisions.CrystalReports.Engine.ReportDocument), "F480.7C")
+            Dim objPreview As New ReportPreview(objRpt, "F480.7C")
             cProgressBar.Close()
             objPreview.Show()
 

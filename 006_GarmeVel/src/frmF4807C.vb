@@ -53,9 +53,9 @@ Public Class frmF4807C
             Connection = objTaxReturn.FileConnection
             EntityID = objTaxReturn.EntityID
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ' Only the IEL host reads the UI culture. English is used only when the culture name
-            ' is exactly "en"; the other hosts always use English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ' Only the IEL host reads the UI culture. English is used when the culture's language
+            ' is "en" ("en-US" too); the other hosts always use English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
         ' The IEL host hides the print button, the header panel and the duplicate checkbox, and
         ' uses the localized captions below.
@@ -136,12 +136,12 @@ Public Class frmF4807C
 
         Me.DsClientData.tblPayees.AddtblPayeesRow(NewPayeesRow)
 
-        Dim myNewCurbsidefee As dsClientData.tblF4807CRow = Me.DsClientData.tblF4807C.NewtblF4807CRow
-        myNewCurbsidefee.EntityID = Me.EntityID
+        Dim newF4807CRow As dsClientData.tblF4807CRow = Me.DsClientData.tblF4807C.NewtblF4807CRow
+        newF4807CRow.EntityID = Me.EntityID
         ' F4807CID 0 marks the row as not yet inserted, so tblF4807CRowChange replaces it with the
         ' database key.
-        myNewCurbsidefee.F4807CID = 0
-        Me.DsClientData.tblF4807C.AddtblF4807CRow(myNewCurbsidefee)
+        newF4807CRow.F4807CID = 0
+        Me.DsClientData.tblF4807C.AddtblF4807CRow(newF4807CRow)
 
         ' No payee exists yet, so accounts are loaded for payee ID 0.
         Me.TblPayeesAcctsTableAdapter.Fill(Me.DsClientData.tblPayeesAccts, 0)
@@ -178,7 +178,7 @@ Public Class frmF4807C
             Me.Connection = objTaxReturn.FileConnection
             EntityID = objTaxReturn.EntityID
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
         ' The existing form is loaded before the styling below so that LoadData's read-only and
         ' visibility settings are in place first.
@@ -473,8 +473,8 @@ Public Class frmF4807C
 
             ' The payee is saved first so that thePayeeID already holds the new payee's key when
             ' it is written into the form row.
-            Dim thePayee As dsClientData.tblF4807CRow = CType(CType(Me.TblF4807CBindingSource.Current, DataRowView).Row, dsClientData.tblF4807CRow)
-            thePayee.PayeeID = thePayeeID
+            Dim formRow As dsClientData.tblF4807CRow = CType(CType(Me.TblF4807CBindingSource.Current, DataRowView).Row, dsClientData.tblF4807CRow)
+            formRow.PayeeID = thePayeeID
 
             ' Mono's EndEdit takes no value from the controls: the option groups, which a click can set
             ' with no validation after it, write theirs (a plan left so was saved as null); so does line 3,
@@ -536,7 +536,7 @@ Public Class frmF4807C
                 End If
             Else
                 ' CInt of an empty SelectedValue gives 0, the blank account row.
-                Dim ObjectID As Nullable(Of Integer) = CType(Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID), Nullable(Of Integer))
+                Dim ObjectID As Nullable(Of Integer) = Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID)
                 If ObjectID.HasValue Then
                     myError += 1
                     ErrMsg = GetTextLanguage("There is already a form with this Payee and this Account Number.", "Ya esxiste una forma con este Pagador.")
@@ -552,7 +552,7 @@ Public Class frmF4807C
                 myError += 1
                 ErrMsg = GetTextLanguage("This Payee Social Security Number Already Exist.", "Este número de seguro social ya existe.")
             Else
-                Dim ObjectID As Nullable(Of Integer) = CType(Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID), Nullable(Of Integer))
+                Dim ObjectID As Nullable(Of Integer) = Me.TblF4807CTableAdapter.CheckIfFormExist(Me.thePayeeID, CInt(Me.AcctNumberComboBox.SelectedValue), Me.theF4807CID)
                 If ObjectID.HasValue Then
                     myError += 1
                     ErrMsg = GetTextLanguage("There is already a form with this Payee and this Account Number.", "Ya esxiste una forma con este Pagador.")
@@ -812,15 +812,15 @@ Public Class frmF4807C
     Public Function CloseForm() As Boolean
         ' This assumes the dataset holds at least one form row. Rows(0) is the row both
         ' constructors create or load.
-        Dim mytest As DataRowView = CType(Me.TblF4807CBindingSource.Current, DataRowView)
+        Dim currView As DataRowView = CType(Me.TblF4807CBindingSource.Current, DataRowView)
         Dim myRow As dsClientData.tblF4807CRow
-        Dim FirtsF4807CSaved As Boolean = False
+        Dim formRowChanged As Boolean = False
         myRow = CType(Me.DsClientData.tblF4807C.Rows(0), dsClientData.tblF4807CRow)
-        If myRow.RowState <> DataRowState.Unchanged Then FirtsF4807CSaved = True
-        If Utilities.DataRowChanged(mytest.Row) = True Or FirtsF4807CSaved = True Then
+        If myRow.RowState <> DataRowState.Unchanged Then formRowChanged = True
+        If Utilities.DataRowChanged(currView.Row) = True Or formRowChanged = True Then
             ' Yes saves and notifies the host. No drops only the pending edit on the form binding;
             ' payee edits remain in the dataset. Cancel keeps the screen open.
-            If mytest.IsNew = True Or mytest.IsEdit = True Or FirtsF4807CSaved = True Then
+            If currView.IsNew = True Or currView.IsEdit = True Or formRowChanged = True Then
                 Select Case MsgBox(GetTextLanguage("Do you wish to save changes made?", "Desea guardar los cambios?"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, My.Settings.MsgBoxTitle)
                     Case MsgBoxResult.Cancel
                         Return False

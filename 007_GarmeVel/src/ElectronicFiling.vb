@@ -46,12 +46,12 @@ Public Class ElectronicFiling
         End If
     End Sub
     Public Function CreateDisk() As Boolean
-        Dim theTempStr As String
-        Dim The4805TempStr As String
+        Dim strF4807Dtxt As String
+        Dim strF4805txt As String
         ' The last two digits of the tax year name both files, so 2011 gives F4807DY11.txt and
         ' F4805Y11.txt. MyCurrentTaxYear needs at least four characters.
-        theTempStr = "F4807DY" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
-        The4805TempStr = "F4805Y" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
+        strF4807Dtxt = "F4807DY" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
+        strF4805txt = "F4805Y" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
         If MyIsDemo Then
             MsgBox("This feature is not available in DEMO version.", MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
             Return False
@@ -70,14 +70,14 @@ Public Class ElectronicFiling
         Dim filepath As String = FolderLocation.SelectedPath
         ' Only these two file names are removed. Delete failures are ignored because the writers
         ' below open with append set to False and replace the contents anyway.
-        If File.Exists(Path.Combine(filepath, theTempStr)) Or File.Exists(Path.Combine(filepath, The4805TempStr)) Then
+        If File.Exists(Path.Combine(filepath, strF4807Dtxt)) Or File.Exists(Path.Combine(filepath, strF4805txt)) Then
             If MsgBox(String.Format("Informatives Returns has detected files on {0}. If you proceed all files on {0} will be DELETED. Do you want to continue?", filepath), MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Settings.MsgBoxTitle) = MsgBoxResult.Yes Then
                 Try
-                    File.Delete(Path.Combine(filepath, theTempStr))
+                    File.Delete(Path.Combine(filepath, strF4807Dtxt))
                 Catch
                 End Try
                 Try
-                    File.Delete(Path.Combine(filepath, The4805TempStr))
+                    File.Delete(Path.Combine(filepath, strF4805txt))
                 Catch
                 End Try
             Else
@@ -134,10 +134,10 @@ Public Class ElectronicFiling
             MyProgress.IncreaseProgress()
             ' The summary file is written first. If the detail write then fails, the summary file
             ' stays on disk and False is returned.
-            Dim theWriter As New StreamWriter(Path.Combine(filepath, The4805TempStr), False)
+            Dim theWriter As New StreamWriter(Path.Combine(filepath, strF4805txt), False)
             theWriter.Write(the4805String.ToString())
             theWriter.Close()
-            theWriter = New StreamWriter(Path.Combine(filepath, theTempStr), False)
+            theWriter = New StreamWriter(Path.Combine(filepath, strF4807Dtxt), False)
             theWriter.Write(theFileString.ToString())
             theWriter.Close()
         Catch ex As Exception
@@ -620,9 +620,9 @@ Public Class ElectronicFiling
     End Sub
 
     Private Sub Load4805_Specification(ByVal dr As dsClientData.tblSummaryRow)
-        Dim taSDC As New dsClientDataTableAdapters.tblF4807DcTableAdapter
+        Dim taF4807Dc As New dsClientDataTableAdapters.tblF4807DcTableAdapter
         Dim theLine01Tot As Decimal
-        taSDC.Connection = Connection
+        taF4807Dc.Connection = Connection
         ' This sums all ten Tot and ten Int fields of the summary row. For example, Line01Tot
         ' 1,000 and Line01Int 25 with the rest zero give 1,025.
         theLine01Tot = dr.Line01Tot + dr.Line02Tot + dr.Line03Tot + dr.Line04Tot + dr.Line05Tot +
@@ -630,7 +630,7 @@ Public Class ElectronicFiling
                     dr.Line02Int + dr.Line03Int + dr.Line04Int + dr.Line05Int + dr.Line06Int + dr.Line07Int +
                     dr.Line08Int + dr.Line09Int + dr.Line10Int
         Dim theBa As Decimal = 0
-        Dim theDE As Nullable(Of Integer)
+        Dim amendedCount As Nullable(Of Integer)
         With the4805String
             .Append(" ") '1 Record Sequence number-Sequential
 
@@ -648,9 +648,9 @@ Public Class ElectronicFiling
             .Append("2") '14 Media Type
             ' Any amended form makes the whole summary A. A null or zero count gives O. The
             ' summary never writes a void code.
-            theDE = taSDC.GetAmendedCount(EntityID)
-            If theDE.HasValue = True Then
-                If theDE.Value > 0 Then
+            amendedCount = taF4807Dc.GetAmendedCount(EntityID)
+            If amendedCount.HasValue = True Then
+                If amendedCount.Value > 0 Then
                     .Append("A") '15 Original/Void/Amend O, V, A
                 Else
                     .Append("O")

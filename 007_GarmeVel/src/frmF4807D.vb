@@ -49,9 +49,9 @@ Public Class frmF4807D
             Connection = IELreturn.FileConnection
             EntityID = IELreturn.EntityID
             AddHandler modUtilities.MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ' This needs an exact match. A UI culture of "en-US" gives ToString "en-US", not "en",
-            ' so the Spanish texts are used. The other hosts always stay in English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ' The culture's language is compared, so a UI culture of "en-US" keeps the English
+            ' texts too. The other hosts always stay in English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         If modUtilities.MyHostType = modUtilities.ReturnType.IEL Then
@@ -128,7 +128,7 @@ Public Class frmF4807D
             Connection = IELreturn.FileConnection
             EntityID = IELreturn.EntityID
             AddHandler modUtilities.MyHost3.OnEntitySelectedChanged, AddressOf LoadData
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         ' LoadData runs before the styling below, so the read-only and Delete state comes from the
@@ -278,11 +278,11 @@ Public Class frmF4807D
             TblF4807DTableAdapter.Connection = Connection
             TblF4807DTableAdapter.FillByID(DsClientData.tblF4807D, theF4807DID)
 
-            Dim currF78929 As dsClientData.tblF4807DRow
+            Dim currF4807D As dsClientData.tblF4807DRow
             ' If FillByID returns no row, Current is Nothing and the failure goes to
             ' MyErrorHandler. The form then stays empty.
-            currF78929 = DirectCast(DirectCast(TblF4807DBindingSource.Current, DataRowView).Row, dsClientData.tblF4807DRow)
-            TblPayeesTableAdapter.FillBy(DsClientData.tblPayees, currF78929.PayeeID)
+            currF4807D = DirectCast(DirectCast(TblF4807DBindingSource.Current, DataRowView).Row, dsClientData.tblF4807DRow)
+            TblPayeesTableAdapter.FillBy(DsClientData.tblPayees, currF4807D.PayeeID)
 
             Dim tblF4807D As dsClientData.tblF4807DRow
             tblF4807D = DirectCast(DirectCast(TblF4807DBindingSource.Current, DataRowView).Row, dsClientData.tblF4807DRow)
