@@ -59,7 +59,7 @@ Public Class ElectronicFiling
             Connection = TaxReturn.FileConnection
             EntityID = TaxReturn.EntityID
             ' Only IEL hosts can switch to Spanish text; other hosts keep English.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
     End Sub
 

@@ -36,9 +36,9 @@ Public Class NavigationControl
         Else
             Connection = CType(theTaxReturn, IELTaxReturn).FileConnection
             EntityID = CType(theTaxReturn, IELTaxReturn).EntityID
-            ' CurrentUICulture.ToString gives the culture name, so only the neutral name "en"
-            ' matches. A specific name such as "en-US" leaves ENGLanguage False.
-            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language is compared, so a specific culture such as "en-US" sets
+            ' ENGLanguage too.
+            ENGLanguage = IIf(Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         Me.LoadData()

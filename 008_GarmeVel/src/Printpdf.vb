@@ -27,9 +27,9 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim LanguageParameter As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                ' Only a UI culture named exactly "en" gives ENG. A regional name such as "en-US"
-                ' gives SPA.
-                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                ' The UI culture's language is compared, so "en" and a regional name such as
+                ' "en-US" give ENG.
+                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", LanguageParameter)
             Else
                 rpt.SetParameterValue("IEL", False)
@@ -69,7 +69,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim LanguageParameter As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", LanguageParameter)
             Else
                 rpt.SetParameterValue("IEL", False)
@@ -104,7 +104,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim LanguageParameter As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", LanguageParameter)
             Else
                 rpt.SetParameterValue("IEL", False)
@@ -139,7 +139,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim LanguageParameter As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                LanguageParameter = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", LanguageParameter)
             Else
                 rpt.SetParameterValue("IEL", False)

@@ -43,9 +43,8 @@ Partial Public Class frmF499R2C_rev0911
             EntityID = IelReturn.EntityID
             AddHandler MyHost3.OnEntitySelectedChanged, AddressOf HandleEntityChanges3
             ' ENGLanguage is set only for the IEL host; the other hosts keep False but never use
-            ' it. Only the neutral "en" culture counts as English, so "en-US" still gets the
-            ' Spanish headers.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' it. The culture's language is compared, so "en-US" gets the English headers too.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
 
