@@ -1187,10 +1187,10 @@ Public Class ElectronicFiling
         Dim dtError As New dsImport.tblImportErrorDataTable
         Dim drError As dsImport.tblImportErrorRow
         Dim dr As dsClientData.tblPayrollSettingsRow
-        Dim ta8 As New tblPayrollSettingsTableAdapter
-        ta8.Connection = Connection
+        Dim taPayrollSettings As New tblPayrollSettingsTableAdapter
+        taPayrollSettings.Connection = Connection
         ' The entity needs a payroll settings row; the social security limits below come from it.
-        dr = ta8.GetTable(EntityID).Rows(0)
+        dr = taPayrollSettings.GetTable(EntityID).Rows(0)
         ta.Connection = Connection
         ta.Fill(ds.tblF499R2cW2c_rpt, EntityID)
 

@@ -102,20 +102,20 @@ Public Class frmSettings
         DVOption.Sort = "SortOrder"
 
         'load the data sets, update the OPTION dataset at the same time
-        Dim F499R2cW2row As DataRowView
+        Dim SelectedRow As DataRowView
         ' Each saved field is taken out of the option list, so a field shows in only one of the
         ' two lists.
         For Each r As GarmeVel.dsClientData.tblSortSettingsRow In DSSelected.tblSortSettings.Rows
             ' This is the SELECTED
-            F499R2cW2row = DVSelected.AddNew
-            F499R2cW2row("SortSettingID") = r.SortSettingID
-            F499R2cW2row("TableName") = r.TableName
-            F499R2cW2row("FieldName") = r.FieldName
-            F499R2cW2row("Description") = getDescription(r.FieldName)
-            F499R2cW2row("SortOrder") = r.SortOrder
+            SelectedRow = DVSelected.AddNew
+            SelectedRow("SortSettingID") = r.SortSettingID
+            SelectedRow("TableName") = r.TableName
+            SelectedRow("FieldName") = r.FieldName
+            SelectedRow("Description") = getDescription(r.FieldName)
+            SelectedRow("SortOrder") = r.SortOrder
             ' EndEdit commits the row made by AddNew; until then it is a pending edit the view may
             ' discard.
-            F499R2cW2row.EndEdit()
+            SelectedRow.EndEdit()
             ' Remove the index from the option dataview
             DVOption.Delete(DVOption.Find(getSettingIndex(r.FieldName)))
         Next
