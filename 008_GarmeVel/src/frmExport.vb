@@ -31,11 +31,10 @@ Public Class frmExport
     End Sub
 
     Friend Sub ExportTo(ByVal FileName As String)
-        Dim tr As Object = TaxReturn
         Dim ds As New dsClientData
         Dim ta As New dsClientDataTableAdapters.tblF499R2cW2c_rptTableAdapter
-        ta.Connection = tr.FileConnection
-        ta.Fill(ds.tblF499R2cW2c_rpt, tr.EntityID)
+        ta.Connection = TaxReturn.FileConnection
+        ta.Fill(ds.tblF499R2cW2c_rpt, TaxReturn.EntityID)
         Using w As New StreamWriter(FileName)
             w.WriteLine(String.Join(vbTab, (From c As DataColumn In ds.tblF499R2cW2c_rpt.Columns Select c.ColumnName)))
             For Each r As DataRow In ds.tblF499R2cW2c_rpt.Rows

@@ -161,8 +161,7 @@ Partial Public Class frmF499R2C_rev0911
         ' The binding source must be positioned on a row. If Current is Nothing, rowView.Row
         ' throws.
         Dim row As dsClientData.tblF499R2cW2cRow
-        Dim MyTblF499R2cW2cBindingSource As BindingSource = Me.tblF499R2cW2cBindingSource
-        Dim rowView As DataRowView = CType(MyTblF499R2cW2cBindingSource.Current, DataRowView)
+        Dim rowView As DataRowView = CType(Me.tblF499R2cW2cBindingSource.Current, DataRowView)
         row = CType(rowView.Row, dsClientData.tblF499R2cW2cRow)
         ' Checking the flag shows the stored number as the incorrect value and unlocks the
         ' correction box. Unchecking clears the shown number and locks the box, but leaves any
@@ -180,8 +179,7 @@ Partial Public Class frmF499R2C_rev0911
     ''' </summary>
     Private Sub NameIncorrFlagCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameIncorrFlagCheckBox.CheckedChanged
         Dim row As dsClientData.tblF499R2cW2cRow
-        Dim MyTblF499R2cW2cBindingSource As BindingSource = Me.tblF499R2cW2cBindingSource
-        Dim rowView As DataRowView = CType(MyTblF499R2cW2cBindingSource.Current, DataRowView)
+        Dim rowView As DataRowView = CType(Me.tblF499R2cW2cBindingSource.Current, DataRowView)
         row = CType(rowView.Row, dsClientData.tblF499R2cW2cRow)
         ' Checking the flag shows the stored complete name as the incorrect value and unlocks the
         ' four corrected name parts. Unchecking clears the shown name and locks the parts without
