@@ -34,7 +34,7 @@ Partial Class NavigationControl
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.EFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.Export488R2W2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Export499R2cW2cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.PrintEmployersCopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintSocialSecuritysCopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -118,7 +118,7 @@ Partial Class NavigationControl
         '
         resources.ApplyResources(Me.SettingsMEnuToolStripButton, "SettingsMEnuToolStripButton")
         Me.SettingsMEnuToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.SettingsMEnuToolStripButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Validate499R2cW2cPRToolStripMenuItem, Me.ControlNumbersToolStripMenuItem, Me.ToolStripSeparator2, Me.EFileToolStripMenuItem, Me.ToolStripSeparator3, Me.Export488R2W2ToolStripMenuItem, Me.ToolStripSeparator5, Me.PrintEmployersCopyToolStripMenuItem, Me.PrintSocialSecuritysCopyToolStripMenuItem, Me.HaciendasCopyToolStripMenuItem, Me.ToolStripSeparator4, Me.SettingsToolStripButton})
+        Me.SettingsMEnuToolStripButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Validate499R2cW2cPRToolStripMenuItem, Me.ControlNumbersToolStripMenuItem, Me.ToolStripSeparator2, Me.EFileToolStripMenuItem, Me.ToolStripSeparator3, Me.Export499R2cW2cToolStripMenuItem, Me.ToolStripSeparator5, Me.PrintEmployersCopyToolStripMenuItem, Me.PrintSocialSecuritysCopyToolStripMenuItem, Me.HaciendasCopyToolStripMenuItem, Me.ToolStripSeparator4, Me.SettingsToolStripButton})
         Me.SettingsMEnuToolStripButton.Name = "SettingsMEnuToolStripButton"
         '
         'Validate499R2cW2cPRToolStripMenuItem
@@ -146,10 +146,10 @@ Partial Class NavigationControl
         resources.ApplyResources(Me.ToolStripSeparator3, "ToolStripSeparator3")
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         '
-        'Export488R2W2ToolStripMenuItem
+        'Export499R2cW2cToolStripMenuItem
         '
-        resources.ApplyResources(Me.Export488R2W2ToolStripMenuItem, "Export488R2W2ToolStripMenuItem")
-        Me.Export488R2W2ToolStripMenuItem.Name = "Export488R2W2ToolStripMenuItem"
+        resources.ApplyResources(Me.Export499R2cW2cToolStripMenuItem, "Export499R2cW2cToolStripMenuItem")
+        Me.Export499R2cW2cToolStripMenuItem.Name = "Export499R2cW2cToolStripMenuItem"
         '
         'ToolStripSeparator5
         '
@@ -551,7 +551,7 @@ Partial Class NavigationControl
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PrintSocialSecuritysCopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintEmployersCopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Export488R2W2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Export499R2cW2cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents EmployersCopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -514,7 +514,7 @@ Public Class NavigationControl
         End If
     End Sub
 
-    Private Sub Export488R2W2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Export488R2W2ToolStripMenuItem.Click
+    Private Sub Export499R2cW2cToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Export499R2cW2cToolStripMenuItem.Click
         Dim frm As New frmExport(TaxReturn)
         frm.ShowDialog()
     End Sub
