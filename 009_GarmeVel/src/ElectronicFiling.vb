@@ -49,9 +49,9 @@ Public Class ElectronicFiling
             Connection = tmpTaxReturn.FileConnection
             EntityID = tmpTaxReturn.EntityID
 
-            ' Only this last branch follows the UI culture, and only the exact name "en"
+            ' Only this last branch follows the UI culture, and any English culture ("en", "en-US")
             ' counts as English. The other host types always keep English.
-            ENGLanguage = CType(IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False), Boolean)
+            ENGLanguage = CType(IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False), Boolean)
         End If
     End Sub
     ''' <summary>

@@ -37,9 +37,8 @@ Partial Public Class NavigationControl
                 Me.Connection = .FileConnection
                 Me.EntityID = .EntityID
             End With
-            ' CurrentUICulture.ToString gives the culture name. Only the neutral "en" counts as
-            ' English, so a specific name such as "en-US" leaves Spanish text.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language is compared, so a specific culture such as "en-US" keeps English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
             PrintToolstrip.Visible = True
         End If
         ''load data on the grid

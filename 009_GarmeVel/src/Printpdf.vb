@@ -18,9 +18,9 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim lang As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                ' Only a UI culture named exactly "en" gives English. "en-US" or any other culture
+                ' A UI culture whose language is English ("en", "en-US") gives English; any other culture
                 ' gives Spanish.
-                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", lang)
             Else
                 rpt.SetParameterValue("IEL", False)
@@ -56,7 +56,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim lang As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", lang)
             End If
 
@@ -91,7 +91,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim lang As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", lang)
             Else
                 rpt.SetParameterValue("IEL", False)
@@ -129,7 +129,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim lang As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", lang)
             Else
                 rpt.SetParameterValue("IEL", False)
@@ -162,7 +162,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim lang As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", lang)
             Else
                 rpt.SetParameterValue("IEL", False)
@@ -195,7 +195,7 @@ Public Class Printpdf
             If MyHostType = ReturnType.IEL Then
                 Dim lang As String = "ENG"
                 rpt.SetParameterValue("IEL", True)
-                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", "ENG", "SPA")
+                lang = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", "ENG", "SPA")
                 rpt.SetParameterValue("Language", lang)
             Else
                 rpt.SetParameterValue("IEL", False)
