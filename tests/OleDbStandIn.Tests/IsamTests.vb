@@ -3,8 +3,8 @@ Imports NPOI.HSSF.UserModel
 Imports Xunit
 
 ' Jet's text and Excel ISAMs as the parts use them: import of a fixed-width file described by
-' schema.ini (009 NavigationControl.5 CreateSchemaFileIEL + NavigationControl.3 import), and export
-' rows into a copied .xls template (009 frmExport.ExportToExcel).
+' schema.ini (009 NavigationControl.FileMethods CreateSchemaFileIEL + NavigationControl.MenusAndGrid
+' import), and export rows into a copied .xls template (009 frmExport.ExportToExcel).
 Public Class IsamTests
     Private ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "isam" & Guid.NewGuid().ToString("N"))).FullName
 
