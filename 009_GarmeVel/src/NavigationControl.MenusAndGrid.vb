@@ -72,29 +72,29 @@ Partial Public Class NavigationControl
 
                     Me.TblF499R2W2TableAdapter.Connection = Connection
                     progressBar.IncreaseProgress()
-                    For Each tuR_ithRow As DsClientData.tblF499R2W2GridViewRow In Me.DsClientData.tblF499R2W2GridView
+                    For Each rowGrid As DsClientData.tblF499R2W2GridViewRow In Me.DsClientData.tblF499R2W2GridView
 
                         progressBar.IncreaseProgress()
-                        If tuR_ithRow.IsSelected = True Then
+                        If rowGrid.IsSelected = True Then
                             ' ANNUAL deletes the employee by ID. IEL deletes the form through
                             ' DeleteFormNotEFiled and then the employee by SSN. Every other type
                             ' deletes only the form.
                             If MyHostType = ReturnType.ANNUAL Then
                                 Dim tblEmployees As New dsClientDataTableAdapters.tblEmployeesTableAdapter()
                                 tblEmployees.Connection = Connection
-                                tblEmployees.DeleteByEmployeeID(tuR_ithRow.F499R2W2EmployeeID)
+                                tblEmployees.DeleteByEmployeeID(rowGrid.F499R2W2EmployeeID)
                             ElseIf MyHostType = ReturnType.IEL Then
-                                Me.TblF499R2W2TableAdapter.DeleteFormNotEFiled(tuR_ithRow.F499R2W2ID, False)
+                                Me.TblF499R2W2TableAdapter.DeleteFormNotEFiled(rowGrid.F499R2W2ID, False)
                                 If MyHostType = ReturnType.IEL Then
                                     ' Quotes in the SSN are doubled so it stays inside the SQL
                                     ' string literal.
-                                    Dim Delte = "DELETE *.* FROM tblEmployees WHERE tblEmployees.SocialSecurityNo='" & Replace(tuR_ithRow.SocialSecurityNo, "'", "''") & "'"
-                                    ExecuteSQLStatement(Delte, Connection)
+                                    Dim sqlDelete = "DELETE *.* FROM tblEmployees WHERE tblEmployees.SocialSecurityNo='" & Replace(rowGrid.SocialSecurityNo, "'", "''") & "'"
+                                    ExecuteSQLStatement(sqlDelete, Connection)
                                 End If
                             Else
                                 Dim table As New dsClientDataTableAdapters.tblF499R2W2TableAdapter()
                                 table.Connection = Connection
-                                table.DeleteForm(tuR_ithRow.F499R2W2ID)
+                                table.DeleteForm(rowGrid.F499R2W2ID)
                             End If
                         End If
                     Next
@@ -126,13 +126,13 @@ Partial Public Class NavigationControl
                     progressBar.progressMax = 2 + Me.DsClientData.tblF499R2W2.Rows.Count
                     progressBar.Show()
                     progressBar.IncreaseProgress()
-                    For Each tuR_ithRow As DsClientData.tblF499R2W2Row In Me.DsClientData.tblF499R2W2.Rows
+                    For Each theRow As DsClientData.tblF499R2W2Row In Me.DsClientData.tblF499R2W2.Rows
 
                         progressBar.IncreaseProgress()
 
                         ' Each form is deleted by its own call. An exception stops the loop, and
                         ' forms already deleted stay deleted.
-                        Me.TblF499R2W2TableAdapter.DeleteForm(tuR_ithRow.F499R2W2ID)
+                        Me.TblF499R2W2TableAdapter.DeleteForm(theRow.F499R2W2ID)
 
                     Next
 
@@ -237,12 +237,12 @@ Partial Public Class NavigationControl
 
         progressBar.IncreaseProgress()
 
-        For Each tuR_ithRow As DsClientData.tblF499R2W2GridViewRow In Me.DsClientData.tblF499R2W2GridView
+        For Each rowGrid As DsClientData.tblF499R2W2GridViewRow In Me.DsClientData.tblF499R2W2GridView
             progressBar.IncreaseProgress()
-            If tuR_ithRow.IsSelected = True Then
+            If rowGrid.IsSelected = True Then
                 ' FillbyForm reloads the shared report table with one form, and only its first row
                 ' is copied into TempDS.
-                tblRpt499.FillbyForm(Me.DsClientData.tblRptF499R2W2, tuR_ithRow.F499R2W2ID)
+                tblRpt499.FillbyForm(Me.DsClientData.tblRptF499R2W2, rowGrid.F499R2W2ID)
                 TempDS.tblRptF499R2W2.ImportRow(Me.DsClientData.tblRptF499R2W2.Rows(0))
                 SelectedCount += 1
             End If
@@ -426,10 +426,10 @@ Partial Public Class NavigationControl
 
         progressBar.IncreaseProgress()
 
-        For Each tuR_ithRow As DsClientData.tblF499R2W2GridViewRow In Me.DsClientData.tblF499R2W2GridView
+        For Each rowGrid As DsClientData.tblF499R2W2GridViewRow In Me.DsClientData.tblF499R2W2GridView
             progressBar.IncreaseProgress()
-            If tuR_ithRow.IsSelected = True Then
-                tblRpt499.FillbyForm(Me.DsClientData.tblRptF499R2W2, tuR_ithRow.F499R2W2ID)
+            If rowGrid.IsSelected = True Then
+                tblRpt499.FillbyForm(Me.DsClientData.tblRptF499R2W2, rowGrid.F499R2W2ID)
                 TempDS.tblRptF499R2W2.ImportRow(Me.DsClientData.tblRptF499R2W2.Rows(0))
                 SelectedCount += 1
             End If

@@ -110,10 +110,10 @@ Partial Public Class NavigationControl
                 modUtilities.CloseOpenedForms(Me.TaxReturn)
 
                 ''Open a new 499R2/W2 form
-                Dim NewF6652T As New frmF499W2_rev11(Me.TaxReturn, EmployeeID)
+                Dim NewF499R2W2Form As New frmF499W2_rev11(Me.TaxReturn, EmployeeID)
 
                 ''open form
-                modUtilities.OpenaForm(Me.TaxReturn, NewF6652T)
+                modUtilities.OpenaForm(Me.TaxReturn, NewF499R2W2Form)
             Catch ex As Exception
                 modUtilities.MyErrorHandler(ex)
             End Try

@@ -186,19 +186,19 @@ Public Class frmF499W2_rev11
                 If MsgBox(String.Format(GetTextLanguage("Are you sure you want to delete {0} Return?", "Esta seguro que desea eliminar la planilla de {0}?"), IIf(String.IsNullOrEmpty(FirstNameTextBox.Text), GetTextLanguage("this ", ""), FirstNameTextBox.Text & " " & MiddleNameTextBox.Text & " " & LastFatherTextBox.Text & " " & LastMotherTextBox.Text & "'s")), MsgBoxStyle.Question + MsgBoxStyle.YesNo, My.Settings.MsgBoxTitle) = MsgBoxResult.Yes Then
                     If MsgBox(GetTextLanguage("Once you delete this Return all information will be lost. Do you want to continue?", "Una vez eliminada, no podrá accesar estos datos. Desea continuar?"), MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, My.Settings.MsgBoxTitle) = MsgBoxResult.Ok Then
 
-                        Dim theScheduleAEstimEmployeeID As Integer
+                        Dim formEmployeeID As Integer
 
                         Try
                             Me.TblF499R2W2TableAdapter.Connection = Me.Connection
                             ' The employee ID must be read before DeleteForm removes the statement
                             ' row it is looked up from.
-                            theScheduleAEstimEmployeeID = Me.TblF499R2W2TableAdapter.GetEmployeeIDbyW2ID(Me.theF499R2W2ID)
+                            formEmployeeID = Me.TblF499R2W2TableAdapter.GetEmployeeIDbyW2ID(Me.theF499R2W2ID)
                             Me.TblF499R2W2TableAdapter.DeleteForm(Me.theF499R2W2ID)
 
                             If MyHostType = ReturnType.ANNUAL Then
                                 Dim tblEmployeesTA As New dsClientDataTableAdapters.tblEmployeesTableAdapter
                                 tblEmployeesTA.Connection = Connection
-                                tblEmployeesTA.DeleteByEmployeeID(theScheduleAEstimEmployeeID)
+                                tblEmployeesTA.DeleteByEmployeeID(formEmployeeID)
                             End If
 
                             ' Set before the control is removed so the Validating handler skips
