@@ -37,9 +37,8 @@ Partial Public Class NavigationControl
                 Me.Connection = .FileConnection
                 Me.EntityID = .EntityID
             End With
-            ' CurrentUICulture.ToString gives the culture name. Only the neutral "en" counts as
-            ' English, so a specific name such as "en-US" leaves Spanish text.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The culture's language is compared, so a specific culture such as "en-US" keeps English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
             PrintToolstrip.Visible = True
         End If
         ''load data on the grid
@@ -111,10 +110,10 @@ Partial Public Class NavigationControl
                 modUtilities.CloseOpenedForms(Me.TaxReturn)
 
                 ''Open a new 499R2/W2 form
-                Dim NewF6652T As New frmF499W2_rev11(Me.TaxReturn, EmployeeID)
+                Dim NewF499R2W2Form As New frmF499W2_rev11(Me.TaxReturn, EmployeeID)
 
                 ''open form
-                modUtilities.OpenaForm(Me.TaxReturn, NewF6652T)
+                modUtilities.OpenaForm(Me.TaxReturn, NewF499R2W2Form)
             Catch ex As Exception
                 modUtilities.MyErrorHandler(ex)
             End Try
