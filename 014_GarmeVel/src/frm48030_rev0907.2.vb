@@ -44,7 +44,7 @@ Partial Public Class frm48030_rev0907
 
             ' Only IEL returns read the UI culture. The other return types keep the English
             ' default.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         End If
 

@@ -58,9 +58,9 @@ Public Class frmIndustrialCodes
 
     Private Sub frmIndustrialCodes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Only the neutral culture "en" counts as English. A culture such as "en-US" does not
-        ' match, so it switches to the Spanish tables.
-        ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+        ' The language part of the UI culture is compared, so a culture such as "en-US" keeps
+        ' the English tables; any other language switches to the Spanish tables.
+        ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         If Not ENGLanguage Then
 
