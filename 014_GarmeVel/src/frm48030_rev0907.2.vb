@@ -435,6 +435,10 @@ Partial Public Class frm48030_rev0907
         Dim drv1 As DataRowView = Me.tblF48030PartIBindingSource.Current
         Dim drv2 As DataRowView = Me.tblF48030PartIIBindingSource.Current
 
+        ' With no 480.30 row loaded for this entity (or a load that failed), Current is Nothing
+        ' and there is nothing to save, so the panel may close.
+        If drv1 Is Nothing OrElse drv2 Is Nothing Then Return True
+
         ' Mono validates this panel before the box being edited (the host closing it): that box's
         ' edit is written to its row and computed first, as its own Validated would have done.
         ' .NET keeps the bound rows in edit; Mono writes to them outside an edit, so once the user
