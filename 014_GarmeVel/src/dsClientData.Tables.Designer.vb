@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Completes the typed DataSet: the members the pieces above lack (tables, columns, rows, events).
+' Completes the typed DataSet: the members its other pieces lack (tables, columns, rows, events).
 Partial Public Class dsClientData
     Inherits Global.System.Data.DataSet
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
