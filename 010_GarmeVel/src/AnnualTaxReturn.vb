@@ -5,7 +5,7 @@
 Public Class AnnualTaxReturn
     Inherits PayrollTaxReturn
 
-    Sub New(ByVal FilePath As String, Optional ByVal ShareMode As VALRENO.Utilities.MdbManagement.dbShareModes = 1)
+    Sub New(ByVal FilePath As String, Optional ByVal ShareMode As VALRENO.Utilities.MdbManagement.dbShareModes = VALRENO.Utilities.MdbManagement.dbShareModes.NotShare)
         MyBase.New(FilePath, ShareMode)
     End Sub
 

@@ -35,7 +35,7 @@ Public Class PayrollTaxReturn
     ''' The constructor only builds the connection and opens nothing. ShareMode is passed
     ''' straight into the connection string.
     ''' </summary>
-    Sub New(ByVal FilePath As String, Optional ByVal ShareMode As VALRENO.Utilities.MdbManagement.dbShareModes = 1)
+    Sub New(ByVal FilePath As String, Optional ByVal ShareMode As VALRENO.Utilities.MdbManagement.dbShareModes = VALRENO.Utilities.MdbManagement.dbShareModes.NotShare)
         theFilePath = FilePath
         Dim mdbmanager As New VALRENO.Utilities.MdbManagement
         theConnectionString = mdbmanager.CreateConnectionString(FilePath, DatabasePassword, SystemFileName, SystemUserName, SystemPassword, ShareMode)
