@@ -122,16 +122,13 @@ namespace GarmeVel
 		{
 			if (MyHostType == ReturnType.ANNUAL) {
 				var TR = (AnnualTaxReturn)TaxReturn;
-				var argtaxreturnContainer = MyHost1.get_TaxReturnContainer(TR);
-				argtaxreturnContainer.Controls.Clear();
+				MyHost1.get_TaxReturnContainer(TR).Controls.Clear();
 			} else if (MyHostType == ReturnType.PARENT) {
 				var TR = (PayrollTaxReturn)TaxReturn;
-				var argtaxreturnContainer1 = MyHost2.get_TaxReturnContainer(TR);
-				argtaxreturnContainer1.Controls.Clear();
+				MyHost2.get_TaxReturnContainer(TR).Controls.Clear();
 			} else {
 				var TR = (IELTaxReturn)TaxReturn;
-				var argtaxreturnContainer2 = MyHost3.get_TaxReturnContainer(TR);
-				argtaxreturnContainer2.Controls.Clear();
+				MyHost3.get_TaxReturnContainer(TR).Controls.Clear();
 			}
 		}
 
@@ -144,16 +141,13 @@ namespace GarmeVel
 			frm.BringToFront();
 			if (MyHostType == ReturnType.ANNUAL) {
 				var TR = (AnnualTaxReturn)TaxReturn;
-				var argtaxreturnContainer = MyHost1.get_TaxReturnContainer(TR);
-				argtaxreturnContainer.Controls.Add(frm);
+				MyHost1.get_TaxReturnContainer(TR).Controls.Add(frm);
 			} else if (MyHostType == ReturnType.PARENT) {
 				var TR = (PayrollTaxReturn)TaxReturn;
-				var argtaxreturnContainer1 = MyHost2.get_TaxReturnContainer(TR);
-				argtaxreturnContainer1.Controls.Add(frm);
+				MyHost2.get_TaxReturnContainer(TR).Controls.Add(frm);
 			} else {
 				var TR = (IELTaxReturn)TaxReturn;
-				var argtaxreturnContainer2 = MyHost3.get_TaxReturnContainer(TR);
-				argtaxreturnContainer2.Controls.Add(frm);
+				MyHost3.get_TaxReturnContainer(TR).Controls.Add(frm);
 			}
 		}
 
@@ -161,16 +155,13 @@ namespace GarmeVel
 		{
 			if (MyHostType == ReturnType.ANNUAL) {
 				var TR = (AnnualTaxReturn)TaxReturn;
-				var argtaxreturnContainer = MyHost1.get_TaxReturnContainer(TR);
-				argtaxreturnContainer.Controls.Clear();
+				MyHost1.get_TaxReturnContainer(TR).Controls.Clear();
 			} else if (MyHostType == ReturnType.PARENT) {
 				var TR = (PayrollTaxReturn)TaxReturn;
-				var argtaxreturnContainer1 = MyHost2.get_TaxReturnContainer(TR);
-				argtaxreturnContainer1.Controls.Clear();
+				MyHost2.get_TaxReturnContainer(TR).Controls.Clear();
 			} else {
 				var TR = (IELTaxReturn)TaxReturn;
-				var argtaxreturnContainer2 = MyHost3.get_TaxReturnContainer(TR);
-				argtaxreturnContainer2.Controls.Clear();
+				MyHost3.get_TaxReturnContainer(TR).Controls.Clear();
 			}
 		}
 
