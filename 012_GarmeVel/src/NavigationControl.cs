@@ -1,7 +1,6 @@
 using System;
 using System.Data.OleDb;
 using System.Drawing;
-using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using VALRENO.Utilities.PDFClass;
 using Microsoft.VisualBasic;
@@ -23,7 +22,7 @@ namespace GarmeVel
             InitializeComponent();
             // Stores the return untyped. Each host type casts it to its own return class where
             // needed.
-            TaxReturn = RuntimeHelpers.GetObjectValue(theTaxReturn);
+            TaxReturn = theTaxReturn;
             // The host type picks the return class and the host whose entity-change event is
             // hooked. A return of the wrong class for the host throws InvalidCastException here.
             if (modUtilities.MyHostType == modUtilities.ReturnType.ANNUAL)

@@ -176,7 +176,7 @@ namespace GarmeVel
                         SetPar(ref prnDc, "F499R3Date", Conversions.ToString(W2CEDate));
                     } 
                 }
-                dsClientData.tblF499R3_rptRow F499R3row = (dsClientData.tblF499R3_rptRow)dsF499R3Form.tblF499R3_rpt[0];
+                dsClientData.tblF499R3_rptRow F499R3row = dsF499R3Form.tblF499R3_rpt[0];
                 // Any W-2c causes the form to be marked amended, even when the stored flag is
                 // false.
                 if (!F499R3row.F499R3Amended && numW2c > 0)

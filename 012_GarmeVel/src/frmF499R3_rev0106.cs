@@ -2,7 +2,6 @@ using System;
 using System.ComponentModel;
 using System.Data;
 using System.Drawing;
-using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
@@ -24,7 +23,7 @@ namespace GarmeVel
             // prompt, and answering Cancel keeps focus here.
             this.Validating += frmF499R3_rev0106_FormClosing;
             InitializeComponent();
-            TaxReturn = RuntimeHelpers.GetObjectValue(theTaxReturn);
+            TaxReturn = theTaxReturn;
             if (GarmeVel.modUtilities.MyHostType == modUtilities.ReturnType.ANNUAL)
             {
                 var TaxReturnData = (AnnualTaxReturn)TaxReturn;
@@ -377,7 +376,7 @@ namespace GarmeVel
                 PrintButon = true;
                 // The printer is built from the same tax return object, so the preview reflects
                 // whatever was stored by the save that follows, not unsaved edits.
-                var printForm = new Printpdf(RuntimeHelpers.GetObjectValue(TaxReturn));
+                var printForm = new Printpdf(TaxReturn);
                 // The save runs after ValidData has already passed and its result is ignored, so
                 // the preview opens even when the update throws and is reported by the error
                 // handler.
@@ -395,7 +394,7 @@ namespace GarmeVel
 
             // Find and remove control from panel
 
-            modUtilities.get_MyTaxReturnContainer(RuntimeHelpers.GetObjectValue(TaxReturn)).Controls.RemoveByKey(this.Name);
+            modUtilities.get_MyTaxReturnContainer(TaxReturn).Controls.RemoveByKey(this.Name);
         }
 
         private void btnSave_Click(object sender, EventArgs e)
