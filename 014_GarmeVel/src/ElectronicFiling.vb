@@ -53,7 +53,6 @@ Public Class ElectronicFiling
         ' string needs at least four characters.
         Dim FileName As String = "F48030Y" & MyCurrentTaxYear.Substring(2, 2) & ".txt"
         Dim CD As System.Windows.Forms.FolderBrowserDialog
-        Dim Path As String = Nothing
 
         ' Demo installs stop here, before any validation or file work.
         If MyIsDemo Then
@@ -75,15 +74,13 @@ Public Class ElectronicFiling
         Dim PBar As ProgressBar
         Dim file As System.IO.StreamWriter
 
-        Path = FileName
-
         CD = New System.Windows.Forms.FolderBrowserDialog
 
         If CD.ShowDialog = Windows.Forms.DialogResult.Cancel Then
             Return False
         End If
 
-        Dim WholePath As String = System.IO.Path.Combine(CD.SelectedPath, Path)
+        Dim WholePath As String = System.IO.Path.Combine(CD.SelectedPath, FileName)
 
         If IO.File.Exists(WholePath) Then
             If MsgBox(String.Format("Payroll Returns has detected files on {0}. If you proceed all files on {0} will be DELETED. Do you want to continue?",
@@ -102,18 +99,18 @@ Public Class ElectronicFiling
         Dim ds As New dsClientData
 
         'Create an instance of Table Adapters
-        Dim A As New dsClientDataTableAdapters.tblRptF48030TableAdapter
-        ' B is used only to mark the forms filed, after the records are built.
-        Dim B As New dsClientDataTableAdapters.tblF48030TableAdapter
+        Dim RptF48030TA As New dsClientDataTableAdapters.tblRptF48030TableAdapter
+        ' F48030TA is used only to mark the forms filed, after the records are built.
+        Dim F48030TA As New dsClientDataTableAdapters.tblF48030TableAdapter
 
         'Set the TA's Connections to our shared connection
-        A.Connection = Connection
-        B.Connection = Connection
+        RptF48030TA.Connection = Connection
+        F48030TA.Connection = Connection
 
         'Fill all the necessary buckets
         Try
             ' Loads only the forms of this EntityID.
-            A.Fill(ds.tblRptF48030, EntityID)
+            RptF48030TA.Fill(ds.tblRptF48030, EntityID)
         Catch ex As Exception
             MyErrorHandler(ex)
             Return False
@@ -174,7 +171,7 @@ Public Class ElectronicFiling
 
             ' Runs only after the file is written and the log row is inserted; if it fails, both
             ' stay in place and the method returns False.
-            B.UpdateEfiledtoTrueState(Date.Now, EntityID)
+            F48030TA.UpdateEfiledtoTrueState(Date.Now, EntityID)
 
         Catch ex As Exception
             MyErrorHandler(ex)
@@ -202,16 +199,16 @@ Public Class ElectronicFiling
         Dim ds As New dsClientData
 
         'Create an instance of Table Adapters
-        Dim A As New dsClientDataTableAdapters.tblRptF48030TableAdapter
-        Dim B As New dsClientDataTableAdapters.tblF48030TableAdapter
+        Dim RptF48030TA As New dsClientDataTableAdapters.tblRptF48030TableAdapter
+        Dim F48030TA As New dsClientDataTableAdapters.tblF48030TableAdapter
 
         'Set the TA's Connections to our shared connection
-        A.Connection = Connection
-        B.Connection = Connection
+        RptF48030TA.Connection = Connection
+        F48030TA.Connection = Connection
 
         'Fill all the necessary buckets
         Try
-            A.Fill(ds.tblRptF48030, EntityID)
+            RptF48030TA.Fill(ds.tblRptF48030, EntityID)
         Catch ex As Exception
             MyErrorHandler(ex)
             Return False
@@ -248,7 +245,7 @@ Public Class ElectronicFiling
             pb.Close()
 
             'Update all to TRUE state (Electronically filed completed)
-            B.UpdateEfiledtoTrueState(Date.Now, EntityID)
+            F48030TA.UpdateEfiledtoTrueState(Date.Now, EntityID)
 
             ' Record lines are separated by Environment.NewLine, and the caller gets the whole
             ' text.
@@ -291,11 +288,11 @@ Public Class ElectronicFiling
         ' A fixed label stored with every log row written by this class.
         FillingType = "480.30"
 
-        For Each I As dsClientData.tblRptF48030Row In F48030DS.tblRptF48030
+        For Each dr As dsClientData.tblRptF48030Row In F48030DS.tblRptF48030
 
-            If I.EFiled Then
-                TotalTaxDueC1 += I.F48030_C1_Total
-                TotalTaxDueC2 += I.F48030_C2_Total
+            If dr.EFiled Then
+                TotalTaxDueC1 += dr.F48030_C1_Total
+                TotalTaxDueC2 += dr.F48030_C2_Total
                 TotalRecords += 1
             End If
 
