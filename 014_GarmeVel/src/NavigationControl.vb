@@ -61,11 +61,11 @@ Public Partial Class NavigationControl
     ''' </summary>
     Private Sub LoadData(ByVal EntityID As Integer)
 
-        Dim ded As ListViewItem
+        Dim ListItem As ListViewItem
         ' Only items in FormsGroup are cleared. The designer's blank-return items stay in place.
-        For Each ded In QuartersListView.Items
-            If ded.Group.Name = "FormsGroup" Then
-                QuartersListView.Items.Remove(ded)
+        For Each ListItem In QuartersListView.Items
+            If ListItem.Group.Name = "FormsGroup" Then
+                QuartersListView.Items.Remove(ListItem)
             End If
         Next
 
