@@ -57,7 +57,7 @@ Public Class Printpdf
         Try
             _progressBar.Show()
             _progressBar.IncreaseProgress()
-            _Report.SetDataSource(CType(dsDatatoPrint, DataSet))
+            _Report.SetDataSource(dsDatatoPrint)
             _progressBar.IncreaseProgress()
 
             Dim _ReportPreview As New VALRENO.Utilities.ReportPreview(_Report, "F480.30")

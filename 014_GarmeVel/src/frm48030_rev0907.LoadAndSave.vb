@@ -457,7 +457,7 @@ Partial Public Class frm48030_rev0907
 
                 ' Question (32) plus YesNoCancel (3) plus DefaultButton1 (0) gives style 35, with
                 ' Yes as the default button.
-                Select Case MsgBox("Do you wish to save changes made?", CInt(MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton1), My.Settings.MsgBoxTitle)
+                Select Case MsgBox("Do you wish to save changes made?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton1, My.Settings.MsgBoxTitle)
 
                     Case MsgBoxResult.Cancel
                         Return False
