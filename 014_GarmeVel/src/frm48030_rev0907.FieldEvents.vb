@@ -18,7 +18,7 @@ Partial Public Class frm48030_rev0907
     ''' Total and difference boxes are listed too, so editing one of them also recalculates. A
     ''' numeric box left out of this list will not recalculate the form when it changes.
     ''' </summary>
-    Private Sub FormCompute_Validating(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub FormCompute_Validated(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles F48030_C4_L10NumericTextBox.Validated, F48030_C4_L09NumericTextBox.Validated, _
                 F48030_C4_L08NumericTextBox.Validated, F48030_C4_L07NumericTextBox.Validated, _
                 F48030_C4_L06NumericTextBox.Validated, F48030_C4_L05NumericTextBox.Validated, _
