@@ -44,7 +44,7 @@ Partial Public Class frm48030_rev0907
 
             ' Only IEL returns read the UI culture. The other return types keep the English
             ' default.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         End If
 
@@ -435,6 +435,10 @@ Partial Public Class frm48030_rev0907
         Dim drv1 As DataRowView = Me.tblF48030PartIBindingSource.Current
         Dim drv2 As DataRowView = Me.tblF48030PartIIBindingSource.Current
 
+        ' With no 480.30 row loaded for this entity (or a load that failed), Current is Nothing
+        ' and there is nothing to save, so the panel may close.
+        If drv1 Is Nothing OrElse drv2 Is Nothing Then Return True
+
         ' Mono validates this panel before the box being edited (the host closing it): that box's
         ' edit is written to its row and computed first, as its own Validated would have done.
         ' .NET keeps the bound rows in edit; Mono writes to them outside an edit, so once the user
@@ -453,7 +457,7 @@ Partial Public Class frm48030_rev0907
 
                 ' Question (32) plus YesNoCancel (3) plus DefaultButton1 (0) gives style 35, with
                 ' Yes as the default button.
-                Select Case MsgBox("Do you wish to save changes made?", CInt(MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton1), My.Settings.MsgBoxTitle)
+                Select Case MsgBox("Do you wish to save changes made?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton1, My.Settings.MsgBoxTitle)
 
                     Case MsgBoxResult.Cancel
                         Return False
