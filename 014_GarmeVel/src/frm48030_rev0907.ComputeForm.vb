@@ -8,7 +8,8 @@ Partial Public Class frm48030_rev0907
         ' Commits any pending edit from the bound controls to the row first. Without this, a value
         ' still being typed is not yet in the row and would be left out of the results.
         Me.tblF48030PartIBindingSource.EndEdit()
-        ' Both binding sources need a current row. If Current is Nothing, reading .Row throws.
+        ' With no 480.30 row loaded for this entity (or a load that failed) there is nothing to compute.
+        If Me.tblF48030PartIBindingSource.Current Is Nothing OrElse Me.tblF48030PartIIBindingSource.Current Is Nothing Then Exit Sub
         Dim drF48030PartI As dsClientData.tblF48030PartIRow = DirectCast(DirectCast(Me.tblF48030PartIBindingSource.Current, DataRowView).Row, dsClientData.tblF48030PartIRow)
         Me.tblF48030PartIIBindingSource.EndEdit()
         Dim drF48030PartII As dsClientData.tblF48030PartIIRow = DirectCast(DirectCast(Me.tblF48030PartIIBindingSource.Current, DataRowView).Row, dsClientData.tblF48030PartIIRow)
