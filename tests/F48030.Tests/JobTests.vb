@@ -98,6 +98,16 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>An editor for an entity with no 480.30 row opens and closes.</summary>
+    <Fact>
+    Public Sub OpensAndClosesWithNoForm()
+        Using f As New F48030File
+            Using frm As New frm48030_rev0907(f.TaxReturn, 1)
+                Assert.True(frm.CloseForm())
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>The transfer from transactions puts each payment line's and each month's sums in place of what was there.</summary>
     <Fact>
     Public Sub TransfersFromTransactions()
