@@ -35,7 +35,7 @@ Public Class AnnualSettingsFile
     ''' </summary>
     Public Function Load(ByVal TaxYear As String) As Boolean Implements ISettingsFile.Load
         Try
-            SettingsFilePath = SettingsFileMethods.GetSettingsPath(TaxYear, SettingsFileMethods.BraroRix.Annual)
+            SettingsFilePath = SettingsFileMethods.GetSettingsPath(TaxYear, SettingsFileMethods.ProductType.Annual)
             If (File.Exists(SettingsFilePath)) Then
                 ' Only SettingsInfo is copied from the deserialized object. The path and error
                 ' message of this instance are left alone.

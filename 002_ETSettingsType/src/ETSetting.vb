@@ -75,7 +75,7 @@ Public Class SettingsFileMethods
     ''' Each member maps to a file-name suffix in GetSettingsPath. The numbers themselves play
     ''' no part in the path.
     ''' </summary>
-    Public Enum BraroRix
+    Public Enum ProductType
         Corporate = 200
         Individual = 300
         Informative = 400
@@ -89,24 +89,24 @@ Public Class SettingsFileMethods
     ''' plus ".set". For example, TaxYear "T1" with Payroll gives "T1PAY.set". The folder is
     ''' created here, so Save can open the file without a missing-folder error.
     ''' </summary>
-    Public Shared Function GetSettingsPath(ByVal TaxYear As String, ByVal LicenseType As BraroRix) As String
+    Public Shared Function GetSettingsPath(ByVal TaxYear As String, ByVal LicenseType As ProductType) As String
         Dim FOLDERNAME As String
         Dim ProgramCode As String = Nothing
 
         Select Case LicenseType
-            Case BraroRix.Corporate
+            Case ProductType.Corporate
                 ProgramCode = TaxYear + "CORP"
-            Case BraroRix.Individual
+            Case ProductType.Individual
                 ProgramCode = TaxYear + "INDI"
-            Case BraroRix.Informative
+            Case ProductType.Informative
                 ProgramCode = TaxYear + "INFO"
-            Case BraroRix.Payroll
+            Case ProductType.Payroll
                 ProgramCode = TaxYear + "PAY"
-            Case BraroRix.Annual
+            Case ProductType.Annual
                 ProgramCode = TaxYear + "ANN"
-            Case BraroRix.IVU
+            Case ProductType.IVU
                 ProgramCode = TaxYear + "IVU"
-            Case BraroRix.Federal
+            Case ProductType.Federal
                 ProgramCode = TaxYear + "FEDE"
         End Select
 

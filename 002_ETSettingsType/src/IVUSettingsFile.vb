@@ -35,7 +35,7 @@ Public Class IVUSettingsFile
     ''' </summary>
     Public Function Load(ByVal TaxYear As String) As Boolean Implements ISettingsFile.Load
         Try
-            SettingsFilePath = SettingsFileMethods.GetSettingsPath(TaxYear, SettingsFileMethods.BraroRix.IVU)
+            SettingsFilePath = SettingsFileMethods.GetSettingsPath(TaxYear, SettingsFileMethods.ProductType.IVU)
             If (File.Exists(SettingsFilePath)) Then
                 ' Only the loaded SettingsInfo replaces this instance's value. The path and
                 ' error message are kept.

@@ -35,7 +35,7 @@ Public Class InformativeSettingsFile
     ''' </summary>
     Public Function Load(ByVal TaxYear As String) As Boolean Implements ISettingsFile.Load
         Try
-            SettingsFilePath = SettingsFileMethods.GetSettingsPath(TaxYear, SettingsFileMethods.BraroRix.Informative)
+            SettingsFilePath = SettingsFileMethods.GetSettingsPath(TaxYear, SettingsFileMethods.ProductType.Informative)
             If (File.Exists(SettingsFilePath)) Then
                 ' The whole file object is read, but only its SettingsInfo is kept. This
                 ' instance's path and error message stay as they are.

@@ -233,7 +233,7 @@ Public Class JobTests
                 prep.SettingsInfo.OrganizationName = "TAX CO"
                 prep.SettingsInfo.SpecialistsInfo.Add(New ETSettingsType.SpecialistInfo With {.SpecialistName = "ANA RIVERA", .SpecialistPTIN = "123456789", .SpecialistRegisterNumber = "R-77"})
                 Assert.True(prep.Save())
-                setFile = ETSettingsType.SettingsFileMethods.GetSettingsPath("2011", ETSettingsType.SettingsFileMethods.BraroRix.Informative)
+                setFile = ETSettingsType.SettingsFileMethods.GetSettingsPath("2011", ETSettingsType.SettingsFileMethods.ProductType.Informative)
                 If IO.File.Exists(setFile) Then before = IO.File.ReadAllBytes(setFile)
                 Dim info As New ETSettingsType.InformativeSettingsFile
                 info.Load("2011")
