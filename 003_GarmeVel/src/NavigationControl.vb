@@ -44,9 +44,9 @@ Public Class NavigationControl
             IELTaxReturn = theTaxReturn
             Connection = IELTaxReturn.FileConnection
             EntityID = IELTaxReturn.EntityID
-            ' Only the exact culture name "en" counts as English, so "en-US" selects Spanish. For
+            ' The culture's language decides, so "en-US" keeps English. For
             ' other hosts the field keeps its default of True.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
         LoadData()
         Me.Dock = DockStyle.Fill

@@ -29,9 +29,8 @@ Public Class frm4805_rev0907
             Connection = TR.FileConnection
             EntityID = TR.EntityID
 
-            ' Only a UI culture named exactly "en" gives English; any other name, including a
-            ' regional one such as "en-US", selects Spanish.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The UI culture's language decides, so a regional one such as "en-US" keeps English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         ' LoadData takes the FormID as a parameter, so it does not depend on theFormID being set
