@@ -29,10 +29,10 @@ Public Class ElectronicFiling
             Dim TR As IELTaxReturn = DirectCast(theTaxReturn, IELTaxReturn)
             Connection = TR.FileConnection
             EntityID = TR.EntityID
-            ' Only the IEL host checks the UI language, and only a culture named exactly "en"
-            ' gives English. A name such as "en-US" gives Spanish. The other hosts keep the
+            ' Only the IEL host checks the UI language, and any English culture, "en-US" too,
+            ' gives English. The other hosts keep the
             ' English default.
-            ENGLanguage = IIf(CultureInfo.CurrentUICulture.ToString() = "en", True, False)
+            ENGLanguage = IIf(CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
     End Sub

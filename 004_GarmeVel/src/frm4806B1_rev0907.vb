@@ -49,7 +49,7 @@ Partial Public Class frm4806B1_rev0907
             Label44.Visible = False
             AmendedDateTextBox.Visible = False
             'Test for language
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         'Load the data
@@ -380,6 +380,7 @@ Partial Public Class frm4806B1_rev0907
         ' Only the tblF4806B1 row is checked, so changes made only to the basic info do not
         ' trigger the save prompt.
         Dim rowView As System.Data.DataRowView = CType(TblF4806B1BindingSource.Current, DataRowView)
+        If rowView Is Nothing Then Return True
         If Utilities.DataRowChanged(rowView.Row) Then
             ' The user is asked only when the row differs from the stored values and is new, still
             ' being edited, or holds edits ComputeForm has already committed (its EndEdit ends the edit).

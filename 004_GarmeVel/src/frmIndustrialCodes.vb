@@ -43,9 +43,9 @@ Public Class frmIndustrialCodes
     End Sub
 
     Private Sub frmIndustrialCodes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Only the exact culture name "en" keeps the _ENG tables. Any other name, including a
-        ' regional one such as en-US, switches to the _SPA tables.
-        ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+        ' An English culture, regional ones such as en-US included, keeps the _ENG tables. Any
+        ' other language switches to the _SPA tables.
+        ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
 
         If ENGLanguage = False Then
             Me.ParentBindingSource.DataMember = "tblIndustrialCodesParent_SPA"
