@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' The members of dsClientData's tables and rows the first commit lacks: constructors, column
+' The members of dsClientData's tables and rows: constructors, column
 ' properties, the row accessors and null tests, tblBasicInfo's events and the report table's
 ' expression columns (the totals of columns 1, 2 and 5).
 Partial Public Class dsClientData

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' The parts of dsClientData the first commit lacks: the row-change delegates and event classes,
+' dsClientData's row-change delegates and event classes,
 ' the rows of the log, municipal-code and e-file count tables, and the one-value count and date tables.
 Partial Public Class dsClientData
 

@@ -3,7 +3,7 @@ Option Explicit On
 
 Namespace dsClientDataTableAdapters
 
-    ' The adapter plumbing the first commit lacks: the data adapter and its insert, update and
+    ' The adapter plumbing: the data adapter and its insert, update and
     ' delete commands (the positional Insert/Update functions fill their parameters by index),
     ' the connection shared by every command, and ClearBeforeFill.
     Partial Public Class tblF4806B1TableAdapter
