@@ -440,27 +440,27 @@ Public Class Printpdf
     ''' manager.
     ''' </summary>
     Public Sub PrintOrSave(ByVal Action As PDFAction, ByVal QID As Integer)
-        Dim foo As New PDFClass.PDFManager
-        Dim D As New Dictionary(Of String, PDFClass.PrintDocumentInfo)
+        Dim PDFManager As New PDFClass.PDFManager
+        Dim docs As New Dictionary(Of String, PDFClass.PrintDocumentInfo)
         Dim doc As PDFClass.PrintDocumentInfo = Nothing
         doc = PrintDocument(QID)
         If doc IsNot Nothing Then
-            D.Add("GARMEVEL-Withholding", doc)
+            docs.Add("GARMEVEL-Withholding", doc)
         End If
-        For Each x As PDFClass.PrintDocumentInfo In D.Values
-            foo.AddDocument(x)
+        For Each x As PDFClass.PrintDocumentInfo In docs.Values
+            PDFManager.AddDocument(x)
             ' Errors are reported through returnedException rather than thrown. It is checked
             ' after adding the document and again after the chosen action.
-            If foo.returnedException IsNot Nothing Then MyErrorHandler(foo.returnedException)
+            If PDFManager.returnedException IsNot Nothing Then MyErrorHandler(PDFManager.returnedException)
         Next
         Select Case Action
             Case PDFAction.Print
-                foo.Print()
+                PDFManager.Print()
             Case PDFAction.Preview
-                foo.Preview()
+                PDFManager.Preview()
             Case PDFAction.Save
-                foo.Save()
+                PDFManager.Save()
         End Select
-        If foo.returnedException IsNot Nothing Then MyErrorHandler(foo.returnedException)
+        If PDFManager.returnedException IsNot Nothing Then MyErrorHandler(PDFManager.returnedException)
     End Sub
 End Class

@@ -238,10 +238,10 @@ Public Class frm4805_rev0907
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles Validating. Cancelling keeps focus in this control until the
+    ''' Cancelling keeps focus in this control until the
     ''' user saves, discards or cancels.
     ''' </summary>
-    Private Sub frm4805_rev0907_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frm4805_rev0907_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Not CloseForm() Then e.Cancel = True
     End Sub
 
