@@ -55,7 +55,7 @@ Public Class Printpdf
         Dim doc As PrintDocumentInfo = Nothing
         Dim Ta As New dsClientDataTableAdapters.tblRptF4806B1TableAdapter
         Dim ds As dsClientData = New dsClientData
-        Dim slh As DivideByFields = New DivideByFields
+        Dim Divider As DivideByFields = New DivideByFields
         Dim row As dsClientData.tblRptF4806B1Row
         doc = New PrintDocumentInfo()
         Ta.Connection = Connection
@@ -86,7 +86,7 @@ Public Class Printpdf
             End If
         Next
 
-        doc.data = slh.CreateDividedDS(ds, ds.tblRptF4806B1.TableName)
+        doc.data = Divider.CreateDividedDS(ds, ds.tblRptF4806B1.TableName)
         ' Outside the IEL host, demo status sets the evaluation mark. The settings watermark
         ' is added only for non-demo copies, and only when UseWatermarkINFO is on.
         If Not MyHostType = ReturnType.IEL Then

@@ -115,7 +115,7 @@ Partial Public Class frm4806B1_rev0907
         ComputeForm()
     End Sub
     'Added 10/02/08
-    Private Sub frm4806B1_rev0907_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frm4806B1_rev0907_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Not CloseForm() Then e.Cancel = True
     End Sub
     Private Sub ChangeLanguage()
