@@ -92,22 +92,22 @@ Public Class NavigationControl
                 ' Type codes 1-4 map to 480.6A-D, 8 to 480.7C and 9 to 480.7D. Any other code adds
                 ' an item with no text.
                 Select Case row.TypeOf480
-                    Case 1
+                    Case DataLayer.FormType.F4806A
                         Q.Text = "F480.6A"
                         AToolStripMenuItem.Visible = False
-                    Case 2
+                    Case DataLayer.FormType.F4806B
                         Q.Text = "F480.6B"
                         BToolStripMenuItem.Visible = False
-                    Case 3
+                    Case DataLayer.FormType.F4806C
                         Q.Text = "F480.6C"
                         CToolStripMenuItem.Visible = False
-                    Case 4
+                    Case DataLayer.FormType.F4806D
                         Q.Text = "F480.6D"
                         DToolStripMenuItem.Visible = False
-                    Case 8
+                    Case DataLayer.FormType.F4807C
                         Q.Text = "F480.7C"
                         CToolStripMenuItem1.Visible = False
-                    Case 9
+                    Case DataLayer.FormType.F4807D
                         Q.Text = "F480.7D"
                         DToolStripMenuItem1.Visible = False
 
@@ -179,17 +179,17 @@ Public Class NavigationControl
         Dim Message As String = ""
         ' Codes outside the six known types leave the label empty in the prompt.
         Select Case TypeOf4806
-            Case 1
+            Case DataLayer.FormType.F4806A
                 Message = "F480.6A"
-            Case 2
+            Case DataLayer.FormType.F4806B
                 Message = "F480.6B"
-            Case 3
+            Case DataLayer.FormType.F4806C
                 Message = "F480.6C"
-            Case 4
+            Case DataLayer.FormType.F4806D
                 Message = "F480.6D"
-            Case 8
+            Case DataLayer.FormType.F4807C
                 Message = "F480.7C"
-            Case 9
+            Case DataLayer.FormType.F4807D
                 Message = "F480.7D"
         End Select
         If MsgBox(String.Format("Do you wish to create {0} Summary for Form 480.5?", Message), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, My.Settings.MsgBoxTitle) = MsgBoxResult.Yes Then
@@ -236,7 +236,7 @@ Public Class NavigationControl
 
                     If item.Name = "NONE" Then
                         'No Quarters Exists
-                        CreateForm(EntityID, 1)
+                        CreateForm(EntityID, DataLayer.FormType.F4806A)
 
                     Else
                         CloseAllOpenedForms(TaxReturn)
@@ -374,24 +374,24 @@ Public Class NavigationControl
     ''' These codes must match the Select Case values in LoadData and CreateForm.
     ''' </summary>
     Private Sub AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AToolStripMenuItem.Click
-        CreateForm(EntityID, 1)
+        CreateForm(EntityID, DataLayer.FormType.F4806A)
     End Sub
     Private Sub BToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToolStripMenuItem.Click
-        CreateForm(EntityID, 2)
+        CreateForm(EntityID, DataLayer.FormType.F4806B)
     End Sub
     Private Sub CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CToolStripMenuItem.Click
-        CreateForm(EntityID, 3)
+        CreateForm(EntityID, DataLayer.FormType.F4806C)
     End Sub
     Private Sub DToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DToolStripMenuItem.Click
-        CreateForm(EntityID, 4)
+        CreateForm(EntityID, DataLayer.FormType.F4806D)
     End Sub
 
     Private Sub CToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CToolStripMenuItem1.Click
-        CreateForm(EntityID, 8)
+        CreateForm(EntityID, DataLayer.FormType.F4807C)
     End Sub
 
     Private Sub DToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DToolStripMenuItem1.Click
-        CreateForm(EntityID, 9)
+        CreateForm(EntityID, DataLayer.FormType.F4807D)
     End Sub
 
 End Class

@@ -50,20 +50,20 @@ Public Class Printpdf
         SetPar(F4805rptd, "TaxYear", MyCurrentTaxYear)
 
         ' Type 1 forms do not carry the amount-withheld field.
-        If row.TypeOf480 <> 1 Then
+        If row.TypeOf480 <> DataLayer.FormType.F4806A Then
             SetPar(F4805rptd, "F4805AmountWithheld1", CStr(row.F4805AmountWithheld))
         End If
         SetPar(F4805rptd, "TypeOf480c", CStr(row.TypeOf480))
         SetPar(F4805rptd, "TypeofBusiness", CStr(row.CompanyTypeofBusiness))
         SetPar(F4805rptd, "CompanyTypeofBusiness1", CStr(row.CompanyTypeofBusiness))
         Select Case row.TypeOf480
-            Case 1
+            Case DataLayer.FormType.F4806A
                 SetPar(F4805rptd, "Typeof480c6A", "X")
-            Case 2
+            Case DataLayer.FormType.F4806B
                 SetPar(F4805rptd, "Typeof480c6B", "X")
-            Case 3
+            Case DataLayer.FormType.F4806C
                 SetPar(F4805rptd, "Typeof480c6C", "X")
-            Case 4
+            Case DataLayer.FormType.F4806D
                 SetPar(F4805rptd, "Typeof480c6D", "X")
             Case 5
 
@@ -71,9 +71,9 @@ Public Class Printpdf
 
             Case 7
 
-            Case 8
+            Case DataLayer.FormType.F4807C
                 SetPar(F4805rptd, "Typeof480c7C", "X")
-            Case 9
+            Case DataLayer.FormType.F4807D
                 SetPar(F4805rptd, "Typeof480c7D", "X")
         End Select
         If MyHostType = ReturnType.IEL Then
@@ -185,25 +185,25 @@ Public Class Printpdf
             ' Types 1 to 4 select form codes "2", "3", "5" and "X". These must stay in step with
             ' Get6XFormtype, which supplies the same codes to the date queries below.
             Select Case row.TypeOf480
-                Case 1
+                Case DataLayer.FormType.F4806A
                     ta_F4806XAll.Fill(ds.tblF4806XAll, Me.EntityID, "2")
                     ta_F4806XcAll.Fill(ds.tblF4806XcAll, "2")
                     ta_F4806XEF.Fill(ds.tblF4806XEF, "2", Me.EntityID)
                     ta_F4806XCEF.Fill(ds.tblF4806XcEF, "2")
                     ta_6X_Amended.Fill(ds.tblF4806XAmendedDate, "2")
-                Case 2
+                Case DataLayer.FormType.F4806B
                     ta_F4806XAll.Fill(ds.tblF4806XAll, Me.EntityID, "3")
                     ta_F4806XcAll.Fill(ds.tblF4806XcAll, "3")
                     ta_F4806XEF.Fill(ds.tblF4806XEF, "3", Me.EntityID)
                     ta_F4806XCEF.Fill(ds.tblF4806XcEF, "3")
                     ta_6X_Amended.Fill(ds.tblF4806XAmendedDate, "3")
-                Case 3
+                Case DataLayer.FormType.F4806C
                     ta_F4806XAll.Fill(ds.tblF4806XAll, Me.EntityID, "5")
                     ta_F4806XcAll.Fill(ds.tblF4806XcAll, "5")
                     ta_F4806XEF.Fill(ds.tblF4806XEF, "5", Me.EntityID)
                     ta_F4806XCEF.Fill(ds.tblF4806XcEF, "5")
                     ta_6X_Amended.Fill(ds.tblF4806XAmendedDate, "5")
-                Case 4
+                Case DataLayer.FormType.F4806D
                     ta_F4806XAll.Fill(ds.tblF4806XAll, Me.EntityID, "X")
                     ta_F4806XcAll.Fill(ds.tblF4806XcAll, "X")
                     ta_F4806XEF.Fill(ds.tblF4806XEF, "X", Me.EntityID)
@@ -215,13 +215,13 @@ Public Class Printpdf
 
                 Case 7
 
-                Case 8
+                Case DataLayer.FormType.F4807C
                     ta_F4807CAll.Fill(ds.tblF4807CAll, Me.EntityID)
                     ta_F4807CcAll.Fill(ds.tblF4807CcAll)
                     ta_F4807CEF.Fill(ds.tblF4807CEF, Me.EntityID)
                     ta_F4807cCEF.Fill(ds.tblF4807cCEF)
                     ta_7C_Amended.Fill(ds.tblF4807CAmendedDate)
-                Case 9
+                Case DataLayer.FormType.F4807D
                     ta_F4807DAll.Fill(ds.tblF4807DAll, Me.EntityID)
                     ta_F4807DcAll.Fill(ds.tblF4807DcAll)
                     ta_F4807DEF.Fill(ds.tblF4807DEF, Me.EntityID)
@@ -272,7 +272,7 @@ Public Class Printpdf
                 If ds.tblF4806XcEF.Rows.Count > 0 Then
                     PreparerSubmissionCountSec = ds.tblF4806XcEF.Rows(0).Item(0)
                 End If
-            ElseIf row.TypeOf480 = 8 Then
+            ElseIf row.TypeOf480 = DataLayer.FormType.F4807C Then
                 'Fill Efdate for 7C
                 Dim ta_7CEFDate As New dsClientDataTableAdapters.F4807CEFDateTableAdapter
                 Dim ta_7cCEFDate As New dsClientDataTableAdapters.F4807CcEFDateTableAdapter
@@ -394,13 +394,13 @@ Public Class Printpdf
     ''' </summary>
     Private Function Get6XFormtype(ByVal Type As Integer) As Char
         Select Case Type
-            Case 1
+            Case DataLayer.FormType.F4806A
                 Return "2"
-            Case 2
+            Case DataLayer.FormType.F4806B
                 Return "3"
-            Case 3
+            Case DataLayer.FormType.F4806C
                 Return "5"
-            Case 4
+            Case DataLayer.FormType.F4806D
                 Return "X"
         End Select
     End Function

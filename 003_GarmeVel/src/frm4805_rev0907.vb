@@ -62,17 +62,17 @@ Public Class frm4805_rev0907
         ' IEL text set in LoadData. A listed value overwrites that IEL text, because Load runs
         ' after the constructor.
         Select Case F4805Row.TypeOf480
-            Case 1
+            Case DataLayer.FormType.F4806A
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6A", "Form 480.5 - Resumen de la F480.6A")
-            Case 2
+            Case DataLayer.FormType.F4806B
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6B", "Form 480.5 - Resumen de la F480.6B")
-            Case 3
+            Case DataLayer.FormType.F4806C
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6C", "Form 480.5 - Resumen de la F480.6C")
-            Case 4
+            Case DataLayer.FormType.F4806D
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6D", "Form 480.5 - Resumen de la F480.6D")
-            Case 8
+            Case DataLayer.FormType.F4807C
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.7C", "Form 480.5 - Resumen de la F480.7C")
-            Case 9
+            Case DataLayer.FormType.F4807D
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.7D", "Form 480.5 - Resumen de la F480.7D")
 
         End Select

@@ -38,17 +38,17 @@ Module modTransfertoReturns
         Try
             EntityID = EntID
             Select Case TypeOf480
-                Case 1 'A
+                Case DataLayer.FormType.F4806A
                     TransferSub(True, False, False, False, Conn)
-                Case 2 'B
+                Case DataLayer.FormType.F4806B
                     TransferSub(False, True, False, False, Conn)
-                Case 3 'C
+                Case DataLayer.FormType.F4806C
                     TransferSub(False, False, True, False, Conn)
-                Case 4 'D
+                Case DataLayer.FormType.F4806D
                     TransferSub(False, False, False, True, Conn)
-                Case 8 '4807C
+                Case DataLayer.FormType.F4807C
                     TransferSub4807C(Conn)
-                Case 9 '4807D
+                Case DataLayer.FormType.F4807D
                     TransferSub4807D(Conn)
                 Case Else
 
