@@ -354,7 +354,7 @@ Module modTransfertoReturns
             AmountWithheld = F7C.Paid13
             ' Paid4 through Paid11 are summed, while Paid12 is left out. For example, Paid4 = 100
             ' and Paid5 = 50 with the rest 0 gives 150.
-            PaidTaxesToPenn = CType(F7C.Paid4 + F7C.Paid5 + F7C.Paid6 + F7C.Paid7 + F7C.Paid8 + F7C.Paid9 + F7C.Paid10 + F7C.Paid11, Decimal)
+            PaidTaxesToPenn = F7C.Paid4 + F7C.Paid5 + F7C.Paid6 + F7C.Paid7 + F7C.Paid8 + F7C.Paid9 + F7C.Paid10 + F7C.Paid11
             If NumberOfForms = 0 Then
                 ' Insert and update both put the Paid4–Paid11 total in the withheld column and
                 ' Paid13 in the total-paid column. Keep the two paths in step.
