@@ -75,7 +75,7 @@ Public Class NavigationControl
                 Dim newItem As New ListViewItem
                 ' The name is "Q" plus the row's EntityID, e.g. 7 gives "Q7". The text always
                 ' shows the current tax year, not a value from the row.
-                newItem.Name = String.Concat("Q", CStr(CInt(drv.EntityID)))
+                newItem.Name = String.Concat("Q", CStr(drv.EntityID))
                 newItem.Text = String.Concat("Year ", MyCurrentTaxYear)
                 newItem.Group = Me.QuartersListView.Groups("FormsGroup")
                 QuartersListView.Items.Add(newItem)
