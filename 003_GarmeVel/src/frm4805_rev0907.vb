@@ -29,9 +29,8 @@ Public Class frm4805_rev0907
             Connection = TR.FileConnection
             EntityID = TR.EntityID
 
-            ' Only a UI culture named exactly "en" gives English; any other name, including a
-            ' regional one such as "en-US", selects Spanish.
-            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.ToString = "en", True, False)
+            ' The UI culture's language decides, so a regional one such as "en-US" keeps English.
+            ENGLanguage = IIf(System.Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "en", True, False)
         End If
 
         ' LoadData takes the FormID as a parameter, so it does not depend on theFormID being set
@@ -63,17 +62,17 @@ Public Class frm4805_rev0907
         ' IEL text set in LoadData. A listed value overwrites that IEL text, because Load runs
         ' after the constructor.
         Select Case F4805Row.TypeOf480
-            Case 1
+            Case DataLayer.FormType.F4806A
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6A", "Form 480.5 - Resumen de la F480.6A")
-            Case 2
+            Case DataLayer.FormType.F4806B
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6B", "Form 480.5 - Resumen de la F480.6B")
-            Case 3
+            Case DataLayer.FormType.F4806C
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6C", "Form 480.5 - Resumen de la F480.6C")
-            Case 4
+            Case DataLayer.FormType.F4806D
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.6D", "Form 480.5 - Resumen de la F480.6D")
-            Case 8
+            Case DataLayer.FormType.F4807C
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.7C", "Form 480.5 - Resumen de la F480.7C")
-            Case 9
+            Case DataLayer.FormType.F4807D
                 HeaderTextLabel.Text = GetTextLanguage("Form 480.5 - Summary of F480.7D", "Form 480.5 - Resumen de la F480.7D")
 
         End Select
@@ -239,10 +238,10 @@ Public Class frm4805_rev0907
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles Validating. Cancelling keeps focus in this control until the
+    ''' Cancelling keeps focus in this control until the
     ''' user saves, discards or cancels.
     ''' </summary>
-    Private Sub frm4805_rev0907_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frm4805_rev0907_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Not CloseForm() Then e.Cancel = True
     End Sub
 
