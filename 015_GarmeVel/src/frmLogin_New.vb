@@ -16,8 +16,8 @@ Public Class frmLogin_New
         Dim strTemp As String = ""
         Dim intErrors As Integer = 0
         Dim isAgency As Boolean
-        Dim CreateLogin As Boolean
-        Dim NewCo As Boolean
+        Dim UnlockedFlag480 As Boolean
+        Dim UnlockedFlagW2 As Boolean
         Dim CompanyDataSource As String
 
         strTemp = ""
@@ -68,7 +68,7 @@ Public Class frmLogin_New
             Dim theForm As GarmeVel.dlgAgencyName
 
             If modRemoteData.IsServiceAvailable() Then
-                If modRemoteData.CheckEmployerExistance(txtSSN.Text, txtPIN.Text, bi.CompanyName, bi.FormType, NewCo, CreateLogin, isAgency, CompanyDataSource) Then
+                If modRemoteData.CheckEmployerExistance(txtSSN.Text, txtPIN.Text, bi.CompanyName, bi.FormType, UnlockedFlagW2, UnlockedFlag480, isAgency, CompanyDataSource) Then
 
                     modUtilities.UserAuth = True
 
@@ -116,7 +116,7 @@ Public Class frmLogin_New
 
     End Sub
 
-    Private Sub frmLogin_Open_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLogin_New_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         VALRENOToolTip.SetToolTip(Me.txtPIN, GetTextLanguage("Case sensitive.", "Sensitivo al tamaño de letra."))
     End Sub
