@@ -59,17 +59,17 @@ Public Class ctrlUtilities
 
         ' Stored settings are loaded first, so any fields beyond the five set here are written
         ' back as they were.
-        Dim PR As New ProxyManager(AppInfo.DataPath)
+        Dim proxySettings As New ProxyManager(AppInfo.DataPath)
 
-        PR.LoadSettings()
+        proxySettings.LoadSettings()
 
-        PR.Info.UseProxySettings = ProxyActive.Checked
-        PR.Info.Address = ProxyServer.Text()
-        PR.Info.Port = ProxyPort.Text()
-        PR.Info.UserName = ProxyUser.Text()
-        PR.Info.Password.StringValue = ProxyPass.Text()
+        proxySettings.Info.UseProxySettings = ProxyActive.Checked
+        proxySettings.Info.Address = ProxyServer.Text()
+        proxySettings.Info.Port = ProxyPort.Text()
+        proxySettings.Info.UserName = ProxyUser.Text()
+        proxySettings.Info.Password.StringValue = ProxyPass.Text()
 
-        PR.SaveSettings()
+        proxySettings.SaveSettings()
         btnSaveProxy.Enabled = False
     End Sub
 

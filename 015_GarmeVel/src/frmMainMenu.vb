@@ -913,30 +913,30 @@ Public Class frmMainMenu
         fileInfo.FilingMaster = filingMaster.ToArray()
         frmStatus.IncreaseProgressBar(1, 1)
 
-        Dim wsX As New WSIEL_2011.WSIEL_2011
-        Dim psX As New VALRENO.Utilities.ProxyManager(modUtilities.AppInfo.DataPath)
-        psX.LoadSettings()
+        Dim webService As New WSIEL_2011.WSIEL_2011
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(modUtilities.AppInfo.DataPath)
+        proxySettings.LoadSettings()
 
         ' Proxy settings saved under the data path take precedence. Otherwise the system default
         ' proxy is used.
-        If psX.Info.UseProxySettings = True Then
-            wsX.Proxy = psX.Info.GetWebProxyObject
+        If proxySettings.Info.UseProxySettings = True Then
+            webService.Proxy = proxySettings.Info.GetWebProxyObject
         Else
-            wsX.Proxy = System.Net.WebProxy.GetDefaultProxy
+            webService.Proxy = System.Net.WebProxy.GetDefaultProxy
         End If
 
         Try
             ' The service must answer exactly "HOLA"; any other reply is treated as no connection.
             ' An exception from this call or from the send goes to the Catch below, which shows
             ' its message.
-            If wsX.CheckInternetConnection <> "HOLA" Then
+            If webService.CheckInternetConnection <> "HOLA" Then
                 MsgBox(modUtilities.GetTextLanguage("Please verify your internet connection and try again.", "Favor de verificar la conexión al Internet y tratar nuevamente."), MsgBoxStyle.OkOnly, modUtilities.GetTextLanguage("Warning", "Aviso al Usuario"))
                 frmStatus.Close()
                 Return False
             End If
 
             frmStatus.IncreaseProgressBar(2, 1)
-            Dim eResponse As WSIEL_2011.EFileConfirmation() = wsX.SendElectronicFile(fileInfo)
+            Dim eResponse As WSIEL_2011.EFileConfirmation() = webService.SendElectronicFile(fileInfo)
             frmStatus.IncreaseProgressBar(3, 1)
 
             ' Only the first confirmation in the reply is read. An empty reply array throws and
@@ -1110,25 +1110,25 @@ Public Class frmMainMenu
         fileInfo.FilingMaster = filingMaster.ToArray()
         frmStatus.IncreaseProgressBar(1, 1)
 
-        Dim wsX As New WSIEL_2011.WSIEL_2011
-        Dim psX As New VALRENO.Utilities.ProxyManager(modUtilities.AppInfo.DataPath)
-        psX.LoadSettings()
+        Dim webService As New WSIEL_2011.WSIEL_2011
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(modUtilities.AppInfo.DataPath)
+        proxySettings.LoadSettings()
 
-        If psX.Info.UseProxySettings = True Then
-            wsX.Proxy = psX.Info.GetWebProxyObject
+        If proxySettings.Info.UseProxySettings = True Then
+            webService.Proxy = proxySettings.Info.GetWebProxyObject
         Else
-            wsX.Proxy = System.Net.WebProxy.GetDefaultProxy
+            webService.Proxy = System.Net.WebProxy.GetDefaultProxy
         End If
 
         Try
-            If wsX.CheckInternetConnection <> "HOLA" Then
+            If webService.CheckInternetConnection <> "HOLA" Then
                 MsgBox(modUtilities.GetTextLanguage("Please verify your internet connection and try again.", "Favor de verificar la conexión al Internet y tratar nuevamente."), MsgBoxStyle.OkOnly, modUtilities.GetTextLanguage("Warning", "Aviso al Usuario"))
                 frmStatus.Close()
                 Return False
             End If
 
             frmStatus.IncreaseProgressBar(2, 1)
-            Dim eResponse As WSIEL_2011.EFileConfirmation() = wsX.SendElectronicFile(fileInfo)
+            Dim eResponse As WSIEL_2011.EFileConfirmation() = webService.SendElectronicFile(fileInfo)
             frmStatus.IncreaseProgressBar(3, 1)
 
             confirmation = eResponse(0)

@@ -159,10 +159,10 @@ Module modRemoteData
         Dim objProxy As New WSIEL_2011.WSIEL_2011
         ' Proxy settings are reloaded from AppInfo.DataPath on every call, so a change takes
         ' effect on the next call. Without custom settings, the system default proxy is used.
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -267,10 +267,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function GetEditInfoFlag(ByVal strSSN As String, ByVal strPIN As String) As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -292,10 +292,10 @@ Module modRemoteData
     Public Function GetCompanyName(ByVal strSSN As String, ByVal strPIN As String) As String
         Dim strCompany As String = ""
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -334,10 +334,10 @@ Module modRemoteData
 
     Public Function CheckEmployerExistance(ByVal strSSN As String, ByVal strPIN As String, ByRef CompanyName As String, ByRef FType As Short, ByRef UnlockedFlagW2 As Boolean, ByRef UnlockedFlag480 As Boolean, ByVal Agency As Boolean, ByRef CompleteName As String) As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -374,10 +374,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function IsServiceAvailable() As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -412,10 +412,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function CheckInternetConnection() As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -448,10 +448,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function CheckFormsCreated(ByVal strSSN As String, ByVal strPIN As String, ByVal intType As Integer) As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -481,10 +481,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function MarkFilesCreated(ByVal strSSN As String, ByVal strPIN As String, ByVal intForm As Integer, ByVal ContactPerson As String, ByVal ContactPhone As String) As UserControlNumbers()
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -581,10 +581,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Sub LockEditInfoFlag(ByVal strSSN As String, ByVal strPIN As String)
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
