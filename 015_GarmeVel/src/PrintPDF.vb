@@ -7,10 +7,10 @@ Public Class PrintPDF
         Dim MyProgress As New VALRENO.Utilities.ProgressBar("Creating MMTF Document", 0, 100, 1)
         Dim entity As New dsEntityInfo
         Dim entityrow As dsEntityInfo.tblBasicInfoRow
-        Dim ta01 As New dsEntityInfoTableAdapters.tblBasicInfoTableAdapter
+        Dim taBasicInfo As New dsEntityInfoTableAdapters.tblBasicInfoTableAdapter
 
-        ta01.Connection = Conn
-        ta01.Fill(entity.tblBasicInfo)
+        taBasicInfo.Connection = Conn
+        taBasicInfo.Fill(entity.tblBasicInfo)
         ' The first row supplies the company number and name. This runs before the Try, so an
         ' empty table or a failed fill throws to the caller instead of reaching the message box.
         entityrow = entity.tblBasicInfo.Item(0)

@@ -11,9 +11,9 @@ Public Class ValidateInfo
         ''' Fails only when none of the three flags is set. On failure it both shows the message box
         ''' and sets strError.
         ''' </summary>
-        Public Function ValidChoosedForm(ByVal strValue1 As Boolean, ByVal strValue2 As Boolean, ByVal strValue3 As Boolean, ByRef strError As String) As Boolean
+        Public Function ValidChoosedForm(ByVal W2Checked As Boolean, ByVal F480Checked As Boolean, ByVal BothChecked As Boolean, ByRef strError As String) As Boolean
 
-            If strValue1 = False And strValue2 = False And strValue3 = False Then
+            If W2Checked = False And F480Checked = False And BothChecked = False Then
 
                 MsgBox(GetTextLanguage("Please select a form to create.", "Favor de seleccionar el formulario a crear."), MsgBoxStyle.Critical, GetTextLanguage("Warning", "Aviso al Usuario"))
                 strError = GetTextLanguage("Please select a form to create.", "Favor de seleccionar el formulario a crear.")

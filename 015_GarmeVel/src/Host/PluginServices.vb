@@ -83,14 +83,14 @@ Public Class PluginServices
         Dim asm As System.Reflection.Assembly = Nothing
         asm = System.Reflection.Assembly.LoadFrom(filePath)
         Dim aType As System.Type
-        Dim bType As System.Type
+        Dim pluginInterface As System.Type
 
         For Each aType In asm.GetTypes()
             If aType.IsPublic Then
                 If Not aType.IsAbstract Then
                     ' if the current Type implements the interface
-                    bType = aType.GetInterface("GarmeVel.PluginInterface3.IIELReturn", True)
-                    If Not bType Is Nothing Then
+                    pluginInterface = aType.GetInterface("GarmeVel.PluginInterface3.IIELReturn", True)
+                    If Not pluginInterface Is Nothing Then
                         'Found a plugin create a new instance of that
 
                         Dim ReturnPlugin As New Host.Types.ReturnPlugin
