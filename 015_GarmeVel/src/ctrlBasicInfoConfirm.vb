@@ -1,3 +1,5 @@
+Imports PluginInterfaceIEL.FormType
+
 Public Class ctrlBasicInfoConfirm
 
     Public Sub New(ByVal BasicInfo As dsEntityInfo.tblBasicInfoDataTable)
@@ -15,10 +17,10 @@ Public Class ctrlBasicInfoConfirm
         Dim rowItem As dsEntityInfo.tblBasicInfoRow = CType(CType(TblBasicInfoBindingSource.Current, System.Data.DataRowView).Row, dsEntityInfo.tblBasicInfoRow)
 
         Select Case rowItem.FormType
-            Case 1 'W2
+            Case FormTypeEnum.W2
                 rb480s.Enabled = False
                 rbBoth.Enabled = False
-            Case 2 '480.6A / 480.7A 
+            Case FormTypeEnum.F480 '480.6A / 480.7A 
                 rbW2.Enabled = False
                 rbBoth.Enabled = False
         End Select

@@ -364,9 +364,9 @@ Public Class frmMainMenu
         ' nothing.
         Select Case AppInfo.FormType
             Case FormTypeEnum.W2
-                AddFormToFile(2)
+                AddFormToFile(FormTypeEnum.F480)
             Case FormTypeEnum.F480
-                AddFormToFile(1)
+                AddFormToFile(FormTypeEnum.W2)
             Case Else
         End Select
 

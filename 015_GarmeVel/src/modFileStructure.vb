@@ -1,5 +1,6 @@
 Option Explicit On
 Imports System.IO
+Imports PluginInterfaceIEL.FormType
 
 
 Module modFileStructure
@@ -109,8 +110,8 @@ Module modFileStructure
 
         ' A FormType of 2 is named "480" in the prompt, and any other value is named "W2".
         ' Answering No leaves the file unchanged.
-        If MsgBox(GetTextLanguage("Are you sure you want to add the form " & IIf(FormType = 2, "480", "W2") & " to " & "this file?",
-                                  "¿Está seguro que desea añadir el formulario " & IIf(FormType = 2, "480", "W2") & " a este archivo?"),
+        If MsgBox(GetTextLanguage("Are you sure you want to add the form " & IIf(FormType = FormTypeEnum.F480, "480", "W2") & " to " & "this file?",
+                                  "¿Está seguro que desea añadir el formulario " & IIf(FormType = FormTypeEnum.F480, "480", "W2") & " a este archivo?"),
                   MsgBoxStyle.YesNo, GetTextLanguage("Warning", "Aviso al Usuario")) = MsgBoxResult.No Then
             Exit Sub
         End If

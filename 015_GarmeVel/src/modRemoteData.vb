@@ -1,4 +1,5 @@
 Imports GarmeVel.modUtilities
+Imports PluginInterfaceIEL.FormType
 
 Module modRemoteData
 
@@ -29,7 +30,7 @@ Module modRemoteData
         End If
 
         'Verify the W-2 portion of the 499R-2
-        If AppInfo.FormType = 1 Or AppInfo.FormType = 3 Then
+        If AppInfo.FormType = FormTypeEnum.W2 Or AppInfo.FormType = 3 Then
             ' For form types 1 and 3, both the W-2 and the W-2c rows must exist, and either one
             ' missing triggers a repair.
             If (From n As dsEntityInfo.tblControlNumbersRow In tblControl Where n.ControlForm = "tblF499R2W2").Count = 0 Then
@@ -43,7 +44,7 @@ Module modRemoteData
         End If
 
         'Verify the 480.6 portion of the 480.6 installer
-        If AppInfo.FormType = 2 Or AppInfo.FormType = 3 Then
+        If AppInfo.FormType = FormTypeEnum.F480 Or AppInfo.FormType = 3 Then
             ' Form types 2 and 3 need all six 480 rows.
             If (From n As dsEntityInfo.tblControlNumbersRow In tblControl Where n.ControlForm = "480.6A").Count = 0 Then
                 blnRepair = True
@@ -185,7 +186,7 @@ Module modRemoteData
         ' Any intForm other than 1, 2 or 3, including 0, leaves udcControls as Nothing, and that
         ' is what is returned.
         Select Case intForm
-            Case 1  'Form 499R-2
+            Case FormTypeEnum.W2  'Form 499R-2
                 ' ReDim takes the upper bound, so (1) makes two entries, (5) six and (7) eight.
                 ReDim udcControls(1)
 
@@ -202,7 +203,7 @@ Module modRemoteData
                 udcControls(1).ControlFrom = strW2A
                 udcControls(1).ControlTo = strW2Z
 
-            Case 2  'Form 480.6A
+            Case FormTypeEnum.F480  'Form 480.6A
                 ReDim udcControls(5)
 
                 udcControls(0).ControlForm = "480.6A"
@@ -507,7 +508,7 @@ Module modRemoteData
         ' Same mapping as GetControlNumbers, built from the ranges MarkFilesCreated returns, so
         ' both copies must change together.
         Select Case intForm
-            Case 1 'Form 499R-2
+            Case FormTypeEnum.W2 'Form 499R-2
                 ReDim udcControls(1)
 
                 udcControls(0).ControlForm = "tblF499R2W2"
@@ -519,7 +520,7 @@ Module modRemoteData
                 udcControls(1).ControlFrom = strW2A
                 udcControls(1).ControlTo = strW2Z
 
-            Case 2 'Form 480.6A
+            Case FormTypeEnum.F480 'Form 480.6A
                 ReDim udcControls(5)
 
                 udcControls(0).ControlForm = "480.6A"
