@@ -450,15 +450,11 @@ Module modUtilities
     End Function
 
     Public Function GetFilePath(ByVal FilePath As String) As String
-        Dim tempstr As String
-        tempstr = Path.GetDirectoryName(FilePath)
-        Return tempstr
+        Return Path.GetDirectoryName(FilePath)
     End Function
 
     Public Function GetFilePathText(ByVal FilePath As String) As String
-        Dim tempstr As String
-        tempstr = Path.GetDirectoryName(FilePath)
-        Return tempstr
+        Return Path.GetDirectoryName(FilePath)
     End Function
 
     ''' <summary>
@@ -1168,9 +1164,7 @@ Module modUtilities
     End Function
 
     Public Function RecAmount(ByVal dataset As DataSet) As Short
-        Dim shrRecords As Integer
-        shrRecords = dataset.Tables(0).Rows.Count
-        Return shrRecords
+        Return dataset.Tables(0).Rows.Count
     End Function
 
     Public Function LanguageID() As String
