@@ -1,4 +1,5 @@
 Imports GarmeVel.modUtilities
+Imports PluginInterfaceIEL.FormType
 
 Module modRemoteData
 
@@ -29,7 +30,7 @@ Module modRemoteData
         End If
 
         'Verify the W-2 portion of the 499R-2
-        If AppInfo.FormType = 1 Or AppInfo.FormType = 3 Then
+        If AppInfo.FormType = FormTypeEnum.W2 Or AppInfo.FormType = 3 Then
             ' For form types 1 and 3, both the W-2 and the W-2c rows must exist, and either one
             ' missing triggers a repair.
             If (From n As dsEntityInfo.tblControlNumbersRow In tblControl Where n.ControlForm = "tblF499R2W2").Count = 0 Then
@@ -43,7 +44,7 @@ Module modRemoteData
         End If
 
         'Verify the 480.6 portion of the 480.6 installer
-        If AppInfo.FormType = 2 Or AppInfo.FormType = 3 Then
+        If AppInfo.FormType = FormTypeEnum.F480 Or AppInfo.FormType = 3 Then
             ' Form types 2 and 3 need all six 480 rows.
             If (From n As dsEntityInfo.tblControlNumbersRow In tblControl Where n.ControlForm = "480.6A").Count = 0 Then
                 blnRepair = True
@@ -159,10 +160,10 @@ Module modRemoteData
         Dim objProxy As New WSIEL_2011.WSIEL_2011
         ' Proxy settings are reloaded from AppInfo.DataPath on every call, so a change takes
         ' effect on the next call. Without custom settings, the system default proxy is used.
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -185,7 +186,7 @@ Module modRemoteData
         ' Any intForm other than 1, 2 or 3, including 0, leaves udcControls as Nothing, and that
         ' is what is returned.
         Select Case intForm
-            Case 1  'Form 499R-2
+            Case FormTypeEnum.W2  'Form 499R-2
                 ' ReDim takes the upper bound, so (1) makes two entries, (5) six and (7) eight.
                 ReDim udcControls(1)
 
@@ -202,7 +203,7 @@ Module modRemoteData
                 udcControls(1).ControlFrom = strW2A
                 udcControls(1).ControlTo = strW2Z
 
-            Case 2  'Form 480.6A
+            Case FormTypeEnum.F480  'Form 480.6A
                 ReDim udcControls(5)
 
                 udcControls(0).ControlForm = "480.6A"
@@ -267,10 +268,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function GetEditInfoFlag(ByVal strSSN As String, ByVal strPIN As String) As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -292,10 +293,10 @@ Module modRemoteData
     Public Function GetCompanyName(ByVal strSSN As String, ByVal strPIN As String) As String
         Dim strCompany As String = ""
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -334,10 +335,10 @@ Module modRemoteData
 
     Public Function CheckEmployerExistance(ByVal strSSN As String, ByVal strPIN As String, ByRef CompanyName As String, ByRef FType As Short, ByRef UnlockedFlagW2 As Boolean, ByRef UnlockedFlag480 As Boolean, ByVal Agency As Boolean, ByRef CompleteName As String) As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -374,10 +375,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function IsServiceAvailable() As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -412,10 +413,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function CheckInternetConnection() As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -448,10 +449,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function CheckFormsCreated(ByVal strSSN As String, ByVal strPIN As String, ByVal intType As Integer) As Boolean
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -481,10 +482,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Function MarkFilesCreated(ByVal strSSN As String, ByVal strPIN As String, ByVal intForm As Integer, ByVal ContactPerson As String, ByVal ContactPhone As String) As UserControlNumbers()
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
@@ -507,7 +508,7 @@ Module modRemoteData
         ' Same mapping as GetControlNumbers, built from the ranges MarkFilesCreated returns, so
         ' both copies must change together.
         Select Case intForm
-            Case 1 'Form 499R-2
+            Case FormTypeEnum.W2 'Form 499R-2
                 ReDim udcControls(1)
 
                 udcControls(0).ControlForm = "tblF499R2W2"
@@ -519,7 +520,7 @@ Module modRemoteData
                 udcControls(1).ControlFrom = strW2A
                 udcControls(1).ControlTo = strW2Z
 
-            Case 2 'Form 480.6A
+            Case FormTypeEnum.F480 'Form 480.6A
                 ReDim udcControls(5)
 
                 udcControls(0).ControlForm = "480.6A"
@@ -581,10 +582,10 @@ Module modRemoteData
     ''' <remarks></remarks>
     Public Sub LockEditInfoFlag(ByVal strSSN As String, ByVal strPIN As String)
         Dim objProxy As New WSIEL_2011.WSIEL_2011
-        Dim uwcm As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
-        uwcm.LoadSettings()
-        If uwcm.Info.UseProxySettings Then
-            objProxy.Proxy = uwcm.Info.GetWebProxyObject()
+        Dim proxySettings As New VALRENO.Utilities.ProxyManager(AppInfo.DataPath)
+        proxySettings.LoadSettings()
+        If proxySettings.Info.UseProxySettings Then
+            objProxy.Proxy = proxySettings.Info.GetWebProxyObject()
         Else
             objProxy.Proxy = System.Net.WebProxy.GetDefaultProxy()
         End If
