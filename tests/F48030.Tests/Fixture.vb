@@ -29,10 +29,10 @@ Public Class F48030File
 
     Public Sub New()
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(IO.Path.Combine(root, "015_GarmeVel"))
+        Do Until Directory.Exists(IO.Path.Combine(root, "GarmeVel"))
             root = IO.Path.GetDirectoryName(root.TrimEnd("/"c, "\"c))
         Loop
-        Dim scripts = Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f).ToList()
+        Dim scripts = Directory.GetFiles(IO.Path.Combine(root, "GarmeVel", "Schema"), "*.sql").OrderBy(Function(f) f).ToList()
         For Each script In scripts.Where(Function(f) IO.Path.GetFileName(f) < "015")
             Sql(File.ReadAllText(script))
         Next

@@ -29,7 +29,7 @@ Public Class F4806B1File
 
     Public Shared Function Root() As String
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(IO.Path.Combine(dir, "015_GarmeVel"))
+        Do Until Directory.Exists(IO.Path.Combine(dir, "GarmeVel"))
             dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c, "\"c))
         Loop
         Return dir
@@ -37,7 +37,7 @@ Public Class F4806B1File
 
     Public Sub New()
         Dim root As String = F4806B1File.Root()
-        Dim scripts = Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f).ToList()
+        Dim scripts = Directory.GetFiles(IO.Path.Combine(root, "GarmeVel", "Schema"), "*.sql").OrderBy(Function(f) f).ToList()
         For Each script In scripts.Where(Function(f) IO.Path.GetFileName(f) < "015")
             Sql(File.ReadAllText(script))
         Next

@@ -26,10 +26,10 @@ Public Class F4806XFile
 
     Public Sub New(Optional ByVal formType As IELTaxReturn.SelectedFormTypeEnum = IELTaxReturn.SelectedFormTypeEnum.F4806A)
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(IO.Path.Combine(root, "015_GarmeVel"))
+        Do Until Directory.Exists(IO.Path.Combine(root, "GarmeVel"))
             root = IO.Path.GetDirectoryName(root.TrimEnd("/"c, "\"c))
         Loop
-        For Each script In Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f)
+        For Each script In Directory.GetFiles(IO.Path.Combine(root, "GarmeVel", "Schema"), "*.sql").OrderBy(Function(f) f)
             Sql(File.ReadAllText(script))
         Next
         Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, CompanyPostalAddress1, CompanyPostalAddress2, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTypeofBusiness, CompanyTaxYear, ContactPerson, ContactPhone, ContactEmail) " &

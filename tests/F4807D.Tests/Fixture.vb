@@ -25,11 +25,11 @@ Public Class F4807DFile
 
     Public Sub New(Optional ByVal formType As IELTaxReturn.SelectedFormTypeEnum = IELTaxReturn.SelectedFormTypeEnum.F4807D)
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(IO.Path.Combine(root, "015_GarmeVel"))
+        Do Until Directory.Exists(IO.Path.Combine(root, "GarmeVel"))
             root = IO.Path.GetDirectoryName(root.TrimEnd("/"c, "\"c))
         Loop
         Directory.CreateDirectory(DataPath)
-        For Each script In Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f)
+        For Each script In Directory.GetFiles(IO.Path.Combine(root, "GarmeVel", "Schema"), "*.sql").OrderBy(Function(f) f)
             Sql(File.ReadAllText(script))
         Next
         Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, CompanyPostalAddress1, CompanyPostalAddress2, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyPhone, CompanyTypeofBusiness, CompanyTaxYear, ContactPerson, ContactPhone) " &

@@ -21,7 +21,7 @@ Public Class R3Tests
     Public Sub New()
         ' The plugin shows English when the UI culture is "en".
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("en")
-        Dim schema = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "015_GarmeVel", "src", "Schema")
+        Dim schema = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "GarmeVel", "Schema")
         Using c As New SqliteConnection("Data Source=" & File & ";Version=3")
             c.Open()
             For Each f In IO.Directory.GetFiles(schema, "*.sql").OrderBy(Function(n) n, StringComparer.Ordinal)

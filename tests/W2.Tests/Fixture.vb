@@ -24,10 +24,10 @@ Public Class W2File
 
     Public Sub New()
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(IO.Path.Combine(root, "015_GarmeVel"))
+        Do Until Directory.Exists(IO.Path.Combine(root, "GarmeVel"))
             root = IO.Path.GetDirectoryName(root.TrimEnd("/"c, "\"c))
         Loop
-        For Each script In Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f)
+        For Each script In Directory.GetFiles(IO.Path.Combine(root, "GarmeVel", "Schema"), "*.sql").OrderBy(Function(f) f)
             Sql(File.ReadAllText(script))
         Next
         Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalAddress2, PostalCity, PostalState, PostalZipCode, PhoneNumber, PINSocSec, SpecialistNumber, AccessCode, ContactPerson, ContactPhone, ContactEmail, EmployerCode, PreparerCode, OperClosingDate, ResubWFID, TaxYear) " &

@@ -27,10 +27,10 @@ Public Class W2cFile
 
     Public Sub New()
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(IO.Path.Combine(root, "015_GarmeVel"))
+        Do Until Directory.Exists(IO.Path.Combine(root, "GarmeVel"))
             root = IO.Path.GetDirectoryName(root.TrimEnd("/"c, "\"c))
         Loop
-        For Each script In Directory.GetFiles(IO.Path.Combine(root, "015_GarmeVel", "src", "Schema"), "*.sql").OrderBy(Function(f) f)
+        For Each script In Directory.GetFiles(IO.Path.Combine(root, "GarmeVel", "Schema"), "*.sql").OrderBy(Function(f) f)
             Sql(File.ReadAllText(script))
         Next
         Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, PostalAddress1, PostalCity, PostalState, PostalZipCode, PhoneNumber, TaxYear, MethodOfNotification, ContactPerson, ContactPhone, ContactEmail, PINSocSec, EmployerCode, PreparerCode, ResubIndicatorCorr, ResubWFIDCorr, PostalAddress2) VALUES (1, 'ACME INC', '660123456', 'PO BOX 1', 'SAN JUAN', 'PR', '00901', '7875551234', '2011', 1, 'ANA', '7875550000', 'ANA@ACME.PR', 'AB12CD34', 'R', 'L', 0, '', '');")
