@@ -266,7 +266,7 @@ Public Class PercentTextBox
                         If Me.SelectionLength > 0 Then
                             strNewText = Me.Text.Substring(0, Me.SelectionStart) & pressedChar & Me.Text.Substring(Me.SelectionLength + Me.SelectionStart)
                         Else
-                            strNewText = Me.Text.Substring(0, Me.SelectionStart) & pressedChar & Me.Text.Substring(Me.SelectionStart, newCursorPlacement + 1)
+                            strNewText = Me.Text.Substring(0, Me.SelectionStart) & pressedChar & Me.Text.Substring(Me.SelectionStart, Math.Min(Math.Max(newCursorPlacement + 1, 0), Me.TextLength - Me.SelectionStart))
                         End If
 
                     End If
@@ -306,7 +306,7 @@ Public Class PercentTextBox
                 Else
                     ' Example: 2 places, "12" with the caret at 2, typing "3": 2 + 0 + (3 - 2) + 0
                     ' = 3, which is just after the new digit.
-                    newCursor = selStrt + selectLen + (Me.TextLength - txtLn) + IIf((nParDec.Length = Me.nDecimalPlaces), 1, 0)
+                    newCursor = selStrt + selectLen + (Me.TextLength - txtLn) + IIf((Me.nDecimalPlaces > 0 And nParDec.Length = Me.nDecimalPlaces), 1, 0)
                 End If
 
                 selLen = 0
@@ -341,6 +341,10 @@ Public Class PercentTextBox
                     Else
 
                         If pressedChar = "." Then
+                            Dim newTextDot As String = Me.Text.Substring(0, Me.SelectionStart) & "." & Me.Text.Substring(Me.SelectionStart + Me.SelectionLength)
+                            If IsValid(newTextDot) Then
+                                InitializeNumberParts(newTextDot)
+                            End If
                         Else
                             e.Handled = True
                         End If
@@ -372,9 +376,9 @@ Public Class PercentTextBox
                     InitializeNumberParts(newTextBack)
                 End If
 
-                ' Shifted by the number of characters removed, measured before reformatting.
-                ' Example: "123" with the caret at 3 gives 3 - (3 - 2) = 2.
-                newCursor = Me.SelectionStart - (Me.TextLength - newTextBack.Length)
+                ' Shifted by the number of characters removed outside the selection, measured before
+                ' reformatting. Example: "123" with the caret at 3 gives 3 + 0 - (3 - 2) = 2.
+                newCursor = Me.SelectionStart + Me.SelectionLength - (Me.TextLength - newTextBack.Length)
                 MyBase.Text = Me.ReturnFormatedText(False)
                 e.Handled = True
             End If
@@ -417,9 +421,9 @@ Public Class PercentTextBox
             End If
 
 
-            ' Same shift as Backspace. Example: "1234" with the caret at 1 becomes "134", and the
-            ' caret lands at 1 - (4 - 3) = 0.
-            s = Me.SelectionStart - (Me.TextLength - pk.Length)
+            ' The caret stays where it was. Example: "1234" with the caret at 1 becomes "134", and
+            ' the caret stays at 1.
+            s = Me.SelectionStart
 
             MyBase.Text = ReturnFormatedText(False)
             e.Handled = True
