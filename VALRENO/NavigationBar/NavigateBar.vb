@@ -140,7 +140,7 @@ Public Class NavigateBar
                 Exit For
             End If
         Next
-        If index = -1 Then Exit Sub ' should no happen
+        If index = -1 OrElse Not (CType(navigateBarButtonContainer.Controls(index), NavigateBarButton).Key = NewNavigateBarButton.Key) Then Exit Sub ' should no happen
         navigateBarButtonContainer.Controls.RemoveAt(index)
         navigateBarButtonContainer.Controls.Add(NewNavigateBarButton)
         ' With bottom docking, the child index sets the stacking position, so the replacement goes
