@@ -260,7 +260,6 @@ Public Class NavigateBarButton
         MyBase.OnEnabledChanged(e)
         PaintThisControl(IIf(theIsSelected, NavigateBar.PaintType.Selected, NavigateBar.PaintType.Normal))
         Invalidate()
-        MyBase.OnEnabledChanged(e)
     End Sub
 
     Public Overrides Function ToString() As String
@@ -301,6 +300,7 @@ Public Class NavigateBarButton
                 'Image and space for the image
                 theGraphic.DrawString(theCaption, Font, theFontBrush, 16 + theImage.Width, ((Height / 2) - (Font.Height / 2)))
             End If
+            If theFontBrush IsNot SystemBrushes.GrayText Then theFontBrush.Dispose()
         End If
 
         If theImage IsNot Nothing Then
@@ -321,7 +321,10 @@ Public Class NavigateBarButton
 
         ' The border is drawn at Width - 1 and Height - 1 so the right and bottom edges fall
         ' inside the client area.
-        theGraphic.DrawRectangle(New System.Drawing.Pen(ProfessionalColors.ButtonSelectedHighlightBorder), New Rectangle(0, 0, Width - 1, Height - 1))
+        Using theBorderPen As New System.Drawing.Pen(ProfessionalColors.ButtonSelectedHighlightBorder)
+            theGraphic.DrawRectangle(theBorderPen, New Rectangle(0, 0, Width - 1, Height - 1))
+        End Using
+        theGraphic.Dispose()
     End Sub
 #End Region
 
