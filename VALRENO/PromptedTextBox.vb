@@ -108,8 +108,8 @@ Public Class PromptedTextBox
 
 #Region "Hidden Class Properties"
     ''' <summary>
-    ''' Setting Text is one of the two places that refresh theTextLen; OnKeyUp is the other. Paint
-    ''' decisions use that cached length, not TextLength.
+    ''' Setting Text is one of the two places that refresh theTextLen; OnKeyUp is the other. The
+    ''' WM_PAINT check reads TextLength directly.
     ''' </summary>
     Public Overrides Property Text() As String
         Get
@@ -179,7 +179,7 @@ Public Class PromptedTextBox
         End Select
         MyBase.WndProc(m)
         ' Drawn after the base paint so the prompt lies on top of the native background.
-        If m.Msg = WM_PAINT And theDrawPrompted And theTextLen = 0 And _
+        If m.Msg = WM_PAINT And theDrawPrompted And Me.TextLength = 0 And _
            Not Me.GetStyle(ControlStyles.UserPaint) Then
             Me.DrawText()
         End If
@@ -257,8 +257,9 @@ Public Class PromptedTextBox
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub DrawText()
-        Dim g As Graphics = Me.CreateGraphics
-        DrawText(g)
+        Using g As Graphics = Me.CreateGraphics
+            DrawText(g)
+        End Using
     End Sub
     ''' <summary>
     ''' Draws the text in the right place and with the right alignment.
