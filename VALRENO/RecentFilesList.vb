@@ -19,6 +19,7 @@ Public Class RecentFilesList
         ' duplicate returns False and leaves the list unchanged.
         If (From item In Me.RecentFilesInfo Where item.FilePath.ToLower = newFileRecentFileItem.FilePath.ToLower).Count = 0 Then
             Me.RecentFilesInfo.Add(newFileRecentFileItem)
+            RaiseEvent OnItemAdded()
             Return True
         End If
         Return False
