@@ -36,14 +36,17 @@ Public Class SettingsFileMethods
         ' FileMode.Create truncates an existing file, so each save replaces the whole stored
         ' object.
         Dim fs As New System.IO.FileStream(objPath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
-
-        Dim x As New XmlSerializer(objType)
-        Dim ns As New XmlSerializerNamespaces
-        ' An empty prefix and namespace stop the serializer adding the xsi and xsd declarations to
-        ' the root element.
-        ns.Add("", "")
-        x.Serialize(fs, obj, ns)
-        fs.Close()
+        Dim x As XmlSerializer
+        Try
+            x = New XmlSerializer(objType)
+            Dim ns As New XmlSerializerNamespaces
+            ' An empty prefix and namespace stop the serializer adding the xsi and xsd declarations
+            ' to the root element.
+            ns.Add("", "")
+            x.Serialize(fs, obj, ns)
+        Finally
+            fs.Close()
+        End Try
 
         x = Nothing
         fs = Nothing
@@ -73,8 +76,12 @@ Public Class SettingsFileMethods
     Shared Function DeserializeObjectFromFile(ByVal objType As Type, ByVal objPath As String) As Object
         Dim x As New XmlSerializer(objType)
         Dim fs As New StreamReader(objPath)
-        Dim obja As Object = x.Deserialize(fs)
-        fs.Close()
+        Dim obja As Object
+        Try
+            obja = x.Deserialize(fs)
+        Finally
+            fs.Close()
+        End Try
         fs = Nothing
         Return obja
     End Function
