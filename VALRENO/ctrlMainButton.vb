@@ -115,7 +115,7 @@ Public Class ctrlMainButton
             DescriptionLabel.Text = theDescription
         Else
             DescriptionLabel.Text = ""
-            Invalidate()
+            DescriptionLabel.Invalidate()
         End If
     End Sub
 
@@ -449,7 +449,7 @@ Public Class ctrlMainButton
 
 
             'Alignment of text, with an ellipsis when the string is trimmed because too long
-            Dim theStringformat As StringFormat = New StringFormat
+            Using theStringformat As StringFormat = New StringFormat, theBrush As New SolidBrush(DescriptionLabel.ForeColor)
             theStringformat.Alignment = StringAlignment.Center
             theStringformat.Trimming = StringTrimming.EllipsisCharacter
 
@@ -457,8 +457,9 @@ Public Class ctrlMainButton
             ' row height set by AutoExpandDescription.
             gDraw.DrawString(theDescription, _
                              DescriptionLabel.Font, _
-                             New SolidBrush(DescriptionLabel.ForeColor), _
+                             theBrush, _
                              New RectangleF(0, 0, Width, 16), theStringformat)
+            End Using
         End If
     End Sub
 #End Region
