@@ -123,10 +123,12 @@ Public Class ctrlRecentFileItem
                     RaiseEvent FileCopiedClicked(aFileItem)
 
                 Catch ex As System.Exception
-                    ' A failed copy is ignored.
+                    ' A failed copy is reported to the user.
+                    MsgBox("The file could not be copied: " & ex.Message, MsgBoxStyle.Exclamation, "")
                 End Try
             End If
         End If
+        FileSaver.Dispose()
     End Sub
     Private Sub OpenFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFolderToolStripMenuItem.Click
         theFileItem.OpenExplorer()
