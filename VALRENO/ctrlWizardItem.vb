@@ -51,6 +51,16 @@ Public Class ctrlWizardItem
         theWizardItem = WizardItem
         ' Items are rebuilt on each load; when details are hidden they are built later by
         ' ExpandItems.
+        While RecordsFlowLayoutPanel.Controls.Count > 0
+            Dim oldSubItem As Control = RecordsFlowLayoutPanel.Controls(0)
+            If theShowDetails Then
+                Me.Height = Me.Height - oldSubItem.Height
+            Else
+                theCurrentHeight = theCurrentHeight - oldSubItem.Height
+            End If
+            RecordsFlowLayoutPanel.Height = RecordsFlowLayoutPanel.Height - oldSubItem.Height
+            oldSubItem.Dispose()
+        End While
         RecordsFlowLayoutPanel.Controls.Clear()
         theIsLoaded = False
 
@@ -83,6 +93,7 @@ Public Class ctrlWizardItem
             theShowDetails = False
             DisplayCollapse = False
         End If
+        theWizardItem.WizardItems.Reverse()
     End Sub
 
     Private Sub OnItemClicked(ByVal SubItem As WizardBaseItem)
@@ -122,6 +133,7 @@ Public Class ctrlWizardItem
         ShowDetails = True
         If Not theIsLoaded Then
             CreateSubItems()
+            ShowDetails = True
         End If
         RaiseEvent OnShowDetailsClick(Me)
     End Sub
