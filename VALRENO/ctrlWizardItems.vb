@@ -26,6 +26,10 @@ Public Class ctrlWizardItems
 
         theWizardItemList = WizardItemList
 
+        While MainPanel.Controls.Count > 0
+            MainPanel.Controls(0).Dispose()
+        End While
+
         theWizardItemList.Reverse()
 
         For Each item In theWizardItemList
@@ -40,6 +44,8 @@ Public Class ctrlWizardItems
             MainPanel.Controls.Add(ctrl)
 
         Next
+
+        theWizardItemList.Reverse()
     End Sub
 #End Region
 
