@@ -130,16 +130,18 @@ Public Class SettingsFileMethods
     ''' </summary>
     Public Shared Function SerializeObjectToFile(ByVal obj As Object, ByVal objType As System.Type, ByVal objPath As String) As Boolean
 
-        Dim fs As FileStream = New FileStream(objPath, FileMode.Create, FileAccess.Write)
         Dim s As XmlSerializer = New XmlSerializer(objType)
+        Dim fs As FileStream = New FileStream(objPath, FileMode.Create, FileAccess.Write)
         Dim namespaces As XmlSerializerNamespaces = New XmlSerializerNamespaces()
 
         ' The empty prefix and namespace pair stops the serializer from adding xsi and xsd
         ' declarations to the root element.
         namespaces.Add("", "")
-        s.Serialize(fs, obj, namespaces)
-
-        fs.Close()
+        Try
+            s.Serialize(fs, obj, namespaces)
+        Finally
+            fs.Close()
+        End Try
 
         s = Nothing
         fs = Nothing
@@ -179,9 +181,12 @@ Public Class SettingsFileMethods
 
         Dim s As XmlSerializer = New XmlSerializer(objType)
         Dim fs As StreamReader = New StreamReader(objPath)
-        Dim obj As Object = s.Deserialize(fs)
-
-        fs.Close()
+        Dim obj As Object = Nothing
+        Try
+            obj = s.Deserialize(fs)
+        Finally
+            fs.Close()
+        End Try
         fs = Nothing
 
         Return obj
