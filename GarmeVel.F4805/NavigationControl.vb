@@ -69,19 +69,19 @@ Public Class NavigationControl
         Catch ex As Exception
             MyErrorHandler(ex)
         End Try
+        ' Every Add entry is made visible again before the loop hides the types that already
+        ' exist, so deleted types become addable again.
+        AToolStripMenuItem.Visible = True
+        BToolStripMenuItem.Visible = True
+        CToolStripMenuItem.Visible = True
+        DToolStripMenuItem.Visible = True
+        CToolStripMenuItem1.Visible = True
+        DToolStripMenuItem1.Visible = True
         ' An empty table shows the "NONE" placeholder item instead of any form rows.
         If DsClientData.tblForms.Rows.Count = 0 Then
             QuartersListView.Items.Add(NoQuarter)
 
         Else
-            ' Every Add entry is made visible again before the loop hides the types that already
-            ' exist, so deleted types become addable again.
-            AToolStripMenuItem.Visible = True
-            BToolStripMenuItem.Visible = True
-            CToolStripMenuItem.Visible = True
-            DToolStripMenuItem.Visible = True
-            CToolStripMenuItem1.Visible = True
-            DToolStripMenuItem1.Visible = True
             Dim row As dsClientData.tblFormsRow
 
             For Each row In DsClientData.tblForms
