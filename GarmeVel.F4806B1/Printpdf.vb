@@ -45,10 +45,10 @@ Public Class Printpdf
         Dim MrDemo As Boolean = MyIsDemo
         Dim DataSourcePath As String
         ' Under the annual host, the templates are read from the informative application's
-        ' folder. Replace changes every "ANN" in the path to "INFO", so a path ending "\ANN"
+        ' folder. Only the last "ANN" in the path changes to "INFO", so a path ending "\ANN"
         ' yields "\INFO\Templates".
         If MyHostType = ReturnType.ANNUAL Then
-            DataSourcePath = MyApplicationPath.ToString.Replace("ANN", "INFO") & "\Templates"
+            DataSourcePath = ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
         Else
             DataSourcePath = MyApplicationPath.ToString & "\Templates"
         End If
@@ -209,8 +209,8 @@ Public Class Printpdf
 
         End If
 
-        ' Only 2010 and 2011 have templates. Any other year shows a message and still returns
-        ' the document, with no template set.
+        ' Only 2010 and 2011 have templates. Any other year shows a message and returns
+        ' Nothing.
         Select Case MyCurrentTaxYear
             Case 2010
                 doc.template = DataSourcePath & "\F4806B1_rev0810.pdf"
@@ -218,8 +218,15 @@ Public Class Printpdf
                 doc.template = DataSourcePath & "\F4806B1_rev2311.pdf"
             Case Else
                 MsgBox("This return is not available for this Tax Year", MsgBoxStyle.Information, My.Settings.MsgBoxTitle)
+                Return Nothing
         End Select
         Return doc
+    End Function
+
+    Friend Shared Function ReplaceLastANN(ByVal path As String) As String
+        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
+        If i < 0 Then Return path
+        Return path.Remove(i, 3).Insert(i, "INFO")
     End Function
 
     ''' <summary>
@@ -249,6 +256,7 @@ Public Class Printpdf
         Dim docs As Dictionary(Of String, PrintDocumentInfo) = New Dictionary(Of String, PrintDocumentInfo)()
         Dim doc As PrintDocumentInfo = Nothing
         doc = PrintDocument(QID)
+        If doc Is Nothing Then Exit Sub
         'add document
         If doc IsNot Nothing Then docs.Add("GARMEVEL-Withholding", doc)
         ' An error while adding a document is reported, but it does not stop the requested
