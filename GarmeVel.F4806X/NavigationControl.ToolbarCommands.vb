@@ -414,24 +414,34 @@ Partial Public Class NavigationControl
             Else
                 SortText = "SocialSecurityNo"
             End If
+            Dim TotableDT As DataTable = Nothing
+            Dim sortedWritten As Boolean = False
             Try
                 ' The printer receives the dataset, not the view, so the sorted view is written
                 ' out as XML and read back below. That leaves the rows physically stored in sort
                 ' order.
-                Dim TotableDT As DataTable = dV.ToTable
+                TotableDT = dV.ToTable
                 TotableDT.WriteXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
-                'Nothing to do just continue
+                sortedWritten = True
+            Catch ex As Exception
+                'The unsorted rows are kept and printing continues
+                ErrorHandler(ex)
             End Try
 
-            ' Clear comes before ReadXml so the reloaded sorted rows replace the unsorted ones
-            ' instead of being appended to them.
-            ds.tblF4806X_rpt.Clear()
-            Try
-                ds.tblF4806X_rpt.ReadXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
-                'Nothing to do just continue
-            End Try
+            If sortedWritten Then
+                ' Clear comes before ReadXml so the reloaded sorted rows replace the unsorted ones
+                ' instead of being appended to them.
+                ds.tblF4806X_rpt.Clear()
+                Try
+                    ds.tblF4806X_rpt.ReadXml(ApplicationDataPath & "\tmpxml.xml")
+                Catch
+                    'The sorted rows are taken from the in-memory copy instead
+                    ds.tblF4806X_rpt.Clear()
+                    For Each sortedRow As DataRow In TotableDT.Rows
+                        ds.tblF4806X_rpt.ImportRow(sortedRow)
+                    Next
+                End Try
+            End If
             Try
                 ' The temporary file is removed whether or not the write and read above succeeded.
                 ' Errors here are ignored.
