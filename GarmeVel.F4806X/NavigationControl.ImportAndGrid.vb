@@ -87,7 +87,7 @@ Partial Public Class NavigationControl
             Dim MyDataAdapter As OleDbDataAdapter
             Dim MyCommand As OleDbCommand
 
-            Dim MyTextConnection As New OleDbConnection
+            Using MyTextConnection As New OleDbConnection
             ' For the Jet text provider, Data Source is the folder and each file in it is a table.
             ' HDR=Yes reads the first line as column names. Jet 4.0 runs only in a 32-bit process.
             MyTextConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.GetDirectoryName(MyOpenFileDialog.FileName) & ";Extended Properties=""text;HDR=Yes;"";"
@@ -117,6 +117,7 @@ Partial Public Class NavigationControl
             Else
                 MsgBox(GetTextLanguage("There is no information for import.", "No se encontró información válida para importar."), MsgBoxStyle.Exclamation, "Warning")
             End If
+            End Using
 
         End If
     End Sub
