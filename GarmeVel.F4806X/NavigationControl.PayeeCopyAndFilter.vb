@@ -88,6 +88,7 @@ Partial Public Class NavigationControl
                 objview.Sort = strsortfield
             Else
                 strsortfield = "SocialSecurityNo"
+                objview.Sort = strsortfield
             End If
 
             Try
