@@ -40,6 +40,7 @@ Partial Public Class NavigationControl
         ' One step per grid row plus five fixed steps, e.g. 3 rows give a maximum of 8.
         pb.progressMax = 5 + FormsDataGridView.Rows.Count
         pb.Show()
+        Try
 
         pb.IncreaseProgress()
 
@@ -85,20 +86,21 @@ Partial Public Class NavigationControl
                 dvwTemp.Sort = strSortExpression
             Else
                 strSortExpression = "SocialSecurityNo"
+                dvwTemp.Sort = strSortExpression
             End If
 
             Try
                 ' The sorted view is written out and read back so the table's own rows sit in the
-                ' saved sort order, which the report reads. Each step swallows its own error and
-                ' the next still runs.
+                ' saved sort order, which the report reads. If the write fails the table keeps its
+                ' rows as they are; the delete below swallows its own error.
                 dvwTemp.ToTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
-            End Try
             ' Clear only after ToTable has copied the sorted rows, since the view reads from this
             ' same table.
             dsTemp.Tables("tblF4806X_rpt").Clear()
             Try
                 dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
+            Catch
+            End Try
             Catch
             End Try
             Try
@@ -118,6 +120,10 @@ Partial Public Class NavigationControl
             pb.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma para imprimir"), MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
         End If
+        Catch
+            pb.Close()
+            Throw
+        End Try
 
 
     End Sub
@@ -137,6 +143,7 @@ Partial Public Class NavigationControl
         Dim pb As New VALRENO.Utilities.ProgressBar(GetTextLanguage("Preparing for Print", "Preparando para impresion"), 0, 100, 1)
         pb.progressMax = 5 + FormsDataGridView.Rows.Count
         pb.Show()
+        Try
         pb.IncreaseProgress()
         Dim tmptabl As New dsClientDataTableAdapters.tblF4806X_rptTableAdapter
         tmptabl.Connection = Connection
@@ -176,15 +183,16 @@ Partial Public Class NavigationControl
                 dvwTemp.Sort = strSortExpression
             Else
                 strSortExpression = "SocialSecurityNo"
+                dvwTemp.Sort = strSortExpression
             End If
 
             Try
                 dvwTemp.ToTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
-            End Try
             dsTemp.Tables("tblF4806X_rpt").Clear()
             Try
                 dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
+            Catch
+            End Try
             Catch
             End Try
             Try
@@ -202,6 +210,10 @@ Partial Public Class NavigationControl
             pb.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma a imprimir"), MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
         End If
+        Catch
+            pb.Close()
+            Throw
+        End Try
 
     End Sub
 
