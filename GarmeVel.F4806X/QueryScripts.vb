@@ -407,8 +407,9 @@ Public Class QueryScripts
 #Region " qryYTDSalariesByEmployees2 "
 
     Public Function qryYTDSalariesByEmployees2Script(ByVal EntityID As Integer) As String
-        ' String.Format puts the EntityID argument in place of {0} and 1500 in place of {1}
-        ' throughout the text. Any literal brace added to this SQL must be written doubled, or
+        ' String.Format puts 1500 in place of {1} throughout the text. The EntityID argument sits at
+        ' {0}, which the text does not use; the entity comes from parEntityID when the procedure
+        ' runs. Any literal brace added to this SQL must be written doubled, or
         ' Format will throw. A new placeholder needs a matching argument in the same position.
         Dim SQLStr As String = String.Format("CREATE PROCEDURE qryYTDSalariesByEmployees2(parDateTo varchar(10),parEntityID long) AS SELECT qryProviders.EntityID, qryProviders.ProviderID, qryProviders.ProviderName, " & _
                                              "qryProviders.ProviderSSN, qryProviders.ProviderCode, qryProviders.ProviderPhone, " & _
@@ -418,11 +419,11 @@ Public Class QueryScripts
                                              "IIF(qryYTDExclusion.AmountBilled IS Null,0,qryYTDExclusion.AmountBilled)<=0,0,{1} - " & _
                                              "IIF(qryYTDExclusion.AmountBilled IS Null,0,qryYTDExclusion.AmountBilled)) " & _
                                              "AS RemainingExclusion  " & _
-                                             "FROM ((qryProviders LEFT JOIN qryYTDExclusion ON qryProviders.ProviderID = qryYTDExclusion.ProviderID) INNER JOIN " & _
+                                             "FROM ((qryProviders LEFT JOIN qryYTDExclusion ON qryProviders.ProviderID = qryYTDExclusion.PayeeID) INNER JOIN " & _
                                              "(tblTransactions INNER JOIN tblTransDetail ON tblTransactions.TransID = tblTransDetail.TransID) ON " & _
                                              "qryProviders.ProviderID = tblTransactions.ProviderID) INNER JOIN tblTypeOfWith ON qryProviders.TypeOfWithholding = tblTypeOfWith.TypeOfWithID " & _
                                              " WHERE tblTransactions.TransRegister = True And tblTransactions.TransVoid = False " & _
-                                             "AND qryProviders.EntityID={0} " & _
+                                             "AND qryProviders.EntityID=parEntityID AND tblTransactions.TransDate<=CDate(parDateTo) " & _
                                              " GROUP BY qryProviders.EntityID, qryProviders.ProviderID, qryProviders.ProviderName, " & _
                                              "qryProviders.ProviderSSN, qryProviders.ProviderCode, qryProviders.ProviderPhone, " & _
                                              "[tblTypeOfWith]![WithPercent]*100," & _
