@@ -92,6 +92,8 @@ Public Class SortSettings
     Private Sub cmdSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelect.Click
         If SortOptions.SelectedIndex >= 0 Then
             Dim DRV As DataRowView
+            Dim NextOrder As Integer = 1
+            If DVSelected.Count > 0 Then NextOrder = CInt(DVSelected(DVSelected.Count - 1).Item("SortOrder")) + 1
             DRV = DVSelected.AddNew
             DRV("SortSettingID") = DVOption.Item(SortOptions.SelectedIndex).Item("SortSettingID")
             DRV("TableName") = DVOption.Item(SortOptions.SelectedIndex).Item("TableName")
@@ -99,7 +101,7 @@ Public Class SortSettings
             DRV("Description") = DVOption.Item(SortOptions.SelectedIndex).Item("Description")
             ' This value only needs to place the new field after the others. Gaps left by removals
             ' are renumbered on save.
-            DRV("SortOrder") = DVSelected.Count + 1
+            DRV("SortOrder") = NextOrder
             DVSelected.Sort = "SortOrder"
             DRV.EndEdit()
             DVOption.Delete(SortOptions.SelectedIndex)
