@@ -579,7 +579,7 @@ Public Class frmF4806C_v11
             Else
 
                 ' For a new form a missing account only marks the save as pending.
-                If (AcctNumberComboBox.SelectedValue) <> 0 Then
+                If (AcctNumberComboBox.SelectedValue) <> 0 Or BankAnswerCheckBox.Checked Then
                     BankAccountPending = False
                 Else
                     BankAccountPending = True
@@ -589,6 +589,10 @@ Public Class frmF4806C_v11
 
         Else
             BankAccountPending = False
+            If NewForm = False And (AcctNumberComboBox.SelectedValue <> 0) Then
+                ThisMessage = GetTextLanguage("If you don't have amounts in Interest or Dividends you can't include the Bank Account Number.", "Si no tiene cantidad pagada en Intereses o Dividendos, no puede incluir Numero de Cuenta Bancaria.")
+                ErrorCount = ErrorCount + 1
+            End If
         End If
 
         CEGerror.SetError(btnBanckAcc, ThisMessage) : ThisMessage = ""
@@ -887,6 +891,7 @@ Public Class frmF4806C_v11
                 Me.TblPayeesAcctsTableAdapter.Fill(Me.DsClientData.tblPayeesAccts, thePayeeID)
             End If
         End If
+        accounts.Dispose()
     End Sub
 
     Private Sub SocialSecurityNoTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SocialSecurityNoTextBox.Validating
