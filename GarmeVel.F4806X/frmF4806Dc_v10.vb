@@ -204,8 +204,8 @@ Public Class frmF4806Dc_v10
         If String.IsNullOrEmpty(PayeeAddress1TextBox.Text) Then
             NumberOfErrors += 1
             strError = GetTextLanguage("You must include the Address.", "Debe Incluir la Dirección.")
-        ElseIf NameTextBox.Text.Length < 4 Then
-            strError = GetTextLanguage("Please include a minimum of 4 characters for the Payee Name.", "")
+        ElseIf PayeeAddress1TextBox.Text.Length < 4 Then
+            strError = GetTextLanguage("Please include a minimum of 4 characters for the Address.", "Favor de incluir como mínimo 4 letras en la dirección.")
             NumberOfErrors += 1
         End If
         CEGerror.SetError(Label4, strError) : strError = ""
