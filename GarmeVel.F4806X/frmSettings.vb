@@ -40,6 +40,9 @@ Public Class frmSettings
         Dim currentSelection As TreeNode = SettingsList.SelectedNode
         If Not currentSelection Is Nothing Then
             ' The panel holds one page at a time.
+            For i As Integer = ContainerPanel.Controls.Count - 1 To 0 Step -1
+                ContainerPanel.Controls(i).Dispose()
+            Next
             ContainerPanel.Controls.Clear()
             ' The cases match the node Name set in the designer, not its shown Text, so renaming a
             ' node leaves the panel empty.
