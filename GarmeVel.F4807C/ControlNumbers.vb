@@ -152,7 +152,7 @@ Public Class ControlNumbers
         daControlNumbers.Fill(dsFiles.tblControlNumbers, strForm, EntityID)
         Dim numbersAvailable As Integer = 0
         For Each rowControlNumn As dsClientData.tblControlNumbersRow In (dsFiles.tblControlNumbers.Rows)
-            numbersAvailable = CType(rowControlNumn.ControlTo - rowControlNumn.ControlMax, Integer)
+            numbersAvailable += CType(rowControlNumn.ControlTo - rowControlNumn.ControlMax + 1, Integer)
         Next
         If numbersAvailable = 0 Then
             MsgBox("You don't have suficient control numbers available for the amount of forms 4807C you have created.", MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
@@ -213,9 +213,9 @@ Public Class ControlNumbers
             Dim numbersAvailable As Integer = 0
             Dim thisNo As Integer = 0
             For Each rowControlNumn As dsClientData.tblControlNumbersRow In (dsFiles.tblControlNumbers.Rows)
-                ' Here the count is ControlTo minus ControlMax, without the +1 used when
-                ' assigning. For example, ControlTo 100 and ControlMax 91 gives 9.
-                Dim numbersAv As Integer = CType(rowControlNumn.ControlTo - rowControlNumn.ControlMax, Integer)
+                ' Here the count is inclusive, with the same +1 used when
+                ' assigning. For example, ControlTo 100 and ControlMax 91 gives 10.
+                Dim numbersAv As Integer = CType(rowControlNumn.ControlTo - rowControlNumn.ControlMax + 1, Integer)
                 numbersAvailable += numbersAv
             Next
 
@@ -228,7 +228,7 @@ Public Class ControlNumbers
             End If
 
             For Each rowControlNumn As dsClientData.tblControlNumbersRow In (dsFiles.tblControlNumbers.Rows)
-                Dim numbersAv As Integer = CType(rowControlNumn.ControlTo - rowControlNumn.ControlMax, Integer)
+                Dim numbersAv As Integer = CType(rowControlNumn.ControlTo - rowControlNumn.ControlMax + 1, Integer)
                 Dim thisCount As Integer = 0
                 For i As Integer = 0 To numbersAv - 1
                     thisCount += 1
