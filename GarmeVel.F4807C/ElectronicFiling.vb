@@ -552,7 +552,7 @@ Public Class ElectronicFiling
             Else
                 theErrorRow.Paid15AFlag = True
                 totalErrors += 1
-                dr.Paid13 = 0
+                dr.Paid15A = 0
             End If
 
             'Is Number
