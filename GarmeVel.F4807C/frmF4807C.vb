@@ -528,7 +528,9 @@ Public Class frmF4807C
                 Dim myObjectID As Nullable(Of Integer) = Nothing
                 Try
                     myObjectID = Me.TblPayeesTableAdapter.CheckIfSSNExists(Me.SocialSecurityNoMaskedTextBox.Text, Me.thePayeeID, Me.EntityID)
-                Catch
+                Catch ex As Exception
+                    MyErrorHandler(ex)
+                    myError += 1
                 End Try
                 If myObjectID.HasValue Then
                     myError += 1
@@ -546,7 +548,9 @@ Public Class frmF4807C
             Dim myObjectID As Nullable(Of Integer) = Nothing
             Try
                 myObjectID = Me.TblPayeesTableAdapter.CheckIfSSNExistsExcludedID(Me.SocialSecurityNoMaskedTextBox.Text, Me.thePayeeID, Me.EntityID, Me.theF4807CID)
-            Catch
+            Catch ex As Exception
+                MyErrorHandler(ex)
+                myError += 1
             End Try
             If myObjectID.HasValue Then
                 myError += 1
@@ -915,10 +919,12 @@ Public Class frmF4807C
                 ' SelectedValue 0 as no account chosen.
                 Me.TblPayeesAcctsTableAdapter.ClearBeforeFill = False
                 Me.TblPayeesAcctsTableAdapter.Fill(Me.DsClientData.tblPayeesAccts, Me.thePayeeID)
+                Me.TblPayeesAcctsTableAdapter.ClearBeforeFill = True
 
             End If
         End If
 
+        myBankAcc.Dispose()
     End Sub
 
     Private Sub SocialSecurityNoTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SocialSecurityNoMaskedTextBox.Validating
@@ -941,6 +947,7 @@ Public Class frmF4807C
                     Me.DsClientData.tblPayeesAccts.Rows.Add(ClientFileBank)
                     Me.TblPayeesAcctsTableAdapter.ClearBeforeFill = False
                     Me.TblPayeesAcctsTableAdapter.Fill(Me.DsClientData.tblPayeesAccts, newSSNPayee)
+                    Me.TblPayeesAcctsTableAdapter.ClearBeforeFill = True
                     ' Locking the SSN makes ValidateData check for a duplicate form with this
                     ' payee and account, not a duplicate SSN.
                     Me.SocialSecurityNoMaskedTextBox.ReadOnly = True
