@@ -162,6 +162,8 @@ Public Class frmF4807Cc
             ' loaded, so listeners refresh only on those changes.
             If (SocialSecurityNoMaskedTextBox.Text <> OriginalSocialSecurity) Or (NameTextBox.Text <> OriginalName) Then
                 RaiseEvent OnSaveData()
+                OriginalSocialSecurity = SocialSecurityNoMaskedTextBox.Text
+                OriginalName = NameTextBox.Text
             End If
         End If
     End Sub
@@ -172,6 +174,8 @@ Public Class frmF4807Cc
             MsgBox(GetTextLanguage("Changes saved succesfully!", "Almacenado o Guardado exitosamente."), MsgBoxStyle.Information, My.Settings.MsgBoxTitle)
             If (SocialSecurityNoMaskedTextBox.Text <> OriginalSocialSecurity) Or (NameTextBox.Text <> OriginalName) Then
                 RaiseEvent OnSaveData()
+                OriginalSocialSecurity = SocialSecurityNoMaskedTextBox.Text
+                OriginalName = NameTextBox.Text
             End If
 
             'Print
@@ -217,6 +221,7 @@ Public Class frmF4807Cc
     ''' </summary>
     Public Sub ReloadData(ByVal F4807CID As Integer)
         theF4807CID = F4807CID
+        FormDeleted = False
         LoadData()
     End Sub
 
@@ -298,8 +303,8 @@ Public Class frmF4807Cc
         ElseIf SocialSecurityNoMaskedTextBox.Text.Replace("-", "").Length <> 9 Then
             ErrCount += 1
             errMsg = GetTextLanguage("Payee's SocialSecurity Number is Incomplete.", "El número de seguro social está incompleto.")
-        ElseIf SocialSecurityNoMaskedTextBox.Text.Length = 9 Then
-            If Not ValidSSN(SocialSecurityNoMaskedTextBox.Text) Then
+        ElseIf SocialSecurityNoMaskedTextBox.Text.Replace("-", "").Length = 9 Then
+            If Not ValidSSN(SocialSecurityNoMaskedTextBox.Text.Replace("-", "")) Then
                 ErrCount += 1
                 errMsg = GetTextLanguage("Please enter a valid Social Security Number.", "Debe entrar un número de Seguro Social válido.")
             End If
@@ -520,6 +525,10 @@ Public Class frmF4807Cc
 
         'check if they want to save before closing
 
+        If FormDeleted Then
+            Return True
+        End If
+
         Dim drv As DataRowView = TblF4807CcBindingSource.Current
 
         ' The prompt appears only when the row has changed and is still new or being edited.
@@ -544,6 +553,8 @@ Public Class frmF4807Cc
                         Else
                             If (SocialSecurityNoMaskedTextBox.Text <> OriginalSocialSecurity) Or (NameTextBox.Text <> OriginalName) Then
                                 RaiseEvent OnSaveData()
+                                OriginalSocialSecurity = SocialSecurityNoMaskedTextBox.Text
+                                OriginalName = NameTextBox.Text
                             End If
                         End If
                     Case MsgBoxResult.No
