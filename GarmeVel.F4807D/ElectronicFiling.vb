@@ -532,7 +532,7 @@ Public Class ElectronicFiling
                 .Append("O")
             End If
             .Append(Utilities.FillBlanks("", 2, " "))  '15 Filler
-            .Append(Utilities.FillBlanks("2011", 4, " ")) 'Tax Year
+            .Append(Utilities.FillBlanks(MyCurrentTaxYear, 4, " ")) 'Tax Year
             .Append(Utilities.FillBlanks("", 8, " "))  '27 Filler
             .Append(Utilities.FillBlanks("", 2, " "))  '28 Filler Filler
             .Append(Utilities.FillBlanks(Utilities.CleanString(dr.SocialSecurityNo), 9, " ")) '35 SSN
@@ -545,17 +545,20 @@ Public Class ElectronicFiling
             .Append(Utilities.FillBlanks(dr.PayeeZip, 9, "0")) '159 Zipcode
             .Append(Utilities.FillBlanks("", 2, " "))  '161 Filler
             .Append(Utilities.FillBlanks(dr.CompanyIDNumber, 9, " "))  '170 Company ID
-            ' Only codes 1, 2 and 4 get their own letter here. Every other code, including those
-            ' the summary maps to C, P or T, is written as O.
+            ' Codes map to the same letters as in the summary record. Any other code is written
+            ' as O.
             Select Case dr.CompanyTypeofBusiness
                 Case 1 'Individual
                     .Append(Utilities.FillBlanks("I", 1, " "))  '171Type of Business I = Individual C = Corporation P = Partnership T = Trust O = Other
 
-                Case 2 'Corporation
+                Case 2, 3 'Corporation
                     .Append(Utilities.FillBlanks("C", 1, " "))  '171Type of Business I = Individual C = Corporation P = Partnership T = Trust O = Other
 
-                Case 4 'Partnership
+                Case 4, 5 'Partnership
                     .Append(Utilities.FillBlanks("P", 1, " "))  '171Type of Business I = Individual C = Corporation P = Partnership T = Trust O = Other
+
+                Case 6 'Trust
+                    .Append(Utilities.FillBlanks("T", 1, " "))  '171Type of Business I = Individual C = Corporation P = Partnership T = Trust O = Other
 
                 Case Else
                     .Append(Utilities.FillBlanks("O", 1, " "))  '171Type of Business I = Individual C = Corporation P = Partnership T = Trust O = Other
@@ -660,7 +663,7 @@ Public Class ElectronicFiling
             End If
             .Append(Utilities.FillBlanks("", 2, " ")) '17 Filler
 
-            .Append(Utilities.FillBlanks("2011", 4, " ")) '21 Tax Year
+            .Append(Utilities.FillBlanks(MyCurrentTaxYear, 4, " ")) '21 Tax Year
 
             .Append(Utilities.FillBlanks("", 2, " ")) '23 Filler
 
