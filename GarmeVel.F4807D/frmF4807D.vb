@@ -588,6 +588,7 @@ Public Class frmF4807D
     End Function
 
     Public Function CloseForm() As Boolean
+        If FormDeleted Then Return True
         Dim currView As DataRowView = TblF4807DBindingSource.Current
 
         'Added this code line to determine if a row changed on the tblF4807D table.
