@@ -29,7 +29,7 @@ Public Class NavigationControl
             Connection = CType(theTaxReturn, AnnualTaxReturn).FileConnection
             EntityID = CType(theTaxReturn, AnnualTaxReturn).EntityID
             ' Annual hosts refill the grid whenever their selected entity changes.
-            AddHandler MyHost1.OnEntitySelectedChanged, AddressOf LoadData
+            AddHandler MyHost1.OnEntitySelectedChanged, AddressOf AnnualEntityChanged
         ElseIf MyHostType = ReturnType.PARENT Then
             Connection = CType(theTaxReturn, PayrollTaxReturn).FileConnection
             EntityID = CType(theTaxReturn, PayrollTaxReturn).EntityID
@@ -44,6 +44,13 @@ Public Class NavigationControl
         Me.LoadData()
         Me.Dock = DockStyle.Fill
 
+    End Sub
+
+    Private Sub AnnualEntityChanged(ByVal theTaxReturn As AnnualTaxReturn)
+        TaxReturn = theTaxReturn
+        Connection = theTaxReturn.FileConnection
+        EntityID = theTaxReturn.EntityID
+        LoadData()
     End Sub
 
     ''' <summary>
@@ -274,18 +281,25 @@ Public Class NavigationControl
                 dv.Sort = sort
             Else
                 sort = "SocialSecurityNo"
+                dv.Sort = sort
             End If
             Try
                 ' ToTable materialises the rows in view order. They are written out, cleared and
-                ' read back so dsPrinting holds them sorted. Each step swallows its errors, so a
-                ' failed write or read can leave the print table empty after the Clear.
+                ' read back so dsPrinting holds them sorted. A failed write or read is reported
+                ' and nothing is printed.
                 dv.ToTable.WriteXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             dsPrinting.tblF499R2cW2c_rpt.Clear()
             Try
                 dsPrinting.tblF499R2cW2c_rpt.ReadXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             Try
                 System.IO.File.Delete(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
@@ -348,15 +362,22 @@ Public Class NavigationControl
                 dv.Sort = sort
             Else
                 sort = "SocialSecurityNo"
+                dv.Sort = sort
             End If
             Try
                 dv.ToTable.WriteXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             dsPrinting.tblF499R2cW2c_rpt.Clear()
             Try
                 dsPrinting.tblF499R2cW2c_rpt.ReadXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             Try
                 System.IO.File.Delete(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
@@ -418,15 +439,22 @@ Public Class NavigationControl
                 dv.Sort = sort
             Else
                 sort = "SocialSecurityNo"
+                dv.Sort = sort
             End If
             Try
                 dv.ToTable.WriteXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             dsPrinting.tblF499R2cW2c_rpt.Clear()
             Try
                 dsPrinting.tblF499R2cW2c_rpt.ReadXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             Try
                 System.IO.File.Delete(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
@@ -487,15 +515,22 @@ Public Class NavigationControl
                 dv.Sort = sort
             Else
                 sort = "SocialSecurityNo"
+                dv.Sort = sort
             End If
             Try
                 dv.ToTable.WriteXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             dsPrinting.tblF499R2cW2c_rpt.Clear()
             Try
                 dsPrinting.tblF499R2cW2c_rpt.ReadXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                pb.Close()
+                modUtilities.MyErrorHandler(ex)
+                Exit Sub
             End Try
             Try
                 System.IO.File.Delete(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
