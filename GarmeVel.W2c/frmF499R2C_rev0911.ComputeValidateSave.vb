@@ -453,8 +453,8 @@ Partial Public Class frmF499R2C_rev0911
         " of CODA Plans.", "No puede tener ambos: Fondo de Retiro y Contribuciones a Planes Cualificados.")
       End If
 
-      ' The retirement-fund ceiling check below sets this same control again and replaces this
-      ' message, while the error counted here still stands.
+      ' The retirement-fund ceiling check below sets this same control again and keeps this
+      ' message unless its own check fails and replaces it.
       CEGerror.SetError(Me.RetirementFundNumericTextBox, strError)
 
       strError = ""
@@ -465,8 +465,8 @@ Partial Public Class frmF499R2C_rev0911
         " of CODA Plans.", "No puede tener ambos: Fondo de Retiro y Contribuciones a Planes Cualificados.")
       End If
 
-      ' The two CODA ceiling checks below set this same control again and replace this message,
-      ' while the error counted here still stands.
+      ' The two CODA ceiling checks below set this same control again and keep this message
+      ' unless one of their own checks fails and replaces it.
       CEGerror.SetError(Me.ContCODAPlansNumericTextBox, strError)
 
       strError = ""
@@ -526,6 +526,7 @@ Partial Public Class frmF499R2C_rev0911
     CEGerror.SetError(Me.TaxWithheldNumericTextBox, strError)
 
     strError = ""
+    If MyHostType = ReturnType.IEL Then strError = CEGerror.GetError(RetirementFundNumericTextBox)
 
     'Retirement funds validation
     If Me.RetirementFundFlagCheckBox.Checked Then
@@ -563,6 +564,7 @@ Partial Public Class frmF499R2C_rev0911
     CEGerror.SetError(ReimbursedExpensesNumericTextBox, strError)
 
     strError = ""
+    If MyHostType = ReturnType.IEL Then strError = CEGerror.GetError(ContCODAPlansNumericTextBox)
 
     'Contributions of CODA PLans Flag
     If Me.ContCODAPlansFlagCheckBox.Checked Then
@@ -580,7 +582,7 @@ Partial Public Class frmF499R2C_rev0911
     End If
     CEGerror.SetError(ContCODAPlansNumericTextBox, strError)
 
-    strError = ""
+    strError = CEGerror.GetError(ContCODAPlansNumericTextBox)
 
     'Validate Contributions of CODA plans is not more than $11000.00
     If Me.ContCODAPlansFlagCheckBox.Checked Then
