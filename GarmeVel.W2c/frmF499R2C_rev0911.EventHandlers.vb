@@ -129,6 +129,7 @@ Partial Public Class frmF499R2C_rev0911
     Private Sub NumericTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
              Handles AllowancesCorrNumericTextBox.Validating, _
                      SalActNo324NumericTextBox.Validating, _
+                     SalActNo324CorrNumericTextBox.Validating, _
                      CommissionsCorrNumericTextBox.Validating, _
                      WagesCorrNumericTextBox.Validating, _
                      CostPensionAnnuityCorrNumericTextBox.Validating, _
