@@ -87,13 +87,13 @@ Public Class frmSettings
                                                                "SocialSecurityNoCorr", 3, _
                                                                getDescription("SocialSecurityNoCorr"))
         DSOption.tblSortSettingsTemp.AddtblSortSettingsTempRow("4", FormTable, _
-                                                   "StateCorr", 5, _
+                                                   "StateCorr", 4, _
                                                    getDescription("StateCorr"))
         DSOption.tblSortSettingsTemp.AddtblSortSettingsTempRow("5", FormTable, _
-                                                   "F499R2cW2cID", 6, _
+                                                   "F499R2cW2cID", 5, _
                                                    getDescription("F499R2cW2cID"))
         DSOption.tblSortSettingsTemp.AddtblSortSettingsTempRow("6", FormTable, _
-                                                   "ControlNumberCorr", 7, _
+                                                   "ControlNumberCorr", 6, _
                                                    getDescription("ControlNumberCorr"))
 
         'DSOptions settings
