@@ -64,7 +64,8 @@ Public Class ControlNumbers
             Dim sort As String = GetSortSettings(ds.tblF499R2W2.TableName)
             ' Ranges are read in ControlFrom order, so lower ranges are used up before higher
             ' ones.
-            Dim daControlNumbers As New OleDbDataAdapter("SELECT * FROM tblControlNumbers WHERE ControlForm='" & ds.tblF499R2W2.TableName & "' ORDER BY ControlFrom; ", Me.Connection)
+            Dim daControlNumbers As New OleDbDataAdapter("SELECT * FROM tblControlNumbers WHERE ControlForm='" & ds.tblF499R2W2.TableName & "' AND EntityID=? ORDER BY ControlFrom; ", Me.Connection)
+            daControlNumbers.SelectCommand.Parameters.AddWithValue("EntityID", EntityID)
             Dim CNUpdate As New OleDbCommand
             ' OleDb parameters bind by position, so ControlMax must be added before ControlFormID
             ' to match the two ? marks.
@@ -151,8 +152,8 @@ Public Class ControlNumbers
 #End Region
 
     ''' <summary>
-    ''' Sums ControlTo - ControlMax over this entity's W2 ranges and fails only when that sum is
-    ''' exactly 0. For example, ControlMax 100 and ControlTo 100 count as none left.
+    ''' Sums ControlTo - ControlMax + 1 over this entity's W2 ranges and fails only when that sum is
+    ''' exactly 0. For example, ControlMax 101 and ControlTo 100 count as none left.
     ''' </summary>
     Public Function VerifyControlNumbersW2() As Boolean
         Dim ds As New dsClientData
@@ -160,7 +161,7 @@ Public Class ControlNumbers
         daCN.Fill(ds.tblControlNumbers, ds.tblF499R2W2.TableName, EntityID)
         Dim totalAvailable As Integer = 0
         For Each c As dsClientData.tblControlNumbersRow In ds.tblControlNumbers.Rows
-            totalAvailable += CInt(c.ControlTo - c.ControlMax)
+            totalAvailable += CInt(c.ControlTo - c.ControlMax + 1)
         Next
         If totalAvailable = 0 Then
             MsgBox("You don't have suficient control numbers available for the amount of forms W2 you have created.", MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
@@ -179,7 +180,8 @@ Public Class ControlNumbers
             Dim CMcounter As Integer = 0
             Dim tablename As String = ds.tblF499R2W2.TableName
             Dim sort As String = GetSortSettings(ds.tblF499R2W2.TableName)
-            Dim daControlNumbers As New OleDbDataAdapter("SELECT * FROM tblControlNumbers WHERE ControlForm='" & ds.tblF499R2W2.TableName & "' ORDER BY ControlFrom; ", Me.Connection)
+            Dim daControlNumbers As New OleDbDataAdapter("SELECT * FROM tblControlNumbers WHERE ControlForm='" & ds.tblF499R2W2.TableName & "' AND EntityID=? ORDER BY ControlFrom; ", Me.Connection)
+            daControlNumbers.SelectCommand.Parameters.AddWithValue("EntityID", EntityID)
             Dim CNUpdate As New OleDbCommand
             CNUpdate.CommandText = "UPDATE tblControlNumbers SET ControlMax = ? WHERE (ControlFormID = ?);"
             CNUpdate.Connection = Me.Connection
@@ -210,8 +212,8 @@ Public Class ControlNumbers
             Dim totalCN As Integer = 0
             Dim range As Integer = 0
             For Each cn As dsClientData.tblControlNumbersRow In ds.tblControlNumbers.Rows
-                ' No +1 here, so a range from 91 to 100 counts as 9 numbers.
-                range = CInt(cn.ControlTo - cn.ControlMax)
+                ' Counts both ends, so a range from 91 to 100 counts as 10 numbers.
+                range = CInt(cn.ControlTo - cn.ControlMax + 1)
                 totalCN = totalCN + range
             Next
             If totalW2 <= 0 Then Return False
@@ -222,18 +224,18 @@ Public Class ControlNumbers
 
             'Assign to CN to assign table.
             For Each r As dsClientData.tblControlNumbersRow In ds.tblControlNumbers.Rows
-                Dim totalNumbers As Integer = CInt(r.ControlTo - r.ControlMax)
+                Dim totalNumbers As Integer = CInt(r.ControlTo - r.ControlMax + 1)
                 Dim count As Integer = 0
                 For i As Integer = 0 To totalNumbers - 1
                     count += 1
                     Dim newrow As dsClientData.CNtoAssignDTRow = ds.CNtoAssignDT.NewCNtoAssignDTRow
                     newrow.CNRangeID = r.ControlFormID
-                    ' Eight-digit padding here: 42 gives "00000042".
-                    newrow.ControlNumber = Format(i + r.ControlMax, "00000000")
+                    ' Nine-digit padding here: 42 gives "000000042".
+                    newrow.ControlNumber = Format(i + r.ControlMax, "000000000")
                     ds.CNtoAssignDT.AddCNtoAssignDTRow(newrow)
                     If ds.CNtoAssignDT.Rows.Count >= totalW2 Then Exit For
                 Next
-                r.ControlMax = Format(count + r.ControlMax, "00000000")
+                r.ControlMax = Format(count + r.ControlMax, "000000000")
                 If ds.CNtoAssignDT.Rows.Count >= totalW2 Then Exit For
             Next
 
