@@ -1,4 +1,5 @@
 Imports System.Data
+Imports System.Globalization
 ''' <summary>
 ''' Splits a record's fields into one-character columns for printing in boxed forms.
 ''' </summary>
@@ -48,6 +49,7 @@ Public Class DivideByFields
                 value = value.PadRight(times)
         End Select
         If Not type = "s" Then
+            value = Convert.ToString(row.Item(Col.ColumnName), CultureInfo.InvariantCulture)
             Dim dec As Integer = value.IndexOf(".")
             ' A "." in the first position is not taken as a decimal point.
             If dec > 0 Then
