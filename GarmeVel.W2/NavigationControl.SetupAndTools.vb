@@ -131,7 +131,7 @@ Partial Public Class NavigationControl
 
     Private Sub TransferButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         'transfer the current tax return data from payroll
-        modTransferToReturn.FillReturn(Me.TaxReturn, Me.EntityID, "1/1/" & Me.EntityID, "12/31/" & Me.EntityID)
+        modTransferToReturn.FillReturn(Me.TaxReturn, Me.EntityID, "1/1/" & modUtilities.MyCurrentTaxYear, "12/31/" & modUtilities.MyCurrentTaxYear)
 
     End Sub
 
