@@ -226,6 +226,7 @@ Partial Public Class NavigationControl
      & "Data Source= " & SaveTo _
      & "; Extended Properties=""" & ExcelVersion & ";HDR=YES"""
     cnMain.ConnectionString = myConnectionMain
+    Try
     cnMain.Open()
 
     ' The "$" suffix makes the name refer to the worksheet itself, not to a named range.
@@ -270,10 +271,12 @@ Partial Public Class NavigationControl
       End Try
       cm.Dispose()
     End While
+    Finally
     dr.Close()
     cnMain.Close()
     dr.Dispose()
     cnMain.Dispose()
+    End Try
     Return True
   End Function
   ''' <summary>
