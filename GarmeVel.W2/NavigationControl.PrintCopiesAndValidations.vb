@@ -76,7 +76,10 @@ Partial Public Class NavigationControl
             Try
                 'this code sorts the dataview and writes into temporary file.
                 mydatview.ToTable.WriteXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                MyProgressBar.Close()
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
+                Exit Sub
             End Try
 
             'this code reads the temporary file and loads into a dataset with the order
@@ -85,7 +88,10 @@ Partial Public Class NavigationControl
             ' adding sorted copies after the unsorted ones.
             Try
                 dsMyClientData.tblRptF499R2W2.ReadXml(My.Computer.FileSystem.SpecialDirectories.Temp & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                MyProgressBar.Close()
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
+                Exit Sub
             End Try
 
             Try
@@ -165,14 +171,20 @@ Partial Public Class NavigationControl
             Try
                 'this code sorts the dataview and writes into temporary file.
                 mydatview.ToTable.WriteXml(TmpXMLFile)
-            Catch
+            Catch ex As Exception
+                MyProgressBar.Close()
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
+                Exit Sub
             End Try
 
             'this code reads the temporary file and loads into a dataset with the order
             dsMyClientData.tblRptF499R2W2.Clear()
             Try
                 dsMyClientData.tblRptF499R2W2.ReadXml(TmpXMLFile)
-            Catch
+            Catch ex As Exception
+                MyProgressBar.Close()
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
+                Exit Sub
             End Try
 
             Try
@@ -248,14 +260,20 @@ Partial Public Class NavigationControl
                 'this code sorts the dataview and writes into temporary file.
                 mydatview.ToTable.WriteXml(TmpXMLFile)
 
-            Catch
+            Catch ex As Exception
+                MyProgressBar.Close()
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
+                Exit Sub
             End Try
 
             'this code reads the temporary file and loads into a dataset with the order
             dsMyClientData.tblRptF499R2W2.Clear()
             Try
                 dsMyClientData.tblRptF499R2W2.ReadXml(TmpXMLFile)
-            Catch
+            Catch ex As Exception
+                MyProgressBar.Close()
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
+                Exit Sub
             End Try
             Try
 
@@ -291,7 +309,7 @@ Partial Public Class NavigationControl
     Private Function ValidDate(ByVal theDate As String)
         ' The upper bound is inclusive. The function has no return type, so it returns an Object
         ' holding a Boolean.
-        Dim maxDate As Date = "12/31/2011"
+        Dim maxDate As Date = #12/31/2011#
         ' Text that IsDate rejects returns False without being compared to the bound.
         If IsDate(theDate) Then
             Dim Tempdate As Date = CDate(theDate)
