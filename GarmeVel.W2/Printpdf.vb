@@ -107,9 +107,10 @@ Public Class Printpdf
                 End Try
             End If
             rpt.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, Path)
-            rpt.Dispose()
         Catch ex As Exception
             MyErrorHandler(ex)
+        Finally
+            rpt.Dispose()
         End Try
 
     End Sub
