@@ -150,6 +150,7 @@ Public Class frmExport
         Dim sSQL As String
         Dim drCar As DataRow
         Dim SourceTemplate As String = "ExportF499R2W2.xls"
+        Dim AllRowsWritten As Boolean = True
         Dim ExcelSheet As String = "ExportF499R2W2"
         Try
             If (MyHostType = ReturnType.ANNUAL) Then
@@ -208,12 +209,13 @@ Public Class frmExport
                 myParam.Value = tempVal
                 Command.Parameters.Add(myParam)
             Next
-            ' A row that fails shows its message and the loop moves on. The function still returns
-            ' True, so the finish message appears even if some rows were not written.
+            ' A row that fails shows its message and the loop moves on. The function then returns
+            ' False, so the finish message does not appear if some rows were not written.
             Try
                 Command.ExecuteNonQuery()
             Catch MyException As Exception
                 MsgBox(MyException.Message)
+                AllRowsWritten = False
             End Try
             Command.Dispose()
         Loop
@@ -221,7 +223,7 @@ Public Class frmExport
         strConnection.Close()
         dr.Dispose()
         strConnection.Dispose()
-        Return True
+        Return AllRowsWritten
     End Function
 
     Private Function ExportToExcelHacienda(ByVal dr As IDataReader, ByVal SaveTo As String) As Boolean
