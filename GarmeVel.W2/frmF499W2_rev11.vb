@@ -12,7 +12,7 @@ Public Class frmF499W2_rev11
     Private ENGLanguage As Boolean = False
     Private MSGBoxIEL As String = "W2 & INFO 2011"
     ''' <summary>
-    ''' True only for the constructor that creates a blank statement; the loading constructor sets
+    ''' True for a statement created blank until its first save; the loading constructor sets
     ''' it False.
     ''' </summary>
     Dim NewW2 As Boolean = True
@@ -103,12 +103,14 @@ Public Class frmF499W2_rev11
         ' Add any initialization after the InitializeComponent() call.
         TaxReturn = theTaxReturn
         If MyHostType = ReturnType.ANNUAL Then
+            ENGLanguage = True
             With CType(theTaxReturn, AnnualTaxReturn)
                 Connection = .FileConnection
                 EntityID = .EntityID
             End With
             AddHandler MyHost1.OnEntitySelectedChanged, AddressOf LoadData
         ElseIf MyHostType = ReturnType.PARENT Then
+            ENGLanguage = True
             With CType(theTaxReturn, PayrollTaxReturn)
                 Connection = .FileConnection
                 EntityID = .EntityID
@@ -219,6 +221,7 @@ Public Class frmF499W2_rev11
                         End Try
                         ' Runs even when the delete threw, so the control is always removed after
                         ' the user confirms twice.
+                        DetachEntityHandler()
                         MyTaxReturnContainer(TaxReturn).Controls.RemoveByKey(Me.Name)
                     End If
                 End If
@@ -226,6 +229,7 @@ Public Class frmF499W2_rev11
         Else
             ' A statement that was never saved has nothing in the database, so the control is only
             ' removed.
+            DetachEntityHandler()
             MyTaxReturnContainer(TaxReturn).Controls.RemoveByKey(Me.Name)
         End If
     End Sub
@@ -243,6 +247,7 @@ Public Class frmF499W2_rev11
                 MsgBox(GetTextLanguage("Changes saved succesfully.", "Almacenado o Guardado exitosamente."), MsgBoxStyle.Information, MSGBoxIEL)
             End If
             RaiseEvent OnSaveData()
+            DetachEntityHandler()
             MyTaxReturnContainer(TaxReturn).Controls.RemoveByKey(Me.Name)
         End If
     End Sub
@@ -267,6 +272,7 @@ Public Class frmF499W2_rev11
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         If CloseForm() Then
+            DetachEntityHandler()
             MyTaxReturnContainer(TaxReturn).Controls.RemoveByKey(Me.Name)
         End If
     End Sub
@@ -289,8 +295,6 @@ Public Class frmF499W2_rev11
         If Char.IsLetter(e.KeyChar) Then
             ' The user typed a letter. Make it upper case.
             char_code = Char.ToUpper(char_code)
-        Else
-            StateTextBox.Text = ""
         End If
 
         ' Only A-Z, space and backspace get through; other letters, such as accented ones, are
@@ -346,6 +350,14 @@ Public Class frmF499W2_rev11
 #End Region
 
 #Region "Load and Save Methods"
+
+    Private Sub DetachEntityHandler()
+        If MyHostType = ReturnType.ANNUAL Then
+            RemoveHandler MyHost1.OnEntitySelectedChanged, AddressOf LoadData
+        ElseIf MyHostType = ReturnType.PARENT Then
+            RemoveHandler MyHost2.OnEntitySelectedChanged, AddressOf LoadData
+        End If
+    End Sub
 
     Public Sub ReloadData(ByVal FormID As Integer)
         theF499R2W2ID = FormID
@@ -504,6 +516,7 @@ Public Class frmF499W2_rev11
                 Dim thedsClientDataRow1 As dsClientData.tblF499R2W2Row = CType(rowView1.Row, dsClientData.tblF499R2W2Row)
                 Me.theEmployeeID = thedsClientDataRow1.F499R2W2EmployeeID
                 SaveData = True
+                NewW2 = False
             Catch ex As Exception
                 MyErrorHandler(ex)
             End Try
@@ -689,6 +702,9 @@ Public Class frmF499W2_rev11
             End If
             Me.CEGerror.SetError(Me.F499R2W2ReimbursedExpensesNumericTextBox, ErrorMessage)
 
+            ErrorMessage = ""
+        Else
+            Me.CEGerror.SetError(Me.F499R2W2TaxWithheldNumericTextBox, ErrorMessage)
             ErrorMessage = ""
         End If
         ' Equal amounts pass this check; only a fund above total wages is flagged.
