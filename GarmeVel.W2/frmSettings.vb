@@ -83,13 +83,17 @@ Public Class frmSettings
 
     Private Sub cmdSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelect.Click
         If SortOptions.SelectedIndex >= 0 Then
+            Dim maxOrder As Integer = 0
+            For Each row As DataRowView In DVSelected
+                If CInt(row.Item("SortOrder")) > maxOrder Then maxOrder = CInt(row.Item("SortOrder"))
+            Next
             Dim drv As DataRowView = DVSelected.AddNew
             drv.Item("SortSettingID") = DVOption.Item(SortOptions.SelectedIndex).Item("SortSettingID")
             drv.Item("TableName") = DVOption.Item(SortOptions.SelectedIndex).Item("TableName")
             drv.Item("FieldName") = DVOption.Item(SortOptions.SelectedIndex).Item("FieldName")
             drv.Item("Description") = DVOption.Item(SortOptions.SelectedIndex).Item("Description")
-            ' Count + 1 is above every existing SortOrder, so the new field sorts last.
-            drv.Item("SortOrder") = DVSelected.Count + 1
+            ' maxOrder + 1 is above every existing SortOrder, so the new field sorts last.
+            drv.Item("SortOrder") = maxOrder + 1
             ' The sort is set before EndEdit so the committed row takes its place by SortOrder.
             DVSelected.Sort = "SortOrder"
             drv.EndEdit()
