@@ -92,6 +92,7 @@ Public Class PayrollTaxReturn
                 Me.FileConnection.Close()
             End If
             Me.FileConnection.Dispose()
+            theFileConnection = New System.Data.OleDb.OleDbConnection(theConnectionString)
         Catch exp As Exception
             LastExeption = exp
             Return False
