@@ -122,6 +122,7 @@ Public Class MdbManagement
             Return True
         Catch ex As Exception
             _ex = ex
+            If cat.ActiveConnection IsNot Nothing Then cnnC.Close()
             Return False
         End Try
 
