@@ -161,8 +161,9 @@ Public Class OledbDatabases
         If Not OpenConnection() Then Return Nothing
         Dim retResults As Boolean
         ' Construct sql string
-        Dim strSQL As String = "UPDATE " & tableName & " SET " & tableName & "." & fieldName & "=" & newValue & IIf(whereClause = Nothing, "", " WHERE " & whereClause)
+        Dim strSQL As String = "UPDATE " & tableName & " SET " & tableName & "." & fieldName & "=?" & IIf(whereClause = Nothing, "", " WHERE " & whereClause)
         Dim objCmd As New OleDbCommand(strSQL, cnn)
+        objCmd.Parameters.AddWithValue("?", IIf(newValue Is Nothing, DBNull.Value, newValue))
         Try
             objCmd.ExecuteNonQuery()
             retResults = True
