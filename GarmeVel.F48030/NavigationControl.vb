@@ -56,10 +56,11 @@ Public Partial Class NavigationControl
 #Region "Data Related Methods "
 
     ''' <summary>
-    ''' The parameter shadows the EntityID field. Create, delete, transfer and print keep using the
-    ''' field set in the constructor.
+    ''' The parameter shadows the EntityID field. The field is set to it, so create, delete,
+    ''' transfer and print use the entity that was last loaded.
     ''' </summary>
     Private Sub LoadData(ByVal EntityID As Integer)
+        Me.EntityID = EntityID
 
         Dim ListItem As ListViewItem
         ' Only items in FormsGroup are cleared. The designer's blank-return items stay in place.
@@ -292,6 +293,7 @@ Public Partial Class NavigationControl
 
         Dim RptName As String = "480.30"
         Dim pd As New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
+        Try
         Dim PrintTax As New Printpdf(Me.TaxReturn)
 
         Dim reportDS As New dsClientData
@@ -303,7 +305,7 @@ Public Partial Class NavigationControl
         Dim RptTbl As New dsClientDataTableAdapters.tblRptF48030TableAdapter
         RptTbl.Connection = Connection
         pd.IncreaseProgress()
-        ' Only the first row is printed. An empty result throws here, since this part has no Try.
+        ' Only the first row is printed. An empty result throws here and reaches the caller.
         RptTbl.Fill(Me.DsClientData.tblRptF48030, EntityID)
         reportDS.tblRptF48030.ImportRow(Me.DsClientData.tblRptF48030.Rows(0))
 
@@ -311,18 +313,21 @@ Public Partial Class NavigationControl
         Dim data As New DataView(reportDS.tblRptF48030)
 
         pd.IncreaseProgress()
-        ' The row is written to a temporary XML file and read back into the report table. Each
-        ' step swallows its own exceptions, so printing continues even if the file cannot be
-        ' written, read or deleted.
+        ' The row is written to a temporary XML file and read back into the report table. A
+        ' write or read failure is reported and printing stops. A failed delete is ignored.
         Dim file As String = MyApplicationDataPath & "\tmpxml.xml"
         Try
             data.ToTable.WriteXml(file)
-        Catch
+        Catch ex As Exception
+            MyErrorHandler(ex)
+            Return
         End Try
         reportDS.tblRptF48030.Clear()
         Try
             reportDS.tblRptF48030.ReadXml(file)
-        Catch
+        Catch ex As Exception
+            MyErrorHandler(ex)
+            Return
         End Try
         Try
             IO.File.Delete(file)
@@ -335,7 +340,9 @@ Public Partial Class NavigationControl
 
         PrintTax.Print(reportDS, ReportPage)
         pd.IncreaseProgress()
-        pd.Close()
+        Finally
+            pd.Close()
+        End Try
 
     End Sub
 
