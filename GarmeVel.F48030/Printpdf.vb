@@ -156,12 +156,11 @@ Public Class Printpdf
 
         If Settings.SettingsInfo.PreparerInformation.PrintPrerarerInfo Then
             Dim preparerSettings As ETSettingsType.PreparerFile = New ETSettingsType.PreparerFile
-            ' A load failure is swallowed, and the fields below are read from preparerSettings as
-            ' it stands after construction.
-            Try
-                preparerSettings.Load(Settings.SettingsInfo.PreparerInformation.PreparerInfoLocation)
-            Catch
-            End Try
+            ' Load reports a failure by its result, not by an exception. The failure is shown and
+            ' the form prints with the empty preparer details the file starts with.
+            If Not preparerSettings.Load(Settings.SettingsInfo.PreparerInformation.PreparerInfoLocation) Then
+                MyErrorHandler(New IO.IOException(preparerSettings.LastErrorMsg))
+            End If
             Dim Specialist As dsClientData.tblSelectedSpecialistRow
             ' First throws InvalidOperationException when no specialist row was filled.
             Specialist = ETDataset.tblSelectedSpecialist.First
