@@ -30,6 +30,7 @@ Public Class PrintPDF
 
         Catch ex As Exception
             ' Errors from binding or previewing are only shown to the user and are not rethrown.
+            MyProgress.Close()
             MsgBox(ex.Message)
 
         End Try
