@@ -207,9 +207,9 @@ Public Class ValidateInfo
                 Dim a As Integer = strValue.Length
                 Dim i As Integer
                 For i = 1 To a
-                    ' A numeric character returns False without setting strError, so the caller
-                    ' keeps whatever strError held before.
+                    ' A numeric character sets strError and returns False.
                     If IsNumeric(Mid(strValue, i, 1)) Then
+                        strError = GetTextLanguage("Please enter a valid state.", "Favor de entrar un estado válido.")
                         Return False
                     End If
                 Next i
@@ -290,7 +290,7 @@ Public Class ValidateInfo
         End Function
 
         ''' <summary>
-        ''' A non-digit character returns False without setting strError. After that, ValidPhoneNo's
+        ''' A non-digit character sets strError and returns False. After that, ValidPhoneNo's
         ''' result alone decides.
         ''' </summary>
         Public Function ValidPhoneNumber(ByVal strValue As String, ByRef strError As String) As Boolean
@@ -298,6 +298,7 @@ Public Class ValidateInfo
             Dim i As Integer
             For i = 1 To a
                 If Not IsNumeric(Mid(strValue, i, 1)) Then
+                    strError = GetTextLanguage("Please enter a valid Phone Number. Remember to include the Area Code.", "Favor de incluir un Numero de Teléfono valido. Recuerde incluir el codigo de area.")
                     Return False
                 End If
             Next i
@@ -1268,10 +1269,9 @@ Public Class ValidateInfo
 
         Public Function F4807C_ValidAmountLine5(ByVal Line5 As Decimal, ByVal Line11 As Decimal, ByRef strError As String) As Boolean
             If Line5 > 0 Then
-                ' This overload compares against the unrounded 12.5%, while the one below rounds
-                ' to cents. Worked: Line11 1000.10 gives 125.0125, which no cent amount matches
-                ' here, while the overload below expects 125.01.
-                If Line5 <> CDbl(Line11 * 0.125) Then
+                ' Compares against 12.5% rounded to cents, like the overload below. Worked: Line11
+                ' 1000.10 gives 125.0125, which rounds to 125.01.
+                If Line5 <> Math.Round(CDbl(Line11 * 0.125), 2) Then
                     strError = GetTextLanguage("The amount of Line 5 must be at least 12.5% and no greater than Line 11.", "La cantidad de la Linea 5 debe ser al menos 12.5% de la Linea 11 y no mayor que esta.")
                     Return False
                 Else
@@ -1720,9 +1720,8 @@ Public Class ValidateInfo
             Dim Line8_Form As Decimal
             Line8_Form = CDbl(Line12 * 0.1)
             Line8_Form = Math.Round(Line8_Form, 2)
-            ' This overload has no Line8 > 0 guard, so a zero Line8 fails whenever Line12 is
-            ' non-zero. With Line12 1000 only 100.00 passes.
-            If Line8 <> Line8_Form Then
+            ' A zero Line8 passes. Otherwise, with Line12 1000 only 100.00 passes.
+            If Line8 <> 0 And Line8 <> Line8_Form Then
                 Return False
             Else
                 Return True
@@ -1734,9 +1733,9 @@ Public Class ValidateInfo
             Line5_Form = CDbl(Line12 * 0.1)
             Line5_Form = Math.Round(Line5_Form, 2)
             If Line5 > 0 Then
-                ' Line5 equal to Line12 passes; only a value above it fails. Worked: Line12 1000
-                ' accepts 100.00 through 1000.00.
-                If Line5 < Line5_Form Or Line5 > Line12 Then
+                ' Line5 equal to or above Line12 fails. Worked: Line12 1000 accepts 100.00 up to
+                ' 999.99.
+                If Line5 < Line5_Form Or Line5 >= Line12 Then
                     strError = GetTextLanguage("The amount of Line 5 must be at least 10% of Line 12. Not greater or equal to the Line 12.", "La cantidad de la Linea 5 debe ser al menos 10% de la Linea 12. No debe ser igual o mayor a la Linea 12.")
                     Return False
                 Else
