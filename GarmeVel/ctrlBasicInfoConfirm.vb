@@ -73,8 +73,10 @@ Public Class ctrlBasicInfoConfirm
 
         If rowItem.ContactPhone.Length = 10 Then
             txtContactPhoneTMP.Text = "(" & rowItem.ContactPhone.Substring(0, 3) & ") " & rowItem.ContactPhone.Substring(3, 3) & "-" & rowItem.ContactPhone.Substring(6, 4)
-        Else
+        ElseIf rowItem.ContactPhone.Length >= 7 Then
             txtContactPhoneTMP.Text = rowItem.ContactPhone.Substring(0, 3) & "-" & rowItem.ContactPhone.Substring(3, 4)
+        Else
+            txtContactPhoneTMP.Text = rowItem.ContactPhone
         End If
 
         ' A 9-digit ZIP+4 is split, so "123456789" becomes "12345-6789". Any other length is shown
