@@ -129,6 +129,8 @@ Module modFileStructure
             ' CN receives the control number ranges that MarkFilesCreated returns. They are stored
             ' below, after the form type has been saved.
             CN = MarkFilesCreated(dtEntityInfo(0).CompanyIDNumber, dtEntityInfo(0).AccessCode, FormType, dtEntityInfo(0).ContactPerson, dtEntityInfo(0).ContactPhone)
+            ' A failed call has shown its message and returns Nothing: the file stays as it was.
+            If CN Is Nothing Then Exit Sub
             ' The form type becomes 3 no matter which FormType was added. The row and
             ' AppInfo.FormType are set together so that the open file and the in-memory state
             ' agree.

@@ -102,6 +102,7 @@ Module modRemoteData
                     ' Only the first tblBasicInfo row is used. An empty table throws here, and the
                     ' Catch below turns that into a message and a False result.
                     udaControlNumbers = GetControlNumbers(tblBasicInfo(0).CompanyIDNumber, tblBasicInfo(0).AccessCode, AppInfo.FormType)
+                    If udaControlNumbers Is Nothing Then Return False
 
                     'Validate the new set of control numbers
                     For Each MyControlRange As UserControlNumbers In udaControlNumbers
@@ -179,6 +180,7 @@ Module modRemoteData
         Catch ex As SystemException
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Internet Connection Error")
             frmMain.Close()
+            Return Nothing
         End Try
 
         Dim udcControls As UserControlNumbers()
@@ -501,6 +503,7 @@ Module modRemoteData
         Catch ex As SystemException
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Internet Connection Error")
             frmMain.Close()
+            Return Nothing
         End Try
 
         Dim udcControls() As UserControlNumbers
