@@ -151,6 +151,8 @@ Module modUtilities
             ds.AcceptChanges()
             CloseConnection()
         Catch ex As SystemException
+            CloseConnection()
+            Throw
         End Try
 
     End Sub
@@ -284,7 +286,7 @@ Module modUtilities
 
     ''' <summary>
     ''' This function verifies if the SSN is any of the consecutive numbers
-    ''' such as 012345678, 234567891, 3456789012, 456789012, 567890123,
+    ''' such as 012345678, 234567890, 345678901, 456789012, 567890123,
     ''' 678901234, 789012345, 890123456, 901234567
     ''' </summary>
     ''' <param name="SSN"></param>
@@ -293,7 +295,7 @@ Module modUtilities
     Private Function SSNConcecutiveNumbers(ByVal SSN As String) As Boolean
 
         Select Case SSN
-            Case "012345678", "234567891", "3456789012", "456789012", "567890123", "678901234", "789012345", "890123456", "901234567"
+            Case "012345678", "234567890", "345678901", "456789012", "567890123", "678901234", "789012345", "890123456", "901234567"
                 Return True
             Case Else
                 Return False
@@ -896,15 +898,17 @@ Module modUtilities
 
     Public Function ReadI03Keys(ByVal FilePath As String, ByRef XMLKey As String, ByRef FormType As String)
         FileOpen(1, FilePath, OpenMode.Input, OpenAccess.Read)
-        Dim eKey As New EncryptString(VALRENOKey)
-        Dim eXMLKey As String = LineInput(1)
-        Dim eFormType As String = LineInput(1)
-        eFormType = eKey.DecryptData(eFormType)
+        Try
+            Dim eKey As New EncryptString(VALRENOKey)
+            Dim eXMLKey As String = LineInput(1)
+            Dim eFormType As String = LineInput(1)
+            eFormType = eKey.DecryptData(eFormType)
 
-        FileClose(1)
-
-        XMLKey = eXMLKey
-        FormType = eFormType
+            XMLKey = eXMLKey
+            FormType = eFormType
+        Finally
+            FileClose(1)
+        End Try
     End Function
 
     ''' <summary>
@@ -1017,6 +1021,8 @@ Module modUtilities
         End Try
 
         CloseConnection()
+
+        If DS.Tables(0).Rows.Count = 0 Then Return Nothing
 
         Return DS.Tables(0).Rows(0).Item(FieldName)
     End Function
