@@ -104,6 +104,13 @@ Public Class JetSqlTests
     End Sub
 
     <Fact>
+    Public Sub UpdateValueStoresTextAsGiven()
+        Db.ExecuteSQLStatement("INSERT INTO tblF499R2W2 (SocialSecurityNo, Surname) VALUES ('111', 'X')")
+        Assert.True(Db.UpdateValue("Surname", "tblF499R2W2", "O'Neill", "SocialSecurityNo='111'"), Db.returnedException?.Message)
+        Assert.Equal("O'Neill", Db.LookUpValue("Surname", "tblF499R2W2", "SocialSecurityNo='111'"))
+    End Sub
+
+    <Fact>
     Public Sub DeleteStar_FormsOfTheProgram()
         ' 015 modUtilities "DELETE * FROM tblControlNumbers"; 009 "DELETE *.* FROM tblEmployees WHERE ..."
         Db.ExecuteSQLStatement("INSERT INTO tblEmployees (SocialSecurityNo) VALUES ('111')")
