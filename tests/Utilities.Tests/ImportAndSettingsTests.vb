@@ -95,6 +95,19 @@ Public Class ImportAndSettingsTests
     End Sub
 
     <Fact>
+    Public Sub SettingsFiles_BrokenFileIsSavedOverAfterItsLoadFails()
+        Dim prepPath = Path.Combine(TempDir(), "prep.set")
+        File.WriteAllText(prepPath, "<PreparerFile><SettingsInfo>")
+        Dim prep As New PreparerFile()
+        Assert.False(prep.Load(prepPath))
+        prep.SettingsInfo.City = "Ponce"
+        Assert.True(prep.Save(), prep.LastErrorMsg)
+        Dim again As New PreparerFile()
+        Assert.True(again.Load(prepPath))
+        Assert.Equal("Ponce", again.SettingsInfo.City)
+    End Sub
+
+    <Fact>
     Public Sub ProxyManager_SavesUnderDataPathAndBuildsProxy()
         Dim dir = TempDir()
         Dim pm As New ProxyManager(dir)
