@@ -242,14 +242,14 @@ Public Class NavigateBarButton
         PaintThisControl(IIf(theIsSelected, NavigateBar.PaintType.Selected, NavigateBar.PaintType.MouseOver))
         ' The tooltip is set again on each enter so that later changes to ToolTipText or
         ' CaptionDescription are picked up.
-        theTootTip.SetToolTip(Me, ToolTipText)
+        theToolTip.SetToolTip(Me, ToolTipText)
     End Sub
 
     Protected Overrides Sub OnMouseLeave(ByVal e As System.EventArgs)
         MyBase.OnMouseLeave(e)
         PaintThisControl(IIf(theIsSelected, NavigateBar.PaintType.Selected, NavigateBar.PaintType.Normal))
         ' The tooltip is cleared on leave, and the next enter sets it again.
-        theTootTip.RemoveAll()
+        theToolTip.RemoveAll()
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
@@ -333,7 +333,7 @@ Public Class NavigateBarButton
         MinimumSize = New Size(20, 32)
         Me.Cursor = Windows.Forms.Cursors.Hand
         AutoSize = False
-        theTootTip = New ToolTip()
+        theToolTip = New ToolTip()
     End Sub
 
 #End Region
@@ -355,7 +355,7 @@ Public Class NavigateBarButton
     245, 190, 85, _
     245, 190, 85, _
     240, 153, 25)
-    Private theTootTip As ToolTip
+    Private theToolTip As ToolTip
     Private theImage As Image = Nothing
     Private theDisableImage As Image = Nothing
     Private theCaption As String = "Button"
