@@ -217,10 +217,6 @@ Public Class PercentTextBox
         ' Determines whether a character is a control character.
         If Not Char.IsControl(pressedChar) Then
 
-            ' Only if "-"
-            If pressedChar = "-" Then
-            End If
-
             ' Position of the point in the text before this key, or -1 if there is none. All caret
             ' arithmetic below uses this old layout.
             Dim PointIndex As Integer = Me.Text.IndexOf(".")
