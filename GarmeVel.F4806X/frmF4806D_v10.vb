@@ -522,8 +522,8 @@ Public Class frmF4806D_v10
         If String.IsNullOrEmpty(PayeeAddress1TextBox.Text) Then
             Error_Count += 1
             ErrString = GetTextLanguage("You must include the Address.", "Debe Incluir la Dirección.")
-        ElseIf NameTextBox.Text.Length < 4 Then
-            ErrString = GetTextLanguage("Please include a minimum of 4 characters for the Payee Name.", "")
+        ElseIf PayeeAddress1TextBox.Text.Length < 4 Then
+            ErrString = GetTextLanguage("Please include a minimum of 4 characters for the Address.", "Favor de incluir como mínimo 4 letras en la dirección.")
             Error_Count += 1
         End If
         CEGerror.SetError(Label4, ErrString)
@@ -667,6 +667,10 @@ Public Class frmF4806D_v10
         CEGerror.SetError(SocialSecurityNoTextBox, "")
         CEGerror.SetError(NameTextBox, "")
         CEGerror.SetError(AcctNumberComboBox, "")
+        CEGerror.SetError(Label4, "")
+        CEGerror.SetError(PayeeCityTextBox, "")
+        CEGerror.SetError(PayeeStateTextBox, "")
+        CEGerror.SetError(PayeeZipTextBox, "")
 
     End Sub
 
@@ -947,6 +951,7 @@ Public Class frmF4806D_v10
             TblPayeesAcctsTableAdapter.Fill(DsClientData.tblPayeesAccts, thePayeeID)
 
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub SocialSecurityNoTextBox_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SocialSecurityNoTextBox.Validating
