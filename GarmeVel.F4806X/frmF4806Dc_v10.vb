@@ -402,6 +402,10 @@ Public Class frmF4806Dc_v10
         CEGerror.SetError(Me.SocialSecurityNoTextBox, "")
         CEGerror.SetError(Me.NameTextBox, "")
         CEGerror.SetError(Me.BankAcctNumberTextBox, "")
+        CEGerror.SetError(Me.Label4, "")
+        CEGerror.SetError(Me.PayeeCityTextBox, "")
+        CEGerror.SetError(Me.PayeeStateTextBox, "")
+        CEGerror.SetError(Me.PayeeZipTextBox, "")
     End Sub
     Private Sub F4806XAmendedCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles F4806XAmendedCheckBox.CheckedChanged
         ' The correction flag is forced on. Setting it inside its own handler re-raises the event
