@@ -489,6 +489,10 @@ Public Class frmF4806Bc_v11
 
         Me.CEGerror.SetError(Me.SocialSecurityNoTextBox, "")
         Me.CEGerror.SetError(Me.NameTextBox, "")
+        Me.CEGerror.SetError(Me.PayeeAddress1TextBox, "")
+        Me.CEGerror.SetError(Me.PayeeCityTextBox, "")
+        Me.CEGerror.SetError(Me.PayeeStateTextBox, "")
+        Me.CEGerror.SetError(Me.PayeeZipTextBox, "")
         Me.CEGerror.SetError(Me.BankAcctNumberTextBox, "")
         Me.CEGerror.SetError(Me.F4806With01NumericTextBox, "")
         Me.CEGerror.SetError(Me.F4806With02NumericTextBox, "")
