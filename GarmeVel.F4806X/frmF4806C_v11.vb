@@ -765,6 +765,10 @@ Public Class frmF4806C_v11
     Private Sub ClearErrors()
         Me.CEGerror.SetError(Me.SocialSecurityNoTextBox, "")
         Me.CEGerror.SetError(Me.NameTextBox, "")
+        Me.CEGerror.SetError(Me.PayeeAddress1TextBox, "")
+        Me.CEGerror.SetError(Me.PayeeCityTextBox, "")
+        Me.CEGerror.SetError(Me.PayeeStateTextBox, "")
+        Me.CEGerror.SetError(Me.PayeeZipTextBox, "")
         Me.CEGerror.SetError(Me.AcctNumberComboBox, "")
 
 
