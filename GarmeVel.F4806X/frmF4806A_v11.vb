@@ -593,7 +593,7 @@ Public Class frmF4806A_v11
                 CEGerror.SetError(btnBanckAcc, ErrorMessage)
                 ErrorMessage = ""
             Else
-                If AcctNumberComboBox.SelectedValue <> 0 Then
+                If AcctNumberComboBox.SelectedValue <> 0 Or BankAnswerCheckBox.Checked Then
                     BankAccountPending = False
                 Else
                     BankAccountPending = True
@@ -601,6 +601,12 @@ Public Class frmF4806A_v11
             End If
         Else
             BankAccountPending = False
+            If Newform = False And AcctNumberComboBox.SelectedValue <> 0 Then
+                ErrorMessage = GetTextLanguage("If you don't have amounts in Interest or Dividends you can't include the Bank Account Number.", "Si no tiene cantidad pagada en Intereses o Dividendos, no puede incluir Numero de Cuenta Bancaria.")
+                ErrorCount = ErrorCount + 1
+            End If
+            CEGerror.SetError(btnBanckAcc, ErrorMessage)
+            ErrorMessage = ""
         End If
 
         ' Example: nine boxes all at 0.00 give TotalPaid 0, which is rejected below. Amounts
@@ -707,6 +713,10 @@ Public Class frmF4806A_v11
         CEGerror.SetError(SocialSecurityNoTextBox, "")
         CEGerror.SetError(NameTextBox, "")
         CEGerror.SetError(AcctNumberComboBox, "")
+        CEGerror.SetError(PayeeAddress1TextBox, "")
+        CEGerror.SetError(PayeeCityTextBox, "")
+        CEGerror.SetError(PayeeStateTextBox, "")
+        CEGerror.SetError(PayeeZipTextBox, "")
     End Sub
 
     ''' <summary>
@@ -896,6 +906,7 @@ Public Class frmF4806A_v11
             TblPayeesAcctsTableAdapter.ClearBeforeFill = False
             TblPayeesAcctsTableAdapter.Fill(DsClientData.tblPayeesAccts, thePayeeID)
         End If
+        frmBA.Dispose()
     End Sub
 
     Private Sub SocialSecurityNoTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SocialSecurityNoTextBox.Validating
