@@ -583,7 +583,7 @@ Public Class frmF4806B_v11
                 End If
 
 
-            ElseIf AcctNumberComboBox.SelectedValue <> 0 Then
+            ElseIf AcctNumberComboBox.SelectedValue <> 0 Or BankAnswerCheckBox.Checked Then
 
 
                 BankAccountPending = False
@@ -595,6 +595,10 @@ Public Class frmF4806B_v11
 
         Else
             BankAccountPending = False
+            If Not NewForm And AcctNumberComboBox.SelectedValue <> 0 Then
+                tmp = GetTextLanguage("If you don't have amounts in Interest or Dividends you can't include the Bank Account Number.", "Si no tiene cantidad pagada en Intereses o Dividendos, no puede incluir Numero de Cuenta Bancaria.")
+                errorCount += 1
+            End If
 
         End If
 
@@ -796,6 +800,10 @@ Public Class frmF4806B_v11
         CEGerror.SetError(SocialSecurityNoTextBox, "")
         CEGerror.SetError(NameTextBox, "")
         CEGerror.SetError(AcctNumberComboBox, "")
+        CEGerror.SetError(PayeeAddress1TextBox, "")
+        CEGerror.SetError(PayeeCityTextBox, "")
+        CEGerror.SetError(PayeeStateTextBox, "")
+        CEGerror.SetError(PayeeZipTextBox, "")
 
         CEGerror.SetError(F4806With01NumericTextBox, "")
         CEGerror.SetError(F4806With02NumericTextBox, "")
@@ -962,6 +970,7 @@ Public Class frmF4806B_v11
 
             End If
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub SocialSecurityNoTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SocialSecurityNoTextBox.Validating
