@@ -18,6 +18,7 @@ Partial Public Class NavigationControl
         ' loading sort settings and one after printing. With 3 rows the maximum is 8.
         progress.progressMax = 5 + FormsDataGridView.Rows.Count
         progress.Show()
+        Try
         Dim pdfPrint As New Printpdf
         Dim objds As New dsClientData
         ' Rows are imported one at a time, and basic info is added later, so constraints stay off
@@ -93,16 +94,16 @@ Partial Public Class NavigationControl
 
             Try
                 ' The sorted view is written to a temporary file and read back into the cleared
-                ' table, so the report receives the rows in sort order. Errors in these three
-                ' steps are ignored.
+                ' table, so the report receives the rows in sort order. If the write fails the
+                ' table keeps its rows as they are; the read and the delete ignore their errors.
                 objview.ToTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
-
-            End Try
 
             objds.tblF4806X_rpt.Clear()
             Try
                 objds.tblF4806X_rpt.ReadXml(ApplicationDataPath & "\tmpxml.xml")
+            Catch
+
+            End Try
             Catch
 
             End Try
@@ -128,6 +129,10 @@ Partial Public Class NavigationControl
             progress.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print.", "Seleccione al menos una forma para imprimir."), MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
         End If
+        Catch
+            progress.Close()
+            Throw
+        End Try
 
     End Sub
 
@@ -149,11 +154,12 @@ Partial Public Class NavigationControl
         If Me.EmployeeSearchTextBox.TextLength > 0 Then
             strFilter &= " AND "
             ' Numeric text matches the start of the social security number, so "12" gives LIKE
-            ' '12*'. Other text matches anywhere in the name, with quotes doubled.
+            ' '12*'. Other text matches anywhere in the name, with quotes doubled and the
+            ' characters LIKE reads as wildcards or brackets taken literally.
             If Integer.TryParse(EmployeeSearchTextBox.Text, Int) Then
                 strFilter &= present.SocialSecurityNoColumn.ColumnName & " LIKE '" & EmployeeSearchTextBox.Text & "*'"
             Else
-                strFilter &= present.NameColumn.ColumnName & " LIKE '*" & EmployeeSearchTextBox.Text.Replace("'", "''") & "*'"
+                strFilter &= present.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(EmployeeSearchTextBox.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "*'"
             End If
         End If
         With Me.TblF4806XGridViewBindingSource
