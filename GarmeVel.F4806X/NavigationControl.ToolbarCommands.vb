@@ -352,6 +352,7 @@ Partial Public Class NavigationControl
         ' fill, and after printing), plus one per grid row.
         oProgressBar.progressMax = 5 + FormsDataGridView.Rows.Count
         oProgressBar.Show()
+        Try
 
         Dim objManager As New Printpdf
 
@@ -399,8 +400,7 @@ Partial Public Class NavigationControl
             DsClientData.tblSortSettings.Clear()
             Adp.Fill(DsClientData.tblSortSettings)
             oProgressBar.IncreaseProgress()
-            ' When no sort settings exist, dV.Sort is never assigned, so the view keeps the order
-            ' in which rows were imported.
+            ' When no sort settings exist, the view is sorted by social security number.
             If DsClientData.tblSortSettings.Rows.Count > 0 Then
 
                 ' Fields arrive in SortOrder and are joined with ", ". For example, LastName then
@@ -413,6 +413,7 @@ Partial Public Class NavigationControl
                 dV.Sort = SortText
             Else
                 SortText = "SocialSecurityNo"
+                dV.Sort = SortText
             End If
             Dim TotableDT As DataTable = Nothing
             Dim sortedWritten As Boolean = False
@@ -463,6 +464,10 @@ Partial Public Class NavigationControl
             oProgressBar.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma a imprimir."), MsgBoxStyle.Critical, My.Settings.MsgBoxTitle)
         End If
+        Catch
+            oProgressBar.Close()
+            Throw
+        End Try
     End Sub
 
     Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
