@@ -105,6 +105,67 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A new return with interest and no bank account, where the user answers Yes to going without one, saves with the success message and no account error.</summary>
+    <Theory>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806A, "F4806Paid05=100")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B, "F4806Paid05=100|F4806With05=20")>
+    <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806C, "F4806Paid04=1000|F4806With04=100")>
+    Public Sub NewReturnWithInterestSavesWhenGoingWithoutAnAccount(ByVal form As IELTaxReturn.SelectedFormTypeEnum, ByVal amounts As String)
+        Using f As New F4806XFile(form)
+            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
+            F4806XFile.Run(f.Nav(), "AddBlankPayee")
+            Dim frm = f.Container.Controls(0)
+            For Each pair In {"SocialSecurityNo=581234567", "Name=MARIA LOPEZ", "PayeeAddress1=CALLE 2", "PayeeCity=CAGUAS", "PayeeState=PR", "PayeeZip=00725"}.Concat(amounts.Split("|"c).Select(Function(a) a.Replace("=", "Numeric=")))
+                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0) & "TextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            F4806XFile.Run(frm, "btnSave_Click", frm, EventArgs.Empty)
+            Assert.Contains(f.Messages, Function(m) m.Contains("Changes saved succesfully!") OrElse m.Contains("Guardado exitosamente"))
+            Assert.Equal("", CType(F4806XFile.Field(frm, "CEGerror"), ErrorProvider).GetError(CType(F4806XFile.Field(frm, "btnBanckAcc"), Control)))
+        End Using
+    End Sub
+
+    ''' <summary>A saved return that keeps a bank account while its interest and dividends are zero is not saved.</summary>
+    <Theory>
+    <InlineData(GetType(frmF4806A_v11), "2", "F4806Paid01=250")>
+    <InlineData(GetType(frmF4806B_v11), "3", "F4806Paid01=250")>
+    <InlineData(GetType(frmF4806C_v11), "5", "F4806Paid01=250|F4806With01=50")>
+    Public Sub SavedReturnRefusesAnAccountWithoutInterestOrDividends(ByVal editor As Type, ByVal type As String, ByVal amounts As String)
+        Using f As New F4806XFile
+            f.Add4806(type, 0, 0)
+            Dim frm = CType(Activator.CreateInstance(editor, f.TaxReturn, 1), Control)
+            f.Container.Controls.Add(frm)
+            F4806XFile.Run(frm, "ReloadData", 1)
+            For Each pair In amounts.Split("|"c)
+                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0) & "NumericTextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Assert.False(CBool(F4806XFile.Run(frm, "SaveData")))
+            Assert.Matches("Interest or Dividends you can't|Intereses o Dividendos, no puede", CType(F4806XFile.Field(frm, "CEGerror"), ErrorProvider).GetError(CType(F4806XFile.Field(frm, "btnBanckAcc"), Control)))
+            Assert.Equal(0D, CDec(f.Scalar("SELECT F4806Paid01 FROM tblF4806X")))
+        End Using
+    End Sub
+
+    ''' <summary>In the 480.6D editors a payee name of three letters and a full address save.</summary>
+    <Theory>
+    <InlineData(GetType(frmF4806D_v10), "tblF4806X")>
+    <InlineData(GetType(frmF4806Dc_v10), "tblF4806XC")>
+    Public Sub F4806DTakesAThreeLetterName(ByVal editor As Type, ByVal table As String)
+        Using f As New F4806XFile
+            f.Add4806("X", 0, 0)
+            f.Sql("UPDATE tblF4806X SET BanckAccountID = 0; UPDATE tblPayees SET Name = 'ANA'; INSERT INTO tblF4806XC (F4806XID, F4806XType, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, TypeOfBusiness) VALUES (1, 'X', 1, 'ANA', '581234567', 'CALLE 1', 'PONCE', 'PR', '00716', 1);")
+            Dim frm = CType(Activator.CreateInstance(editor, f.TaxReturn, 1), Control)
+            f.Container.Controls.Add(frm)
+            Dim paid = CType(F4806XFile.Field(frm, "F4806Paid01NumericTextBox"), Control)
+            paid.Text = "250"
+            paid.DataBindings(0).WriteValue()
+            Assert.True(CBool(F4806XFile.Run(frm, "SaveData")), String.Join("|", f.Messages))
+            Assert.Equal(250D, CDec(f.Scalar("SELECT F4806Paid01 FROM " & table)))
+        End Using
+    End Sub
+
     ''' <summary>In the 480.6B, C and D editors the social security box stands right of its label and the zip box inside the payee table.</summary>
     <Theory>
     <InlineData(IELTaxReturn.SelectedFormTypeEnum.F4806B)>
