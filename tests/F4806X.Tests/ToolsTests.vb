@@ -60,6 +60,26 @@ Public Class ToolsTests
         End Using
     End Sub
 
+    ''' <summary>With no sort saved for the form, the payee's, payer's and Hacienda's copies print by social security number.</summary>
+    <Fact>
+    Public Sub CopiesPrintBySocialSecurityNumberWithoutASavedSort()
+        Using f As New F4806XFile
+            f.Sql("INSERT INTO tblPayees (PayeeID, EntityID, Name, SocialSecurityNo, TypeOfBusiness) VALUES (2, 1, 'ANA ARROYO', '580000001', 1);")
+            f.Add4806("2", 100, 0)
+            f.Add4806("2", 200, 0)
+            f.Sql("UPDATE tblF4806X SET PayeeID = 2 WHERE F4806XID = 2;")
+            Dim nav = f.Nav()
+            F4806XFile.Run(nav, "btnSelectAll_Click", nav, EventArgs.Empty)
+            Dim shown As New List(Of String)
+            For Each job In {"btnPrint_Click", "PrintPayerCopyToolStripMenuItem_Click", "PrintHaciendasCopyToolStripMenuItem_Click"}
+                F4806XFile.Run(nav, job, nav, EventArgs.Empty)
+                Dim rows = f.WaitReport(shown.Count + 1).Tables("tblF4806X_rpt").Rows
+                shown.Add(rows(0)("SocialSecurityNo") & "|" & rows(1)("SocialSecurityNo"))
+            Next
+            Assert.Equal({"580000001|581234567", "580000001|581234567", "580000001|581234567"}, shown)
+        End Using
+    End Sub
+
     ''' <summary>Hacienda's copy prints in the order saved in the settings' sort for the form (as the payee's copy does).</summary>
     <Fact>
     Public Sub HaciendasCopyFollowsTheFormsSortSettings()
