@@ -207,7 +207,7 @@ Public Class frmF4806A_v11
     ''' Handles Validating. A False result from CloseForm cancels validation, which keeps focus in
     ''' this control.
     ''' </summary>
-    Private Sub frmF4806A_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4806A_v11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If CloseForm() = False Then
             e.Cancel = True
         End If

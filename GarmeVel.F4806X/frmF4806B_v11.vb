@@ -188,7 +188,7 @@ Public Class frmF4806B_v11
     ''' Despite its name, this handles Validating. Cancelling keeps focus on the control when the
     ''' user cancels the prompt or the save fails.
     ''' </summary>
-    Private Sub frmF4806B_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Validating
+    Private Sub frmF4806B_v11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Validating
         If Not CloseForm() Then e.Cancel = True
     End Sub
 #End Region

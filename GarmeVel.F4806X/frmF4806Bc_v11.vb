@@ -96,7 +96,7 @@ Public Class frmF4806Bc_v11
     ''' This runs on Validating: cancelling keeps focus in this control while CloseForm reports a
     ''' cancelled prompt or a failed save.
     ''' </summary>
-    Private Sub frmF4806Bc_v07_FormClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4806Bc_v11_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
 
         If CloseForm() = False Then
             e.Cancel = True

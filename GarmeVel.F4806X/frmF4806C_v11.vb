@@ -208,7 +208,7 @@ Public Class frmF4806C_v11
     ''' Runs on Validating, not on form closing. When CloseForm returns False, the cancel keeps
     ''' focus on this control.
     ''' </summary>
-    Private Sub frmF4806B_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4806C_v11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Not CloseForm() Then
             e.Cancel = True
         End If

@@ -108,7 +108,7 @@ Partial Public Class frmF4806Cc_v11
     ''' This handles Validating, not a closing event. When CloseForm returns False, validation is
     ''' cancelled and focus stays on the panel.
     ''' </summary>
-    Private Sub frmF4806Cc_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4806Cc_v11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If CloseForm() = False Then
             e.Cancel = True
         End If

@@ -196,7 +196,7 @@ Public Class frmF4806D_v10
     ''' Hooked to Validating rather than a closing event. Cancelling keeps focus here until
     ''' CloseForm allows leaving.
     ''' </summary>
-    Private Sub frmF4806A_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4806D_v10_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If CloseForm() = False Then
             e.Cancel = True
         End If

@@ -95,7 +95,7 @@ Public Class frmF4806Dc_v10
     ''' <summary>
     ''' Cancelling Validating keeps focus here when the user picks Cancel or the save fails.
     ''' </summary>
-    Private Sub frmF4806Ac_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4806Dc_v10_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Not CloseForm() Then
             e.Cancel = True
         End If
