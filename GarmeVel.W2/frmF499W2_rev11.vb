@@ -892,7 +892,7 @@ Public Class frmF499W2_rev11
 
     Private Function ValidDate(ByVal theDate As String)
         ' Anything IsDate cannot parse, or any date after MaxDate, is rejected.
-        Dim MaxDate As Date = CDate("12/31/2011")
+        Dim MaxDate As Date = #12/31/2011#
 
         If IsDate(theDate) Then
             Dim FormDate As Date = CDate(theDate)
