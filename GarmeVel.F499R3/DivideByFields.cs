@@ -78,6 +78,7 @@ namespace GarmeVel
             // above.
             if (type != "s")
             {
+                entry = Convert.ToString(row[Col.ColumnName], System.Globalization.CultureInfo.InvariantCulture);
                 decimalplace = entry.IndexOf(".");
 
                 // A value starting with "." gives index 0 and is treated like a value without
