@@ -61,6 +61,35 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A new W-2 saved by printing, then deleted on the same screen, leaves no statement or employee behind.</summary>
+    <Fact>
+    Public Sub DeletesANewW2AfterPrintSavedIt()
+        Using w As New W2File
+            Nav(w)
+            Dim f = w.Container.Controls.OfType(Of frmF499W2_rev11).Single()
+            f.SocialSecurityNoMaskedTextBox.Text = "581234567" : f.FirstNameTextBox.Text = "ANA" : f.LastFatherTextBox.Text = "COLON"
+            f.Address1TextBox.Text = "CALLE 2" : f.CityTextBox.Text = "PONCE" : f.StateTextBox.Text = "PR" : f.ZipCodeMaskedTextBox.Text = "00716"
+            f.F499R2W2WagesNumericTextBox.Text = "30000" : f.F499R2W2TaxWithheldNumericTextBox.Text = "1500"
+            f.ValidateChildren()
+            Run(f, "ComputeForm")
+            f.btnPrint.PerformClick()
+            Assert.Equal(1L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2")))
+            f.btnDelete.PerformClick()
+            Assert.Equal(0L, CLng(w.Scalar("SELECT COUNT(*) FROM tblF499R2W2")))
+            Assert.Equal(0L, CLng(w.Scalar("SELECT COUNT(*) FROM tblEmployees WHERE SocialSecurityNo = '581234567'")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpaceInTheNameKeepsTheState()
+        Using w As New W2File
+            Dim f As New frmF499W2_rev11(w.TaxReturn, w.AddW2("581234567", "TORRES", 1000))
+            w.Container.Controls.Add(f)
+            Run(f, "VerifyLetter_KeyPress", f.FirstNameTextBox, New KeyPressEventArgs(" "c))
+            Assert.Equal("PR", f.StateTextBox.Text)
+        End Using
+    End Sub
+
     ''' <summary>Retirement with CODA is refused and both boxes zeroed; CODA typed again is saved with retirement 0.</summary>
     <Fact>
     Public Sub CodaWithRetirementZeroesBothAndSavesTheZero()
@@ -208,6 +237,31 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub AssignsControlNumbersOnlyFromTheEntitysOwnRanges()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000)
+            w.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (2, 'tblF499R2W2', '000000001', '000000099', '000000001');" &
+                  "INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000199', '000000100');")
+            Assert.True(New ControlNumbers(w.TaxReturn).AssignControlNumbers())
+            Assert.Equal("000000100", w.Scalar("SELECT F499R2W2ControlNumber FROM tblF499R2W2"))
+            Assert.Equal("000000001", w.Scalar("SELECT ControlMax FROM tblControlNumbers WHERE EntityID = 2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReassignsFiledFormsUpToTheLastNumberOfTheRange()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000)
+            w.AddW2("582345678", "ORTIZ", 2000)
+            w.Sql("UPDATE tblF499R2W2 SET Efiled = -1, F499R2W2ControlNumber = '000000050';" &
+                  "INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000101', '000000100');")
+            Assert.True(New ControlNumbers(w.TaxReturn).ReAssignControlNumbers())
+            Assert.Equal("000000101", w.Scalar("SELECT F499R2W2ControlNumber FROM tblF499R2W2 INNER JOIN tblEmployees ON F499R2W2EmployeeID = EmployeeID WHERE SocialSecurityNo = '582345678'"))
+            Assert.Equal("000000102", w.Scalar("SELECT ControlMax FROM tblControlNumbers"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SavesControlNumberRanges()
         Using w As New W2File
             Dim f As New frmControlNumbers(w.TaxReturn)
@@ -285,6 +339,21 @@ Public Class JobTests
             End Using
             IO.File.Delete(file)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DividesAmountsIntoBoxesUnderACommaDecimalCulture()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+            Dim ds As New DataSet
+            ds.Tables.Add("Amounts").Columns.Add("Wages", GetType(Decimal)).Caption = "d8"
+            ds.Tables("Amounts").Rows.Add(1234.5D)
+            Dim boxes = New DivideByFields().CreateDividedDS(ds, "Amounts")
+            Assert.Equal("  123450", String.Concat(Enumerable.Range(1, 8).Select(Function(i) CStr(boxes.Rows(0)("Wages_" & i)))))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Theory>
