@@ -169,7 +169,7 @@ Public Class frmF499W2_rev11
     ''' Runs on the control's Validating event; a False from CloseForm cancels validation, which
     ''' keeps focus inside the control.
     ''' </summary>
-    Private Sub frmF499W2_rev07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF499W2_rev11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Not FormDeleted Then
             If Not CloseForm() Then
                 e.Cancel = True

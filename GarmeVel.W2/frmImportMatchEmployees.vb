@@ -58,7 +58,7 @@ Public Class frmImportMatchEmployees
         theImportID = ImportID
     End Sub
 
-    Private Sub frmImportMatchPayees_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImportMatchEmployees_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The Action column is unbound, so its cells start empty. Every row defaults to Replace
         ' once the form loads.
         For Each aRow As DataGridViewRow In PayeeInformationLayoutDataGridView.Rows

@@ -45,7 +45,7 @@ Public Class frmTransferDuplicate
     End Sub
 
 
-    Private Sub frmImportMatchPayees_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTransferDuplicate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         For Each r As DataGridViewRow In PayeeInformationLayoutDataGridView.Rows
             ' Every row defaults to Replace, so continuing without changes rewrites all listed
             ' forms.
