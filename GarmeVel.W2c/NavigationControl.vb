@@ -123,7 +123,8 @@ Public Class NavigationControl
  
     ''' <summary>
     ''' Digits-only input filters by corrected SSN prefix. Anything else matches anywhere in the
-    ''' name, with single quotes doubled for the filter syntax. For example, "123" gives
+    ''' name, with single quotes doubled and *, %, [ and ] bracketed for the filter syntax, so they
+    ''' match as typed. For example, "123" gives
     ''' "SocialSecurityNoCorr LIKE '123*'", and "O'NEIL" gives "CompleteName LIKE '*O''NEIL*'".
     ''' Empty text leaves filter as Nothing, which clears it.
     ''' </summary>
@@ -137,7 +138,7 @@ Public Class NavigationControl
             If Integer.TryParse(EmployeeSearchTextBox.Text, result) Then
                 filter = x.SocialSecurityNoCorrColumn.ColumnName & " LIKE '" & Me.EmployeeSearchTextBox.Text & "*'"
             Else
-                filter = x.CompleteNameColumn.ColumnName & " LIKE '*" & Me.EmployeeSearchTextBox.Text.Replace("'", "''") & "*'"
+                filter = x.CompleteNameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(Me.EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
             End If
         End If
         Me.TblF499R2cW2cGridViewBindingSource.Filter = filter
