@@ -211,4 +211,80 @@ Public Class JobTests
             IO.File.Delete(file)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PrintsTheTickedRowsBySocialSecurityNumberWhenNoSortIsSaved()
+        Using w As New W2cFile
+            w.AddW2c("582345678", "ORTIZ", 2000, 2500)
+            w.AddW2c("581234567", "TORRES", 1000, 1200)
+            Dim n = Nav(w)
+            For Each r As DataGridViewRow In n.FormsDataGridView.Rows
+                r.Cells(n.optSelected.Index).Value = True
+            Next
+            n.HaciendasCopyToolStripMenuItem1.PerformClick()
+            Application.DoEvents() : Threading.Thread.Sleep(200) : Application.DoEvents()
+            Dim rpt = Assert.IsType(Of rpt499R_2cW2cCopyA)(W2cFile.Field(w.Previews.Single(), "_report"))
+            Dim rows = rpt.DataSource.Tables("tblF499R2cW2c_rpt").Rows.Cast(Of DataRow)
+            Assert.Equal({"581234567", "582345678"}, rows.Select(Function(r) CStr(r("SocialSecurityNo"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchForFiledW2sTakesAnAsteriskAsTyped()
+        Using w As New W2cFile
+            w.Sql("INSERT INTO tblEmployees (EmployeeID, EntityID, SocialSecurityNo, FirstName, MiddleName, LastFather, LastMother, Address1, Address2, City, State, ZipCode) VALUES (7, 1, '581234567', 'ANA', 'M', 'RIVERA', '', 'CALLE 1', '', 'SAN JUAN', 'PR', '00901');" &
+                  "INSERT INTO tblF499R2W2 (F499R2W2ID, EntityID, F499R2W2EmployeeID, F499R2W2ControlNumber, F499R2W2DatePenStart, F499R2W2Wages, Efiled) VALUES (9, 1, 7, '000000005', '', 1000, -1);")
+            Using f As New frmEmployeeSelect(w.TaxReturn)
+                f.EmployeeSearchTextBox.Text = "ANA*RIVERA"
+                W2cFile.Run(f, "EmployeeSearchTextBox_KeyUp", f.EmployeeSearchTextBox, New KeyEventArgs(Keys.Multiply))
+                Assert.Equal(0, f.TblF499R2W2NoCorrBindingSource.Count)
+                f.EmployeeSearchTextBox.Text = "RIVERA"
+                W2cFile.Run(f, "EmployeeSearchTextBox_KeyUp", f.EmployeeSearchTextBox, New KeyEventArgs(Keys.A))
+                Assert.Equal(1, f.TblF499R2W2NoCorrBindingSource.Count)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SortSettingsOpenWithStateSaved()
+        Using w As New W2cFile
+            w.Sql("INSERT INTO tblSortSettings (TableName, FieldName, SortOrder) VALUES ('tblF499R2cW2c', 'StateCorr', 1);")
+            Dim hostType = modUtilities.MyHostType
+            modUtilities.MyHostType = modUtilities.ReturnType.PARENT
+            Try
+                Using f As New frmSettings(New PayrollTaxReturn(w.Path) With {.EntityID = 1})
+                    Assert.Equal({"State"}, f.SortSettings.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("Description"))))
+                    Assert.Equal(5, f.SortOptions.Items.Count)
+                End Using
+            Finally
+                modUtilities.MyHostType = hostType
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValidateShowsTheRetirementFundAndCodaErrors()
+        Using w As New W2cFile
+            Dim id = w.AddW2c("581234567", "TORRES", 1000, 1000)
+            w.Sql("UPDATE tblF499R2cW2c SET RetirementFundFlag = 1, RetirementFundCorr = 500, ContCODAPlansFlag = 1, ContCODAPlansCorr = 1500;")
+            Dim frm As New frmF499R2C_rev0911(w.TaxReturn, id)
+            w.Container.Controls.Add(frm)
+            Assert.False(CBool(W2cFile.Run(frm, "ValidateData")))
+            Assert.NotEqual("", frm.CEGerror.GetError(frm.RetirementFundNumericTextBox))
+            Assert.NotEqual("", frm.CEGerror.GetError(frm.ContCODAPlansNumericTextBox))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeavingTheCorrectedAct324BoxComputesItsDifference()
+        Using w As New W2cFile
+            Dim id = w.AddW2c("581234567", "TORRES", 1000, 1000)
+            w.Sql("UPDATE tblF499R2cW2c SET SalActNo324Flag = 1, SalActNo324 = 100, SalActNo324Corr = 100;")
+            Dim frm As New frmF499R2C_rev0911(w.TaxReturn, id)
+            w.Container.Controls.Add(frm)
+            frm.SalActNo324CorrNumericTextBox.Text = "400.00"
+            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.SalActNo324CorrNumericTextBox, {New System.ComponentModel.CancelEventArgs})
+            Assert.Equal(300D, frm.DsClientData.tblF499R2cW2c(0).SalActNo324Diff)
+        End Using
+    End Sub
 End Class
