@@ -156,8 +156,8 @@ Public Class NavigationControl
         Dim document As VALRENO.Utilities.PDFClass.PDFManager
         Dim folder As String
         If MyHostType = ReturnType.ANNUAL Then
-            ' Replace changes every "ANN" in the path, e.g. "C:\ANN\Tax" becomes "C:\INFO\Tax".
-            folder = MyApplicationPath.ToString.Replace("ANN", "INFO") + "\Templates"
+            ' Only the last "ANN" in the path changes, e.g. "C:\ANN\Tax" becomes "C:\INFO\Tax".
+            folder = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) + "\Templates"
         Else
             folder = MyApplicationPath.ToString + "\Templates"
         End If
@@ -265,7 +265,7 @@ Public Class NavigationControl
         Dim folder As String
 
         If MyHostType = ReturnType.ANNUAL Then
-            folder = MyApplicationPath.ToString.Replace("ANN", "INFO") + "\Templates"
+            folder = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) + "\Templates"
         Else
             folder = MyApplicationPath.ToString + "\Templates"
         End If
