@@ -30,9 +30,9 @@ Public Class Printpdf
         If My.Settings.UseWatermarkINFO = False Then watermarkINFO = ""
         Dim PDFfolder As String
         If MyHostType = ReturnType.ANNUAL Then
-            ' The annual host keeps its templates under the INFO folder. Every "ANN" in the
+            ' The annual host keeps its templates under the INFO folder. The last "ANN" in the
             ' application path is replaced, so "...\ANN" becomes "...\INFO\Templates".
-            PDFfolder = MyApplicationPath.ToString.Replace("ANN", "INFO") & "\Templates"
+            PDFfolder = ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
         Else
             PDFfolder = MyApplicationPath.ToString & "\Templates"
         End If
@@ -376,7 +376,7 @@ Public Class Printpdf
         End If
         Dim TaxYear As String = MyCurrentTaxYear
         ' TaxYear is a string compared with integer cases and converted at run time. For a year
-        ' with no case, a message is shown but the document is still returned without a template.
+        ' with no case, a message is shown and Nothing is returned.
         Select Case TaxYear
             Case 2010
                 F4805rptd.template = PDFfolder & "\F4805_Rev0710.pdf"
@@ -384,9 +384,16 @@ Public Class Printpdf
                 F4805rptd.template = PDFfolder & "\F4805_Rev0911.pdf"
             Case Else
                 MsgBox("This form is not avalilable yet.", MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
+                Return Nothing
         End Select
 
         Return F4805rptd
+    End Function
+
+    Friend Shared Function ReplaceLastANN(ByVal path As String) As String
+        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
+        If i < 0 Then Return path
+        Return path.Remove(i, 3).Insert(i, "INFO")
     End Function
 
     ''' <summary>
@@ -444,6 +451,7 @@ Public Class Printpdf
         Dim docs As New Dictionary(Of String, PDFClass.PrintDocumentInfo)
         Dim doc As PDFClass.PrintDocumentInfo = Nothing
         doc = PrintDocument(QID)
+        If doc Is Nothing Then Exit Sub
         If doc IsNot Nothing Then
             docs.Add("GARMEVEL-Withholding", doc)
         End If
