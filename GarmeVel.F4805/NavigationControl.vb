@@ -220,9 +220,9 @@ Public Class NavigationControl
         If MyHostType <> ReturnType.IEL OrElse (QuartersListView.SelectedItems.Count > 0 AndAlso QuartersListView.SelectedItems(0).Group.Name <> "FormsGroup") Then
             Dim TemplatePath As String
             If MyHostType = ReturnType.ANNUAL Then
-                ' Replace changes every "ANN" in the path, so an application path ending in "\ANN"
+                ' Only the last "ANN" in the path changes, so an application path ending in "\ANN"
                 ' yields "\INFO\Templates".
-                TemplatePath = MyApplicationPath.ToString.Replace("ANN", "INFO") & "\Templates"
+                TemplatePath = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
             Else
                 TemplatePath = MyApplicationPath.ToString & "\Templates"
             End If
