@@ -45,9 +45,9 @@ namespace GarmeVel
             string TemplatePath;
             if (modUtilities.MyHostType == modUtilities.ReturnType.ANNUAL)
             {
-                // Annual installs share the payroll templates, found by replacing "ANN" with "PAY"
-                // in the application path.
-                TemplatePath = modUtilities.MyApplicationPath.ToString().Replace("ANN", "PAY") + @"\Templates";
+                // Annual installs share the payroll templates, found by replacing the last "ANN"
+                // in the application path with "PAY".
+                TemplatePath = ReplaceLastANN(modUtilities.MyApplicationPath.ToString()) + @"\Templates";
             }
             else if (modUtilities.MyHostType == modUtilities.ReturnType.PARENT)
             {
@@ -205,6 +205,12 @@ namespace GarmeVel
             return prnDc;
         }
         #endregion Forms sections end here
+        internal static string ReplaceLastANN(string path)
+        {
+            int i = path.LastIndexOf("ANN", StringComparison.Ordinal);
+            return i < 0 ? path : path.Remove(i, 3).Insert(i, "PAY");
+        }
+
         private void setvals(GarmeVel.dsClientData.tblF499R3_rptRow row)
         {
             try
