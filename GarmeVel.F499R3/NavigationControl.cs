@@ -261,9 +261,9 @@ namespace GarmeVel
             string TemplatePath;
             if (modUtilities.MyHostType == modUtilities.ReturnType.ANNUAL)
             {
-                // The annual host reads its templates from the payroll installation. Replace swaps
-                // every "ANN" in the path, not just the folder name.
-                TemplatePath = modUtilities.MyApplicationPath.ToString().Replace("ANN", "PAY") + @"\Templates";
+                // The annual host reads its templates from the payroll installation: the last
+                // "ANN" in the path becomes "PAY".
+                TemplatePath = Printpdf.ReplaceLastANN(modUtilities.MyApplicationPath.ToString()) + @"\Templates";
             }
             else
             {
