@@ -40,6 +40,20 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DeletingTheLastSummaryOffersItsTypeAgain()
+        Using f As New F4805File
+            Dim nav = f.Nav()
+            Dim addB = CType(F4805File.Field(nav, "BToolStripMenuItem"), ToolStripMenuItem)
+            addB.PerformClick()
+            Assert.False(addB.Available)
+            SelectItem(nav, "F480.6B")
+            F4805File.Run(nav, "DeleteQuarterButton_Click", nav, EventArgs.Empty)
+            Assert.Equal({"No Forms Created"}, Items(nav))
+            Assert.True(addB.Available)
+        End Using
+    End Sub
+
     ''' <summary>Under IEL the editor shows the stored amounts; the amended flag needs a valid amended date, and none without it.</summary>
     <Fact>
     Public Sub EditsValidatesAndSavesASummary()
