@@ -98,6 +98,35 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Tax paid before on line 11 (column 3) lowers the amount due like the other lines.</summary>
+    <Fact>
+    Public Sub LineElevenPaidBeforeLowersTheAmountDue()
+        Using f As New F48030File
+            f.Sql("INSERT INTO tblF48030 (EntityID) VALUES (1);")
+            Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(frm)
+            Dim p1 = Row(frm, "tblF48030PartI")
+            Dim p2 = Row(frm, "tblF48030PartII")
+            p1("F48030_C2_L11") = 100D : p1("F48030_C3_L11") = 30D
+            p2("TaxWith01") = 100D : p2("TaxDep01") = 50D
+            F48030File.Run(frm, "ComputeForm")
+            Assert.Equal({20D, 0D}, {p2("AmountToPaid"), p2("CreditForward")}.Select(Function(x) CDec(x)))
+        End Using
+    End Sub
+
+    ''' <summary>After the host selects another entity, Add creates that entity's form.</summary>
+    <Fact>
+    Public Sub AddCreatesTheFormOfTheEntityLastSelected()
+        Using f As New F48030File
+            f.Sql("INSERT INTO tblF48030 (EntityID) VALUES (1);")
+            Dim nv = Nav(f)
+            ' The handler the host's OnEntitySelectedChanged is bound to.
+            GetType(NavigationControl).GetMethod("LoadData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(Integer)}, Nothing).Invoke(nv, New Object() {2})
+            F48030File.Run(nv, "AddQuarterButton_Click", nv, EventArgs.Empty)
+            Assert.Equal(1L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF48030 WHERE EntityID = 2")))
+        End Using
+    End Sub
+
     ''' <summary>An editor for an entity with no 480.30 row opens and closes.</summary>
     <Fact>
     Public Sub OpensAndClosesWithNoForm()
