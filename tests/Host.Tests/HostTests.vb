@@ -131,6 +131,25 @@ Public Class HostTests
         Assert.True(File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "Manuals", "Manual_ESP.pdf")))
     End Sub
 
+    <Fact>
+    Public Sub WizardSaysWhyAStateWithADigitIsRefused()
+        Dim info As New dsEntityInfo.tblBasicInfoDataTable
+        Dim row As dsEntityInfo.tblBasicInfoRow = info.NewtblBasicInfoRow
+        row.EntityID = 1
+        row.CompanyName = "EMPRESAS EJEMPLO INC"
+        row.CompanyIDNumber = "660000001"
+        row.AccessCode = "12345"
+        info.Rows.Add(row)
+        modUtilities.AppInfo.Language = modUtilities.EngLang
+        Using window As New Form, wizard As New ctrlBasicInfoNew(info)
+            window.Controls.Add(wizard)
+            window.Show()
+            wizard.CompanyState.Text = "P1"
+            Assert.False(wizard.ValidInformation())
+            Assert.Equal("Please enter a valid state.", wizard.VALRENOError.GetError(wizard.CompanyState))
+        End Using
+    End Sub
+
     Private Function TryOpen(ByVal ein As String, ByVal pin As String) As DialogResult
         Using login As New frmLogin_Open
             login.Show()
