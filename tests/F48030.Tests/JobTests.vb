@@ -279,6 +279,33 @@ Public Class JobTests
         End Try
     End Sub
 
+    ''' <summary>A preparer file that can't be read is reported, and the form still prints with the selected specialist.</summary>
+    <Fact>
+    Public Sub ReportsAnUnreadablePreparerFileAndStillPrints()
+        Dim dir = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "f48030set_" & Guid.NewGuid().ToString("N"))).FullName
+        Dim setFile As String = Nothing, before As Byte() = Nothing
+        Try
+            Using f As New F48030File
+                f.Sql("UPDATE tblBasicInfo SET CompanyMuninID = 65; INSERT INTO tblF48030 (EntityID) VALUES (1); INSERT INTO tblSelectedSpecialist (SpecialistFullName, SpecialistSocialSecurity) VALUES ('ANA RIVERA', '123456789');")
+                IO.File.WriteAllText(IO.Path.Combine(dir, "preparer.set"), "not xml")
+                setFile = ETSettingsType.SettingsFileMethods.GetSettingsPath("2011", ETSettingsType.SettingsFileMethods.ProductType.Informative)
+                If IO.File.Exists(setFile) Then before = IO.File.ReadAllBytes(setFile)
+                Dim info As New ETSettingsType.InformativeSettingsFile
+                info.Load("2011")
+                info.SettingsInfo.PreparerInformation.PrintPrerarerInfo = True
+                info.SettingsInfo.PreparerInformation.PreparerInfoLocation = IO.Path.Combine(dir, "preparer.set")
+                Assert.True(info.Save())
+                Dim doc = CType(F48030File.Run(New Printpdf(f.TaxReturn), "PrintDocument", 1), VALRENO.Utilities.PDFClass.PrintDocumentInfo)
+                Assert.NotNull(doc)
+                Assert.Equal("ANA RIVERA", doc.parameters.LastOrDefault(Function(p) p.Key = "PrepName").Value)
+                Assert.Contains(f.Messages, Function(m) m.Contains("XML"))
+            End Using
+        Finally
+            If before IsNot Nothing Then IO.File.WriteAllBytes(setFile, before) Else If setFile IsNot Nothing Then IO.File.Delete(setFile)
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ''' <summary>An edit still in its box when the host closes the window asks to be saved and is saved.</summary>
     <Fact>
     Public Sub SavesAnEditWhenTheHostCloses()
