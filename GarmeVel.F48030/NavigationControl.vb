@@ -291,7 +291,6 @@ Public Partial Class NavigationControl
 
     Public Sub PrintReport(ByVal ReportPage As Integer)
 
-        Dim RptName As String = "480.30"
         Dim pd As New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
         Try
         Dim PrintTax As New Printpdf(Me.TaxReturn)
@@ -300,7 +299,6 @@ Public Partial Class NavigationControl
         ' The report set is only partly filled, so constraint checks are turned off before rows
         ' are copied in.
         reportDS.EnforceConstraints = False
-        Dim ctr As Integer = 0
         pd.IncreaseProgress()
         Dim RptTbl As New dsClientDataTableAdapters.tblRptF48030TableAdapter
         RptTbl.Connection = Connection

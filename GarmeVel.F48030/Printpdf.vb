@@ -146,7 +146,6 @@ Public Class Printpdf
         Next
 
         ' Grab Preparer Info from file
-        Dim preparerFile As dsPreparerFile = New dsPreparerFile
         ' Declared as Object, so the members below are bound late and a wrong member name fails
         ' only at run time.
         Dim Settings As Object = New ETSettingsType.InformativeSettingsFile
