@@ -814,6 +814,7 @@ Public Class frmF4807C
 
 
     Public Function CloseForm() As Boolean
+        If FormDeleted Then Return True
         ' This assumes the dataset holds at least one form row. Rows(0) is the row both
         ' constructors create or load.
         Dim currView As DataRowView = CType(Me.TblF4807CBindingSource.Current, DataRowView)
