@@ -127,6 +127,8 @@ Public Class frmF4807Dc
             ' LoadData, so saving other fields does not raise it.
             If SocialSecurityNoMaskedTextBox.Text <> OriginalSocialSecurity Or NameTextBox.Text <> OriginalName Then
                 RaiseEvent OnSaveData()
+                OriginalSocialSecurity = SocialSecurityNoMaskedTextBox.Text
+                OriginalName = NameTextBox.Text
             End If
         End If
     End Sub
@@ -137,6 +139,8 @@ Public Class frmF4807Dc
             MsgBox(GetTextLanguage("Changes saved succesfully!", "Almacenado o Guardado exitosamente."), MsgBoxStyle.Information, My.Settings.MsgBoxTitle)
             If SocialSecurityNoMaskedTextBox.Text <> OriginalSocialSecurity Or NameTextBox.Text <> OriginalName Then
                 RaiseEvent OnSaveData()
+                OriginalSocialSecurity = SocialSecurityNoMaskedTextBox.Text
+                OriginalName = NameTextBox.Text
             End If
 
             Dim thePrintpdf As New Printpdf
@@ -171,6 +175,7 @@ Public Class frmF4807Dc
 
     Public Sub ReloadData(ByVal F4807DID As Integer)
         theF4807DID = F4807DID
+        FormDeleted = False
         LoadData()
     End Sub
 
@@ -416,6 +421,7 @@ Public Class frmF4807Dc
     End Function
 
     Public Function CloseForm() As Boolean
+        If FormDeleted Then Return True
         Dim theRowView As DataRowView = tblF4807DcBindingSource.Current
         Dim Answer As MsgBoxResult
 
@@ -432,6 +438,8 @@ Public Class frmF4807Dc
                     Else
                         If SocialSecurityNoMaskedTextBox.Text <> OriginalSocialSecurity Or NameTextBox.Text <> OriginalName Then
                             RaiseEvent OnSaveData()
+                            OriginalSocialSecurity = SocialSecurityNoMaskedTextBox.Text
+                            OriginalName = NameTextBox.Text
                         End If
                     End If
                 Case MsgBoxResult.No
