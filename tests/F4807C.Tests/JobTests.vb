@@ -157,6 +157,21 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A form edited and then deleted is gone, with no offer to save it.</summary>
+    <Fact>
+    Public Sub Delete_WithEditsIsNotSaved()
+        Using f As New F4807CFile
+            Using frm As New frmF4807C(f.TaxReturn, f.AddForm("581234567"))
+                f.Container.Controls.Add(frm)
+                frm.Paid13NumericTextBox.Value = 2000D
+                frm.Paid13NumericTextBox.DataBindings("Text").WriteValue() ' the edit still pending on the row
+                Click(frm, "btnDelete_Click")
+                Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C")))
+                Assert.DoesNotContain(f.Messages, Function(m) m.Contains("guardar los cambios") OrElse m.Contains("save changes"))
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ExportToExcel_WritesTheFormsOnTheLayout()
         Using f As New F4807CFile
@@ -398,6 +413,52 @@ Public Class ListJobTests
             Click(nav, "ResetControlNumbersToolStripMenuItem_Click")
             Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807C WHERE ControlNo <> ''")))
             Assert.Equal("100", f.Scalar("SELECT ControlMax FROM tblControlNumbers"))
+        End Using
+    End Sub
+
+    ''' <summary>Renumbering the filed forms when the range holds exactly as many numbers as forms: its last number is used.</summary>
+    <Fact>
+    Public Sub ControlNumbers_ReassignUsesTheLastNumberOfTheRange()
+        Using f As New F4807CFile
+            f.AddForm("581234567", "ANA", filed:=-1)
+            f.AddForm("581234568", "BETO", filed:=-1)
+            f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '000000100', '000000101', '000000100', 1);")
+            Assert.True(New ControlNumbers(f.TaxReturn).ReAssignControlNumbers("480.7C"))
+            Assert.Equal("000000100,000000101|000000102", f.Scalar("SELECT (SELECT GROUP_CONCAT(ControlNo) FROM (SELECT ControlNo FROM tblF4807C ORDER BY ControlNo)) || '|' || (SELECT ControlMax FROM tblControlNumbers)"))
+        End Using
+    End Sub
+
+    ''' <summary>A correction on file for a filed original; returns its ID.</summary>
+    Private Shared Function AddCorrection(ByVal f As F4807CFile, ByVal ssn As String) As Integer
+        Dim id = f.AddForm(ssn, filed:=-1)
+        f.Sql("INSERT INTO tblF4807Cc (F4807CID, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, TypeOfBusiness, optFormDist, optPlan, DistributionCode, Paid1, Paid4, Paid13) " &
+              "SELECT F4807CID, PayeeID, 'JUAN DEL PUEBLO', '" & ssn & "', 'CALLE LUNA 1', 'SAN JUAN', 'PR', '00901', 1, 1, 2, 'A', 1000, 200, 1000 FROM tblF4807C WHERE F4807CID = " & id & ";")
+        Return CInt(f.Scalar("SELECT MAX(F4807CcID) FROM tblF4807Cc"))
+    End Function
+
+    ''' <summary>A correction's payee number made of consecutive digits is refused, as on the original.</summary>
+    <Fact>
+    Public Sub Correction_ConsecutiveSSNIsRefused()
+        Using f As New F4807CFile
+            Using corr As New frmF4807Cc(f.TaxReturn, AddCorrection(f, "123456789"))
+                f.Container.Controls.Add(corr)
+                Assert.False(CBool(corr.GetType().GetMethod("SaveData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(corr, Nothing)))
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>A correction edited and then deleted is gone, with no offer to save it.</summary>
+    <Fact>
+    Public Sub Correction_DeletedWithEditsIsNotSaved()
+        Using f As New F4807CFile
+            Using corr As New frmF4807Cc(f.TaxReturn, AddCorrection(f, "581234567"))
+                f.Container.Controls.Add(corr)
+                corr.NameTextBox.Text = "JUANA DEL PUEBLO"
+                corr.NameTextBox.DataBindings("Text").WriteValue() ' the edit still pending on the row
+                Click(corr, "btnDelete_Click")
+                Assert.Equal(0L, CLng(f.Scalar("SELECT COUNT(*) FROM tblF4807Cc")))
+                Assert.DoesNotContain(f.Messages, Function(m) m.Contains("guardar los cambios") OrElse m.Contains("save changes"))
+            End Using
         End Using
     End Sub
 
