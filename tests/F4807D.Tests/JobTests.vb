@@ -103,6 +103,35 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The payor's type of business (a C corporation) is written alike in the 480.7D records and the 480.5 summary.</summary>
+    <Fact>
+    Public Sub RecordsAndSummaryGiveTheSameTypeOfBusiness()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1200.5D, 30.25D)
+            f.Sql("INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7D', '000000100', '000000199', '000000100', 1);")
+            Dim t7d As String = Nothing, t5 As String = Nothing
+            Assert.True(New ElectronicFiling(f.TaxReturn).CreateDiskIEL(t7d, t5))
+            Assert.Equal("C", t5.Substring(198, 1))
+            Assert.Equal("660123456C", t7d.Substring(166, 10))
+        End Using
+    End Sub
+
+    ''' <summary>A form edited and then deleted is gone, with no offer to save it.</summary>
+    <Fact>
+    Public Sub FormDeletedWithEditsIsNotSaved()
+        Using f As New F4807DFile
+            Dim id = f.AddForm("584123456", "JUAN DEL PUEBLO", 1200.5D, 30.25D)
+            Using frm As New frmF4807D(f.TaxReturn, id)
+                f.Container.Controls.Add(frm)
+                Application.DoEvents()
+                Type(frm, New Dictionary(Of String, String) From {{"Line02TotNumericTextBox", "99"}})
+                CType(F4807DFile.Field(frm, "btnDelete"), Button).PerformClick()
+                Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4807D")))
+                Assert.DoesNotContain(f.Messages, Function(m) m.Contains("guardar los cambios") OrElse m.Contains("save changes"))
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>Import: a valid row makes its payee and form, a row with a bad SSN goes to the error
     ''' report; a second import of the same SSN reuses the payee. The batch is logged and deletable.</summary>
     <Fact>
