@@ -364,7 +364,7 @@ Partial Public Class NavigationControl
         Me.LoadData()
     End Sub
 
-    Private Sub SettingsToolStripButton_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripButton.Click
+    Private Sub SettingsToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripButton.Click
         Dim settings As New frmSettings(Me.TaxReturn)
         settings.ShowDialog()
     End Sub

@@ -245,7 +245,7 @@ Public Class frmF4807C
     ''' Runs when the control loses validation focus, not on a window close. Cancelling keeps focus
     ''' here while CloseForm reports unsaved work that the user chose not to discard.
     ''' </summary>
-    Private Sub frmF4807C_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4807C_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If CloseForm() = False Then
             e.Cancel = True
         End If

@@ -118,10 +118,10 @@ Public Class frmF4807Cc
     End Sub
 
     ''' <summary>
-    ''' This handles Validating, not closing. Cancelling keeps focus on the screen whenever
+    ''' Cancelling keeps focus on the screen whenever
     ''' CloseForm returns False.
     ''' </summary>
-    Private Sub frmF4807cc_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4807Cc_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Not CloseForm() Then
             e.Cancel = True
         End If
