@@ -581,7 +581,7 @@ Partial Public Class NavigationControl
     End Sub
 
 #End Region
-    Private Sub SettingsToolStripButton_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsToolStripButton.Click
+    Private Sub SettingsToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsToolStripButton.Click
         'Create new Settings Form
         Dim frm As New frmSettings(TaxReturn)
         frm.ShowDialog()

@@ -93,10 +93,10 @@ Public Class frmF4807Dc
     End Sub
 
     ''' <summary>
-    ''' Bound to Validating despite its name. Setting e.Cancel keeps focus on this panel while
+    ''' Setting e.Cancel keeps focus on this panel while
     ''' CloseForm reports unsaved changes that were not resolved.
     ''' </summary>
-    Private Sub frmF4807Dc_v07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF4807Dc_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If CloseForm() = False Then
             e.Cancel = True
         End If
