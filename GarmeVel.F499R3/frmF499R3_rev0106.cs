@@ -21,7 +21,7 @@ namespace GarmeVel
         {
             // The closing check is hooked to Validating, so leaving the control can raise the save
             // prompt, and answering Cancel keeps focus here.
-            this.Validating += frmF499R3_rev0106_FormClosing;
+            this.Validating += frmF499R3_rev0106_Validating;
             InitializeComponent();
             TaxReturn = theTaxReturn;
             if (GarmeVel.modUtilities.MyHostType == modUtilities.ReturnType.ANNUAL)
@@ -81,7 +81,7 @@ namespace GarmeVel
             }
         }
 
-        private void frmF499R3_rev0106_FormClosing(object sender, CancelEventArgs e)
+        private void frmF499R3_rev0106_Validating(object sender, CancelEventArgs e)
         {
             if (this.CloseForm() == false) 
             {
