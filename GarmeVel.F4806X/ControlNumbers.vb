@@ -256,7 +256,7 @@ Public Class ControlNumbers
         iLastControlNumber = 0
         oProgressBar.IncreaseProgress()
         For Each oCNRow In ds.tblControlNumbers.Rows
-            iLastControlNumber = CLng(oCNRow.ControlTo - oCNRow.ControlMax)
+            iLastControlNumber += CLng(oCNRow.ControlTo - oCNRow.ControlMax + 1)
         Next
         oProgressBar.IncreaseProgress()
         If iLastControlNumber = 0 Then
@@ -361,7 +361,7 @@ Public Class ControlNumbers
 
             iAssignedCN = 0
             For Each oCNRow In ds.tblControlNumbers.Rows
-                iCNRange = CLng(oCNRow.ControlTo - oCNRow.ControlMax)
+                iCNRange = CLng(oCNRow.ControlTo - oCNRow.ControlMax + 1)
                 iAssignedCN += iCNRange
             Next
             ' Returns False with no message when there are no e-filed forms, while
@@ -381,7 +381,7 @@ Public Class ControlNumbers
             oProgressBar.IncreaseProgress()
 
             For Each oCNRangeRow In ds.tblControlNumbers.Rows
-                iCNTotalRange = CLng(oCNRangeRow.ControlTo - oCNRangeRow.ControlMax)
+                iCNTotalRange = CLng(oCNRangeRow.ControlTo - oCNRangeRow.ControlMax + 1)
                 iRowCounterForCN = 0
                 For ixCounter = 0 To iCNTotalRange - 1
                     iRowCounterForCN += 1
