@@ -75,9 +75,9 @@ Public Class Printpdf
 
         Dim Path As String
         If MyHostType = ReturnType.ANNUAL Then
-            ' Replace changes every "ANN" in the path. For example, C:\App\ANN becomes
+            ' Only the last "ANN" in the path changes. For example, C:\App\ANN becomes
             ' C:\App\INFO\Templates.
-            Path = MyApplicationPath.ToString.Replace("ANN", "INFO") + "\Templates" 'Application folder ...
+            Path = ReplaceLastANN(MyApplicationPath.ToString) + "\Templates" 'Application folder ...
         ElseIf MyHostType = ReturnType.PARENT Then
             Path = MyApplicationPath.ToString + "\Templates"
         Else
@@ -325,6 +325,12 @@ Public Class Printpdf
 
     End Function
 
+    Friend Shared Function ReplaceLastANN(ByVal path As String) As String
+        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
+        If i < 0 Then Return path
+        Return path.Remove(i, 3).Insert(i, "INFO")
+    End Function
+
     Private Sub setvals(ByVal row As GarmeVel.dsClientData.tblRptF48030Row)
         Try
             row.CompanyPostalAddress1 = row.CompanyPostalAddress1 & " " & row.CompanyPostalAddress2
@@ -347,9 +353,9 @@ Public Class Printpdf
         Dim doc As VALRENO.Utilities.PDFClass.PrintDocumentInfo = Nothing
 
         doc = PrintDocument(QID)
+        ' When PrintDocument returns Nothing, there is no template for the year: nothing is done.
+        If doc Is Nothing Then Exit Sub
         If doc IsNot Nothing Then
-            ' When PrintDocument returns Nothing, no document is added, but the chosen action
-            ' below still runs.
             _PrintDocumentCollection.Add("GARMEVEL-Withholding", doc)
 
 
