@@ -22,8 +22,8 @@ Partial Public Class NavigationControl
             If MyHostType = ReturnType.IEL Then
                 templatePath = MyHost3.ApplicationPath.ToString & "\Templates"
             Else
-                ' ANNUAL reads templates from the path with "ANN" replaced by "PAY".
-                templatePath = MyHost1.ApplicationPath.ToString.Replace("ANN", "PAY") & "\Templates"
+                ' ANNUAL reads templates from the path with its last "ANN" replaced by "PAY".
+                templatePath = ReplaceLastANNWithPAY(MyHost1.ApplicationPath.ToString) & "\Templates"
             End If
         End If
 
@@ -533,8 +533,9 @@ Partial Public Class NavigationControl
 
         If Me.EmployeeSearchTextBox.TextLength > 0 Then
             Dim result As Integer
-            ' Single quotes are doubled so the text stays inside the filter's string literals.
-            Dim searchText As String = Me.EmployeeSearchTextBox.Text.Replace("'", "''")
+            ' Single quotes are doubled so the text stays inside the filter's string literals, and
+            ' *, %, [ and ] are bracketed so they match as typed.
+            Dim searchText As String = System.Text.RegularExpressions.Regex.Replace(Me.EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]")
             ' Numeric text matches SSNs by prefix and employee numbers anywhere. For "123" the
             ' filter is "SocialSecurityNo LIKE '123*' OR EmployeeNumber LIKE '*123*'". Digit
             ' strings above 2,147,483,647 fail Integer.TryParse and go to the name search.
@@ -556,4 +557,10 @@ Partial Public Class NavigationControl
         ' A Nothing filter, from an empty box, shows every row again.
         Me.TblF499R2W2GridViewBindingSource.Filter = filter
     End Sub
+
+    Friend Shared Function ReplaceLastANNWithPAY(ByVal path As String) As String
+        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
+        If i < 0 Then Return path
+        Return path.Remove(i, 3).Insert(i, "PAY")
+    End Function
 End Class
