@@ -107,10 +107,10 @@ Partial Public Class NavigationControl
         Dim outDataFile As String = "ExportF499R2W2Hac.xls"
         Dim WorksheetName As String = "ExportF499R2W2Hac"
         Try
-            ' For ANNUAL hosts the template comes from the sibling folder. Every "ANN" in the path
+            ' For ANNUAL hosts the template comes from the sibling folder. The last "ANN" in the path
             ' becomes "PAY", e.g. "C:\App\ANN" becomes "C:\App\PAY".
             If MyHostType = ReturnType.ANNUAL Then
-                System.IO.File.Copy(MyApplicationPath.Replace("ANN", "PAY") & "\" & outDataFile, SaveTo, True)
+                System.IO.File.Copy(ReplaceLastANNWithPAY(MyApplicationPath) & "\" & outDataFile, SaveTo, True)
             ElseIf MyHostType = ReturnType.IEL Then
             Else
                 System.IO.File.Copy(MyApplicationPath & "\" & outDataFile, SaveTo, True)
