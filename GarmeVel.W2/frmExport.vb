@@ -77,12 +77,13 @@ Public Class frmExport
 
                 If (txtLike.Text.Length > 0) Then
                     If (RowFilter.Length > 0) Then
-                        ' Doubling single quotes keeps input such as O'Neil inside the literal.
+                        ' Doubling single quotes keeps input such as O'Neil inside the literal, and
+                        ' bracketing *, %, [ and ] makes them match as typed.
                         ' The * on both sides matches the text anywhere, so 12 matches both 0120
                         ' and 5512.
-                        RowFilter &= " AND EmployeeNumber LIKE '*" & txtLike.Text.Replace("'", "''") & "*'"
+                        RowFilter &= " AND EmployeeNumber LIKE '*" & System.Text.RegularExpressions.Regex.Replace(txtLike.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
                     Else
-                        RowFilter &= "EmployeeNumber LIKE '*" & txtLike.Text.Replace("'", "''") & "*'"
+                        RowFilter &= "EmployeeNumber LIKE '*" & System.Text.RegularExpressions.Regex.Replace(txtLike.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
                     End If
                 End If
 
@@ -154,9 +155,9 @@ Public Class frmExport
         Dim ExcelSheet As String = "ExportF499R2W2"
         Try
             If (MyHostType = ReturnType.ANNUAL) Then
-                ' The annual host takes the template from the payroll directory. Every "ANN" in
+                ' The annual host takes the template from the payroll directory. The last "ANN" in
                 ' the path becomes "PAY", so C:\Apps\ANN turns into C:\Apps\PAY.
-                File.Copy(MyApplicationPath().Replace("ANN", "PAY") & "\" & SourceTemplate, SaveTo, True)
+                File.Copy(NavigationControl.ReplaceLastANNWithPAY(MyApplicationPath()) & "\" & SourceTemplate, SaveTo, True)
             Else
                 File.Copy(MyApplicationPath() & "\" & SourceTemplate, SaveTo, True)
             End If
@@ -237,7 +238,7 @@ Public Class frmExport
         Dim ExcelSheet As String = "ExportF499R2W2"
         Try
             If (MyHostType = ReturnType.ANNUAL) Then
-                File.Copy(MyApplicationPath().Replace("ANN", "PAY") & "\" & SourceTemplate, SaveTo, True)
+                File.Copy(NavigationControl.ReplaceLastANNWithPAY(MyApplicationPath()) & "\" & SourceTemplate, SaveTo, True)
             Else
                 File.Copy(MyApplicationPath() & "\" & SourceTemplate, SaveTo, True)
             End If
