@@ -36,6 +36,21 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ListSearchTakesAnAsteriskAsTyped()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000)
+            w.AddW2("582345678", "ORTIZ", 2000)
+            Dim n = Nav(w)
+            n.EmployeeSearchTextBox.Text = "ORTIZ*RIVERA"
+            Run(n, "EmployeeSearchTextBox_KeyUp", n.EmployeeSearchTextBox, New KeyEventArgs(Keys.Multiply))
+            Assert.Equal(0, n.TblF499R2W2GridViewBindingSource.Count)
+            n.EmployeeSearchTextBox.Text = "ORTIZ"
+            Run(n, "EmployeeSearchTextBox_KeyUp", n.EmployeeSearchTextBox, New KeyEventArgs(Keys.Z))
+            Assert.Equal(1, n.TblF499R2W2GridViewBindingSource.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NewW2OpensByItselfValidatesAndSaves()
         Using w As New W2File
             Nav(w)
