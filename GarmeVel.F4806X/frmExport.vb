@@ -217,9 +217,9 @@ Public Class frmExport
         Try
 
             If MyHostType = ReturnType.ANNUAL Then
-                ' In the annual host the template comes from the folder found by replacing every
-                ' "ANN" in ApplicationPath with "INFO".
-                File.Copy(ApplicationPath.Replace("ANN", "INFO") & "\" & templateFiles, SaveTo, True)
+                ' In the annual host the template comes from the folder found by replacing the
+                ' last "ANN" in ApplicationPath with "INFO".
+                File.Copy(NavigationControl.ReplaceLastANN(ApplicationPath) & "\" & templateFiles, SaveTo, True)
             Else
                 ' Overwrite is True so an existing file is replaced by a fresh template.
                 File.Copy(ApplicationPath & "\" & templateFiles, SaveTo, True)
