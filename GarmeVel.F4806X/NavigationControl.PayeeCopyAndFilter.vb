@@ -95,14 +95,19 @@ Partial Public Class NavigationControl
             Try
                 ' The sorted view is written to a temporary file and read back into the cleared
                 ' table, so the report receives the rows in sort order. If the write fails the
-                ' table keeps its rows as they are; the read and the delete ignore their errors.
-                objview.ToTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
+                ' table keeps its rows as they are; if the read fails the sorted rows are taken
+                ' from the in-memory copy. The delete ignores its errors.
+                Dim sortedTable As DataTable = objview.ToTable
+                sortedTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
 
             objds.tblF4806X_rpt.Clear()
             Try
                 objds.tblF4806X_rpt.ReadXml(ApplicationDataPath & "\tmpxml.xml")
             Catch
-
+                objds.tblF4806X_rpt.Clear()
+                For Each sortedRow As DataRow In sortedTable.Rows
+                    objds.tblF4806X_rpt.ImportRow(sortedRow)
+                Next
             End Try
             Catch
 
