@@ -92,14 +92,20 @@ Partial Public Class NavigationControl
             Try
                 ' The sorted view is written out and read back so the table's own rows sit in the
                 ' saved sort order, which the report reads. If the write fails the table keeps its
-                ' rows as they are; the delete below swallows its own error.
-                dvwTemp.ToTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
+                ' rows as they are; if the read fails the sorted rows are taken from the in-memory
+                ' copy. The delete below swallows its own error.
+                Dim sortedTable As DataTable = dvwTemp.ToTable
+                sortedTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
             ' Clear only after ToTable has copied the sorted rows, since the view reads from this
             ' same table.
             dsTemp.Tables("tblF4806X_rpt").Clear()
             Try
                 dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
             Catch
+                dsTemp.Tables("tblF4806X_rpt").Clear()
+                For Each sortedRow As DataRow In sortedTable.Rows
+                    dsTemp.Tables("tblF4806X_rpt").ImportRow(sortedRow)
+                Next
             End Try
             Catch
             End Try
@@ -187,11 +193,16 @@ Partial Public Class NavigationControl
             End If
 
             Try
-                dvwTemp.ToTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
+                Dim sortedTable As DataTable = dvwTemp.ToTable
+                sortedTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
             dsTemp.Tables("tblF4806X_rpt").Clear()
             Try
                 dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
             Catch
+                dsTemp.Tables("tblF4806X_rpt").Clear()
+                For Each sortedRow As DataRow In sortedTable.Rows
+                    dsTemp.Tables("tblF4806X_rpt").ImportRow(sortedRow)
+                Next
             End Try
             Catch
             End Try
