@@ -133,7 +133,7 @@ Partial Public Class frm48030_rev0907
 
 #Region "Form Functions"
 
-    Private Sub frmF48030_rev0907_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frm48030_rev0907_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
 
         ' Validating is cancelled when the user picks Cancel or the save fails, which keeps focus
         ' inside this panel.

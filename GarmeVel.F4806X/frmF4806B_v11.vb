@@ -185,7 +185,7 @@ Public Class frmF4806B_v11
 #End Region
 #Region "User Control Close"
     ''' <summary>
-    ''' Despite its name, this handles Validating. Cancelling keeps focus on the control when the
+    ''' Handles Validating. Cancelling keeps focus on the control when the
     ''' user cancels the prompt or the save fails.
     ''' </summary>
     Private Sub frmF4806B_v11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Validating

@@ -102,7 +102,7 @@ Partial Public Class frmF499R2C_rev0911
     End Sub
 
 
-    Private Sub frmF499R2cW2c_rev07_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub frmF499R2C_rev0911_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         ' A deleted form skips the close prompt, so removing it doesn't ask to save a record that
         ' no longer exists.
         If FormDeleted Then Exit Sub
