@@ -583,6 +583,7 @@ Partial Public Class NavigationControl
         ' The progress maximum is 5 fixed steps plus one per grid row. With 3 rows it is 8.
         pb.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         pb.Show()
+        Try
 
         Dim PrintDoc As New Printpdf
         Dim dsPrint As New dsClientData
@@ -656,13 +657,14 @@ Partial Public Class NavigationControl
 
             ' Rows are sorted by passing them through a file. The sorted copy from ToTable is
             ' written out, then read back into the cleared print table, so PrintDup receives the
-            ' rows in sort order. All errors are swallowed: if the write fails, the table stays
-            ' empty after Clear and nothing is printed.
+            ' rows in sort order. A write or read failure is reported and printing stops; a failed
+            ' delete is ignored.
             Dim tmpFile As String = MyApplicationDataPath & "\tmpxml.xml"
             Try
                 tView.ToTable().WriteXml(tmpFile)
             Catch ex As Exception
-                ' Ignore errors
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             dsPrint.tblRptF4807C.Clear()
@@ -670,6 +672,8 @@ Partial Public Class NavigationControl
             Try
                 dsPrint.tblRptF4807C.ReadXml(tmpFile)
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             Try
@@ -686,12 +690,14 @@ Partial Public Class NavigationControl
 
             PrintDoc.PrintDup(dsPrint, bCorrections)
             pb.IncreaseProgress()
-            pb.Close()
         Else
             pb.Close()
             ' Outside IEL, ENGLanguage is False, so the Spanish text is shown.
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma para impresión."), MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
         End If
+        Finally
+            pb.Close()
+        End Try
 
 
     End Sub
@@ -888,7 +894,7 @@ Partial Public Class NavigationControl
             sfilter &= " AND "
             Dim numVal As Integer
             ' Single quotes are doubled for the filter expression. For example, O'NEIL becomes
-            ' Name LIKE '*O''NEIL*'.
+            ' Name LIKE '*O''NEIL*'. In a name, *, %, [ and ] are bracketed so they match as typed.
             Dim searchText As String = Me.EmployeeSearchTextBox.Text.Replace("'", "''")
             ' Text that parses as an Int32 is matched as a Social Security prefix: "123" gives
             ' SocialSecurityNo LIKE '123*'. Text with a dash, or digits beyond Int32 range such as
@@ -896,7 +902,7 @@ Partial Public Class NavigationControl
             If Integer.TryParse(Me.EmployeeSearchTextBox.Text, numVal) = True Then
                 sfilter &= dtF4807CGridView.SocialSecurityNoColumn.ColumnName & " LIKE '" & searchText & "*'"
             Else
-                sfilter &= dtF4807CGridView.NameColumn.ColumnName & " LIKE '*" & searchText & "*'"
+                sfilter &= dtF4807CGridView.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(searchText, "[*%\[\]]", "[$0]") & "*'"
             End If
         End If
 
@@ -933,6 +939,7 @@ Partial Public Class NavigationControl
         Dim pb As New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
         pb.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         pb.Show()
+        Try
 
         Dim PrintDoc As New Printpdf
         Dim dsPrint As New dsClientData
@@ -1005,6 +1012,8 @@ Partial Public Class NavigationControl
             Try
                 tView.ToTable().WriteXml(MyApplicationDataPath & "\tmpxml.xml")
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             dsPrint.tblRptF4807C.Clear()
@@ -1012,6 +1021,8 @@ Partial Public Class NavigationControl
             Try
                 dsPrint.tblRptF4807C.ReadXml(MyApplicationDataPath & "\tmpxml.xml")
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             Try
@@ -1027,11 +1038,13 @@ Partial Public Class NavigationControl
 
             PrintDoc.Print(dsPrint, bCorrections)
             pb.IncreaseProgress()
-            pb.Close()
         Else
             pb.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma para impresion"), MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
         End If
+        Finally
+            pb.Close()
+        End Try
 
     End Sub
 
@@ -1292,6 +1305,7 @@ Partial Public Class NavigationControl
         pb = New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
         pb.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         pb.Show()
+        Try
 
         Dim PrintDoc As New Printpdf
         Dim dsPrint As New dsClientData
@@ -1358,7 +1372,8 @@ Partial Public Class NavigationControl
             Try
                 tView.ToTable().WriteXml(tmpFile)
             Catch ex As Exception
-                ' Ignore errors
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             dsPrint.tblRptF4807C.Clear()
@@ -1366,6 +1381,8 @@ Partial Public Class NavigationControl
             Try
                 dsPrint.tblRptF4807C.ReadXml(tmpFile)
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             Try
@@ -1381,11 +1398,13 @@ Partial Public Class NavigationControl
 
             PrintDoc.PrintOrig(dsPrint, bCorrections)
             pb.IncreaseProgress()
-            pb.Close()
         Else
             pb.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma para impresión."), MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
         End If
+        Finally
+            pb.Close()
+        End Try
     End Sub
 
 End Class
