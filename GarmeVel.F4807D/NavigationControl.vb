@@ -757,6 +757,7 @@ Partial Public Class NavigationControl
         Dim ProgDialog As New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
         ProgDialog.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         ProgDialog.Show()
+        Try
 
         Dim PrintDoc As New Printpdf
         Dim printDs As New dsClientData
@@ -819,18 +820,22 @@ Partial Public Class NavigationControl
             End If
 
             ' The sorted copy is written to XML and read back into the cleared table, so the
-            ' printed rows come out in the sort order. Each of the three steps swallows its own
-            ' errors.
+            ' printed rows come out in the sort order. A write or read failure is reported and
+            ' printing stops; a failed delete is ignored.
             Dim temporalFileName As String = MyApplicationDataPath & "\tmpxml.xml"
             Try
                 dv.ToTable().WriteXml(temporalFileName)
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             printDs.tblRptF4807D.Clear()
             Try
                 printDs.tblRptF4807D.ReadXml(temporalFileName)
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
             Try
                 File.Delete(temporalFileName)
@@ -842,11 +847,13 @@ Partial Public Class NavigationControl
             adp2.Fill(printDs.tblBasicInfo, EntityID)
             PrintDoc.PrintDup(printDs, False)
             ProgDialog.IncreaseProgress()
-            ProgDialog.Close()
         Else
             ProgDialog.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma para impresión."), MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
         End If
+        Finally
+            ProgDialog.Close()
+        End Try
     End Sub
 
 #End Region
@@ -1013,9 +1020,9 @@ Partial Public Class NavigationControl
                 filter += dt.SocialSecurityNoColumn.ColumnName & " LIKE '" & EmployeeSearchTextBox.Text & "*'"
             Else
                 ' Name search matches anywhere in the name, and single quotes are doubled so they
-                ' stay inside the filter literal. The numeric branch needs no escaping because
-                ' parsed text holds no quotes.
-                filter += dt.NameColumn.ColumnName & " LIKE '*" & EmployeeSearchTextBox.Text.Replace("'", "''") & "*'"
+                ' stay inside the filter literal; *, %, [ and ] are bracketed to match as typed. The
+                ' numeric branch needs no escaping because parsed text holds no quotes.
+                filter += dt.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
             End If
 
         End If
@@ -1041,6 +1048,7 @@ Partial Public Class NavigationControl
         Dim ProgDialog As New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
         ProgDialog.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         ProgDialog.Show()
+        Try
 
         Dim PrintDoc As New Printpdf
         Dim printDs As New dsClientData
@@ -1107,13 +1115,17 @@ Partial Public Class NavigationControl
 
             Try
                 dv.ToTable().WriteXml(MyApplicationDataPath & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             printDs.tblRptF4807D.Clear()
             Try
                 printDs.tblRptF4807D.ReadXml(MyApplicationDataPath & "\tmpxml.xml")
-            Catch
+            Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
             Try
                 File.Delete(MyApplicationDataPath & "\tmpxml.xml")
@@ -1153,11 +1165,13 @@ Partial Public Class NavigationControl
             PrintDoc.Print(printDs, False)
 
             ProgDialog.IncreaseProgress()
-            ProgDialog.Close()
         Else
             ProgDialog.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma para impresión."), MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
         End If
+        Finally
+            ProgDialog.Close()
+        End Try
 
     End Sub
 
@@ -1216,6 +1230,7 @@ Partial Public Class NavigationControl
         Dim ProgDialog As New VALRENO.Utilities.ProgressBar("Preparing for Print", 0, 100, 1)
         ProgDialog.progressMax = 5 + Me.FormsDataGridView.Rows.Count
         ProgDialog.Show()
+        Try
 
         Dim PrintDoc As New Printpdf
         Dim printDs As New dsClientData
@@ -1274,12 +1289,16 @@ Partial Public Class NavigationControl
             Try
                 dv.ToTable().WriteXml(temporalFileName)
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
 
             printDs.tblRptF4807D.Clear()
             Try
                 printDs.tblRptF4807D.ReadXml(temporalFileName)
             Catch ex As Exception
+                MyErrorHandler(ex)
+                Exit Sub
             End Try
             Try
                 File.Delete(temporalFileName)
@@ -1291,11 +1310,13 @@ Partial Public Class NavigationControl
             adp2.Fill(printDs.tblBasicInfo, EntityID)
             PrintDoc.PrintOrig(printDs, False)
             ProgDialog.IncreaseProgress()
-            ProgDialog.Close()
         Else
             ProgDialog.Close()
             MsgBox(GetTextLanguage("Please select at least one form to print", "Seleccione al menos una forma para impresión."), MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
         End If
+        Finally
+            ProgDialog.Close()
+        End Try
 
     End Sub
 #End Region
