@@ -80,8 +80,8 @@ Public Class frmPayeeSelectCorr
                 filter = String.Concat(TblF4807D.SocialSecurityNoColumn.ColumnName, " LIKE '", Me.EmployeeSearchTextBox.Text, "*'")
             Else
                 ' A name matches anywhere in the text, e.g. "ANA" gives "Name LIKE '*ANA*'".
-                ' Single quotes are doubled for the filter syntax.
-                filter = String.Concat(TblF4807D.NameColumn.ColumnName, " LIKE '*", Me.EmployeeSearchTextBox.Text.Replace("'", "''"), "*'")
+                ' Single quotes are doubled and *, %, [ and ] bracketed for the filter syntax.
+                filter = String.Concat(TblF4807D.NameColumn.ColumnName, " LIKE '*", System.Text.RegularExpressions.Regex.Replace(Me.EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]"), "*'")
             End If
         End If
 
