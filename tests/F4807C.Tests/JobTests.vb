@@ -479,4 +479,21 @@ Public Class ListJobTests
             Assert.Contains(f.Messages, Function(m) m.StartsWith("Report:"))
         End Using
     End Sub
+
+    ''' <summary>The list's name search takes an asterisk as typed.</summary>
+    <Fact>
+    Public Sub ListSearch_TakesAnAsteriskAsTyped()
+        Using f As New F4807CFile
+            f.AddForm("581234567", "ANA LOPEZ")
+            Dim nav = CType(f.Plugin.RelatedControl(f.TaxReturn), NavigationControl)
+            f.Container.Controls.Add(nav)
+            Dim keyUp = nav.GetType().GetMethod("EmployeeSearchTextBox_KeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            nav.EmployeeSearchTextBox.Text = "ANA*LOPEZ"
+            keyUp.Invoke(nav, {nav.EmployeeSearchTextBox, New KeyEventArgs(Keys.Multiply)})
+            Assert.Equal(0, nav.TblF4807CGridViewBindingSource.Count)
+            nav.EmployeeSearchTextBox.Text = "LOPEZ"
+            keyUp.Invoke(nav, {nav.EmployeeSearchTextBox, New KeyEventArgs(Keys.Z)})
+            Assert.Equal(1, nav.TblF4807CGridViewBindingSource.Count)
+        End Using
+    End Sub
 End Class
