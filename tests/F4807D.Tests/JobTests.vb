@@ -342,4 +342,19 @@ Public Class JobTests
             Assert.False(CType(F4807DFile.Field(nav, "ToolStripButton1"), ToolStripItem).Bounds.IntersectsWith(add))
         End Using
     End Sub
+
+    ''' <summary>The list's name search takes an asterisk as typed.</summary>
+    <Fact>
+    Public Sub ListSearchTakesAnAsteriskAsTyped()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "ANA LOPEZ", 1D, 0D)
+            Dim nav = f.Nav()
+            nav.EmployeeSearchTextBox.Text = "ANA*LOPEZ"
+            F4807DFile.Run(nav, "EmployeeSearchTextBox_KeyUp", nav.EmployeeSearchTextBox, New KeyEventArgs(Keys.Multiply))
+            Assert.Equal(0, nav.tblF4807DGridViewBindingSource.Count)
+            nav.EmployeeSearchTextBox.Text = "LOPEZ"
+            F4807DFile.Run(nav, "EmployeeSearchTextBox_KeyUp", nav.EmployeeSearchTextBox, New KeyEventArgs(Keys.Z))
+            Assert.Equal(1, nav.tblF4807DGridViewBindingSource.Count)
+        End Using
+    End Sub
 End Class
