@@ -185,7 +185,7 @@ Public Partial Class NavigationControl
         If MyHostType = ReturnType.ANNUAL Then
             ' The ANNUAL host takes templates from the folder named by replacing the last "ANN" in
             ' the path with "INFO". For example, C:\App\ANN becomes C:\App\INFO\Templates.
-            PrintPath = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
+            PrintPath = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") & "\Templates"
         Else
             PrintPath = MyApplicationPath.ToString & "\Templates"
         End If
@@ -355,7 +355,7 @@ Public Partial Class NavigationControl
     Private Sub PrintBlankToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintBlankToolStripMenuItem.Click
         Dim PrintPath As String
         If MyHostType = ReturnType.ANNUAL Then
-            PrintPath = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
+            PrintPath = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") & "\Templates"
         Else
             PrintPath = MyApplicationPath.ToString & "\Templates"
         End If

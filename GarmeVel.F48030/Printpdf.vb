@@ -77,7 +77,7 @@ Public Class Printpdf
         If MyHostType = ReturnType.ANNUAL Then
             ' Only the last "ANN" in the path changes. For example, C:\App\ANN becomes
             ' C:\App\INFO\Templates.
-            Path = ReplaceLastANN(MyApplicationPath.ToString) + "\Templates" 'Application folder ...
+            Path = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") + "\Templates" 'Application folder ...
         ElseIf MyHostType = ReturnType.PARENT Then
             Path = MyApplicationPath.ToString + "\Templates"
         Else
@@ -323,12 +323,6 @@ Public Class Printpdf
 
         Return _PDFDocument
 
-    End Function
-
-    Friend Shared Function ReplaceLastANN(ByVal path As String) As String
-        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
-        If i < 0 Then Return path
-        Return path.Remove(i, 3).Insert(i, "INFO")
     End Function
 
     Private Sub setvals(ByVal row As GarmeVel.dsClientData.tblRptF48030Row)

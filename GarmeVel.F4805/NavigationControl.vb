@@ -222,7 +222,7 @@ Public Class NavigationControl
             If MyHostType = ReturnType.ANNUAL Then
                 ' Only the last "ANN" in the path changes, so an application path ending in "\ANN"
                 ' yields "\INFO\Templates".
-                TemplatePath = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
+                TemplatePath = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") & "\Templates"
             Else
                 TemplatePath = MyApplicationPath.ToString & "\Templates"
             End If

@@ -32,7 +32,7 @@ Public Class Printpdf
         If MyHostType = ReturnType.ANNUAL Then
             ' The annual host keeps its templates under the INFO folder. The last "ANN" in the
             ' application path is replaced, so "...\ANN" becomes "...\INFO\Templates".
-            PDFfolder = ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
+            PDFfolder = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") & "\Templates"
         Else
             PDFfolder = MyApplicationPath.ToString & "\Templates"
         End If
@@ -388,12 +388,6 @@ Public Class Printpdf
         End Select
 
         Return F4805rptd
-    End Function
-
-    Friend Shared Function ReplaceLastANN(ByVal path As String) As String
-        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
-        If i < 0 Then Return path
-        Return path.Remove(i, 3).Insert(i, "INFO")
     End Function
 
     ''' <summary>

@@ -157,7 +157,7 @@ Public Class NavigationControl
         Dim folder As String
         If MyHostType = ReturnType.ANNUAL Then
             ' Only the last "ANN" in the path changes, e.g. "C:\ANN\Tax" becomes "C:\INFO\Tax".
-            folder = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) + "\Templates"
+            folder = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") + "\Templates"
         Else
             folder = MyApplicationPath.ToString + "\Templates"
         End If
@@ -265,7 +265,7 @@ Public Class NavigationControl
         Dim folder As String
 
         If MyHostType = ReturnType.ANNUAL Then
-            folder = Printpdf.ReplaceLastANN(MyApplicationPath.ToString) + "\Templates"
+            folder = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") + "\Templates"
         Else
             folder = MyApplicationPath.ToString + "\Templates"
         End If

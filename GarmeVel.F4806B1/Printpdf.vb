@@ -48,7 +48,7 @@ Public Class Printpdf
         ' folder. Only the last "ANN" in the path changes to "INFO", so a path ending "\ANN"
         ' yields "\INFO\Templates".
         If MyHostType = ReturnType.ANNUAL Then
-            DataSourcePath = ReplaceLastANN(MyApplicationPath.ToString) & "\Templates"
+            DataSourcePath = VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath.ToString, "INFO") & "\Templates"
         Else
             DataSourcePath = MyApplicationPath.ToString & "\Templates"
         End If
@@ -221,12 +221,6 @@ Public Class Printpdf
                 Return Nothing
         End Select
         Return doc
-    End Function
-
-    Friend Shared Function ReplaceLastANN(ByVal path As String) As String
-        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
-        If i < 0 Then Return path
-        Return path.Remove(i, 3).Insert(i, "INFO")
     End Function
 
     ''' <summary>

@@ -304,7 +304,7 @@ Partial Public Class NavigationControl
         If MyHostType = ReturnType.ANNUAL Then
             ' Only the last "ANN" in the path is swapped. For example, C:\App\ANN becomes
             ' C:\App\INFO\Templates.
-            template_path = ReplaceLastANN(ApplicationPath) & "\Templates"
+            template_path = VALRENO.Utilities.Functions.ReplaceLastANN(ApplicationPath, "INFO") & "\Templates"
         Else
             template_path = ApplicationPath & "\Templates"
         End If
@@ -344,12 +344,6 @@ Partial Public Class NavigationControl
             ErrorHandler(pdfManager1.returnedException)
         End If
     End Sub
-
-    Friend Shared Function ReplaceLastANN(ByVal path As String) As String
-        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
-        If i < 0 Then Return path
-        Return path.Remove(i, 3).Insert(i, "INFO")
-    End Function
 
     Private Sub PrintPayerCopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPayersCopyToolStripMenuItem.Click, PrintPayerCopyToolStripMenuItem.Click, PrintEmployersCopyToolStripMenuItem.Click
         FormsDataGridView.EndEdit()

@@ -219,7 +219,7 @@ Public Class frmExport
             If MyHostType = ReturnType.ANNUAL Then
                 ' In the annual host the template comes from the folder found by replacing the
                 ' last "ANN" in ApplicationPath with "INFO".
-                File.Copy(NavigationControl.ReplaceLastANN(ApplicationPath) & "\" & templateFiles, SaveTo, True)
+                File.Copy(VALRENO.Utilities.Functions.ReplaceLastANN(ApplicationPath, "INFO") & "\" & templateFiles, SaveTo, True)
             Else
                 ' Overwrite is True so an existing file is replaced by a fresh template.
                 File.Copy(ApplicationPath & "\" & templateFiles, SaveTo, True)

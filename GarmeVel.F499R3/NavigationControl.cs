@@ -263,7 +263,7 @@ namespace GarmeVel
             {
                 // The annual host reads its templates from the payroll installation: the last
                 // "ANN" in the path becomes "PAY".
-                TemplatePath = Printpdf.ReplaceLastANN(modUtilities.MyApplicationPath.ToString()) + @"\Templates";
+                TemplatePath = VALRENO.Utilities.Functions.ReplaceLastANN(modUtilities.MyApplicationPath.ToString(), "PAY") + @"\Templates";
             }
             else
             {

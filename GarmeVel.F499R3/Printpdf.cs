@@ -47,7 +47,7 @@ namespace GarmeVel
             {
                 // Annual installs share the payroll templates, found by replacing the last "ANN"
                 // in the application path with "PAY".
-                TemplatePath = ReplaceLastANN(modUtilities.MyApplicationPath.ToString()) + @"\Templates";
+                TemplatePath = VALRENO.Utilities.Functions.ReplaceLastANN(modUtilities.MyApplicationPath.ToString(), "PAY") + @"\Templates";
             }
             else if (modUtilities.MyHostType == modUtilities.ReturnType.PARENT)
             {
@@ -205,12 +205,6 @@ namespace GarmeVel
             return prnDc;
         }
         #endregion Forms sections end here
-        internal static string ReplaceLastANN(string path)
-        {
-            int i = path.LastIndexOf("ANN", StringComparison.Ordinal);
-            return i < 0 ? path : path.Remove(i, 3).Insert(i, "PAY");
-        }
-
         private void setvals(GarmeVel.dsClientData.tblF499R3_rptRow row)
         {
             try

@@ -110,7 +110,7 @@ Partial Public Class NavigationControl
             ' For ANNUAL hosts the template comes from the sibling folder. The last "ANN" in the path
             ' becomes "PAY", e.g. "C:\App\ANN" becomes "C:\App\PAY".
             If MyHostType = ReturnType.ANNUAL Then
-                System.IO.File.Copy(ReplaceLastANNWithPAY(MyApplicationPath) & "\" & outDataFile, SaveTo, True)
+                System.IO.File.Copy(VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath, "PAY") & "\" & outDataFile, SaveTo, True)
             ElseIf MyHostType = ReturnType.IEL Then
             Else
                 System.IO.File.Copy(MyApplicationPath & "\" & outDataFile, SaveTo, True)

@@ -23,7 +23,7 @@ Partial Public Class NavigationControl
                 templatePath = MyHost3.ApplicationPath.ToString & "\Templates"
             Else
                 ' ANNUAL reads templates from the path with its last "ANN" replaced by "PAY".
-                templatePath = ReplaceLastANNWithPAY(MyHost1.ApplicationPath.ToString) & "\Templates"
+                templatePath = VALRENO.Utilities.Functions.ReplaceLastANN(MyHost1.ApplicationPath.ToString, "PAY") & "\Templates"
             End If
         End If
 
@@ -557,10 +557,4 @@ Partial Public Class NavigationControl
         ' A Nothing filter, from an empty box, shows every row again.
         Me.TblF499R2W2GridViewBindingSource.Filter = filter
     End Sub
-
-    Friend Shared Function ReplaceLastANNWithPAY(ByVal path As String) As String
-        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
-        If i < 0 Then Return path
-        Return path.Remove(i, 3).Insert(i, "PAY")
-    End Function
 End Class

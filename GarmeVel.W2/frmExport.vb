@@ -157,7 +157,7 @@ Public Class frmExport
             If (MyHostType = ReturnType.ANNUAL) Then
                 ' The annual host takes the template from the payroll directory. The last "ANN" in
                 ' the path becomes "PAY", so C:\Apps\ANN turns into C:\Apps\PAY.
-                File.Copy(NavigationControl.ReplaceLastANNWithPAY(MyApplicationPath()) & "\" & SourceTemplate, SaveTo, True)
+                File.Copy(VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath(), "PAY") & "\" & SourceTemplate, SaveTo, True)
             Else
                 File.Copy(MyApplicationPath() & "\" & SourceTemplate, SaveTo, True)
             End If
@@ -238,7 +238,7 @@ Public Class frmExport
         Dim ExcelSheet As String = "ExportF499R2W2"
         Try
             If (MyHostType = ReturnType.ANNUAL) Then
-                File.Copy(NavigationControl.ReplaceLastANNWithPAY(MyApplicationPath()) & "\" & SourceTemplate, SaveTo, True)
+                File.Copy(VALRENO.Utilities.Functions.ReplaceLastANN(MyApplicationPath(), "PAY") & "\" & SourceTemplate, SaveTo, True)
             Else
                 File.Copy(MyApplicationPath() & "\" & SourceTemplate, SaveTo, True)
             End If

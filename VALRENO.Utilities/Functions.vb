@@ -88,6 +88,17 @@ Public Class Functions
     End Function
 
     ''' <summary>
+    ''' The annual host's install path with only its last "ANN" replaced, e.g. by "INFO" or "PAY" for
+    ''' the sibling application's folder: "C:\JOANNA\ANN" becomes "C:\JOANNA\INFO". A path without
+    ''' "ANN" is returned as it is.
+    ''' </summary>
+    Public Shared Function ReplaceLastANN(ByVal path As String, ByVal replacement As String) As String
+        Dim i As Integer = path.LastIndexOf("ANN", StringComparison.Ordinal)
+        If i < 0 Then Return path
+        Return path.Remove(i, 3).Insert(i, replacement)
+    End Function
+
+    ''' <summary>
     ''' True when the row holds edits not yet saved: its proposed (or current) values differ from
     ''' the original ones, or, for a new row, from the column defaults.
     ''' </summary>
