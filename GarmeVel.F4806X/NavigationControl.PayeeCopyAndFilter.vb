@@ -164,7 +164,7 @@ Partial Public Class NavigationControl
             If Integer.TryParse(EmployeeSearchTextBox.Text, Int) Then
                 strFilter &= present.SocialSecurityNoColumn.ColumnName & " LIKE '" & EmployeeSearchTextBox.Text & "*'"
             Else
-                strFilter &= present.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(EmployeeSearchTextBox.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "*'"
+                strFilter &= present.NameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(EmployeeSearchTextBox.Text) & "*'"
             End If
         End If
         With Me.TblF4806XGridViewBindingSource

@@ -113,21 +113,6 @@ Public Class frmExport
 
     End Function
 
-    Private Function EscapeLikeValue(ByVal value As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In value
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString
-    End Function
-
     ''' <summary>
     ''' Fills sheets F4806A to F4806D of one workbook in order. The template must already hold those
     ''' sheets, with header cells matching the exported column names. Returns False only when the
@@ -198,11 +183,11 @@ Public Class frmExport
         If txtLike.Text.Length > 0 Then
 
             If RowFilter.Length > 0 Then
-                RowFilter = RowFilter & " AND PayeeCode LIKE '*" & EscapeLikeValue(txtLike.Text) & "*'"
+                RowFilter = RowFilter & " AND PayeeCode LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(txtLike.Text) & "*'"
 
             Else
 
-                RowFilter = RowFilter & "PayeeCode LIKE '*" & EscapeLikeValue(txtLike.Text) & "*'"
+                RowFilter = RowFilter & "PayeeCode LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(txtLike.Text) & "*'"
 
             End If
 
@@ -346,11 +331,11 @@ Public Class frmExport
         If txtLike.Text.Length > 0 Then
 
             If RowFilter.Length > 0 Then
-                RowFilter = RowFilter & " AND PayeeCode LIKE '*" & EscapeLikeValue(txtLike.Text) & "*'"
+                RowFilter = RowFilter & " AND PayeeCode LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(txtLike.Text) & "*'"
 
             Else
 
-                RowFilter = RowFilter & "PayeeCode LIKE '*" & EscapeLikeValue(txtLike.Text) & "*'"
+                RowFilter = RowFilter & "PayeeCode LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(txtLike.Text) & "*'"
 
             End If
 

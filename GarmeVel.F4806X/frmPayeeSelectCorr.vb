@@ -107,7 +107,7 @@ Public Class frmPayeeSelectCorr
 
                 ' Quotes are doubled so the name stays a valid filter literal. The name may match
                 ' anywhere in the field.
-                theSearch = thePayeeDataTable.NameColumn.ColumnName & " LIKE '*" & EscapeLikeWildcards(EmployeeSearchTextBox.Text).Replace("'", "''") & "*'"
+                theSearch = thePayeeDataTable.NameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(EmployeeSearchTextBox.Text) & "*'"
 
             End If
         End If
@@ -243,21 +243,6 @@ Public Class frmPayeeSelectCorr
 
         End If
     End Sub
-
-    Private Function EscapeLikeWildcards(ByVal value As String) As String
-
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In value
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-
-    End Function
 
     Private Function GetTextLanguage(ByVal parEnglishText As String, ByVal parSpanishText As String) As String
 

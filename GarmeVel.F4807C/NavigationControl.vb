@@ -902,7 +902,7 @@ Partial Public Class NavigationControl
             If Integer.TryParse(Me.EmployeeSearchTextBox.Text, numVal) = True Then
                 sfilter &= dtF4807CGridView.SocialSecurityNoColumn.ColumnName & " LIKE '" & searchText & "*'"
             Else
-                sfilter &= dtF4807CGridView.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(searchText, "[*%\[\]]", "[$0]") & "*'"
+                sfilter &= dtF4807CGridView.NameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(Me.EmployeeSearchTextBox.Text) & "*'"
             End If
         End If
 

@@ -58,7 +58,7 @@ Public Class frmPayeeSelect
             If Integer.TryParse(EmployeeSearchTextBox.Text, intSocial) Then
                 filter = tbTransactions.SocialSecurityNoColumn.ColumnName & " LIKE '" & searchText & "*'"
             Else
-                filter = tbTransactions.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(searchText, "[*%\[\]]", "[$0]") & "*'"
+                filter = tbTransactions.NameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(EmployeeSearchTextBox.Text) & "*'"
             End If
         End If
         ' A Nothing filter clears the filter and shows every payee.

@@ -86,7 +86,7 @@ Public Class frmPayeeSelectCorr
             If Integer.TryParse(EmployeeSearchTextBox.Text, myNumber) Then
                 theFilterText = theEmployees.SocialSecurityNoColumn.ColumnName & " LIKE '" & theSearchText & "*'"
             Else
-                theFilterText = theEmployees.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(theSearchText, "[*%\[\]]", "[$0]") & "*'"
+                theFilterText = theEmployees.NameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(Me.EmployeeSearchTextBox.Text) & "*'"
             End If
 
 

@@ -1022,7 +1022,7 @@ Partial Public Class NavigationControl
                 ' Name search matches anywhere in the name, and single quotes are doubled so they
                 ' stay inside the filter literal; *, %, [ and ] are bracketed to match as typed. The
                 ' numeric branch needs no escaping because parsed text holds no quotes.
-                filter += dt.NameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
+                filter += dt.NameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(EmployeeSearchTextBox.Text) & "*'"
             End If
 
         End If

@@ -28,7 +28,7 @@ Public Class frmPayeeSelect
         ElseIf IsNumeric(searchText) Then
             TblPayeesBindingSource.Filter = "SocialSecurityNo LIKE '" & searchText & "*'"
         Else
-            TblPayeesBindingSource.Filter = "Name LIKE '*" & System.Text.RegularExpressions.Regex.Replace(searchText, "[*%\[\]]", "[$0]") & "*'"
+            TblPayeesBindingSource.Filter = "Name LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(EmployeeSearchTextBox.Text) & "*'"
         End If
     End Sub
 

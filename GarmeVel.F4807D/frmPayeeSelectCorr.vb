@@ -81,7 +81,7 @@ Public Class frmPayeeSelectCorr
             Else
                 ' A name matches anywhere in the text, e.g. "ANA" gives "Name LIKE '*ANA*'".
                 ' Single quotes are doubled and *, %, [ and ] bracketed for the filter syntax.
-                filter = String.Concat(TblF4807D.NameColumn.ColumnName, " LIKE '*", System.Text.RegularExpressions.Regex.Replace(Me.EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]"), "*'")
+                filter = String.Concat(TblF4807D.NameColumn.ColumnName, " LIKE '*", VALRENO.Utilities.Functions.EscapeLikeValue(Me.EmployeeSearchTextBox.Text), "*'")
             End If
         End If
 

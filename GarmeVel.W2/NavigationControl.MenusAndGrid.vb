@@ -535,7 +535,7 @@ Partial Public Class NavigationControl
             Dim result As Integer
             ' Single quotes are doubled so the text stays inside the filter's string literals, and
             ' *, %, [ and ] are bracketed so they match as typed.
-            Dim searchText As String = System.Text.RegularExpressions.Regex.Replace(Me.EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]")
+            Dim searchText As String = VALRENO.Utilities.Functions.EscapeLikeValue(Me.EmployeeSearchTextBox.Text)
             ' Numeric text matches SSNs by prefix and employee numbers anywhere. For "123" the
             ' filter is "SocialSecurityNo LIKE '123*' OR EmployeeNumber LIKE '*123*'". Digit
             ' strings above 2,147,483,647 fail Integer.TryParse and go to the name search.

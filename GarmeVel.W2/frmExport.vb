@@ -81,9 +81,9 @@ Public Class frmExport
                         ' bracketing *, %, [ and ] makes them match as typed.
                         ' The * on both sides matches the text anywhere, so 12 matches both 0120
                         ' and 5512.
-                        RowFilter &= " AND EmployeeNumber LIKE '*" & System.Text.RegularExpressions.Regex.Replace(txtLike.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
+                        RowFilter &= " AND EmployeeNumber LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(txtLike.Text) & "*'"
                     Else
-                        RowFilter &= "EmployeeNumber LIKE '*" & System.Text.RegularExpressions.Regex.Replace(txtLike.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
+                        RowFilter &= "EmployeeNumber LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(txtLike.Text) & "*'"
                     End If
                 End If
 

@@ -138,7 +138,7 @@ Public Class NavigationControl
             If Integer.TryParse(EmployeeSearchTextBox.Text, result) Then
                 filter = x.SocialSecurityNoCorrColumn.ColumnName & " LIKE '" & Me.EmployeeSearchTextBox.Text & "*'"
             Else
-                filter = x.CompleteNameColumn.ColumnName & " LIKE '*" & System.Text.RegularExpressions.Regex.Replace(Me.EmployeeSearchTextBox.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "*'"
+                filter = x.CompleteNameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(Me.EmployeeSearchTextBox.Text) & "*'"
             End If
         End If
         Me.TblF499R2cW2cGridViewBindingSource.Filter = filter

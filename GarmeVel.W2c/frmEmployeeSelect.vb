@@ -65,7 +65,7 @@ Public Class frmEmployeeSelect
             If Integer.TryParse(EmployeeSearchTextBox.Text, temp) Then
                 tempFilter = tempDataTable.SocialSecurityNoColumn.ColumnName & " LIKE '" & EmployeeSearchTextBox.Text & "*'"
             Else
-                tempFilter = tempDataTable.CompleteNameColumn.ColumnName & " LIKE '*" & EscapeLikeValue(EmployeeSearchTextBox.Text) & "*'"
+                tempFilter = tempDataTable.CompleteNameColumn.ColumnName & " LIKE '*" & VALRENO.Utilities.Functions.EscapeLikeValue(EmployeeSearchTextBox.Text) & "*'"
             End If
 
         End If
@@ -253,24 +253,6 @@ Public Class frmEmployeeSelect
         Else
             Return parSpanishText
         End If
-    End Function
-
-    ''' <summary>
-    ''' Doubles quotes and brackets wildcard characters so the text matches literally in a LIKE filter.
-    ''' </summary>
-    Private Function EscapeLikeValue(ByVal value As String) As String
-        Dim sb As New System.Text.StringBuilder(value.Length)
-        For Each c As Char In value
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
     End Function
 
 End Class

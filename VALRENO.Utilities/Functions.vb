@@ -99,6 +99,25 @@ Public Class Functions
     End Function
 
     ''' <summary>
+    ''' Text for a LIKE pattern of a RowFilter, matched as typed: quotes doubled, and *, %, [ and ]
+    ''' put in brackets, so "O'NEIL*" gives "O''NEIL[*]".
+    ''' </summary>
+    Public Shared Function EscapeLikeValue(ByVal value As String) As String
+        Dim sb As New StringBuilder(value.Length)
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>
     ''' True when the row holds edits not yet saved: its proposed (or current) values differ from
     ''' the original ones, or, for a new row, from the column defaults.
     ''' </summary>
