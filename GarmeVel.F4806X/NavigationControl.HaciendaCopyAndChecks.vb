@@ -96,17 +96,17 @@ Partial Public Class NavigationControl
                 ' copy. The delete below swallows its own error.
                 Dim sortedTable As DataTable = dvwTemp.ToTable
                 sortedTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
-            ' Clear only after ToTable has copied the sorted rows, since the view reads from this
-            ' same table.
-            dsTemp.Tables("tblF4806X_rpt").Clear()
-            Try
-                dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
+                ' Clear only after ToTable has copied the sorted rows, since the view reads from this
+                ' same table.
                 dsTemp.Tables("tblF4806X_rpt").Clear()
-                For Each sortedRow As DataRow In sortedTable.Rows
-                    dsTemp.Tables("tblF4806X_rpt").ImportRow(sortedRow)
-                Next
-            End Try
+                Try
+                    dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
+                Catch
+                    dsTemp.Tables("tblF4806X_rpt").Clear()
+                    For Each sortedRow As DataRow In sortedTable.Rows
+                        dsTemp.Tables("tblF4806X_rpt").ImportRow(sortedRow)
+                    Next
+                End Try
             Catch
             End Try
             Try
@@ -195,15 +195,15 @@ Partial Public Class NavigationControl
             Try
                 Dim sortedTable As DataTable = dvwTemp.ToTable
                 sortedTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
-            dsTemp.Tables("tblF4806X_rpt").Clear()
-            Try
-                dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
                 dsTemp.Tables("tblF4806X_rpt").Clear()
-                For Each sortedRow As DataRow In sortedTable.Rows
-                    dsTemp.Tables("tblF4806X_rpt").ImportRow(sortedRow)
-                Next
-            End Try
+                Try
+                    dsTemp.Tables("tblF4806X_rpt").ReadXml(ApplicationDataPath & "\tmpxml.xml")
+                Catch
+                    dsTemp.Tables("tblF4806X_rpt").Clear()
+                    For Each sortedRow As DataRow In sortedTable.Rows
+                        dsTemp.Tables("tblF4806X_rpt").ImportRow(sortedRow)
+                    Next
+                End Try
             Catch
             End Try
             Try

@@ -100,15 +100,15 @@ Partial Public Class NavigationControl
                 Dim sortedTable As DataTable = objview.ToTable
                 sortedTable.WriteXml(ApplicationDataPath & "\tmpxml.xml")
 
-            objds.tblF4806X_rpt.Clear()
-            Try
-                objds.tblF4806X_rpt.ReadXml(ApplicationDataPath & "\tmpxml.xml")
-            Catch
                 objds.tblF4806X_rpt.Clear()
-                For Each sortedRow As DataRow In sortedTable.Rows
-                    objds.tblF4806X_rpt.ImportRow(sortedRow)
-                Next
-            End Try
+                Try
+                    objds.tblF4806X_rpt.ReadXml(ApplicationDataPath & "\tmpxml.xml")
+                Catch
+                    objds.tblF4806X_rpt.Clear()
+                    For Each sortedRow As DataRow In sortedTable.Rows
+                        objds.tblF4806X_rpt.ImportRow(sortedRow)
+                    Next
+                End Try
             Catch
 
             End Try
