@@ -392,21 +392,22 @@ Partial Public Class NavigationControl
             Dim decOtherAmount As Decimal = 0
             Select Case drP1.TypeOfWithholding.ToUpper
                 Case "2"
-                    decPaidAmount = decPaidAmount + drP1.F4806Paid05
-                    decOtherAmount = decOtherAmount + drP1.F4806Paid06
+                    Decimal.TryParse(drP1.F4806Paid05, decPaidAmount)
+                    Decimal.TryParse(drP1.F4806Paid06, decOtherAmount)
                 Case "3"
-                    decPaidAmount = decPaidAmount + drP1.F4806Paid05
-                    decOtherAmount = decOtherAmount + drP1.F4806Paid06
+                    Decimal.TryParse(drP1.F4806Paid05, decPaidAmount)
+                    Decimal.TryParse(drP1.F4806Paid06, decOtherAmount)
                 Case "5"
-                    decPaidAmount = decPaidAmount + drP1.F4806Paid04
-                    decOtherAmount = decOtherAmount + drP1.F4806Paid07
+                    Decimal.TryParse(drP1.F4806Paid04, decPaidAmount)
+                    Decimal.TryParse(drP1.F4806Paid07, decOtherAmount)
                 Case Else
-                    decPaidAmount = decPaidAmount + drP1.F4806Paid08
-                    decOtherAmount = decOtherAmount + drP1.F4806Paid09
+                    Decimal.TryParse(drP1.F4806Paid08, decPaidAmount)
+                    Decimal.TryParse(drP1.F4806Paid09, decOtherAmount)
             End Select
 
             ' A row with a bank account number is rejected when the two amounts picked above add
-            ' up to zero. Rows without an account skip this check.
+            ' up to zero; one that is no number counts as 0 here and is flagged below. Rows
+            ' without an account skip this check.
             If (Not drP1.BankAccountNumber.Length = 0) And (decOtherAmount + decPaidAmount = 0) Then
                 newdr.BankAccountNumberFlag = True
                 ErrorFlag += 1

@@ -387,6 +387,28 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Import: a 480.6A line with an account whose box 05 is no number goes to the error report, and the file's good line is still imported and counted.</summary>
+    <Fact>
+    Public Sub ImportReportsAnAccountLineWhoseInterestIsNoNumber()
+        Using f As New F4806XFile
+            f.Sql("DELETE FROM tblPayees; DELETE FROM tblPayeesAccts;")
+            Dim data As New dsImport.F4806XImportLayoutDataTable
+            For Each paid In {"250.50", "abc"}
+                Dim r = data.NewF4806XImportLayoutRow()
+                For Each c As DataColumn In data.Columns
+                    r(c) = If(c.ColumnName.StartsWith("F4806"), "0", "")
+                Next
+                r.TypeOfWithholding = "A" : r.TypeOfBusiness = "1" : r.SocialSecurityNo = If(paid = "abc", "583456789", "582345678") : r.Name = "PEDRO PAN"
+                r.PayeeAddress1 = "CALLE 3" : r.PayeeCity = "MAYAGUEZ" : r.PayeeState = "PR" : r.PayeeZipCode = "00680"
+                r.BankAccountNumber = "7771" : r.F4806Paid05 = paid
+                data.AddF4806XImportLayoutRow(r)
+            Next
+            F4806XFile.Run(f.Nav(), "ProcessPayeeImportData", data, 1)
+            Assert.Equal("480.6A|1", f.Scalar("SELECT ImportType || '|' || ImportCount FROM tblImportLog"))
+            Assert.True(CBool(f.Reports.Single().Tables(0).Select("SocialSecurityNo = '583456789'").Single()("F4806Paid05Flag")))
+        End Using
+    End Sub
+
     ''' <summary>Payee and payer copies of the selected returns go to the report preview with the company's details.</summary>
     <Fact>
     Public Sub PrintsPayeeAndPayerCopiesOfTheSelectedReturns()
