@@ -572,7 +572,6 @@ Public Class frmF4806B_v11
                     End If
 
                     CEGerror.SetError(btnBanckAcc, tmp)
-                    tmp = ""
                 End If
                 ' The reverse rule: an account may only be attached when box 5 or box 6 holds an
                 ' amount.

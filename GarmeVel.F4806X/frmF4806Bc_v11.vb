@@ -255,12 +255,12 @@ Public Class frmF4806Bc_v11
                 TotalNotValid += 1
             End If
             CEGerror.SetError(BankAcctNumberTextBox, theErrMsg)
-            theErrMsg = ""
 
         End If
 
         ' This is the reverse rule: an account number is refused when both boxes 05 and 06, which
-        ' the message calls interest or dividends, are zero.
+        ' the message calls interest or dividends, are zero. The account box shows the message of
+        ' whichever of the two rules failed.
         If BankAcctNumberTextBox.Text.Trim.Length <> 0 And (MoneyPaid06 + MoneyPaid05) = 0 Then
             theErrMsg = GetTextLanguage("If you don't have amounts in Interest or Dividends you can't include the Bank Account Number.", "Si no tiene cantidad pagada en Intereses o Dividendos, no puede incluir Numero de Cuenta Bancaria.")
             TotalNotValid += 1

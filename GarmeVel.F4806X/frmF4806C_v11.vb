@@ -567,7 +567,7 @@ Public Class frmF4806C_v11
                         ThisMessage = GetTextLanguage("Please include a valid Account Number.", "Debe incluir un número de cuenta bancaria válido.")
                         ErrorCount = ErrorCount + 1
                     End If
-                    CEGerror.SetError(btnBanckAcc, ThisMessage) : ThisMessage = ""
+                    CEGerror.SetError(btnBanckAcc, ThisMessage)
                 End If
                 ' The reverse rule: choosing an account while both amounts are zero is also an
                 ' error.

@@ -148,6 +148,28 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A saved 480.6B or 480.6C, or a 480.6B correction, whose interest has an account number of two characters is not saved, and the account shows why.</summary>
+    <Theory>
+    <InlineData(GetType(frmF4806B_v11), "3", "F4806Paid05=100|F4806With05=20", "btnBanckAcc")>
+    <InlineData(GetType(frmF4806C_v11), "5", "F4806Paid04=1000|F4806With04=100", "btnBanckAcc")>
+    <InlineData(GetType(frmF4806Bc_v11), "3", "F4806Paid05=100|F4806With05=20", "BankAcctNumberTextBox")>
+    Public Sub SavedReturnShowsWhyItsAccountNumberIsRefused(ByVal editor As Type, ByVal type As String, ByVal amounts As String, ByVal errorAt As String)
+        Using f As New F4806XFile
+            f.Add4806(type, 0, 0)
+            f.Sql("UPDATE tblPayeesAccts SET AcctNumber = '12'; INSERT INTO tblF4806XC (F4806XID, F4806XType, PayeeID, Name, SocialSecurityNo, PayeeAddress1, PayeeCity, PayeeState, PayeeZip, TypeOfBusiness, BankAcctNumber) VALUES (1, '3', 1, 'JUAN DEL PUEBLO', '581234567', 'CALLE 1', 'PONCE', 'PR', '00716', 1, '12');")
+            Dim frm = CType(Activator.CreateInstance(editor, f.TaxReturn, 1), Control)
+            f.Container.Controls.Add(frm)
+            F4806XFile.Run(frm, "ReloadData", 1)
+            For Each pair In amounts.Split("|"c)
+                Dim c = CType(F4806XFile.Field(frm, pair.Split("="c)(0) & "NumericTextBox"), Control)
+                c.Text = pair.Split("="c)(1)
+                c.DataBindings(0).WriteValue()
+            Next
+            Assert.False(CBool(F4806XFile.Run(frm, "SaveData")))
+            Assert.Matches("valid Account Number|cuenta bancaria válido", CType(F4806XFile.Field(frm, "CEGerror"), ErrorProvider).GetError(CType(F4806XFile.Field(frm, errorAt), Control)))
+        End Using
+    End Sub
+
     ''' <summary>In the 480.6D editors a payee name of three letters and a full address save.</summary>
     <Theory>
     <InlineData(GetType(frmF4806D_v10), "tblF4806X")>
