@@ -431,6 +431,19 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The schema of the 424-character text layout numbers its columns Col1 to Col34 without a gap.</summary>
+    <Fact>
+    Public Sub TextSchemaWithoutPayeeCodeNumbersItsColumnsWithoutAGap()
+        Using f As New F4806XFile
+            Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+            IO.Directory.CreateDirectory(dir)
+            Assert.True(CBool(f.Nav().CreateSchemaFileIEL(False, dir, "f4806x.txt")))
+            Dim numbers = Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(IO.Path.Combine(dir, "schema.ini")), "Col(\d+)=").Cast(Of Text.RegularExpressions.Match).Select(Function(m) CInt(m.Groups(1).Value))
+            Assert.Equal(Enumerable.Range(1, 34), numbers)
+            IO.Directory.Delete(dir, True)
+        End Using
+    End Sub
+
     ''' <summary>Payee and payer copies of the selected returns go to the report preview with the company's details.</summary>
     <Fact>
     Public Sub PrintsPayeeAndPayerCopiesOfTheSelectedReturns()
