@@ -16,7 +16,7 @@ Partial Public Class NavigationControl
 
         Dim templatePath As String
 
-        If MyHostType <> ReturnType.ANNUAL Then
+        If MyHostType = ReturnType.PARENT Then
             templatePath = MyHost2.ApplicationPath.ToString & "\Templates"
         Else
             If MyHostType = ReturnType.IEL Then

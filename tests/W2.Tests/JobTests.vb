@@ -138,6 +138,17 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Under the IEL host the blank form opens from the host's own Templates folder.</summary>
+    <Fact>
+    Public Sub PrintsTheBlankFormFromTheHostsTemplates()
+        Using w As New W2File
+            Dim dir = IO.Directory.CreateDirectory(IO.Path.Combine(w.ApplicationPath, "Templates")).FullName
+            IO.File.Copy(IO.Path.Combine(w.ApplicationPath, "..", "..", "Templates", "F499W2_rev07_CopyBC.pdf"), IO.Path.Combine(dir, "F499W2_rev07_CopyBC.pdf"), True)
+            Dim n = Nav(w)
+            Run(n, "PrintBlankReturnToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AddsW2ForAnEmployeeWithoutOne()
         Using w As New W2File
