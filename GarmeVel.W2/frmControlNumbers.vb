@@ -104,6 +104,8 @@ Public Class frmControlNumbers
         Dim blnDoUpdate As Boolean = True
         Dim NewControlNumber As Boolean = False
         Dim blnDoReAssign As Boolean = False
+        ' blnDoUpdate is reset for each row found below; a restart confirmed on any row is kept here.
+        Dim blnConfirmed As Boolean = False
 
         For Each objRow As dsClientData.tblControlNumbersRow In Me.DsClientData.tblControlNumbers.Rows
             Dim OrigRow As dsClientData.tblControlNumbersRow = Me.dsOriginal.tblControlNumbers.NewRow
@@ -122,7 +124,7 @@ Public Class frmControlNumbers
                         objRow.ControlMax < OrigRow.ControlMax Then
                         blnDoUpdate = True
                         ' Both prompts must be answered Yes. A No at either one restores the
-                        ' stored values and cancels the reassignment.
+                        ' stored values of this row and asks no reassignment for it.
                         If MsgBox("If you change the control ""From"" number any control number assigned previously to  F 499 R-2/W2 will be deleted. Do you want to continue?", vbYesNo, My.Settings.MsgBoxTitle) = vbNo Then
                             objRow.ControlFrom = OrigRow.ControlFrom
                             objRow.ControlTo = OrigRow.ControlTo
@@ -134,6 +136,7 @@ Public Class frmControlNumbers
                             objRow.ControlMax = OrigRow.ControlMax
                             blnDoUpdate = False
                         End If
+                        If blnDoUpdate Then blnConfirmed = True
                     End If
                 Else
                     ' A deleted range only needs to be written. It does not trigger reassignment.
@@ -145,6 +148,7 @@ Public Class frmControlNumbers
             End If
 
         Next
+        If blnConfirmed Then blnDoUpdate = True
 
         If blnDoUpdate = True Or NewControlNumber = True Or blnDoReAssign = True Then
             Me.TblControlNumbersBindingSource.EndEdit()

@@ -301,6 +301,24 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A restart confirmed on the first of two used ranges is saved and renumbers the filed form, though the later range is unchanged.</summary>
+    <Fact>
+    Public Sub SavesARestartConfirmedOnAnEarlierRange()
+        Using w As New W2File
+            w.AddW2("581234567", "TORRES", 1000)
+            w.Sql("UPDATE tblF499R2W2 SET Efiled = -1, F499R2W2ControlNumber = '000000100';" &
+                  "INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000199', '000000101');" &
+                  "INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000300', '000000399', '000000300');")
+            Dim f As New frmControlNumbers(w.TaxReturn)
+            f.Show()
+            f.DsClientData.tblControlNumbers(0).ControlFrom = "150"
+            Run(f, "ComputeTotal")
+            f.btnSave.PerformClick()
+            Assert.Equal("000000150", w.Scalar("SELECT F499R2W2ControlNumber FROM tblF499R2W2"))
+            f.Dispose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RoundsOrTruncatesByTheSetting()
         Using w As New W2File
