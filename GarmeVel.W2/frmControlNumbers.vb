@@ -137,6 +137,9 @@ Public Class frmControlNumbers
                             blnDoUpdate = False
                         End If
                         If blnDoUpdate Then blnConfirmed = True
+                    ElseIf objRow.ControlTo <> OrigRow.ControlTo Then
+                        ' A new end of a range with no number handed out only needs to be written.
+                        blnDoReAssign = True
                     End If
                 Else
                     ' A deleted range only needs to be written. It does not trigger reassignment.

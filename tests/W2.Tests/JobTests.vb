@@ -319,6 +319,21 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A new end typed for a range with no number handed out is saved.</summary>
+    <Fact>
+    Public Sub SavesANewEndOfAnUnusedRange()
+        Using w As New W2File
+            w.Sql("INSERT INTO tblControlNumbers (EntityID, ControlForm, ControlFrom, ControlTo, ControlMax) VALUES (1, 'tblF499R2W2', '000000100', '000000199', '000000100');")
+            Dim f As New frmControlNumbers(w.TaxReturn)
+            f.Show()
+            f.DsClientData.tblControlNumbers(0).ControlTo = "299"
+            Run(f, "ComputeTotal")
+            f.btnSave.PerformClick()
+            Assert.Equal("000000299", w.Scalar("SELECT ControlTo FROM tblControlNumbers"))
+            f.Dispose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RoundsOrTruncatesByTheSetting()
         Using w As New W2File
