@@ -95,6 +95,8 @@ Public Class frmControlNumbers
             If blank.ControlFrom.Trim = "" Then blank.Delete()
         Next
         Dim ForceReassignment As Boolean = True
+        ' A restart confirmed on any row; ForceReassignment is set anew for each row.
+        Dim RestartConfirmed As Boolean = False
         Dim theForm As ControlNumbers
         Dim writeRecord As Boolean = True
         Dim NewRecords As Boolean = False
@@ -132,6 +134,7 @@ Public Class frmControlNumbers
                             ' On restart the high-water mark goes back to the start of the range,
                             ' so From 000000500 gives Max 000000500.
                             row.ControlMax = Format(Long.Parse(row.ControlFrom), "000000000")
+                            RestartConfirmed = True
                         End If
                     Else
                         ' An end below the highest number already used is refused, and Save stops
@@ -164,7 +167,7 @@ Public Class frmControlNumbers
             Me.TblControlNumbersTableAdapter.Update(Me.DsClientData.tblControlNumbers)
         End If
         ' Reassignment runs only after Update, so it works from the saved ranges.
-        If ForceReassignment Then
+        If ForceReassignment Or RestartConfirmed Then
             theForm = New ControlNumbers(Me.TaxReturn)
             theForm.ReAssignControlNumbers(Me.theFormName)
         End If

@@ -428,6 +428,22 @@ Public Class ListJobTests
         End Using
     End Sub
 
+    ''' <summary>A restart confirmed on the first range renumbers the filed forms though a later range is left as it was.</summary>
+    <Fact>
+    Public Sub ControlNumbers_RestartOnOneRangeRenumbersWithALaterRangeUnchanged()
+        Using f As New F4807CFile
+            f.AddForm("581234567", "ANA", filed:=-1)
+            f.AddForm("581234568", "BETO", filed:=-1)
+            f.Sql("UPDATE tblF4807C SET ControlNo = '00000010' || (F4807CID - 1);" &
+                  "INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7C', '000000100', '000000199', '000000102', 1), ('480.7C', '000000300', '000000399', '000000300', 1);")
+            Dim ranges As New frmControlNumbers(f.TaxReturn, "480.7C")
+            ranges.Show()
+            ranges.DsClientData.tblControlNumbers(0).ControlFrom = "150"
+            Click(ranges, "btnSave_Click")
+            Assert.Equal("000000150,000000151|000000152", f.Scalar("SELECT (SELECT GROUP_CONCAT(ControlNo) FROM (SELECT ControlNo FROM tblF4807C ORDER BY ControlNo)) || '|' || (SELECT ControlMax FROM tblControlNumbers WHERE ControlFrom = '000000150')"))
+        End Using
+    End Sub
+
     ''' <summary>A correction on file for a filed original; returns its ID.</summary>
     Private Shared Function AddCorrection(ByVal f As F4807CFile, ByVal ssn As String) As Integer
         Dim id = f.AddForm(ssn, filed:=-1)
