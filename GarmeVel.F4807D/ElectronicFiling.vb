@@ -98,8 +98,8 @@ Public Class ElectronicFiling
         taF4807d.Connection = Connection
         taSummary.Connection = Connection
         Try
-            taEFile.Fill(dsClientData.tblElectronicFiling)
-            taSummary.Fill(dsClientData.tblSummary)
+            taEFile.Fill(dsClientData.tblElectronicFiling, EntityID)
+            taSummary.Fill(dsClientData.tblSummary, EntityID)
         Catch ex As Exception
             MyErrorHandler(ex)
             Return False
@@ -181,8 +181,8 @@ Public Class ElectronicFiling
         taF4807d.Connection = Connection
         taSummary.Connection = Connection
         Try
-            taEFile.Fill(dsClientData.tblElectronicFiling)
-            taSummary.Fill(dsClientData.tblSummary)
+            taEFile.Fill(dsClientData.tblElectronicFiling, EntityID)
+            taSummary.Fill(dsClientData.tblSummary, EntityID)
         Catch ex As Exception
             MyErrorHandler(ex)
             Return False
@@ -217,7 +217,7 @@ Public Class ElectronicFiling
         Try
             taF4807d.UpdateEfiledtoTrueState(DateTime.Now, EntityID)
             ' Correction forms are also marked as filed here, which CreateDisk does not do.
-            taF4807d.UpdateEFileCorrToTrue(DateTime.Now)
+            taF4807d.UpdateEFileCorrToTrue(DateTime.Now, EntityID)
         Catch ex As Exception
             MyErrorHandler(ex)
             Return False
@@ -234,7 +234,7 @@ Public Class ElectronicFiling
         Dim theReportType As String = "Z"
         Dim tblImpErr As New dsImport.tblImportErrorDataTable
         taEFile.Connection = Connection
-        taEFile.Fill(dsClientData.tblElectronicFiling)
+        taEFile.Fill(dsClientData.tblElectronicFiling, EntityID)
         ' Having no rows is not an error here. CreateDisk shows its own "no forms" message after
         ' its fill.
         If dsClientData.tblElectronicFiling.Rows.Count = 0 Then Return True 'No return for this page

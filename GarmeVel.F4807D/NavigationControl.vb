@@ -254,7 +254,7 @@ Partial Public Class NavigationControl
         'Fill the table 
         Dim electronicfiling As New dsClientDataTableAdapters.tblElectronicFilingTableAdapter
         electronicfiling.Connection = Connection
-        electronicfiling.Fill(ds.tblElectronicFiling)
+        electronicfiling.Fill(ds.tblElectronicFiling, EntityID)
         ' With no filing rows nothing is copied or written, yet the result is still True, so the
         ' caller's success message appears.
         If ds.tblElectronicFiling.Rows.Count = 0 Then Return True

@@ -135,8 +135,8 @@ Namespace dsClientDataTableAdapters
             Return Me.Execute("UPDATE tblF4807D SET EFiled = -1, EfiledDate = ? WHERE (EntityID = ?) AND (EFiled = 0)", EfiledDate, EntityID)
         End Function
 
-        Public Function UpdateEFileCorrToTrue(ByVal EfiledDate As Date) As Integer
-            Return Me.Execute("UPDATE tblF4807Dc SET EFiled = -1, EfiledDate = ? WHERE (EFiled = 0)", EfiledDate)
+        Public Function UpdateEFileCorrToTrue(ByVal EfiledDate As Date, ByVal EntityID As Integer) As Integer
+            Return Me.Execute("UPDATE tblF4807Dc SET EFiled = -1, EfiledDate = ? WHERE (EntityID = ?) AND (EFiled = 0)", EfiledDate, EntityID)
         End Function
     End Class
 
@@ -211,8 +211,8 @@ Namespace dsClientDataTableAdapters
     Public Class tblElectronicFilingTableAdapter
         Inherits QueryTableAdapter
 
-        Public Overloads Function Fill(ByVal dataTable As dsClientData.tblElectronicFilingDataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT * FROM qryF4807D_ElectronicFiling ORDER BY SocialSecurityNo")
+        Public Overloads Function Fill(ByVal dataTable As dsClientData.tblElectronicFilingDataTable, ByVal EntityID As Integer) As Integer
+            Return Me.FillBy(dataTable, "SELECT * FROM qryF4807D_ElectronicFiling WHERE (EntityID = ?) ORDER BY SocialSecurityNo", EntityID)
         End Function
     End Class
 

@@ -357,4 +357,29 @@ Public Class JobTests
             Assert.Equal(1, nav.tblF4807DGridViewBindingSource.Count)
         End Using
     End Sub
+
+    ''' <summary>The e-file of a second entity in one file (a withholding host's) holds that entity's forms and 480.5 totals only.</summary>
+    <Fact>
+    Public Sub ElectronicFileOfSecondEntityHoldsItsOwnFormsAndTotals()
+        Using f As New F4807DFile
+            f.AddForm("584123456", "JUAN DEL PUEBLO", 1200.5D, 30.25D)
+            f.Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyTypeofBusiness, CompanyTaxYear) VALUES (2, 'BETA CORP', '660654321', 'PO BOX 2', 'PONCE', 'PR', '00731', 3, '2011');" &
+                  "INSERT INTO tblPayees (EntityID, Name, SocialSecurityNo, PayeeAddress1, PayeeAddress2, PayeeCity, PayeeState, PayeeZip) VALUES (2, 'MARIA RIOS', '584654321', 'CALLE 2', '', 'PONCE', 'PR', '00731');" &
+                  "INSERT INTO tblF4807D (EntityID, PayeeID, CustomerNo, Line01Acc, Line01Tot, Line01Int, EFiled) VALUES (2, (SELECT MAX(PayeeID) FROM tblPayees), 'C-200', 'ACC2', 500, 10, 0);" &
+                  "INSERT INTO tblControlNumbers (ControlForm, ControlFrom, ControlTo, ControlMax, EntityID) VALUES ('480.7D', '000000200', '000000299', '000000200', 2);")
+            Dim t7d As String = Nothing, t5 As String = Nothing
+            modUtilities.MyHostType = modUtilities.ReturnType.PARENT
+            modUtilities.MyHost2 = New HostExample.WithholdingHost(f.DataPath)
+            Try
+                Assert.True(New ElectronicFiling(New InformativeTaxReturn(f.Path) With {.EntityID = 2}).CreateDiskIEL(t7d, t5))
+            Finally
+                modUtilities.MyHostType = modUtilities.ReturnType.IEL
+                modUtilities.MyHost2 = Nothing
+            End Try
+            Assert.Contains("584654321MARIA RIOS", Assert.Single(t7d.Split({vbCr(0), vbLf(0)}, StringSplitOptions.RemoveEmptyEntries)))
+            Assert.Contains("660654321BETA CORP", t5)
+            ' One form, 500.00 paid and 10.00 interest.
+            Assert.Equal("0000000001|000000000000051000", t5.Substring(158, 10) & "|" & t5.Substring(180, 18))
+        End Using
+    End Sub
 End Class
