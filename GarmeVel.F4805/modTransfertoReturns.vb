@@ -187,10 +187,14 @@ Module modTransfertoReturns
             If dsF4806X.tblSummary.Rows.Count > 0 Then
                 Dim F4806Summary As dsTransferToReturn.tblSummaryRow = DirectCast(dsF4806X.tblSummary.Rows(0), dsTransferToReturn.tblSummaryRow)
                 If NumberOfForms = 0 Then
-                    tblF4805TableAdapter.Insert(EntityID, False, False, F4806Summary.FormsCount, _
-                                              F4806Summary.F4806With01 + F4806Summary.F4806With02 + F4806Summary.F4806With03 + F4806Summary.F4806With04 + F4806Summary.F4806With05 + F4806Summary.F4806With06 + F4806Summary.F4806With07 + F4806Summary.F4806With08 + F4806Summary.F4806With09 + F4806Summary.F4806With10, _
-                                              F4806Summary.F4806Paid01 + F4806Summary.F4806Paid02 + F4806Summary.F4806Paid03 + F4806Summary.F4806Paid04 + F4806Summary.F4806Paid05 + F4806Summary.F4806Paid06 + F4806Summary.F4806Paid07 + F4806Summary.F4806Paid08 + F4806Summary.F4806Paid09 + F4806Summary.F4806Paid10, _
-                                              Nothing, "", CalledFrom4805, "")
+                    ' A null Paid01 sum means no type 3 forms exist for the entity, so nothing is
+                    ' inserted.
+                    If F4806Summary.IsF4806Paid01Null = False Then
+                        tblF4805TableAdapter.Insert(EntityID, False, False, F4806Summary.FormsCount, _
+                                                  F4806Summary.F4806With01 + F4806Summary.F4806With02 + F4806Summary.F4806With03 + F4806Summary.F4806With04 + F4806Summary.F4806With05 + F4806Summary.F4806With06 + F4806Summary.F4806With07 + F4806Summary.F4806With08 + F4806Summary.F4806With09 + F4806Summary.F4806With10, _
+                                                  F4806Summary.F4806Paid01 + F4806Summary.F4806Paid02 + F4806Summary.F4806Paid03 + F4806Summary.F4806Paid04 + F4806Summary.F4806Paid05 + F4806Summary.F4806Paid06 + F4806Summary.F4806Paid07 + F4806Summary.F4806Paid08 + F4806Summary.F4806Paid09 + F4806Summary.F4806Paid10, _
+                                                  Nothing, "", CalledFrom4805, "")
+                    End If
                 Else
                     tblF4805TableAdapter.Fill(dsF4805.tblF4805, tblFormsTableAdapter.GetFormId(EntityID, CalledFrom4805))
                     Dim F4805Row As dsClientData.tblF4805Row = DirectCast(dsF4805.tblF4805.Rows(0), dsClientData.tblF4805Row)
@@ -229,10 +233,13 @@ Module modTransfertoReturns
             If dsF4806X.tblSummary.Rows.Count > 0 Then
                 Dim F4806Summary As dsTransferToReturn.tblSummaryRow = DirectCast(dsF4806X.tblSummary.Rows(0), dsTransferToReturn.tblSummaryRow)
                 If NumberOfForms = 0 Then
-                    tblF4805TableAdapter.Insert(EntityID, False, False, F4806Summary.FormsCount, _
-                                             F4806Summary.F4806With01 + F4806Summary.F4806With02 + F4806Summary.F4806With03 + F4806Summary.F4806With04 + F4806Summary.F4806With05 + F4806Summary.F4806With06 + F4806Summary.F4806With07 + F4806Summary.F4806With08 + F4806Summary.F4806With09 + F4806Summary.F4806With10 + F4806Summary.F4806With11, _
-                                             F4806Summary.F4806Paid01 + F4806Summary.F4806Paid02 + F4806Summary.F4806Paid03 + F4806Summary.F4806Paid04 + F4806Summary.F4806Paid05 + F4806Summary.F4806Paid06 + F4806Summary.F4806Paid07 + F4806Summary.F4806Paid08 + F4806Summary.F4806Paid09 + F4806Summary.F4806Paid10 + F4806Summary.F4806Paid11, _
-                                             Nothing, "", CalledFrom4805, "")
+                    ' Likewise, no type 5 forms leave Paid01 null and nothing is inserted.
+                    If F4806Summary.IsF4806Paid01Null = False Then
+                        tblF4805TableAdapter.Insert(EntityID, False, False, F4806Summary.FormsCount, _
+                                                 F4806Summary.F4806With01 + F4806Summary.F4806With02 + F4806Summary.F4806With03 + F4806Summary.F4806With04 + F4806Summary.F4806With05 + F4806Summary.F4806With06 + F4806Summary.F4806With07 + F4806Summary.F4806With08 + F4806Summary.F4806With09 + F4806Summary.F4806With10 + F4806Summary.F4806With11, _
+                                                 F4806Summary.F4806Paid01 + F4806Summary.F4806Paid02 + F4806Summary.F4806Paid03 + F4806Summary.F4806Paid04 + F4806Summary.F4806Paid05 + F4806Summary.F4806Paid06 + F4806Summary.F4806Paid07 + F4806Summary.F4806Paid08 + F4806Summary.F4806Paid09 + F4806Summary.F4806Paid10 + F4806Summary.F4806Paid11, _
+                                                 Nothing, "", CalledFrom4805, "")
+                    End If
                 Else
                     tblF4805TableAdapter.Fill(dsF4805.tblF4805, tblFormsTableAdapter.GetFormId(EntityID, CalledFrom4805))
                     Dim F4805Row As dsClientData.tblF4805Row = DirectCast(dsF4805.tblF4805.Rows(0), dsClientData.tblF4805Row)

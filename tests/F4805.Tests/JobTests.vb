@@ -111,6 +111,17 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>480.6B and 6C with no forms of the type and no summary yet: nothing to transfer, so nothing is stored and the transfer does not fail.</summary>
+    <Fact>
+    Public Sub TransfersNothingForATypeWithNoFormsAndNoSummary()
+        Using f As New F4805File
+            Dim transfer = GetType(NavigationControl).Assembly.GetType("GarmeVel.modTransfertoReturns").GetMethod("FillReturnByTypeOf4806")
+            Assert.True(CBool(transfer.Invoke(Nothing, {1, "", "", 2, f.Connection})))
+            Assert.True(CBool(transfer.Invoke(Nothing, {1, "", "", 3, f.Connection})))
+            Assert.Equal(0L, Convert.ToInt64(f.Scalar("SELECT COUNT(*) FROM tblF4805")))
+        End Using
+    End Sub
+
     ''' <summary>Under IEL the print carries the e-filed signature when every form of the type is filed, else the watermark.</summary>
     <Fact>
     Public Sub PrintsSignedWhenAllFiledElseWatermark()
