@@ -415,9 +415,8 @@ Module modTransfertoReturns
         NumberOfForms = tblFormsTableAdapter.CountFormsByFormType(EntityID, DataLayer.FormType.F4807D)
         Dim tbl7D As New dsTransferToReturnTableAdapters.tblSummary7DTableAdapter
         tbl7D.Connection = Connection
-        ' This summary is filled without an EntityID argument, and its first row is taken as this
-        ' entity's totals.
-        tbl7D.Fill(dsTransFer.tblSummary7D)
+        ' This summary is filled for this entity only, and its first row is taken as its totals.
+        tbl7D.Fill(dsTransFer.tblSummary7D, EntityID)
         If dsTransFer.tblSummary7D.Rows.Count > 0 Then
             Dim F7D As dsTransferToReturn.tblSummary7DRow = DirectCast(dsTransFer.tblSummary7D.Rows(0), dsTransferToReturn.tblSummary7DRow)
             Dim AmountWithheld As Decimal = 0

@@ -122,6 +122,19 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Two entities with 480.7D forms in one file (a withholding host's): the second entity's summary gets its own totals.</summary>
+    <Fact>
+    Public Sub Transfers4807DTotalsOfTheSecondEntityToItsSummary()
+        Using f As New F4805File
+            f.Sql("INSERT INTO tblBasicInfo (EntityID, CompanyName, CompanyIDNumber, CompanyPostalAddress1, CompanyPostalCity, CompanyPostalState, CompanyPostalZip, CompanyTypeofBusiness, CompanyTaxYear) VALUES (2, 'BETA CORP', '660654321', 'PO BOX 2', 'PONCE', 'PR', '00731', 3, '2011');" &
+                  "INSERT INTO tblPayees (PayeeID, EntityID, Name) VALUES (2, 2, 'MARIA RIOS');" &
+                  "INSERT INTO tblF4807D (EntityID, PayeeID, Line01Tot) VALUES (1, 1, 100), (1, 1, 200), (2, 2, 500);")
+            Dim transfer = GetType(NavigationControl).Assembly.GetType("GarmeVel.modTransfertoReturns").GetMethod("FillReturnByTypeOf4806")
+            Assert.True(CBool(transfer.Invoke(Nothing, {2, "", "", 9, f.Connection})))
+            Assert.Equal("1|0|500", CStr(f.Scalar("SELECT F4805NumberOfDocuments || '|' || F4805AmountWithheld || '|' || F4805TotalAmountPaid FROM tblF4805 WHERE EntityID = 2 AND TypeOf480 = 9")))
+        End Using
+    End Sub
+
     ''' <summary>Under IEL the print carries the e-filed signature when every form of the type is filed, else the watermark.</summary>
     <Fact>
     Public Sub PrintsSignedWhenAllFiledElseWatermark()
