@@ -132,10 +132,12 @@ Public Class NavigationControl
             Try
                 Me.TblFormsTableAdapter.InsertForm(entity)
                 Me.TblFormsTableAdapter.Fill(Me.DsClientData.tblForms, entity)
-                Dim DBFunc As New VALRENO.Utilities.OledbDatabases(Connection)
-                ' The seven line-10 columns of tblF4806B1 are set to 0 before the new form is
-                ' opened.
-                DBFunc.ExecuteSQLStatement("UPDATE tblF4806B1 SET tblF4806B1.F4806B1_C1_L10 = 0, tblF4806B1.F4806B1_C2_L10 = 0, tblF4806B1.F4806B1_C3_L10 = 0, tblF4806B1.F4806B1_C4_L10 = 0, tblF4806B1.F4806B1_C5_L10 = 0, tblF4806B1.F4806B1_C6_L10 = 0, tblF4806B1.F4806B1_C7_L10 = 0 WHERE (((tblF4806B1.EntityID)=1));")
+                ' The seven line-10 columns of this entity's tblF4806B1 row are set to 0 before the new
+                ' form is opened.
+                Dim Line10Command As New OleDbCommand("UPDATE tblF4806B1 SET tblF4806B1.F4806B1_C1_L10 = 0, tblF4806B1.F4806B1_C2_L10 = 0, tblF4806B1.F4806B1_C3_L10 = 0, tblF4806B1.F4806B1_C4_L10 = 0, tblF4806B1.F4806B1_C5_L10 = 0, tblF4806B1.F4806B1_C6_L10 = 0, tblF4806B1.F4806B1_C7_L10 = 0 WHERE (((tblF4806B1.EntityID)=?));", Connection)
+                Line10Command.Parameters.AddWithValue("EntityID", entity)
+                If Connection.State <> ConnectionState.Open Then Connection.Open()
+                Line10Command.ExecuteNonQuery()
                 Dim row As DsClientData.tblFormsRow = CType(Me.DsClientData.tblForms.Rows(0), DsClientData.tblFormsRow)
                 LoadData()
                 ' Open forms are closed before the new form is opened, so only one editor for this

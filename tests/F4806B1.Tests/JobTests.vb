@@ -38,6 +38,17 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A new form zeroes line 10 of its own entity's row only.</summary>
+    <Fact>
+    Public Sub CreatingAnotherEntitysFormKeepsLine10OfTheFirst()
+        Using f As New F4806B1File
+            f.Sql("INSERT INTO tblF4806B1 (EntityID, F4806B1_C1_L10) VALUES (1, 5);")
+            F4806B1File.Run(f.Nav(), "CreateForm", 2)
+            Assert.Equal(5D, CDec(f.Scalar("SELECT F4806B1_C1_L10 FROM tblF4806B1 WHERE EntityID = 1")))
+            Assert.Equal(0D, CDec(f.Scalar("SELECT F4806B1_C1_L10 FROM tblF4806B1 WHERE EntityID = 2")))
+        End Using
+    End Sub
+
     ''' <summary>C4 = C2 - C3, C6/C7 the excess either way, Diff = withheld - deposited; the part totals must agree before a save.</summary>
     <Fact>
     Public Sub ComputesValidatesSavesAndReopens()
