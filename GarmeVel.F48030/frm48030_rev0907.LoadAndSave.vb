@@ -434,6 +434,7 @@ Partial Public Class frm48030_rev0907
 
         Dim drv1 As DataRowView = Me.tblF48030PartIBindingSource.Current
         Dim drv2 As DataRowView = Me.tblF48030PartIIBindingSource.Current
+        Dim drv3 As DataRowView = Me.TblBasicInfoBindingSource.Current
 
         ' With no 480.30 row loaded for this entity (or a load that failed), Current is Nothing
         ' and there is nothing to save, so the panel may close.
@@ -452,7 +453,7 @@ Partial Public Class frm48030_rev0907
             drv1.BeginEdit() : drv2.BeginEdit()
         End If
 
-        If (Utilities.DataRowChanged(drv1.Row)) Then
+        If Utilities.DataRowChanged(drv1.Row) Or Utilities.DataRowChanged(drv2.Row) Or Utilities.DataRowChanged(drv3.Row) Then
             If drv1.IsNew Or drv1.IsEdit Or drv2.IsNew Or drv2.IsEdit Then
 
                 ' Question (32) plus YesNoCancel (3) plus DefaultButton1 (0) gives style 35, with
@@ -466,10 +467,11 @@ Partial Public Class frm48030_rev0907
                         ' caller keeps the panel open and the edits are kept.
                         If Not SaveData() Then Return False
                     Case MsgBoxResult.No
-                        ' Answering No discards the pending edits on both parts before the panel
-                        ' closes.
+                        ' Answering No discards the pending edits on both parts and the basic
+                        ' information before the panel closes.
                         Me.tblF48030PartIBindingSource.CancelEdit()
                         Me.tblF48030PartIIBindingSource.CancelEdit()
+                        Me.TblBasicInfoBindingSource.CancelEdit()
                 End Select
 
             End If

@@ -328,4 +328,25 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>An edit to Part II alone, or to the basic information alone, also asks to be saved on closing.</summary>
+    <Fact>
+    Public Sub AsksToSavePartTwoAndBasicInfoEdits()
+        Using f As New F48030File
+            f.Sql("UPDATE tblBasicInfo SET CompanyPhysicalAddress1 = 'CALLE 1', CompanyMuninID = 65, CompanyIndustrialCode = '5400' WHERE EntityID = 1;" &
+                  "INSERT INTO tblF48030 (EntityID, F48030TypeOfIndustry, ChangeOfAddress) VALUES (1, 'CONSULTING', 2);")
+            Dim frm As New frm48030_rev0907(f.TaxReturn, 1)
+            f.Container.Controls.Add(frm)
+            f.Window.Activate()
+            For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
+            For Each kv In {"F48030TypeOfIndustryTextBox=RETAIL SALES", "CompanyPhysicalAddress1TextBox=CALLE 2"}
+                f.Messages.Clear()
+                Dim tb = Box(frm, kv.Split("="c)(0))
+                tb.Focus() : tb.Text = kv.Split("="c)(1)
+                Assert.True(frm.CloseForm())
+                Assert.Contains("Do you wish to save changes made?", f.Messages)
+            Next
+            Assert.Equal("RETAIL SALES|CALLE 2", CStr(f.Scalar("SELECT F48030TypeOfIndustry || '|' || CompanyPhysicalAddress1 FROM tblF48030, tblBasicInfo")))
+        End Using
+    End Sub
+
 End Class
