@@ -74,6 +74,13 @@ Public Class frmControlNumbers
         ComputeTotal()
     End Sub
 
+    Private Sub TblControlNumbersDataGridView_CellValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles TblControlNumbersDataGridView.CellValidating
+        ' From and To take a whole number only: other text, or none, makes the Total Numbers
+        ' conversion throw when the row is committed. The cell stays in edit until one is typed or Esc
+        ' undoes the edit.
+        e.Cancel = Not Me.TblControlNumbersDataGridView.Columns(e.ColumnIndex).ReadOnly AndAlso Not Long.TryParse(CStr(e.FormattedValue), Nothing)
+    End Sub
+
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         If Not Me.TblControlNumbersBindingSource.Current Is Nothing Then
             Dim theRow As dsClientData.tblControlNumbersRow = CType(CType(Me.TblControlNumbersBindingSource.Current, DataRowView).Row, dsClientData.tblControlNumbersRow)

@@ -394,6 +394,23 @@ Public Class ListJobTests
     End Sub
 
     <Fact>
+    Public Sub ControlNumberRanges_RefuseAFromThatIsNoNumber()
+        Using f As New F4807CFile
+            Dim ranges As New frmControlNumbers(f.TaxReturn, "480.7C")
+            ranges.Show()
+            ' ABC typed in the new row's From cell (column 2), and the cell left before To is typed.
+            Dim grid = ranges.TblControlNumbersDataGridView
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(2)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "ABC"
+            grid.NotifyCurrentCellDirty(True)
+            Assert.False(grid.EndEdit())
+            Assert.Empty(ranges.DsClientData.tblControlNumbers.Select("ControlFrom = 'ABC'"))
+            ranges.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ControlNumbers_AreAssignedInSortOrderAndReset()
         Using f As New F4807CFile
             f.AddForm("581234568", "BETO")
