@@ -134,10 +134,6 @@ Module modTransfertoReturns
                         If MyHostType <> ReturnType.IEL Then
                             MsgBox("There is no information to transfer for 480.5. The 4806X form must be transfered first.", MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
                         End If
-                        ' Exit Sub leaves the whole TransferSub, not just this branch. When
-                        ' FillReturn asks for all four types, an empty type A also skips B, C and
-                        ' D.
-                        Exit Sub
                     End If
 
                 Else
@@ -164,9 +160,6 @@ Module modTransfertoReturns
                             If MyHostType <> ReturnType.IEL Then
                                 MsgBox("The are no forms to transfer.", MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
                             End If
-                            ' This also ends TransferSub, so any later selected types are not
-                            ' transferred.
-                            Exit Sub
                         End If
                     End If
                 End If
@@ -216,7 +209,6 @@ Module modTransfertoReturns
                             If MyHostType <> ReturnType.IEL Then
                                 MsgBox("The are no forms to transfer.", MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
                             End If
-                            Exit Sub
                         End If
                     End If
                 End If
@@ -261,7 +253,6 @@ Module modTransfertoReturns
                             If MyHostType <> ReturnType.IEL Then
                                 MsgBox("The are no forms to transfer.", MsgBoxStyle.Exclamation, My.Settings.MsgBoxTitle)
                             End If
-                            Exit Sub
                         End If
                     End If
                 End If

@@ -122,6 +122,24 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>The full transfer of an entity with no 480.6A forms (no summary, then an empty summary, as for empty 6B and 6C) still transfers 6C and 6D.</summary>
+    <Fact>
+    Public Sub FullTransferWithNoTypeAFormsTransfersTheOtherTypes()
+        Using f As New F4805File
+            f.Add4806("5", 10D, 1D)
+            f.Add4806("X", 10D, 1D)
+            Dim transfer = GetType(NavigationControl).Assembly.GetType("GarmeVel.modTransfertoReturns").GetMethod("FillReturn")
+            Dim got = Function(t As Integer) CStr(f.Scalar("SELECT F4805NumberOfDocuments || '|' || F4805AmountWithheld || '|' || F4805TotalAmountPaid FROM tblF4805 WHERE TypeOf480 = " & t))
+            Assert.True(CBool(transfer.Invoke(Nothing, {f.Connection, 1, "", ""})))
+            Assert.Equal("1|11|110", got(3))
+            Assert.Equal("1|7|100", got(4))
+            f.Sql("DELETE FROM tblF4806X WHERE F4806XType = '5'; INSERT INTO tblF4805 (EntityID, TypeOf480) VALUES (1, 1), (1, 2);")
+            f.Add4806("X", 10D, 1D)
+            Assert.True(CBool(transfer.Invoke(Nothing, {f.Connection, 1, "", ""})))
+            Assert.Equal("2|14|200", got(4))
+        End Using
+    End Sub
+
     ''' <summary>Two entities with 480.7D forms in one file (a withholding host's): the second entity's summary gets its own totals.</summary>
     <Fact>
     Public Sub Transfers4807DTotalsOfTheSecondEntityToItsSummary()
