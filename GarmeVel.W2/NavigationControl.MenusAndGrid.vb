@@ -77,19 +77,18 @@ Partial Public Class NavigationControl
                         progressBar.IncreaseProgress()
                         If rowGrid.IsSelected = True Then
                             ' ANNUAL deletes the employee by ID. IEL deletes the form through
-                            ' DeleteFormNotEFiled and then the employee by SSN. Every other type
-                            ' deletes only the form.
+                            ' DeleteFormNotEFiled and, when that deleted it, its employee by ID.
+                            ' Every other type deletes only the form.
                             If MyHostType = ReturnType.ANNUAL Then
                                 Dim tblEmployees As New dsClientDataTableAdapters.tblEmployeesTableAdapter()
                                 tblEmployees.Connection = Connection
                                 tblEmployees.DeleteByEmployeeID(rowGrid.F499R2W2EmployeeID)
                             ElseIf MyHostType = ReturnType.IEL Then
-                                Me.TblF499R2W2TableAdapter.DeleteFormNotEFiled(rowGrid.F499R2W2ID, False)
-                                If MyHostType = ReturnType.IEL Then
-                                    ' Quotes in the SSN are doubled so it stays inside the SQL
-                                    ' string literal.
-                                    Dim sqlDelete = "DELETE *.* FROM tblEmployees WHERE tblEmployees.SocialSecurityNo='" & Replace(rowGrid.SocialSecurityNo, "'", "''") & "'"
-                                    ExecuteSQLStatement(sqlDelete, Connection)
+                                ' An e-filed form is kept (no row deleted), and so is its employee.
+                                If Me.TblF499R2W2TableAdapter.DeleteFormNotEFiled(rowGrid.F499R2W2ID, False) > 0 Then
+                                    Dim tblEmployees As New dsClientDataTableAdapters.tblEmployeesTableAdapter()
+                                    tblEmployees.Connection = Connection
+                                    tblEmployees.DeleteByEmployeeID(rowGrid.F499R2W2EmployeeID)
                                 End If
                             Else
                                 Dim table As New dsClientDataTableAdapters.tblF499R2W2TableAdapter()

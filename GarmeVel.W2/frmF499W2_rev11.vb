@@ -207,12 +207,12 @@ Public Class frmF499W2_rev11
                             ' the save prompt.
                             FormDeleted = True
 
-                            ' IEL returns remove employee rows by SSN, which was read from the box
-                            ' when the button was clicked.
+                            ' IEL returns remove the statement's own employee row, by the ID read
+                            ' above.
                             If MyHostType = ReturnType.IEL Then
-                                Dim sqlDelRecord As String
-                                sqlDelRecord = "DELETE *.* FROM tblEmployees WHERE tblEmployees.SocialSecurityNo='" & SSN.Replace("'", "''") & "'"
-                                ExecuteSQLStatement(sqlDelRecord, Connection)
+                                Dim tblEmployeesTA As New dsClientDataTableAdapters.tblEmployeesTableAdapter
+                                tblEmployeesTA.Connection = Connection
+                                tblEmployeesTA.DeleteByEmployeeID(formEmployeeID)
                             End If
 
                             RaiseEvent OnDeleted()

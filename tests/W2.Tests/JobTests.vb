@@ -138,6 +138,26 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>Deleting W-2s under the IEL host, on the form or selected in the list, deletes only the deleted forms' own employees; an e-filed form stays with its employee.</summary>
+    <Fact>
+    Public Sub DeletingW2sKeepsFiledFormsAndOtherEmployees()
+        Using w As New W2File
+            Dim filed = w.AddW2("581234567", "TORRES", 1000)
+            Dim f As New frmF499W2_rev11(w.TaxReturn, w.AddW2("582345678", "ORTIZ", 2000))
+            w.Sql("UPDATE tblF499R2W2 SET Efiled = -1 WHERE F499R2W2ID = " & filed & ";" &
+                  "INSERT INTO tblEmployees (EntityID, SocialSecurityNo, FirstName, LastFather) VALUES (2, '582345678', 'JUAN', 'ORTIZ');")
+            w.Container.Controls.Add(f)
+            f.btnDelete.PerformClick()
+            w.AddW2("582345678", "ORTIZ", 3000)
+            Dim n = Nav(w)
+            n.btnSelectAll.PerformClick()
+            Run(n, "DeleteSelectedFormsToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(CLng(filed), CLng(w.Scalar("SELECT F499R2W2ID FROM tblF499R2W2")))
+            Assert.Equal(1L, CLng(w.Scalar("SELECT COUNT(*) FROM tblEmployees WHERE SocialSecurityNo = '581234567'")))
+            Assert.Equal(2L, CLng(w.Scalar("SELECT EntityID FROM tblEmployees WHERE SocialSecurityNo = '582345678'")))
+        End Using
+    End Sub
+
     ''' <summary>Under the IEL host the blank form opens from the host's own Templates folder.</summary>
     <Fact>
     Public Sub PrintsTheBlankFormFromTheHostsTemplates()
