@@ -192,4 +192,11 @@ Public Class frmControlNumbers
         Me.ComputeTotal()
     End Sub
 
+    Private Sub TblControlNumbersDataGridView_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles TblControlNumbersDataGridView.CellValidating
+        ' From and To take a whole number only: other text, or none, makes the Total Numbers
+        ' conversion throw when the row is committed. The cell stays in edit until one is typed or Esc
+        ' undoes the edit.
+        e.Cancel = Not Me.TblControlNumbersDataGridView.Columns(e.ColumnIndex).ReadOnly AndAlso Not Integer.TryParse(CStr(e.FormattedValue), Nothing)
+    End Sub
+
 End Class

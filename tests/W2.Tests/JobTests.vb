@@ -355,6 +355,23 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ControlNumberRanges_RefuseAFromThatIsNoNumber()
+        Using w As New W2File
+            Dim f As New frmControlNumbers(w.TaxReturn)
+            f.Show()
+            ' ABC typed in the new row's From cell (column 2), and the cell left before To is typed.
+            Dim grid = f.TblControlNumbersDataGridView
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(2)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "ABC"
+            grid.NotifyCurrentCellDirty(True)
+            Assert.False(grid.EndEdit())
+            Assert.Empty(f.DsClientData.tblControlNumbers.Select("ControlFrom = 'ABC'"))
+            f.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RoundsOrTruncatesByTheSetting()
         Using w As New W2File
             w.AddW2("581234567", "TORRES", 1000.456D)
