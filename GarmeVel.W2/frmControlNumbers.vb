@@ -97,9 +97,10 @@ Public Class frmControlNumbers
         Me.TblControlNumbersDataGridView.Refresh()
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' Rows left with no From (the grid's empty new rows) are dropped, not saved.
+        ' Rows left with no From (the grid's empty new rows), and new rows left with no To, are
+        ' dropped, not saved. A stored range with no To is kept.
         For Each blank As dsClientData.tblControlNumbersRow In Me.DsClientData.tblControlNumbers.Select()
-            If blank.IsNull("ControlFrom") Then blank.Delete()
+            If blank.IsNull("ControlFrom") OrElse (blank.RowState = DataRowState.Added AndAlso blank.IsNull("ControlTo")) Then blank.Delete()
         Next
         Dim blnDoUpdate As Boolean = True
         Dim NewControlNumber As Boolean = False

@@ -371,6 +371,25 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A new range given a From and no To is not saved.</summary>
+    <Fact>
+    Public Sub DropsANewRangeWithNoTo()
+        Using w As New W2File
+            Dim f As New frmControlNumbers(w.TaxReturn)
+            f.Show()
+            ' 300 typed in the new row's From cell (column 2), and Save clicked before To is typed.
+            Dim grid = f.TblControlNumbersDataGridView
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(2)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "300"
+            grid.NotifyCurrentCellDirty(True)
+            grid.EndEdit()
+            f.btnSave.PerformClick()
+            Assert.Equal(0L, CLng(w.Scalar("SELECT COUNT(*) FROM tblControlNumbers")))
+            f.Dispose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RoundsOrTruncatesByTheSetting()
         Using w As New W2File
