@@ -97,6 +97,9 @@ Public Class frmControlNumbers
         Me.TblControlNumbersDataGridView.Refresh()
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        ' The grid's own new row goes first (the screen closes after saving): left on it, Mono's grid
+        ' commits another empty row while the rows below are dropped, and that row would be saved.
+        Me.TblControlNumbersDataGridView.AllowUserToAddRows = False
         ' Rows left with no From (the grid's empty new rows), and new rows left with no To, are
         ' dropped, not saved. A stored range with no To is kept.
         For Each blank As dsClientData.tblControlNumbersRow In Me.DsClientData.tblControlNumbers.Select()

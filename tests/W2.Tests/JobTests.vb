@@ -390,6 +390,32 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A range typed and the grid's empty new row clicked before Save: only the range is saved.</summary>
+    <Fact>
+    Public Sub DropsTheEmptyNewRowClickedBeforeSave()
+        Using w As New W2File
+            Dim f As New frmControlNumbers(w.TaxReturn)
+            f.Show()
+            ' 100 and 199 typed in the new row's From and To cells (columns 2 and 3).
+            Dim grid = f.TblControlNumbersDataGridView
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(2)
+            For Each typed In {"100", "199"}
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = typed
+                grid.NotifyCurrentCellDirty(True)
+                grid.EndEdit()
+                grid.CurrentCell = grid.Rows(grid.CurrentCell.RowIndex).Cells(3)
+            Next
+            Dim cell = grid.GetCellDisplayRectangle(2, grid.NewRowIndex, False)
+            Dim click As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)
+            Run(grid, "OnMouseDown", click)
+            Run(grid, "OnMouseUp", click)
+            f.btnSave.PerformClick()
+            Assert.Equal(1L, CLng(w.Scalar("SELECT COUNT(*) FROM tblControlNumbers")))
+            f.Dispose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RoundsOrTruncatesByTheSetting()
         Using w As New W2File
