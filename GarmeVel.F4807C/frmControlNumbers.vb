@@ -96,6 +96,9 @@ Public Class frmControlNumbers
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        ' The grid's own new row goes first (the screen closes after saving): left on it, Mono's grid
+        ' commits another empty row while the rows below are dropped, and that row would be saved.
+        Me.TblControlNumbersDataGridView.AllowUserToAddRows = False
         ComputeTotal()
         ' Rows left with no From (the grid's empty new rows) are dropped, not saved.
         For Each blank As dsClientData.tblControlNumbersRow In Me.DsClientData.tblControlNumbers.Select()

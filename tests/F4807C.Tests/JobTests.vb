@@ -411,6 +411,32 @@ Public Class ListJobTests
     End Sub
 
     <Fact>
+    Public Sub ControlNumberRanges_DropTheEmptyNewRowClickedBeforeSave()
+        Using f As New F4807CFile
+            Dim ranges As New frmControlNumbers(f.TaxReturn, "480.7C")
+            ranges.Show()
+            ' 100 and 199 typed in the new row's From and To cells (columns 2 and 3).
+            Dim grid = ranges.TblControlNumbersDataGridView
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(2)
+            For Each typed In {"100", "199"}
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = typed
+                grid.NotifyCurrentCellDirty(True)
+                grid.EndEdit()
+                grid.CurrentCell = grid.Rows(grid.CurrentCell.RowIndex).Cells(3)
+            Next
+            ' The grid's empty new row clicked, then Save: only the range is saved.
+            Dim cell = grid.GetCellDisplayRectangle(2, grid.NewRowIndex, False)
+            Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)
+            For Each handler In {"OnMouseDown", "OnMouseUp"}
+                GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {mouse})
+            Next
+            Click(ranges, "btnSave_Click")
+            Assert.Equal("000000100|000000199|000000100", f.Scalar("SELECT GROUP_CONCAT(ControlFrom || '|' || ControlTo || '|' || ControlMax) FROM tblControlNumbers"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ControlNumbers_AreAssignedInSortOrderAndReset()
         Using f As New F4807CFile
             f.AddForm("581234568", "BETO")
