@@ -97,7 +97,7 @@ Public Class frmControlNumbers
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' The grid's own new row goes first (the screen closes after saving): left on it, Mono's grid
-        ' commits another empty row while the rows below are dropped, and that row would be saved.
+        ' commits another empty row while the rows below are dropped, and Save would fail on its empty From.
         Me.TblControlNumbersDataGridView.AllowUserToAddRows = False
         ComputeTotal()
         ' Rows left with no From (the grid's empty new rows) are dropped, not saved.
